@@ -1,0 +1,12 @@
+Public Class DataGrid_3_setting
+    Inherits DataGrid_setting
+
+    ''' <summary>
+    ''' Implicitly runs the parameterless DataGrid_setting constructor; this preset adds nothing
+    ''' else.
+    ''' </summary>
+    Public Sub New()
+
+    End Sub
+
+End Class

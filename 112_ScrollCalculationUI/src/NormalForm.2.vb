@@ -1,0 +1,749 @@
+Option Strict On
+
+Imports FZ_CustomControl
+Imports ProcItemForm
+
+Partial Public Class NormalForm
+    Inherits ProcItemForm.ProcItemForm
+
+#Region "Windows フォーム デザイナで生成されたコード "
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart4()
+        '
+        'lblTH2_1
+        '
+        Me.lblTH2_1.TextIdent = "lblTH2"
+        Me.lblTH2_1.TransparentBackground = True
+        Me.lblTH2_1.UnitNo = -1
+        '
+        'lblR3_1
+        '
+        Me.lblR3_1.DataIdent = ""
+        Me.lblR3_1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblR3_1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblR3_1.Location = New System.Drawing.Point(15, 75)
+        Me.lblR3_1.Name = "lblR3_1"
+        Me.lblR3_1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblR3_1.RefreshWindow = Nothing
+        Me.lblR3_1.Size = New System.Drawing.Size(85, 19)
+        Me.lblR3_1.StopChangeEvent = True
+        Me.lblR3_1.TabIndex = 89
+        Me.lblR3_1.Text = "R3 ："
+        Me.lblR3_1.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblR3_1.TextIdent = "lblR3"
+        Me.lblR3_1.TransparentBackground = True
+        Me.lblR3_1.UnitNo = -1
+        '
+        'lblR2_1()
+        '
+        Me.lblR2_1.DataIdent = ""
+        Me.lblR2_1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblR2_1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblR2_1.Location = New System.Drawing.Point(15, 50)
+        Me.lblR2_1.Name = "lblR2_1"
+        Me.lblR2_1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblR2_1.RefreshWindow = Nothing
+        Me.lblR2_1.Size = New System.Drawing.Size(85, 19)
+        Me.lblR2_1.StopChangeEvent = True
+        Me.lblR2_1.TabIndex = 88
+        Me.lblR2_1.Text = "R2 ："
+        Me.lblR2_1.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblR2_1.TextIdent = "lblR2"
+        Me.lblR2_1.TransparentBackground = True
+        Me.lblR2_1.UnitNo = -1
+        '
+        'lblTH1_1
+        '
+        Me.lblTH1_1.DataIdent = ""
+        Me.lblTH1_1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblTH1_1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblTH1_1.Location = New System.Drawing.Point(260, 25)
+        Me.lblTH1_1.Name = "lblTH1_1"
+        Me.lblTH1_1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblTH1_1.RefreshWindow = Nothing
+        Me.lblTH1_1.Size = New System.Drawing.Size(85, 19)
+        Me.lblTH1_1.StopChangeEvent = True
+        Me.lblTH1_1.TabIndex = LOCATION_LMTY
+        Me.lblTH1_1.Text = "Θ1 ："
+        Me.lblTH1_1.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblTH1_1.TextIdent = "lblTH1"
+        Me.lblTH1_1.TransparentBackground = True
+        Me.lblTH1_1.UnitNo = -1
+        '
+        'lblR1_1()
+        '
+        Me.lblR1_1.DataIdent = ""
+        Me.lblR1_1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblR1_1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblR1_1.Location = New System.Drawing.Point(15, 25)
+        Me.lblR1_1.Name = "lblR1_1"
+        Me.lblR1_1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblR1_1.RefreshWindow = Nothing
+        Me.lblR1_1.Size = New System.Drawing.Size(85, 19)
+        Me.lblR1_1.StopChangeEvent = True
+        Me.lblR1_1.TabIndex = 86
+        Me.lblR1_1.Text = "R1 ："
+        Me.lblR1_1.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblR1_1.TextIdent = "lblR1"
+        Me.lblR1_1.TransparentBackground = True
+        Me.lblR1_1.UnitNo = -1
+        '
+        'lblTH1Value1
+        '
+        Me.lblTH1Value1.DataIdent = ""
+        Me.lblTH1Value1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblTH1Value1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblTH1Value1.Location = New System.Drawing.Point(351, 25)
+        Me.lblTH1Value1.Name = "lblTH1Value1"
+        Me.lblTH1Value1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblTH1Value1.RefreshWindow = Nothing
+        Me.lblTH1Value1.Size = New System.Drawing.Size(125, 19)
+        Me.lblTH1Value1.StopChangeEvent = True
+        Me.lblTH1Value1.TabIndex = 80
+        Me.lblTH1Value1.Text = "0.000000"
+        Me.lblTH1Value1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblTH1Value1.TextIdent = ""
+        Me.lblTH1Value1.TransparentBackground = True
+        Me.lblTH1Value1.UnitNo = -1
+        '
+        'lblTH2Value1
+        '
+        Me.lblTH2Value1.DataIdent = ""
+        Me.lblTH2Value1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblTH2Value1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblTH2Value1.Location = New System.Drawing.Point(351, 50)
+        Me.lblTH2Value1.Name = "lblTH2Value1"
+        Me.lblTH2Value1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblTH2Value1.RefreshWindow = Nothing
+        Me.lblTH2Value1.Size = New System.Drawing.Size(125, 19)
+        Me.lblTH2Value1.StopChangeEvent = True
+        Me.lblTH2Value1.TabIndex = 81
+        Me.lblTH2Value1.Text = "0.000000"
+        Me.lblTH2Value1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblTH2Value1.TextIdent = ""
+        Me.lblTH2Value1.TransparentBackground = True
+        Me.lblTH2Value1.UnitNo = -1
+        '
+        'lblTH3Value1
+        '
+        Me.lblTH3Value1.DataIdent = ""
+        Me.lblTH3Value1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblTH3Value1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblTH3Value1.Location = New System.Drawing.Point(351, 75)
+        Me.lblTH3Value1.Name = "lblTH3Value1"
+        Me.lblTH3Value1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblTH3Value1.RefreshWindow = Nothing
+        Me.lblTH3Value1.Size = New System.Drawing.Size(125, 19)
+        Me.lblTH3Value1.StopChangeEvent = True
+        Me.lblTH3Value1.TabIndex = 82
+        Me.lblTH3Value1.Text = "0.000000"
+        Me.lblTH3Value1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblTH3Value1.TextIdent = ""
+        Me.lblTH3Value1.TransparentBackground = True
+        Me.lblTH3Value1.UnitNo = -1
+        '
+        'lblR1Value1
+        '
+        Me.lblR1Value1.DataIdent = ""
+        Me.lblR1Value1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblR1Value1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblR1Value1.Location = New System.Drawing.Point(110, 25)
+        Me.lblR1Value1.Name = "lblR1Value1"
+        Me.lblR1Value1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblR1Value1.RefreshWindow = Nothing
+        Me.lblR1Value1.Size = New System.Drawing.Size(125, 19)
+        Me.lblR1Value1.StopChangeEvent = True
+        Me.lblR1Value1.TabIndex = LOCATION_LMTX
+        Me.lblR1Value1.Text = "0.000000"
+        Me.lblR1Value1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblR1Value1.TextIdent = ""
+        Me.lblR1Value1.TransparentBackground = True
+        Me.lblR1Value1.UnitNo = -1
+        '
+        'lblR2Value1
+        '
+        Me.lblR2Value1.DataIdent = ""
+        Me.lblR2Value1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblR2Value1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblR2Value1.Location = New System.Drawing.Point(110, 50)
+        Me.lblR2Value1.Name = "lblR2Value1"
+        Me.lblR2Value1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblR2Value1.RefreshWindow = Nothing
+        Me.lblR2Value1.Size = New System.Drawing.Size(125, 19)
+        Me.lblR2Value1.StopChangeEvent = True
+        Me.lblR2Value1.TabIndex = 45
+        Me.lblR2Value1.Text = "0.000000"
+        Me.lblR2Value1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblR2Value1.TextIdent = ""
+        Me.lblR2Value1.TransparentBackground = True
+        Me.lblR2Value1.UnitNo = -1
+        '
+        'lblR3Value1
+        '
+        Me.lblR3Value1.DataIdent = ""
+        Me.lblR3Value1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblR3Value1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblR3Value1.Location = New System.Drawing.Point(110, 75)
+        Me.lblR3Value1.Name = "lblR3Value1"
+        Me.lblR3Value1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblR3Value1.RefreshWindow = Nothing
+        Me.lblR3Value1.Size = New System.Drawing.Size(125, 19)
+        Me.lblR3Value1.StopChangeEvent = True
+        Me.lblR3Value1.TabIndex = 46
+        Me.lblR3Value1.Text = "0.000000"
+        Me.lblR3Value1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblR3Value1.TextIdent = ""
+        Me.lblR3Value1.TransparentBackground = True
+        Me.lblR3Value1.UnitNo = -1
+        '
+        'grpCoordSetting1
+        '
+        Me.grpCoordSetting1.Controls.Add(Me.lblUYValue1)
+        Me.grpCoordSetting1.Controls.Add(Me.lblVYValue1)
+        Me.grpCoordSetting1.Controls.Add(Me.lblWYValue1)
+        Me.grpCoordSetting1.Controls.Add(Me.lblCenterYValue1)
+        Me.grpCoordSetting1.Controls.Add(Me.lblRotCenterY1)
+        Me.grpCoordSetting1.Controls.Add(Me.lblWY1)
+        Me.grpCoordSetting1.Controls.Add(Me.lblRotCenterX1)
+        Me.grpCoordSetting1.Controls.Add(Me.lblVY1)
+        Me.grpCoordSetting1.Controls.Add(Me.lblWX1)
+        Me.grpCoordSetting1.Controls.Add(Me.lblVX1)
+        Me.grpCoordSetting1.Controls.Add(Me.lblUY1)
+        Me.grpCoordSetting1.Controls.Add(Me.lblUX1)
+        Me.grpCoordSetting1.Controls.Add(Me.lblUXValue1)
+        Me.grpCoordSetting1.Controls.Add(Me.lblVXValue1)
+        Me.grpCoordSetting1.Controls.Add(Me.lblWXValue1)
+        Me.grpCoordSetting1.Controls.Add(Me.lblCenterXValue1)
+        Me.grpCoordSetting1.FrameColor = System.Drawing.Color.RoyalBlue
+        Me.grpCoordSetting1.FrameWidth = 2
+        Me.grpCoordSetting1.Location = New System.Drawing.Point(15, 294)
+        Me.grpCoordSetting1.Name = "grpCoordSetting1"
+        Me.grpCoordSetting1.Size = New System.Drawing.Size(507, 132)
+        Me.grpCoordSetting1.TextIdent = "grpCoordSetting"
+        Me.grpCoordSetting1.TitleColor = System.Drawing.SystemColors.WindowText
+        Me.grpCoordSetting1.TitleFont = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.grpCoordSetting1.TitleText = "座標設定"
+        Me.grpCoordSetting1.TransparentBackground = False
+        '
+        'lblUYValue1
+        '
+        Me.lblUYValue1.DataIdent = ""
+        Me.lblUYValue1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblUYValue1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblUYValue1.Location = New System.Drawing.Point(351, 25)
+        Me.lblUYValue1.Name = "lblUYValue1"
+        Me.lblUYValue1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblUYValue1.RefreshWindow = Nothing
+        Me.lblUYValue1.Size = New System.Drawing.Size(125, 19)
+        Me.lblUYValue1.StopChangeEvent = True
+        Me.lblUYValue1.TabIndex = 80
+        Me.lblUYValue1.Text = "0.000000"
+        Me.lblUYValue1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblUYValue1.TextIdent = ""
+        Me.lblUYValue1.TransparentBackground = True
+        Me.lblUYValue1.UnitNo = -1
+        '
+        'lblVYValue1
+        '
+        Me.lblVYValue1.DataIdent = ""
+        Me.lblVYValue1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblVYValue1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblVYValue1.Location = New System.Drawing.Point(351, 50)
+        Me.lblVYValue1.Name = "lblVYValue1"
+        Me.lblVYValue1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblVYValue1.RefreshWindow = Nothing
+        Me.lblVYValue1.Size = New System.Drawing.Size(125, 19)
+        Me.lblVYValue1.StopChangeEvent = True
+        Me.lblVYValue1.TabIndex = 81
+        Me.lblVYValue1.Text = "0.000000"
+        Me.lblVYValue1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblVYValue1.TextIdent = ""
+        Me.lblVYValue1.TransparentBackground = True
+        Me.lblVYValue1.UnitNo = -1
+        '
+        'lblWYValue1
+        '
+        Me.lblWYValue1.DataIdent = ""
+        Me.lblWYValue1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblWYValue1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblWYValue1.Location = New System.Drawing.Point(351, 75)
+        Me.lblWYValue1.Name = "lblWYValue1"
+        Me.lblWYValue1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblWYValue1.RefreshWindow = Nothing
+        Me.lblWYValue1.Size = New System.Drawing.Size(125, 19)
+        Me.lblWYValue1.StopChangeEvent = True
+        Me.lblWYValue1.TabIndex = 82
+        Me.lblWYValue1.Text = "0.000000"
+        Me.lblWYValue1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblWYValue1.TextIdent = ""
+        Me.lblWYValue1.TransparentBackground = True
+        Me.lblWYValue1.UnitNo = -1
+        '
+        'lblCenterYValue1
+        '
+        Me.lblCenterYValue1.DataIdent = ""
+        Me.lblCenterYValue1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblCenterYValue1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblCenterYValue1.Location = New System.Drawing.Point(392, 100)
+        Me.lblCenterYValue1.Name = "lblCenterYValue1"
+        Me.lblCenterYValue1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblCenterYValue1.RefreshWindow = Nothing
+        Me.lblCenterYValue1.Size = New System.Drawing.Size(84, 19)
+        Me.lblCenterYValue1.StopChangeEvent = True
+        Me.lblCenterYValue1.TabIndex = 84
+        Me.lblCenterYValue1.Text = "0.000000"
+        Me.lblCenterYValue1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblCenterYValue1.TextIdent = ""
+        Me.lblCenterYValue1.TransparentBackground = True
+        Me.lblCenterYValue1.UnitNo = -1
+        '
+        'lblRotCenterY1
+        '
+        Me.lblRotCenterY1.DataIdent = ""
+        Me.lblRotCenterY1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblRotCenterY1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblRotCenterY1.Location = New System.Drawing.Point(260, 100)
+        Me.lblRotCenterY1.Name = "lblRotCenterY1"
+        Me.lblRotCenterY1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblRotCenterY1.RefreshWindow = Nothing
+        Me.lblRotCenterY1.Size = New System.Drawing.Size(130, 19)
+        Me.lblRotCenterY1.StopChangeEvent = True
+        Me.lblRotCenterY1.TabIndex = 76
+        Me.lblRotCenterY1.Text = "回転中心Y ："
+        Me.lblRotCenterY1.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblRotCenterY1.TextIdent = "lblRotCenterY"
+        Me.lblRotCenterY1.TransparentBackground = True
+        Me.lblRotCenterY1.UnitNo = -1
+        '
+        'lblWY1
+        '
+        Me.lblWY1.DataIdent = ""
+        Me.lblWY1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblWY1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblWY1.Location = New System.Drawing.Point(260, 75)
+        Me.lblWY1.Name = "lblWY1"
+        Me.lblWY1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblWY1.RefreshWindow = Nothing
+        Me.lblWY1.Size = New System.Drawing.Size(90, 19)
+        Me.lblWY1.StopChangeEvent = True
+        Me.lblWY1.TabIndex = 77
+        Me.lblWY1.Text = "WY ："
+        Me.lblWY1.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblWY1.TextIdent = "lblWY"
+        Me.lblWY1.TransparentBackground = True
+        Me.lblWY1.UnitNo = -1
+        '
+        'lblRotCenterX1
+        '
+        Me.lblRotCenterX1.DataIdent = ""
+        Me.lblRotCenterX1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblRotCenterX1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblRotCenterX1.Location = New System.Drawing.Point(15, 100)
+        Me.lblRotCenterX1.Name = "lblRotCenterX1"
+        Me.lblRotCenterX1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblRotCenterX1.RefreshWindow = Nothing
+        Me.lblRotCenterX1.Size = New System.Drawing.Size(130, 19)
+        Me.lblRotCenterX1.StopChangeEvent = True
+        Me.lblRotCenterX1.TabIndex = 79
+        Me.lblRotCenterX1.Text = "回転中心X ："
+        Me.lblRotCenterX1.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblRotCenterX1.TextIdent = "lblRotCenterX"
+        Me.lblRotCenterX1.TransparentBackground = True
+        Me.lblRotCenterX1.UnitNo = -1
+        '
+        'lblVY1
+        '
+        Me.lblVY1.DataIdent = ""
+        Me.lblVY1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblVY1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblVY1.Location = New System.Drawing.Point(260, 50)
+        Me.lblVY1.Name = "lblVY1"
+        Me.lblVY1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblVY1.RefreshWindow = Nothing
+        Me.lblVY1.Size = New System.Drawing.Size(90, 19)
+        Me.lblVY1.StopChangeEvent = True
+        Me.lblVY1.TabIndex = 71
+        Me.lblVY1.Text = "VY ："
+        Me.lblVY1.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblVY1.TextIdent = "lblVY"
+        Me.lblVY1.TransparentBackground = True
+        Me.lblVY1.UnitNo = -1
+        '
+        'lblWX1
+        '
+        Me.lblWX1.DataIdent = ""
+        Me.lblWX1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblWX1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblWX1.Location = New System.Drawing.Point(15, 75)
+        Me.lblWX1.Name = "lblWX1"
+        Me.lblWX1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblWX1.RefreshWindow = Nothing
+        Me.lblWX1.Size = New System.Drawing.Size(90, 19)
+        Me.lblWX1.StopChangeEvent = True
+        Me.lblWX1.TabIndex = LOCATION_Y
+        Me.lblWX1.Text = "WX ："
+        Me.lblWX1.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblWX1.TextIdent = "lblWX"
+        Me.lblWX1.TransparentBackground = True
+        Me.lblWX1.UnitNo = -1
+        '
+        'lblVX1
+        '
+        Me.lblVX1.DataIdent = ""
+        Me.lblVX1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblVX1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblVX1.Location = New System.Drawing.Point(15, 50)
+        Me.lblVX1.Name = "lblVX1"
+        Me.lblVX1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblVX1.RefreshWindow = Nothing
+        Me.lblVX1.Size = New System.Drawing.Size(90, 19)
+        Me.lblVX1.StopChangeEvent = True
+        Me.lblVX1.TabIndex = HEIGHT_XORY
+        Me.lblVX1.Text = "VX ："
+        Me.lblVX1.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblVX1.TextIdent = "lblVX"
+        Me.lblVX1.TransparentBackground = True
+        Me.lblVX1.UnitNo = -1
+        '
+        'lblUY1
+        '
+        Me.lblUY1.DataIdent = ""
+        Me.lblUY1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblUY1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblUY1.Location = New System.Drawing.Point(260, 25)
+        Me.lblUY1.Name = "lblUY1"
+        Me.lblUY1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblUY1.RefreshWindow = Nothing
+        Me.lblUY1.Size = New System.Drawing.Size(90, 19)
+        Me.lblUY1.StopChangeEvent = True
+        Me.lblUY1.TabIndex = 74
+        Me.lblUY1.Text = "UY ："
+        Me.lblUY1.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblUY1.TextIdent = "lblUY"
+        Me.lblUY1.TransparentBackground = True
+        Me.lblUY1.UnitNo = -1
+        '
+        'lblUX1
+        '
+        Me.lblUX1.DataIdent = ""
+        Me.lblUX1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblUX1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblUX1.Location = New System.Drawing.Point(15, 25)
+        Me.lblUX1.Name = "lblUX1"
+        Me.lblUX1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblUX1.RefreshWindow = Nothing
+        Me.lblUX1.Size = New System.Drawing.Size(90, 19)
+        Me.lblUX1.StopChangeEvent = True
+        Me.lblUX1.TabIndex = 73
+        Me.lblUX1.Text = "UX ："
+        Me.lblUX1.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblUX1.TextIdent = "lblUX"
+        Me.lblUX1.TransparentBackground = True
+        Me.lblUX1.UnitNo = -1
+        '
+        'lblUXValue1
+        '
+        Me.lblUXValue1.DataIdent = ""
+        Me.lblUXValue1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblUXValue1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblUXValue1.Location = New System.Drawing.Point(110, 25)
+        Me.lblUXValue1.Name = "lblUXValue1"
+        Me.lblUXValue1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblUXValue1.RefreshWindow = Nothing
+        Me.lblUXValue1.Size = New System.Drawing.Size(125, 19)
+        Me.lblUXValue1.StopChangeEvent = True
+        Me.lblUXValue1.TabIndex = LOCATION_LMTX
+        Me.lblUXValue1.Text = "0.000000"
+        Me.lblUXValue1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblUXValue1.TextIdent = ""
+        Me.lblUXValue1.TransparentBackground = True
+        Me.lblUXValue1.UnitNo = -1
+        '
+        'lblVXValue1
+        '
+        Me.lblVXValue1.DataIdent = ""
+        Me.lblVXValue1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblVXValue1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblVXValue1.Location = New System.Drawing.Point(110, 50)
+        Me.lblVXValue1.Name = "lblVXValue1"
+        Me.lblVXValue1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblVXValue1.RefreshWindow = Nothing
+        Me.lblVXValue1.Size = New System.Drawing.Size(125, 19)
+        Me.lblVXValue1.StopChangeEvent = True
+        Me.lblVXValue1.TabIndex = 45
+        Me.lblVXValue1.Text = "0.000000"
+        Me.lblVXValue1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblVXValue1.TextIdent = ""
+        Me.lblVXValue1.TransparentBackground = True
+        Me.lblVXValue1.UnitNo = -1
+        '
+        'lblWXValue1
+        '
+        Me.lblWXValue1.DataIdent = ""
+        Me.lblWXValue1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblWXValue1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblWXValue1.Location = New System.Drawing.Point(110, 75)
+        Me.lblWXValue1.Name = "lblWXValue1"
+        Me.lblWXValue1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblWXValue1.RefreshWindow = Nothing
+        Me.lblWXValue1.Size = New System.Drawing.Size(125, 19)
+        Me.lblWXValue1.StopChangeEvent = True
+        Me.lblWXValue1.TabIndex = 46
+        Me.lblWXValue1.Text = "0.000000"
+        Me.lblWXValue1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblWXValue1.TextIdent = ""
+        Me.lblWXValue1.TransparentBackground = True
+        Me.lblWXValue1.UnitNo = -1
+        '
+        'lblCenterXValue1
+        '
+        Me.lblCenterXValue1.DataIdent = ""
+        Me.lblCenterXValue1.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblCenterXValue1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblCenterXValue1.Location = New System.Drawing.Point(151, 100)
+        Me.lblCenterXValue1.Name = "lblCenterXValue1"
+        Me.lblCenterXValue1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblCenterXValue1.RefreshWindow = Nothing
+        Me.lblCenterXValue1.Size = New System.Drawing.Size(84, 19)
+        Me.lblCenterXValue1.StopChangeEvent = True
+        Me.lblCenterXValue1.TabIndex = 61
+        Me.lblCenterXValue1.Text = "0.000000"
+        Me.lblCenterXValue1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblCenterXValue1.TextIdent = ""
+        Me.lblCenterXValue1.TransparentBackground = True
+        Me.lblCenterXValue1.UnitNo = -1
+        '
+        'grpDataUVWR
+        '
+        Me.grpDataUVWR.Controls.Add(Me.lblSliderTypeUvwr)
+        Me.grpDataUVWR.Controls.Add(Me.lblSliderYesOrNoUvwr)
+        Me.grpDataUVWR.Controls.Add(Me.lblStageType5)
+        Me.grpDataUVWR.Controls.Add(Me.lblRotPolarVal5)
+        Me.grpDataUVWR.Controls.Add(Me.lblStageUVWR)
+        Me.grpDataUVWR.Controls.Add(Me.lblRotUVWR)
+        Me.grpDataUVWR.Controls.Add(Me.grpAxisKind2)
+        Me.grpDataUVWR.Controls.Add(Me.grpAxisSetting2)
+        Me.grpDataUVWR.Controls.Add(Me.grpCoordSetting2)
+        Me.grpDataUVWR.FrameColor = System.Drawing.Color.RoyalBlue
+        Me.grpDataUVWR.FrameWidth = 2
+        Me.grpDataUVWR.Location = New System.Drawing.Point(13, 136)
+        Me.grpDataUVWR.Name = "grpDataUVWR"
+        Me.grpDataUVWR.Size = New System.Drawing.Size(541, 499)
+        Me.grpDataUVWR.TextIdent = "grpRefData"
+        Me.grpDataUVWR.TitleColor = System.Drawing.SystemColors.WindowText
+        Me.grpDataUVWR.TitleFont = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.grpDataUVWR.TitleText = "参照データ表示"
+        Me.grpDataUVWR.TransparentBackground = False
+        Me.grpDataUVWR.Visible = False
+        '
+        'lblSliderTypeUvwr
+        '
+        Me.lblSliderTypeUvwr.DataIdent = ""
+        Me.lblSliderTypeUvwr.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblSliderTypeUvwr.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblSliderTypeUvwr.Location = New System.Drawing.Point(15, 75)
+        Me.lblSliderTypeUvwr.Name = "lblSliderTypeUvwr"
+        Me.lblSliderTypeUvwr.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblSliderTypeUvwr.RefreshWindow = Nothing
+        Me.lblSliderTypeUvwr.Size = New System.Drawing.Size(113, 19)
+        Me.lblSliderTypeUvwr.StopChangeEvent = True
+        Me.lblSliderTypeUvwr.TabIndex = 61
+        Me.lblSliderTypeUvwr.Text = "スライダタイプ:"
+        Me.lblSliderTypeUvwr.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblSliderTypeUvwr.TextIdent = "lblSliderTypeUvw"
+        Me.lblSliderTypeUvwr.TransparentBackground = True
+        Me.lblSliderTypeUvwr.UnitNo = -1
+        '
+        'lblSliderYesOrNoUvwr
+        '
+        Me.lblSliderYesOrNoUvwr.DataIdent = ""
+        Me.lblSliderYesOrNoUvwr.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblSliderYesOrNoUvwr.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblSliderYesOrNoUvwr.Location = New System.Drawing.Point(130, 75)
+        Me.lblSliderYesOrNoUvwr.Name = "lblSliderYesOrNoUvwr"
+        Me.lblSliderYesOrNoUvwr.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblSliderYesOrNoUvwr.RefreshWindow = Nothing
+        Me.lblSliderYesOrNoUvwr.Size = New System.Drawing.Size(389, 19)
+        Me.lblSliderYesOrNoUvwr.StopChangeEvent = True
+        Me.lblSliderYesOrNoUvwr.TabIndex = 62
+        Me.lblSliderYesOrNoUvwr.Text = "回転"
+        Me.lblSliderYesOrNoUvwr.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblSliderYesOrNoUvwr.TextIdent = ""
+        Me.lblSliderYesOrNoUvwr.TransparentBackground = True
+        Me.lblSliderYesOrNoUvwr.UnitNo = -1
+        '
+        'lblStageType5
+        '
+        Me.lblStageType5.DataIdent = ""
+        Me.lblStageType5.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblStageType5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblStageType5.Location = New System.Drawing.Point(15, 25)
+        Me.lblStageType5.Name = "lblStageType5"
+        Me.lblStageType5.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblStageType5.RefreshWindow = Nothing
+        Me.lblStageType5.Size = New System.Drawing.Size(104, 19)
+        Me.lblStageType5.StopChangeEvent = True
+        Me.lblStageType5.TabIndex = 54
+        Me.lblStageType5.Text = "ステージ種類 ："
+        Me.lblStageType5.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblStageType5.TextIdent = "lblStageType"
+        Me.lblStageType5.TransparentBackground = True
+        Me.lblStageType5.UnitNo = -1
+        '
+        'lblRotPolarVal5
+        '
+        Me.lblRotPolarVal5.DataIdent = ""
+        Me.lblRotPolarVal5.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblRotPolarVal5.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblRotPolarVal5.Location = New System.Drawing.Point(15, 50)
+        Me.lblRotPolarVal5.Name = "lblRotPolarVal5"
+        Me.lblRotPolarVal5.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblRotPolarVal5.RefreshWindow = Nothing
+        Me.lblRotPolarVal5.Size = New System.Drawing.Size(100, 19)
+        Me.lblRotPolarVal5.StopChangeEvent = True
+        Me.lblRotPolarVal5.TabIndex = 55
+        Me.lblRotPolarVal5.Text = "回転極性 ："
+        Me.lblRotPolarVal5.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblRotPolarVal5.TextIdent = "lblRotPolarVal"
+        Me.lblRotPolarVal5.TransparentBackground = True
+        Me.lblRotPolarVal5.UnitNo = -1
+        '
+        'lblStageUVWR
+        '
+        Me.lblStageUVWR.DataIdent = ""
+        Me.lblStageUVWR.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblStageUVWR.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblStageUVWR.Location = New System.Drawing.Point(130, 25)
+        Me.lblStageUVWR.Name = "lblStageUVWR"
+        Me.lblStageUVWR.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblStageUVWR.RefreshWindow = Nothing
+        Me.lblStageUVWR.Size = New System.Drawing.Size(389, 19)
+        Me.lblStageUVWR.StopChangeEvent = True
+        Me.lblStageUVWR.TabIndex = 56
+        Me.lblStageUVWR.Text = "UVWRステージ"
+        Me.lblStageUVWR.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblStageUVWR.TextIdent = "lblUVWRStage"
+        Me.lblStageUVWR.TransparentBackground = True
+        Me.lblStageUVWR.UnitNo = -1
+        '
+        'lblRotUVWR
+        '
+        Me.lblRotUVWR.DataIdent = ""
+        Me.lblRotUVWR.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblRotUVWR.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblRotUVWR.Location = New System.Drawing.Point(130, 50)
+        Me.lblRotUVWR.Name = "lblRotUVWR"
+        Me.lblRotUVWR.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblRotUVWR.RefreshWindow = Nothing
+        Me.lblRotUVWR.Size = New System.Drawing.Size(389, 19)
+        Me.lblRotUVWR.StopChangeEvent = True
+        Me.lblRotUVWR.TabIndex = 57
+        Me.lblRotUVWR.Text = "正極性"
+        Me.lblRotUVWR.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblRotUVWR.TextIdent = ""
+        Me.lblRotUVWR.TransparentBackground = True
+        Me.lblRotUVWR.UnitNo = -1
+        '
+        'grpAxisKind2
+        '
+        Me.grpAxisKind2.Controls.Add(Me.lblAxisR2)
+        Me.grpAxisKind2.Controls.Add(Me.lblAxisV2)
+        Me.grpAxisKind2.Controls.Add(Me.lblAxisW2)
+        Me.grpAxisKind2.Controls.Add(Me.lblAxisU2)
+        Me.grpAxisKind2.Controls.Add(Me.lblAxisKindW2)
+        Me.grpAxisKind2.Controls.Add(Me.lblAxisKindR2)
+        Me.grpAxisKind2.Controls.Add(Me.lblAxisKindU2)
+        Me.grpAxisKind2.Controls.Add(Me.lblAxisKindV2)
+        Me.grpAxisKind2.FrameColor = System.Drawing.Color.RoyalBlue
+        Me.grpAxisKind2.FrameWidth = 2
+        Me.grpAxisKind2.Location = New System.Drawing.Point(15, 103)
+        Me.grpAxisKind2.Name = "grpAxisKind2"
+        Me.grpAxisKind2.Size = New System.Drawing.Size(507, 81)
+        Me.grpAxisKind2.TextIdent = "grpAxisKind"
+        Me.grpAxisKind2.TitleColor = System.Drawing.SystemColors.WindowText
+        Me.grpAxisKind2.TitleFont = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.grpAxisKind2.TitleText = "軸極性"
+        Me.grpAxisKind2.TransparentBackground = False
+        '
+        'lblAxisR2
+        '
+        Me.lblAxisR2.DataIdent = ""
+        Me.lblAxisR2.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblAxisR2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblAxisR2.Location = New System.Drawing.Point(260, 50)
+        Me.lblAxisR2.Name = "lblAxisR2"
+        Me.lblAxisR2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblAxisR2.RefreshWindow = Nothing
+        Me.lblAxisR2.Size = New System.Drawing.Size(75, 19)
+        Me.lblAxisR2.StopChangeEvent = True
+        Me.lblAxisR2.TabIndex = 54
+        Me.lblAxisR2.Text = "R軸 ："
+        Me.lblAxisR2.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblAxisR2.TextIdent = "lblAxisR"
+        Me.lblAxisR2.TransparentBackground = True
+        Me.lblAxisR2.UnitNo = -1
+        '
+        'lblAxisV2
+        '
+        Me.lblAxisV2.DataIdent = ""
+        Me.lblAxisV2.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblAxisV2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblAxisV2.Location = New System.Drawing.Point(260, 25)
+        Me.lblAxisV2.Name = "lblAxisV2"
+        Me.lblAxisV2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblAxisV2.RefreshWindow = Nothing
+        Me.lblAxisV2.Size = New System.Drawing.Size(75, 19)
+        Me.lblAxisV2.StopChangeEvent = True
+        Me.lblAxisV2.TabIndex = 55
+        Me.lblAxisV2.Text = "V軸 ："
+        Me.lblAxisV2.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblAxisV2.TextIdent = "lblAxisV"
+        Me.lblAxisV2.TransparentBackground = True
+        Me.lblAxisV2.UnitNo = -1
+        '
+        'lblAxisW2
+        '
+        Me.lblAxisW2.DataIdent = ""
+        Me.lblAxisW2.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblAxisW2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblAxisW2.Location = New System.Drawing.Point(15, 50)
+        Me.lblAxisW2.Name = "lblAxisW2"
+        Me.lblAxisW2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblAxisW2.RefreshWindow = Nothing
+        Me.lblAxisW2.Size = New System.Drawing.Size(75, 19)
+        Me.lblAxisW2.StopChangeEvent = True
+        Me.lblAxisW2.TabIndex = 52
+        Me.lblAxisW2.Text = "W軸 ："
+        Me.lblAxisW2.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblAxisW2.TextIdent = "lblAxisW"
+        Me.lblAxisW2.TransparentBackground = True
+        Me.lblAxisW2.UnitNo = -1
+        '
+        'lblAxisU2
+        '
+        Me.lblAxisU2.DataIdent = ""
+        Me.lblAxisU2.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblAxisU2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblAxisU2.Location = New System.Drawing.Point(15, 25)
+        Me.lblAxisU2.Name = "lblAxisU2"
+        Me.lblAxisU2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lblAxisU2.RefreshWindow = Nothing
+        Me.lblAxisU2.Size = New System.Drawing.Size(75, 19)
+        Me.lblAxisU2.StopChangeEvent = True
+        Me.lblAxisU2.TabIndex = 53
+        Me.lblAxisU2.Text = "U軸 ："
+        Me.lblAxisU2.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.lblAxisU2.TextIdent = "lblAxisU"
+        Me.lblAxisU2.TransparentBackground = True
+        Me.lblAxisU2.UnitNo = -1
+        '
+        'lblAxisKindW2
+        '
+        Me.lblAxisKindW2.DataIdent = ""
+        Me.lblAxisKindW2.DataType = FZ_CustomControl.DATATYPE.AsString
+        Me.lblAxisKindW2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
+        Me.lblAxisKindW2.Location = New System.Drawing.Point(110, 50)
+    End Sub
+
+#End Region
+End Class
