@@ -189,6 +189,13 @@ namespace FZ_CustomControl
 				this.Width = 40;
 		}
 
+		protected override void SetBoundsCore(int x, int y, int width, int height, BoundsSpecified specified)
+		{
+			// The same limits as OnResize, taken before the bounds change: a docked box then keeps
+			// them without OnResize undoing the layout, which Mono's layout would redo endlessly.
+			base.SetBoundsCore(x, y, Math.Max(width, 40), 20, specified);
+		}
+
 		/****************/
 		/*  有効状態変化  */
 		/****************/

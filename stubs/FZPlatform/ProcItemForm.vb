@@ -33,7 +33,7 @@ Namespace ProcItemForm
         ''' and returns the mode (0 normal, 1 nonstop); -1 where the scene holds no such unit.
         ''' </summary>
         Public Shared Function BeginSetupUnit() As Integer
-            Return BeginSetupUnit(Environment.GetCommandLineArgs())
+            Return BeginSetupUnit(If(CommandLineArgs, Environment.GetCommandLineArgs()))
         End Function
 
         Public Shared Function BeginSetupUnit(ByVal args() As String) As Integer

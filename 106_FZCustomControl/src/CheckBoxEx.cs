@@ -1,0 +1,75 @@
+using System;
+using System.ComponentModel;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace FZ_CustomControl
+{
+	/// <summary>
+	/// チェックボックス: checked where the unit's value is ValueOn; a user's check writes ValueOn,
+	/// an uncheck ValueOff.
+	/// </summary>
+	public class CheckBoxEx : CheckBox
+	{
+		private UnitDataLink link = new UnitDataLink();
+		private string textIdent = "";
+		private int valueOn = 1;
+		private int valueOff = 0;
+		private bool loading;
+
+		[DefaultValue(-1)]
+		public int UnitNo { get { return link.UnitNo; } set { link.UnitNo = value; RefreshData(); } }
+		[DefaultValue("")]
+		public string DataIdent { get { return link.DataIdent; } set { link.DataIdent = value ?? ""; RefreshData(); } }
+		public DATATYPE DataType { get { return link.DataType; } set { link.DataType = value; } }
+		public Control RefreshWindow { get { return link.RefreshWindow; } set { link.RefreshWindow = value; } }
+		public int ValueOn { get { return valueOn; } set { valueOn = value; RefreshData(); } }
+		public int ValueOff { get { return valueOff; } set { valueOff = value; RefreshData(); } }
+
+		[DefaultValue("")]
+		public string TextIdent
+		{
+			get { return textIdent; }
+			set { textIdent = value ?? ""; RefreshText(); }
+		}
+
+		private void RefreshText()
+		{
+			string text = ControlBase.GetFormText(this, textIdent);
+			if (!string.IsNullOrEmpty(text))
+				this.Text = text;
+		}
+
+		private void RefreshData()
+		{
+			if (!link.IsBound)
+				return;
+			loading = true;
+			try
+			{
+				this.Checked = link.Read((double)(this.Checked ? valueOn : valueOff)) == valueOn;
+			}
+			finally
+			{
+				loading = false;
+			}
+		}
+
+		protected override void OnCheckedChanged(EventArgs e)
+		{
+			if (!loading && link.Write((double)(this.Checked ? valueOn : valueOff)) != 0)
+			{
+				RefreshData();
+				return;
+			}
+			base.OnCheckedChanged(e);
+		}
+
+		protected override void OnCreateControl()
+		{
+			base.OnCreateControl();
+			RefreshText();
+			RefreshData();
+		}
+	}
+}
