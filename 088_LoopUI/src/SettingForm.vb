@@ -101,7 +101,7 @@ Public Class SettingForm
     Private Sub Button_Variable_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_Variable.Click
         Using var As New VariableAssignForm(Me.loopCNTParam.AssignedVariable, "*")
 
-            If var.ShowDialog() <> DialogResult.OK Then
+            If var.ShowDialog() <> Windows.Forms.DialogResult.OK Then
                 Return
             End If
 

@@ -181,7 +181,6 @@ Namespace FZPlatform
                 End If
             End SyncLock
             t.Kind = kind
-            ctl.Invalidate()
             Return t
         End Function
 
@@ -219,6 +218,7 @@ Namespace FZPlatform
             RefreshWhere(Function(t) t.Kind = Kind.Image AndAlso t.WindowNo = windowNo)
         End Sub
 
+        ''' <summary>Draws the matching windows at once, as the controller does (no repaint is queued).</summary>
         Private Sub RefreshWhere(ByVal match As Func(Of Target, Boolean))
             Dim controls As New List(Of Control)
             SyncLock m_targets
@@ -229,19 +229,33 @@ Namespace FZPlatform
             For Each ctl As Control In controls
                 If ctl.IsDisposed OrElse Not ctl.IsHandleCreated Then Continue For
                 If ctl.InvokeRequired Then
-                    ctl.BeginInvoke(New MethodInvoker(AddressOf ctl.Invalidate))
+                    ctl.BeginInvoke(New Action(Of Control)(AddressOf Draw), ctl)
                 Else
-                    ctl.Invalidate()
+                    Draw(ctl)
                 End If
             Next
         End Sub
 
+        Private Sub Draw(ByVal ctl As Control)
+            If ctl.IsDisposed OrElse Not ctl.Visible Then Return
+            Using g As Graphics = ctl.CreateGraphics()
+                Using back As New SolidBrush(ctl.BackColor)
+                    g.FillRectangle(back, ctl.ClientRectangle)
+                End Using
+                Draw(ctl, g)
+            End Using
+        End Sub
+
         Private Sub PaintTarget(ByVal sender As Object, ByVal e As PaintEventArgs)
-            Dim ctl As Control = CType(sender, Control)
+            Draw(CType(sender, Control), e.Graphics)
+        End Sub
+
+        Private Sub Draw(ByVal ctl As Control, ByVal g As Graphics)
             Dim t As Target = Nothing
             SyncLock m_targets
                 If Not m_targets.TryGetValue(ctl, t) Then Return
             End SyncLock
+            Dim e As New PaintEventArgs(g, ctl.ClientRectangle)
             Select Case t.Kind
                 Case Kind.Judge
                     Dim judge As Integer = Measurement.TotalJudge()

@@ -35,20 +35,38 @@ Namespace FZ_PanDAForm
 
         Public Const Ope_OFF_LINE As Integer = FZ_FormBase.FZ_FormBase.OperatingMode.offline_single
 
-        Private m_textHandle As IntPtr = IntPtr.Zero
+        Private ReadOnly m_textHandles As New List(Of IntPtr)
 
 #Region "Text tables (per window)"
-        ''' <summary>Opens the text table of ident for this window's GetText(key).</summary>
+        ''' <summary>
+        ''' Opens the text table of ident and returns its handle. GetText(key) reads the table this
+        ''' window opened first of those still open; a table opened for GetText(handle, key) meanwhile
+        ''' does not change it.
+        ''' </summary>
         Public Shadows Function OpenTextData(ByVal ident As String, Optional ByVal lang As Integer = 0) As IntPtr
-            m_textHandle = TextTable.Open(ident)
-            Return m_textHandle
+            Dim handle As IntPtr = TextTable.Open(ident)
+            SyncLock m_textHandles
+                m_textHandles.Add(handle)
+            End SyncLock
+            Return handle
         End Function
 
+        ''' <summary>Closes the table of handle, or without one the table GetText(key) reads.</summary>
         Public Shadows Sub CloseTextData(Optional ByVal handle As IntPtr = Nothing)
+            SyncLock m_textHandles
+                If handle = IntPtr.Zero Then
+                    If m_textHandles.Count > 0 Then m_textHandles.RemoveAt(0)
+                Else
+                    m_textHandles.Remove(handle)
+                End If
+            End SyncLock
         End Sub
 
         Public Shadows Function GetText(ByVal key As String) As String
-            Return TextTable.GetText(m_textHandle, key)
+            SyncLock m_textHandles
+                If m_textHandles.Count = 0 Then Return ""
+                Return TextTable.GetText(m_textHandles(0), key)
+            End SyncLock
         End Function
 
         Public Shared Shadows Function GetText(ByVal handle As IntPtr, ByVal key As String) As String

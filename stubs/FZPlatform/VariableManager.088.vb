@@ -85,11 +85,14 @@ Namespace VariableManager.Control
             Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
             Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
             Me.ClientSize = New System.Drawing.Size(300, 80)
+            txtVariable.Name = "txtVariable"
             txtVariable.SetBounds(8, 8, 284, 20)
             txtVariable.Text = assignedVariable
+            btnOK.Name = "btnOK"
             btnOK.SetBounds(126, 40, 80, 32)
             btnOK.Text = "OK"
             btnOK.DialogResult = System.Windows.Forms.DialogResult.OK
+            btnCancel.Name = "btnCancel"
             btnCancel.SetBounds(212, 40, 80, 32)
             btnCancel.Text = "Cancel"
             btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
