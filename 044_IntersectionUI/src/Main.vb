@@ -1,5 +1,9 @@
 Module Main
 
+    Public Sub Main()
+        StartUnitForm()
+    End Sub
+
     Public Sub StartUnitForm()
         Select Case ProcItemForm.Initialize.BeginSetupUnit()
             Case ApplicationGUIType._UNIT_FORM

@@ -223,5 +223,20 @@ namespace CharacterRecognition_UI
         internal virtual FZ_CustomControl.LabelEx lblc14 { get; set; }
 
         internal virtual FZ_CustomControl.LabelEx lblc15 { get; set; }
+
+        [System.Diagnostics.DebuggerStepThrough()]
+        private void InitializeComponent()
+        {
+            this.SuspendLayout();
+            //
+            // NormalForm
+            //
+            this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 12F);
+            this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
+            this.ClientSize = new System.Drawing.Size(400, 300);
+            this.Name = "NormalForm";
+            this.Text = "Character Recognition";
+            this.ResumeLayout(false);
+        }
     }
 }

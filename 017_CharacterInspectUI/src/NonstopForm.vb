@@ -1,0 +1,3 @@
+Public Class NonstopForm
+
+End Class

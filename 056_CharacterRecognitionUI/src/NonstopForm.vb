@@ -1,0 +1,5 @@
+Namespace CharacterRecognition_UI
+Public Class NonstopForm
+
+End Class
+End Namespace

@@ -1,0 +1,10 @@
+namespace CharacterRecognition_UI
+{
+    public partial class NormalForm : ProcItemForm.ProcItemForm
+    {
+        public NormalForm()
+        {
+            InitializeComponent();
+        }
+    }
+}

@@ -1,0 +1,3 @@
+Public Class NormalForm
+
+End Class
