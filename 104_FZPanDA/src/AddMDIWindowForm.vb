@@ -15,7 +15,7 @@ Partial Public Class AddMDIWindowForm
         Dim item As System.Windows.Forms.ListViewItem
         ' The main program is always item 0, so Load can select Items(0) unconditionally.
         item = New System.Windows.Forms.ListViewItem(New String() {"FZ_PanDA"})
-        item.Tag = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(System.Windows.Forms.Application.ExecutablePath), "LORLANIA-PanDA.exe")
+        item.Tag = System.IO.Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath, "FZ_PanDA.exe")
         lstLargyCategory.Items.Add(item)
 
         Dim ra As System.Reflection.Assembly
@@ -221,7 +221,7 @@ Partial Public Class AddMDIWindowForm
             OwnerMainWindow = CType(Me.Owner, MainWindow)
 
             'テキストデータを取得
-            Me.OpenTextData("LORLANIA-PanDA")
+            Me.OpenTextData("FZ-PanDA")
             isOpen = True
 
             Me.Text = Me.GetText("MenuAddMDIWindow")

@@ -12,7 +12,7 @@ Public Class CheckMemoryForm
     End Function
     Private Sub CheckMemoryForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            OpenTextData("LORLANIA-PanDA")
+            OpenTextData("FZ-PanDA")
 
             SetupMenuLabel()
 

@@ -31,7 +31,7 @@ Public Class CloseConfirmForm
         '   テキストファイルから該当する漢字コードを取得して、Controls.Text にセットする
         '-----------------------------------------------------------------
         ' テキストシステムのデーターを開く
-        OpenTextData("LORLANIA-PanDA")
+        OpenTextData("FZ-PanDA")
 
         '各コントロールに取得した文字列をセットする
         Me.btnClose.Text = GetText("MenuNo")

@@ -10,7 +10,7 @@ Public Class DriveInfoForm
         Try
 
             ' フロント画面のUnitNo取得処理
-            Me.OpenTextData("LORLANIA-PanDA")
+            Me.OpenTextData("FZ-PanDA")
             ' GetText reads the text data, so it must be opened first.
             Call SetupMenuLabel()
 

@@ -472,6 +472,14 @@ Partial Public Class FZ_PanDA_MDIBase
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Keeps the panel at least at its MinimumSize while the layout area is shrunk under its
+    ''' anchors (RefreshLayout); under Mono a panel sized to nothing there never settles.
+    ''' </summary>
+    Protected Overrides Sub SetBoundsCore(ByVal x As Integer, ByVal y As Integer, ByVal width As Integer, ByVal height As Integer, ByVal specified As System.Windows.Forms.BoundsSpecified)
+        MyBase.SetBoundsCore(x, y, Math.Max(width, MinimumSize.Width), Math.Max(height, MinimumSize.Height), specified)
+    End Sub
+
     Public Sub SetFocus()
         For Each fm As FZ_PanDA_MDIBase In Me.ParentForm.MdiChildren
             ' All panels stay anchored Top|Left until OnMouseUped reapplies RefreshAnchor, so
@@ -483,6 +491,29 @@ Partial Public Class FZ_PanDA_MDIBase
         Me.m_bFocus = True
         Me.BringToFront()
         Me.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' A left press starts a drag: the grab position picks a move or the edges to size. The
+    ''' start edges and the snap points of the other panels are taken here.
+    ''' </summary>
+    Protected Sub OnMouseDowned(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Try
+            If e.Button <> MouseButtons.Left Then
+                Exit Sub
+            End If
+            SetFocus()
+            oldPoint = e.Location
+            moveFlag = getHandle(e.X, e.Y)
+            cursor = getCursor(e.X, e.Y)
+            startTop = Top
+            startLeft = Left
+            startRight = Right
+            startBottom = Bottom
+            SetNearlyRectangle(Me)
+        Catch ex As System.OutOfMemoryException
+            ExceptionProcessOutOfMemory(ex)
+        End Try
     End Sub
 
     Protected Sub OnMouseUped(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panel.MouseUp

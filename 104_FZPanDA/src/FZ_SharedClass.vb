@@ -65,9 +65,24 @@ Public Class FZ_SharedClass
     End Enum
 
     Public Enum LayoutType
+        Normal = 0
         Adjustment = -1
         Run = -2
         Coexistence = -3
+        Maint = -2
+    End Enum
+
+    Public Enum FZ_Error
+        NoErr = 0
+    End Enum
+
+    ''' <summary>
+    ''' Option events sent to the other station after a layout change: UpdateAll reloads the local
+    ''' side's layout (767), RefreshLayout the remote side's (511).
+    ''' </summary>
+    Public Enum RemoteCommand
+        RefreshLayout = 511
+        UpdateAll = 767
     End Enum
 
     Public Structure _layoutProperty
@@ -102,7 +117,7 @@ Public Class FZ_SharedClass
         COUNT
     End Enum
 
-    Public Shared LayoutProperty() As _layoutProperty
+    Public Shared LayoutProperty(LAYOUT_NO_MAX) As _layoutProperty
 #End Region
 
 #Region "Win32API"

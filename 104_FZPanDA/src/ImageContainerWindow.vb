@@ -766,6 +766,17 @@ Public Class ImageContainerWindow
         End If
     End Sub
 
+    ''' <summary>
+    ''' A press on a pane's title starts moving the whole pane.
+    ''' </summary>
+    Private Sub TitleLabel_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        moveImgNo = Array.IndexOf(lblTitle, sender)
+        If moveImgNo < 0 OrElse imgWindow(moveImgNo) Is Nothing Then Exit Sub
+        moveFlag = FZ_FormBase.FZ_FormBase.FormMove.All
+        oldPoint = e.Location
+        ImageWindowBringFront(moveImgNo)
+    End Sub
+
     Private Sub TitleLabel_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
 
         If moveFlag Then

@@ -95,10 +95,10 @@ Public Class ImageContainerWindow_Setting
         lblImageNo.Text = Me.GetText("ImageWindowNo")
         NoticeMessage = Me.GetText("ImageWindowNoError")
 
-        numMinNo.MinValue = ImageContainerWindow._windowNo_minPanDA
-        numMinNo.MaxValue = ImageContainerWindow._windowNo_maxPanDA
-        numMaxNo.MinValue = ImageContainerWindow._windowNo_minPanDA
-        numMaxNo.MaxValue = ImageContainerWindow._windowNo_maxPanDA
+        numMinNo.MinValue = CType(OwnerForm, ImageContainerWindow)._windowNo_minPanDA
+        numMinNo.MaxValue = CType(OwnerForm, ImageContainerWindow)._windowNo_maxPanDA
+        numMaxNo.MinValue = CType(OwnerForm, ImageContainerWindow)._windowNo_minPanDA
+        numMaxNo.MaxValue = CType(OwnerForm, ImageContainerWindow)._windowNo_maxPanDA
 
     End Sub
 

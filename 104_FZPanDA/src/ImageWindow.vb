@@ -264,6 +264,25 @@ Public Class ImageWindow
             SharedClass.ExceptionOutOfMemory(ex)
         End Try
     End Sub
+    ''' <summary>
+    ''' A press on a size handle starts sizing: the bottom-right handle moves that corner, the
+    ''' top-left handle the opposite one.
+    ''' </summary>
+    Private Sub LabelSizeChange_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        Try
+            If sender Is LabelSizeChange Then
+                moveFlag = &H11010
+            Else
+                moveFlag = &H10101
+            End If
+            oldPoint = e.Location
+            BringToFront()
+            RaiseEvent ChangeOrder(Me, EventArgs.Empty)
+        Catch ex As OutOfMemoryException
+            moveFlag = 0
+            SharedClass.ExceptionOutOfMemory(ex)
+        End Try
+    End Sub
     Private Sub LabelSizeChange_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles LabelSizeChange.MouseUp, LabelSizeChange2.MouseUp
         Try
             If (moveFlag) Then

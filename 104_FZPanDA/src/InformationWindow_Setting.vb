@@ -532,6 +532,22 @@ Partial Public Class InformationWindow_Setting
 
     Private moveFlag As Integer = 0
     Private oldPoint As Point
+    ''' <summary>
+    ''' A press selects the label for the size slider and starts moving it (or sizing the time
+    ''' window at its edges); the release ends it.
+    ''' </summary>
+    Private Sub InformationLabel_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Dim ctl As Control = sender
+        ChangeSelectLabel(ctl)
+        moveFlag = GetHandle(ctl, e.X, e.Y)
+        oldPoint = e.Location
+        Me.pnlInformation.Refresh()
+    End Sub
+
+    Private Sub InformationLabel_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        moveFlag = MouseMode.mmModeNone
+    End Sub
+
     Private Sub InformationLabel_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         Dim ctl As Control = sender
 

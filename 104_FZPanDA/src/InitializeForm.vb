@@ -40,7 +40,7 @@ Public Class InitializeForm
 #Region "内部プロシージャ--------------------------------------------------------"
     Friend Sub SetupMenuLabel()
         ' Must precede every GetText call below.
-        OpenTextData("LORLANIA-PanDA")
+        OpenTextData("FZ-PanDA")
         Me.Text = GetText("InitializeTitle")
         lblExplain.Text = GetText("InitializeExplain1") & vbCrLf & GetText("InitializeExplain2")
         btnExecute.Text = GetText("MenuOK")

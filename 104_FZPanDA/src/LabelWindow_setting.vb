@@ -56,7 +56,7 @@ Public Class LabelWindow_setting
         ' この呼び出しは、Windows フォーム デザイナで必要です。
         InitializeComponent()
         ' Released again in the FormClosed handler.
-        OpenTextData("LORLANIA-PanDA")
+        OpenTextData("FZ-PanDA")
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
     End Sub
 

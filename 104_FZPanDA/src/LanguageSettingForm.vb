@@ -23,7 +23,7 @@ Public Class LanguageSettingForm
         InitializeComponent()
 
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
-        OpenTextData("LORLANIA-PanDA")
+        OpenTextData("FZ-PanDA")
     End Sub
 
     Private Sub LanguageSettingForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -42,7 +42,7 @@ Public Class LayoutCreateForm
             cmbLayoutNo.DropDownStyle = ComboBoxStyle.DropDownList
             cmbSelectTemplate.DropDownStyle = ComboBoxStyle.DropDownList
             ' Must run before any GetText call in this form.
-            Call OpenTextData("LORLANIA-PanDA")
+            Call OpenTextData("FZ-PanDA")
             Dim dt As DataTable = New DataTable
             dt.Columns.Add("ID", GetType(Int32))
             dt.Columns.Add("Name", GetType(String))

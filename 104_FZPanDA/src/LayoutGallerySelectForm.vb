@@ -13,7 +13,7 @@ Public Class LayoutGallerySelectForm
     End Property
 
     Private Sub LayoutGallerySelectForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Call OpenTextData("LORLANIA-PanDA")
+        Call OpenTextData("FZ-PanDA")
 
         Me.Text = GetText("LayoutGallerySelect")
 

@@ -14,7 +14,7 @@ Public Class LayoutManager
 
     Private Sub SetTextMessage()
 
-        Me.OpenTextData("LORLANIA-PanDA")
+        Me.OpenTextData("FZ-PanDA")
 
         strLayout = Me.GetText("Layout")
 

@@ -26,7 +26,7 @@ Public Class LayoutSettingForm
 			Dim strTitle As String = ""
 
 			'データベースファイル読み込み
-			OpenTextData("LORLANIA-PanDA")
+			OpenTextData("FZ-PanDA")
 
 			'ボタン
 			btnEnd.Text = GetText("MenuClose")

@@ -158,6 +158,12 @@ Partial Public Class MainWindow
 #End Region
 
 #Region " Sub MenuLayoutCopyMDIWindow "
+    Public Enum Copy_MDIWINDOW
+        SUCCESS = 0
+        ERROR_SENDMESSAGE = -1
+        ERROR_devcontnership = -2
+    End Enum
+
     ''' <summary>
     ''' Returns 0 on success or when the limit was reached. Returns -1 when the window has no
     ''' numbered variants or any step throws, and -2 when AddForm returns Nothing.
@@ -259,7 +265,7 @@ Partial Public Class MainWindow
 
         Try
             ' An empty dll name means the main executable's own types are scanned.
-            Dim dbAssemblyPath As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath, IIf(dllName = "", "FZ-PanDA.exe", dllName))
+            Dim dbAssemblyPath As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetCoreRAPath, IIf(dllName = "", "FZ_PanDA.exe", dllName))
 
             dbAssembly = System.Reflection.Assembly.LoadFrom(dbAssemblyPath)
 

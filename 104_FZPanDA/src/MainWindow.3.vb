@@ -35,13 +35,6 @@ Partial Public Class MainWindow
     'NO.8:新規No.8
 
     '[NO.42]
-    ''' <summary>
-    ''' The first argument selects the core RA that receives the event.
-    ''' </summary>
-    Private Declare Unicode Function RaiseOptionEvent2 Lib "FZ-VBSupport2.dll" Alias "RaiseOptionEvent" (ByVal coreRANo As Integer, ByVal eventNo As Integer, _
-                                                                                                        ByVal parameter As Integer) As Integer
-
-    Public Declare Sub DisableProcessWindowsGhosting Lib "user32" ()
 
 
     Public Property GridSize() As Integer
@@ -364,7 +357,7 @@ Partial Public Class MainWindow
             ' Any nonzero value converts the language data under a progress dialog. Only the value
             ' 2 also resets the system and closes this window.
             If dlg.FlagLanguageChange <> 0 Then
-                Using progressForm As New SaveProgressForm(AddressOf ChangeLanguageProc, Nothing, 1, 1)
+                Using progressForm As New SaveProgressForm(AddressOf SaveLoad.SaveSettingToFlash, Nothing, 1, 1)
                     FJ_ShowDialog(progressForm)
                     progressForm.Dispose()
                 End Using
@@ -497,7 +490,7 @@ Partial Public Class MainWindow
             Case 1
                 '情報ウィンドウ
                 For Each frechild As FZ_PanDA_MDIBase In MdiChildren
-                    If frechild Is m_InformationWindow Then
+                    If TypeOf frechild Is InformationWindow Then
                         Dim pnl As Panel = CType(frechild, InformationWindow).pnlAccountInfo
                         Dim loginText As String = ""
                         ' A status of -1 shows the logout image, and any other value shows the

@@ -306,11 +306,11 @@ Partial Public Class MainWindow
         Select Case (New LayoutSetting(layout)).GetLayoutDataInt("Layout_Type", LayoutType.Normal)
             ' A stored type wins. With none, the default Normal falls to Case Else, where the
             ' layout number decides: 1 is Operation, 8 is Coexistence, any other is Adjust.
-            Case FZ_PanDA.LayoutType.Operation
+            Case FZ_SharedClass.LayoutType.Run
                 MakeDefaultFormSetting_Operation(layout)
-            Case FZ_PanDA.LayoutType.Coexistence
+            Case FZ_SharedClass.LayoutType.Coexistence
                 MakeDefaultFormSetting_Coexistence(layout)
-            Case FZ_PanDA.LayoutType.Adjust
+            Case FZ_SharedClass.LayoutType.Adjustment
                 MakeDefaultFormSetting_Adjust(layout)
             Case Else
 

@@ -558,7 +558,7 @@ Partial Public Class MainWindow
 
             progressTotal = 1
             kind = 1
-            Using progress As New SaveProgressForm(AddressOf Save, fEes, progressTotal, kind)
+            Using progress As New SaveProgressForm(AddressOf SaveLoad.SaveSettingToFlash, fEes, progressTotal, kind)
                 FJ_ShowDialog(progress)
                 progress.Dispose()
             End Using

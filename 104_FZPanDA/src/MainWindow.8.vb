@@ -339,7 +339,7 @@ Partial Public Class MainWindow
 
     End Sub
 
-    Private Sub AddDllWindowMenu_Click(sender As Object, e As System.EventArgs) Handles tsmiAddMDIWindow.Click
+    Private Sub AddDllWindowMenu_Click(sender As Object, e As System.EventArgs) Handles tsmiAddMDIWindow.Click, MenuAddMDIWindowToolStripMenuItem.Click
 
         Dim w As Integer
         Dim rr As New Rectangle
@@ -395,7 +395,7 @@ Partial Public Class MainWindow
                 form.BringToFront()
                 form.Visible = True
             Else
-                Dim form As FZ_PanDA_MDIBase = AddForm(addform.AddWindowName, _
+                Dim form As FZ_PanDA_MDIBase = Me.AddForm(addform.AddWindowName, _
                                                        rr.X, rr.Y, rr.Width, rr.Height, "GetDefault")
 
                 If form IsNot Nothing Then
@@ -607,7 +607,7 @@ Partial Public Class MainWindow
                     Dim fb As String
                     Dim ff As String
                     ' Entry names are decoded with code page 932 (Shift-JIS).
-                    Using z As Ionic.Zip.ZipFile = Ionic.Zip.ZipFile.Read(LoadFileName, System.Text.Encoding.GetEncoding(932))
+                    Using z As Ionic.Zip.ZipFile = Ionic.Zip.ZipFile.Read(LoadFileName, New Ionic.Zip.ReadOptions With {.Encoding = System.Text.Encoding.GetEncoding(932)})
                         '展開する
                         drcData = IO.Path.GetTempPath() & "FZ-DEMO"
                         fb = drcData & "\FZ-Demo.exe"
@@ -781,7 +781,6 @@ Partial Public Class MainWindow
     ' 全て
     '======================================================================
     'const long できないので...
-    Private Const LWS_AllSettings As Integer = &H7F
 
 #Region "private File"
     '''---------------------------------

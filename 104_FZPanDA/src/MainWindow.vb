@@ -25,7 +25,7 @@ Partial Class MainWindow
     Friend WithEvents MenuStripMain As System.Windows.Forms.MenuStrip
     Friend WithEvents WindowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents pnlDisplay As DisplayPanel
-    Private WithEvents pnlLayout As LayoutPanel
+    Friend WithEvents pnlLayout As LayoutPanel
     Private WithEvents MenuLayoutMaximizedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents MenuLayoutNoTitleBarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents MenuLayoutControlBoxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

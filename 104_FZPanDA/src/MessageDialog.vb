@@ -94,6 +94,24 @@ Public Class MessageDialog
         End Using
     End Function
 
+    ' The shapes of FZ_CustomControl.MessageDialog.Show that the program's windows call under this
+    ' class's name go to that dialog.
+    Public Overloads Shared Function Show(ByVal message As String) As System.Windows.Forms.DialogResult
+        Return FZ_CustomControl.MessageDialog.Show(message)
+    End Function
+
+    Public Overloads Shared Function Show(ByVal message As String, ByVal title As String, ByVal buttons As MessageBoxButtons) As System.Windows.Forms.DialogResult
+        Return FZ_CustomControl.MessageDialog.Show(message, title, buttons)
+    End Function
+
+    Public Overloads Shared Function Show(ByVal owner As IWin32Window, ByVal message As String, ByVal title As String, ByVal topMost As Boolean) As System.Windows.Forms.DialogResult
+        Return FZ_CustomControl.MessageDialog.Show(owner, message, title, topMost)
+    End Function
+
+    Public Overloads Shared Function Show(ByVal owner As IWin32Window, ByVal message As String, ByVal title As String, ByVal buttons As MessageBoxButtons, ByVal topMost As Boolean) As System.Windows.Forms.DialogResult
+        Return FZ_CustomControl.MessageDialog.Show(owner, message, title, buttons, topMost)
+    End Function
+
     Private Shared Function _ShowDialog(ByVal frm As MessageDialog) As System.Windows.Forms.DialogResult
         frm.MinimizeBox = False
         frm.MaximizeBox = False

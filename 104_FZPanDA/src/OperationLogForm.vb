@@ -33,7 +33,7 @@ Public Class OperationLogForm
 
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
 
-        Call OpenTextData("LORLANIA-PanDA")
+        Call OpenTextData("FZ-PanDA")
 
         Text = GetText("MenuOperationLog")
 

@@ -22,7 +22,7 @@ Public Class PictureWindow_setting
         InitializeComponent()
 
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
-        Call OpenTextData("LORLANIA-PanDA")
+        Call OpenTextData("FZ-PanDA")
     End Sub
 #End Region
 

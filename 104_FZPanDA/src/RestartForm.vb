@@ -36,7 +36,7 @@ Public Class RestartForm
 
     Friend Sub SetupMenuLabel()
 
-        Call OpenTextData("LORLANIA-PanDA")
+        Call OpenTextData("FZ-PanDA")
 
         Me.Text = GetText("RestartTitle")
         ' Chr(13) & Chr(10) breaks the three resource texts onto separate lines of the label.

@@ -91,7 +91,7 @@ Public Class SceneGroupLoadErrorForm
             textId = IntPtr.Zero
             ' This text data stays open until FormClosed, because the GetText calls below and
             ' btnOK_Click read from it.
-            Me.OpenTextData("LORLANIA-PanDA")
+            Me.OpenTextData("FZ-PanDA")
             lblErrorMessage.Text = GetText("Line") & FZ_PanDAForm.FZ_PanDAForm.GetCoreRANo().ToString & ControlChars.CrLf & GetText("SwitchGroupError4").Replace(";", ControlChars.CrLf)
             lblSceneGroup.Text = GetText("InitialSceneGroup") & SceneGroupNo.ToString
             btnChangeSceneGroup.Text = GetText("InitialSceneGroupChange")

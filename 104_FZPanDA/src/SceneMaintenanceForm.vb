@@ -248,7 +248,7 @@ Public Class SceneMaintenanceForm
     ''' </summary>
     Friend Sub SetupMenuLabel()
         ' Get text data
-        OpenTextData("LORLANIA-PanDA")
+        OpenTextData("FZ-PanDA")
 
         ' Title
         Me.Text = GetText("MaintenanceTitle")

@@ -78,7 +78,7 @@ Public Class SgpNameEditForm
     Friend Sub SetupMenuLabel()
         ' The text data opened here is closed in FormClosed. Every GetText call below needs it
         ' open.
-        Me.OpenTextData("LORLANIA-PanDA")
+        Me.OpenTextData("FZ-PanDA")
 
         Me.Text = Me.GetText("MaintenanceScenegroupTitle")
         lblSceneGroupName.Text = Me.GetText("MaintenanceSceneGroupName")

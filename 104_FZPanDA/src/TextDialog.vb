@@ -62,7 +62,7 @@ Public Class TextDialog
     ''' メニュー表記設定
     ''' </summary>
     Friend Sub SetupMenuLabel()
-        Me.OpenTextData("LORLANIA-PanDA")
+        Me.OpenTextData("FZ-PanDA")
 
         btnOK.Text = Me.GetText("MenuOK")
         btnCancel.Text = Me.GetText("MenuCancel")

@@ -52,7 +52,7 @@ Public Class TextWindow_SetUnit
         ' この呼び出しは、Windows フォーム デザイナで必要です。
         InitializeComponent()
         ' The text data opened here is released in the FormClosed handler.
-        Me.OpenTextData("LORLANIA-PanDA")
+        Me.OpenTextData("FZ-PanDA")
 
     End Sub
 

@@ -58,7 +58,7 @@ Public Class TextWindow_setting
     Public Sub New()
         ' この呼び出しは、Windows フォーム デザイナで必要です。
         InitializeComponent()
-        Me.OpenTextData("LORLANIA-PanDA")
+        Me.OpenTextData("FZ-PanDA")
 
     End Sub
 

@@ -21,7 +21,7 @@ Public Class ToolWindow_ButtonSetting
     'ロード時
     Private Sub ToolWindow_ButtonSetting_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'テキストデータを読み込む
-        Call OpenTextData("LORLANIA-PanDA")
+        Call OpenTextData("FZ-PanDA")
 
         '表示するテキストを設定する
         Call SetText()

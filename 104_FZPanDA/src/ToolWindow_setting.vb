@@ -278,7 +278,7 @@ Partial Public Class ToolWindow_setting
         InitializeComponent()
 
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
-        Me.OpenTextData("LORLANIA-PanDA")
+        Me.OpenTextData("FZ-PanDA")
 
     End Sub
 

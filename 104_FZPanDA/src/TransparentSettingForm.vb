@@ -28,7 +28,7 @@ Public Class TransparentSettingForm
 
 #Region "メッセージテキスト"
     Protected Overrides Sub SetMessageText()
-        MyBase.OpenTextData("LORLANIA-PanDA")
+        MyBase.OpenTextData("FZ-PanDA")
         Me.Text = MyBase.GetText("SetTransparentColor")
         Me.chkTransparent.Text = Me.GetText("PerformTransparencyProcessing")
         Me.lblTransparentColor.Text = Me.GetText("TransparentColor")

@@ -33,7 +33,7 @@ Public Class UserLogoutForm
         ' この呼び出しは、Windows フォーム デザイナで必要です。
         InitializeComponent()
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
-        OpenTextData("LORLANIA-PanDA")
+        OpenTextData("FZ-PanDA")
 
         ' Replaces the caption set in the designer with the localized title.
         Me.Text = GetText("LogoutTitle")

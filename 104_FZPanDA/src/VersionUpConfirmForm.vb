@@ -143,7 +143,7 @@ Public Class VersionUpConfirmForm
         '
         '************************************************************************
 
-        OpenTextData("LORLANIA-PanDA")
+        OpenTextData("FZ-PanDA")
 
         Me.Text = GetText("InformationVersionUp")
         ' Load reads message, so it must be set before the form is shown.
