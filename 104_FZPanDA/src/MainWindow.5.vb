@@ -106,7 +106,7 @@ Partial Public Class MainWindow
         ' VB's / is floating-point division and binds tighter than &, so x is Width/2-300 as text
         ' (Width 1024 gives 212, centring the 600-wide label; an odd Width such as 1025 gives
         ' "212.5").
-        FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "LayoutSetting" & layout & "_0", "\FZ_PanDA.LabelWindow\" & Me.Width / 2 - 300 & "\" & "300" & "\" & (600) & "\" & "100" & "\" & "0018,000000000,192192192," & "\ExData\True;True;#C0C0C0")
+        FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "LayoutSetting" & layout & "_0", "\FZ_PanDA.LabelWindow\" & Me.Width / 2 - 300 & "\" & "300" & "\" & (600) & "\" & "100" & "\" & "0018,000000000,192192192," & txt & "\ExData\True;True;#C0C0C0")
         'メニューウィンドウを設定(Layout_Setting)
         FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "LayoutSetting" & layout & "_1", "\FZ_PanDA.ToolWindow\" & Me.Width / 2 - 300 & "\" & "420" & "\" & "600" & "\" & (71) & "\300$71$2" & vbTab & "LayoutChangeToolStripMenuItem" & vbTab & "BeginLayoutManagerToolStripMenuItem" & "\ExData\False;False;#FF00FF")
         ' ラベル記述は別処理ExData/ExDataなら文字列は取れない

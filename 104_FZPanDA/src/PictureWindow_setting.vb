@@ -12,7 +12,7 @@ Public Class PictureWindow_setting
     ''' Read from the settings on load and written back on save; nothing in this dialog changes it.
     ''' </summary>
     Private _PictureFilename As String
-    Private pathPictWin As String = IO.Path.Combine(FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.CurrentFolder), "pictWin")
+    Private pathPictWin As String = IO.Path.Combine(FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.Net), "pictWin")
 
 
 #End Region

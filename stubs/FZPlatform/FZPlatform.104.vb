@@ -265,7 +265,7 @@ Namespace FZPlatform
                     End Using
                 Case Kind.Time
                     Using f As New Font(FontFamily.GenericSansSerif, t.FontSize)
-                        Dim text As String = String.Format("{0:0.0} ms  #{1}", Measurement.MeasureTime, Measurement.MeasureCount)
+                        Dim text As String = String.Format("{0:0.0}ms", Measurement.MeasureTime)
                         e.Graphics.DrawString(text, f, New SolidBrush(ctl.ForeColor), t.Origin)
                     End Using
                 Case Kind.Text
