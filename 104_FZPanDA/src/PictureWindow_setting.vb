@@ -55,7 +55,7 @@ Public Class PictureWindow_setting
         pictureBoxName = "PictureBox" & imageSelectNo.ToString("0")
         pictureName = IO.Path.Combine(pathPictWin, imageSelectNo.ToString("0") & ".bmp")
         Try
-            If FZ_FormBase.FZ_FormBase.IsExistDirectory(pathPictWin) = True AndAlso FZ_FormBase.FZ_FormBase.IsExistFile(pictureName) = True Then
+            If FZ_FormBase.FZ_FormBase.IsExistDirectory(pathPictWin) <> 0 AndAlso FZ_FormBase.FZ_FormBase.IsExistFile(pictureName) <> 0 Then
                 FZ_FormBase.FZ_FormBase.RemoveFile(pictureName)
             End If
             ' With the file gone, the preview for this slot is cleared.

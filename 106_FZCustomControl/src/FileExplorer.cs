@@ -102,14 +102,14 @@ namespace FZ_CustomControl
 		protected override void OnLoad(EventArgs e)
 		{
 			base.OnLoad(e);
+			if (selectedFolder.Length == 0 || !Directory.Exists(selectedFolder))
+				selectedFolder = rootFolder;
 			cmbFilter.Items.Clear();
 			string[] parts = filter.Split('|');
 			for (int i = 0; i + 1 < parts.Length; i += 2)
 				cmbFilter.Items.Add(parts[i]);
 			if (cmbFilter.Items.Count > 0)
 				cmbFilter.SelectedIndex = Math.Max(0, Math.Min(filterIndex, cmbFilter.Items.Count - 1));
-			if (selectedFolder.Length == 0 || !Directory.Exists(selectedFolder))
-				selectedFolder = rootFolder;
 			ShowFolder();
 		}
 

@@ -314,9 +314,9 @@ Namespace FZ_FormBase
             Return NORMAL_END
         End Function
 
-        ''' <summary>The drive letters of the controller: none on this machine.</summary>
+        ''' <summary>The drive letters of the controller: its system drive only (no data or USB drive on this machine; an empty list would mean a CE controller).</summary>
         Public Shared Function GetDriveList(ByRef drives As String()) As Integer
-            drives = New String() {}
+            drives = New String() {"C"}
             Return NORMAL_END
         End Function
 

@@ -190,9 +190,12 @@ Namespace FZ_PanDAForm
             Return Measurement.Run("", wait)
         End Function
 
-        ''' <summary>Measures again on an image file.</summary>
+        ''' <summary>Measures again on an image file; a file that is not there is reported as the no-file error (44).</summary>
         Public Shared Function Measure(ByVal imageFile As String, ByVal wait As MeasureWait) As Integer
-            If IsExistFile(imageFile) = 0 AndAlso IsExistDirectory(imageFile) = 0 Then Return ErrorCode.Failure
+            If IsExistFile(imageFile) = 0 AndAlso IsExistDirectory(imageFile) = 0 Then
+                ErrorProc.RaiseAll(ErrorProc.ErrorKind.NOFILE_ERROR)
+                Return ErrorCode.Failure
+            End If
             Return Measurement.Run(imageFile, wait)
         End Function
 

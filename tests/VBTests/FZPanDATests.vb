@@ -6,7 +6,7 @@ Imports FZ_PanDA
 Public Class FZPanDATests
 
     ''' <summary>Runs FZ_Application.Main; user acts on the main window once it is shown (from its message loop), then it is closed.</summary>
-    Private Shared Function RunMain(ByVal user As Action(Of MainWindow)) As Integer
+    Friend Shared Function RunMain(ByVal user As Action(Of MainWindow)) As Integer
         Dim done As Boolean = False
         Dim failure As Exception = Nothing
         Dim act As EventHandler = Sub(sender, e)
@@ -36,19 +36,19 @@ Public Class FZPanDATests
     End Function
 
     ''' <summary>The sample data with the first-start language choice already made.</summary>
-    Private Shared Sub UseStartedSampleData()
+    Friend Shared Sub UseStartedSampleData()
         UseSampleData()
         DataStore.SystemIni().SetValue("PanDA", "StartupLanguageSet", "1")
         DataStore.Save()
     End Sub
 
     ''' <summary>A click on a control as the user gives it (ImageButton and the like have no PerformClick).</summary>
-    Private Shared Sub Click(ByVal ctl As Control)
+    Friend Shared Sub Click(ByVal ctl As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {EventArgs.Empty})
     End Sub
 
     ''' <summary>When a dialog of type T has been shown (once): user acts on it. The result tells whether it was.</summary>
-    Private Shared Function OnShown(Of T As Form)(ByVal user As Action(Of T)) As Func(Of Boolean)
+    Friend Shared Function OnShown(Of T As Form)(ByVal user As Action(Of T)) As Func(Of Boolean)
         Dim shown As Boolean = False
         Dim hooked As Boolean = False
         Dim idle As EventHandler = Nothing
@@ -71,11 +71,11 @@ Public Class FZPanDATests
         Return Function() shown
     End Function
 
-    Private Shared Function Panel(Of T As FZ_PanDA_MDIBase)(ByVal w As MainWindow) As T
+    Friend Shared Function Panel(Of T As FZ_PanDA_MDIBase)(ByVal w As MainWindow) As T
         Return w.MdiChildren.OfType(Of T)().First(Function(p) p.Visible)
     End Function
 
-    Private Shared Function MenuItem(ByVal items As ToolStripItemCollection, ByVal name As String) As ToolStripMenuItem
+    Friend Shared Function MenuItem(ByVal items As ToolStripItemCollection, ByVal name As String) As ToolStripMenuItem
         For Each item As ToolStripMenuItem In items.OfType(Of ToolStripMenuItem)()
             If item.Name = name Then Return item
             Dim found As ToolStripMenuItem = MenuItem(item.DropDownItems, name)
@@ -84,7 +84,7 @@ Public Class FZPanDATests
         Return Nothing
     End Function
 
-    Private Shared Sub ClickMenu(ByVal w As MainWindow, ByVal name As String)
+    Friend Shared Sub ClickMenu(ByVal w As MainWindow, ByVal name As String)
         MenuItem(w.MainMenuStrip.Items, name).PerformClick()
     End Sub
 
@@ -173,7 +173,7 @@ Public Class FZPanDATests
     End Sub
 
     ''' <summary>Window > Layout manager > Edit on layout 0: the layout-edit mode.</summary>
-    Private Shared Sub EditLayout0(ByVal w As MainWindow)
+    Friend Shared Sub EditLayout0(ByVal w As MainWindow)
         Dim manager = OnShown(Of LayoutManagerForm)(Sub(f)
                                                         Dim list As ListView = SettingUIRun.Find(Of ListView)(f, "lstMain")
                                                         Dim item0 As ListViewItem = list.Items.Cast(Of ListViewItem)().First(Function(i) CInt(i.Tag) = 0)
@@ -186,13 +186,13 @@ Public Class FZPanDATests
     End Sub
 
     ''' <summary>Layout > End layout editing; the layout manager it shows again is closed.</summary>
-    Private Shared Sub EndEditing(ByVal w As MainWindow)
+    Friend Shared Sub EndEditing(ByVal w As MainWindow)
         Dim managerAgain = OnShown(Of LayoutManagerForm)(Sub(f) Click(SettingUIRun.Find(Of Control)(f, "btnClose")))
         ClickMenu(w, "MenuEndLayoutSettingToolStripMenuItem")
         Assert.True(managerAgain())
     End Sub
 
-    Private Shared Function StoredPanel(ByVal layoutNo As Integer, ByVal panelClass As String) As String
+    Friend Shared Function StoredPanel(ByVal layoutNo As Integer, ByVal panelClass As String) As String
         Return DataStore.SystemIni().Section("PanDA").Where(Function(kv) kv.Key.StartsWith("LayoutSetting" & layoutNo & "_") AndAlso kv.Value.Contains("." & panelClass & "\")).Single().Value
     End Function
 
