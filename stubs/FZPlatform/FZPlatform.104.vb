@@ -164,6 +164,8 @@ Namespace FZPlatform
             Public Origin As Point
             Public FontSize As Single = 12
             Public WindowNo As Integer
+            ''' <summary>1 while a draw posted from another thread waits for the window's thread.</summary>
+            Public Pending As Integer
         End Class
 
         Private ReadOnly m_targets As New Dictionary(Of Control, Target)
@@ -220,16 +222,24 @@ Namespace FZPlatform
 
         ''' <summary>Draws the matching windows at once, as the controller does (no repaint is queued).</summary>
         Private Sub RefreshWhere(ByVal match As Func(Of Target, Boolean))
-            Dim controls As New List(Of Control)
+            Dim controls As New List(Of KeyValuePair(Of Control, Target))
             SyncLock m_targets
                 For Each kv As KeyValuePair(Of Control, Target) In m_targets
-                    If match(kv.Value) Then controls.Add(kv.Key)
+                    If match(kv.Value) Then controls.Add(kv)
                 Next
             End SyncLock
-            For Each ctl As Control In controls
+            For Each kv As KeyValuePair(Of Control, Target) In controls
+                Dim ctl As Control = kv.Key
                 If ctl.IsDisposed OrElse Not ctl.IsHandleCreated Then Continue For
                 If ctl.InvokeRequired Then
-                    ctl.BeginInvoke(New Action(Of Control)(AddressOf Draw), ctl)
+                    ' One draw waits at a time: a measuring thread doesn't flood the window's queue.
+                    Dim t As Target = kv.Value
+                    If Threading.Interlocked.Exchange(t.Pending, 1) = 0 Then
+                        ctl.BeginInvoke(New MethodInvoker(Sub()
+                                                              t.Pending = 0
+                                                              Draw(ctl)
+                                                          End Sub))
+                    End If
                 Else
                     Draw(ctl)
                 End If
