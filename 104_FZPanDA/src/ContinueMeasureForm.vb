@@ -60,6 +60,11 @@ Public Class ContinueMeasureForm
         continuemeas = False
     End Sub
     Private Sub ContinuousMeasure_Done()
+        ' Raised on the measuring thread: the window is closed on its own thread.
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New MethodInvoker(AddressOf ContinuousMeasure_Done))
+            Exit Sub
+        End If
         continuemeas = False
         Me.Close()
         If errorCount > 0 Then
