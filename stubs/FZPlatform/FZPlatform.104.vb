@@ -164,8 +164,7 @@ Namespace FZPlatform
             Public Origin As Point
             Public FontSize As Single = 12
             Public WindowNo As Integer
-            ''' <summary>1 while a draw posted from another thread waits for the window's thread.</summary>
-            Public Pending As Integer
+            Public ReadOnly Redraw As New SinglePost
         End Class
 
         Private ReadOnly m_targets As New Dictionary(Of Control, Target)
@@ -232,14 +231,7 @@ Namespace FZPlatform
                 Dim ctl As Control = kv.Key
                 If ctl.IsDisposed OrElse Not ctl.IsHandleCreated Then Continue For
                 If ctl.InvokeRequired Then
-                    ' One draw waits at a time: a measuring thread doesn't flood the window's queue.
-                    Dim t As Target = kv.Value
-                    If Threading.Interlocked.Exchange(t.Pending, 1) = 0 Then
-                        ctl.BeginInvoke(New MethodInvoker(Sub()
-                                                              t.Pending = 0
-                                                              Draw(ctl)
-                                                          End Sub))
-                    End If
+                    kv.Value.Redraw.Post(ctl, Sub() Draw(ctl))
                 Else
                     Draw(ctl)
                 End If
@@ -315,5 +307,21 @@ Namespace FZPlatform
         End Sub
 
     End Module
+
+    ''' <summary>
+    ''' A post from another thread to a window's thread, of which at most one waits at a time: a
+    ''' measuring thread doesn't flood the window's queue (the one that runs shows the latest state).
+    ''' </summary>
+    Public NotInheritable Class SinglePost
+        Private m_pending As Integer
+
+        Public Sub Post(ByVal ctl As Control, ByVal action As MethodInvoker)
+            If Threading.Interlocked.Exchange(m_pending, 1) <> 0 Then Return
+            ctl.BeginInvoke(New MethodInvoker(Sub()
+                                                  m_pending = 0
+                                                  action()
+                                              End Sub))
+        End Sub
+    End Class
 
 End Namespace

@@ -634,8 +634,8 @@ Namespace FZ_PanDAForm
     Public MustInherit Class EventSink
         Private Shared ReadOnly s_sinks As New List(Of WeakReference)
         Public userForm As Form
-        ''' <summary>1 while an event without arguments, posted from another thread, waits for the form's thread.</summary>
-        Private m_pending As Integer
+        ''' <summary>Posts an event without arguments from another thread.</summary>
+        Private ReadOnly m_post As New SinglePost
 
         Protected Sub New()
             SyncLock s_sinks
@@ -660,15 +660,10 @@ Namespace FZ_PanDAForm
                 If form Is Nothing OrElse form.IsDisposed Then Continue For
                 If form.InvokeRequired Then
                     If Not form.IsHandleCreated Then Continue For
-                    ' One such event waits at a time: a measuring thread doesn't flood the form's queue.
                     If args.Length > 0 Then
                         form.BeginInvoke(New Action(Of Object())(AddressOf sink.Fire), New Object() {args})
-                    ElseIf Threading.Interlocked.Exchange(sink.m_pending, 1) = 0 Then
-                        Dim target As T = sink
-                        form.BeginInvoke(New MethodInvoker(Sub()
-                                                               target.m_pending = 0
-                                                               target.Fire(args)
-                                                           End Sub))
+                    Else
+                        sink.m_post.Post(form, Sub() sink.Fire(args))
                     End If
                 Else
                     sink.Fire(args)
