@@ -101,8 +101,14 @@ Namespace FZPlatform
 
         Public Function GetUnitValue(ByVal unitNo As Integer, ByVal name As String, Optional ByVal sceneNo As Integer = -1) As String
             Dim value As String = ""
-            TryGetUnitValue(unitNo, name, value, sceneNo)
+            If Not TryGetUnitValue(unitNo, name, value, sceneNo) Then Return ""
             Return value
+        End Function
+
+        ''' <summary>True where the unit holds the data name (a unit holds the fixed data set of its item).</summary>
+        Public Function UnitHasValue(ByVal unitNo As Integer, ByVal name As String, Optional ByVal sceneNo As Integer = -1) As Boolean
+            Dim value As String = ""
+            Return TryGetUnitValue(unitNo, name, value, sceneNo)
         End Function
 
         Public Sub SetUnitValue(ByVal unitNo As Integer, ByVal name As String, ByVal value As String, Optional ByVal sceneNo As Integer = -1)

@@ -55,7 +55,7 @@ Namespace FZ_FormBase
         End Function
 
         Public Shared Function SetUnitData(ByVal unitNo As Integer, ByVal dataName As String, ByVal value As Double) As Integer
-            If Not DataStore.UnitExists(unitNo) Then Return ERROR_END
+            If Not DataStore.UnitHasValue(unitNo, dataName) Then Return ERROR_END
             DataStore.SetUnitValue(unitNo, dataName, DataStore.FromDouble(value))
             Return NORMAL_END
         End Function
@@ -65,7 +65,7 @@ Namespace FZ_FormBase
         End Function
 
         Public Shared Function SetUnitData(ByVal unitNo As Integer, ByVal dataName As String, ByVal value As String) As Integer
-            If Not DataStore.UnitExists(unitNo) Then Return ERROR_END
+            If Not DataStore.UnitHasValue(unitNo, dataName) Then Return ERROR_END
             DataStore.SetUnitValue(unitNo, dataName, value)
             Return NORMAL_END
         End Function
