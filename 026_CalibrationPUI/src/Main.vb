@@ -1,0 +1,7 @@
+Module Main
+
+    Sub Main()
+        Application.Run(New frmMain())
+    End Sub
+
+End Module
