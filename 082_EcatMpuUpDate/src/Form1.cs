@@ -213,10 +213,10 @@ namespace EcatMpuUpDate
 			// returns -1 without opening a port.
 			switch( this.modelCode ){
 				case( 0 ):	//Ver2
-					serialPort1.PortName = "COM2";
+					serialPort1.PortName = LocalName( "COM2", "FZ_COM2" );
 					break;
 				case( 8 ):	//T9
-					serialPort1.PortName = "COM1";
+					serialPort1.PortName = LocalName( "COM1", "FZ_COM1" );
 					break;
 				default:
 					return(-1);
@@ -326,7 +326,7 @@ namespace EcatMpuUpDate
 		public void  ErrorFileWrite( string strData )
 		{
 			StreamWriter sw = null;
-			sw = new StreamWriter( "E:/ErrorOut.txt", true, Encoding.GetEncoding( "shift-jis" ) );
+			sw = new StreamWriter( LocalName( "E:/", "FZ_DRIVE_E" ) + "ErrorOut.txt", true, Encoding.GetEncoding( "shift-jis" ) );
 
 			if( sw != null )
 			{
