@@ -92,7 +92,7 @@ Public Class FormMain
 
     'OKボタン
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        If SetKeyboardLayoutProc(cmbKeyboardLayout.Text) = 0 Then
+        If SetKeyboardLayoutProc(CStr(cmbKeyboardLayout.SelectedValue)) = 0 Then
             Me.Close()
         End If
     End Sub

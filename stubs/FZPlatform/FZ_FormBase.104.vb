@@ -40,6 +40,8 @@ Namespace FZ_FormBase
             HardwareID
             HardwareFunctionList
             CheckUsbDrive
+            ModelType
+            SystemVersion
         End Enum
 
         Public Enum OperatingMode
