@@ -11,7 +11,7 @@ Public Class IfElseUITests
         UseSampleData()
         SettingUIRun.Run("IfElse_UI", UNIT, Sub(dlg)
                                                 Assert.False(SettingUIRun.Find(Of CalculationBox)(dlg, "CalcBoxA0").Enabled)
-                                                SettingUIRun.Find(Of CheckBox)(dlg, "chkSpecifyCondition").Checked = True
+                                                FZPanDATests.Click(dlg.Controls.Find("chkSpecifyCondition", True)(0))
                                                 SettingUIRun.Find(Of CalculationBox)(dlg, "CalcBoxA0").CalculateStr = "U0.X"
                                                 SettingUIRun.Find(Of ComboBox)(dlg, "cmbCondition0").SelectedIndex = 4
                                                 Assert.False(SettingUIRun.Find(Of CalculationBox)(dlg, "CalcBoxA1").Enabled)
@@ -26,7 +26,7 @@ Public Class IfElseUITests
         Assert.Equal("2", FileValue(UNIT, "logicalOperation1"))
         Assert.Equal("5", FileValue(UNIT, "expressionB1"))
         SettingUIRun.Run("IfElse_UI", UNIT, Sub(dlg)
-                                                SettingUIRun.Find(Of CheckBox)(dlg, "chkSpecifyCondition").Checked = False
+                                                FZPanDATests.Click(dlg.Controls.Find("chkSpecifyCondition", True)(0))
                                                 SettingUIRun.Find(Of CalculationBox)(dlg, "CalcBoxA0").CalculateStr = "U1.Y"
                                                 FZPanDATests.Click(dlg.Controls.Find("btnCancel", True)(0))
                                             End Sub)
