@@ -10,11 +10,11 @@ namespace FZ_CustomControl
 		Unknown = 0, Unkown = 0, OTHER = 0, System = 0, Change = 0, LABEL = 0, MRU = 0,
 		DT0 = 0, NUM = 0, NUMERIC = 0,
 		INT = 1, Integer = 1, INT16_RANGE0_T = 1, TYP_U8 = 1, BOOL = 1, BIT = 1,
-		DT1 = 1,
+		DT1 = 1, TYPE_LONG = 1,
 		REAL_TYPE = 2, DECIMAL = 2, FZ_MONDATSUCTRL_TYPEDATA = 2,
 		N = 2,
 		STRING = 3, TEXT = 3, tString = 3, STRING_ = 3, PRC_TEXT_DATA = 3,
-		STR = 3,
+		STR = 3, TYPE_STRING = 3,
 	}
 
 	/// <summary>
@@ -27,7 +27,7 @@ namespace FZ_CustomControl
 		niu = 0, Standard = 0, STYLE_LR_COLOR = 0, Rise = 0, Kind1 = 0, ImageButtonStyle = 0,
 		CreateType = 0, Command = 0, ColorChange = 0, TwoStateButton = 0, Image = 0, HardWare = 0,
 		DropDown = 0, BUTTON_TOGGLE = 0,
-		NormalImage = 0,
+		NormalImage = 0, ImageMode = 0,
 	}
 
 	/// <summary>
@@ -36,5 +36,6 @@ namespace FZ_CustomControl
 	public enum ARRAYSTYLE
 	{
 		TILE = 0, MULTIPLE = 0, UP_TO_DOWN = 0, ROW = 0, NUMROL1 = 0, LRUD = 0,
+		STYLE_1D = 0,
 	}
 }

@@ -1,7 +1,7 @@
 Imports FZPlatform
 Imports FZ_CustomControl
 
-''' <summary>The setting windows of 008 ControlFlowParallelCommandUI, 041 MultiImagingUI and 049 DetectionPointUI, run as their setup starts them.</summary>
+''' <summary>The setting windows of 008 ControlFlowParallelCommandUI, 041 MultiImagingUI, 045 SettingFocusUI and 049 DetectionPointUI, run as their setup starts them.</summary>
 Public Class ProcItemUIBatchATests
 
     Private Shared Function Find(Of T As Control)(ByVal dlg As Form, ByVal name As String) As T
@@ -62,6 +62,33 @@ Public Class ProcItemUIBatchATests
                                                 End Sub)
         Assert.Equal("1", FileValue(20, "MultiInput"))
         Assert.Equal("30000", FileValue(20, "timeout"))
+    End Sub
+
+    <Fact>
+    Public Sub SettingFocusShowsTheFocusValuesAndKeepsTheRegionResetAndLimitAfterOk()
+        UseSampleData()
+        DataStore.SetUnitValue(21, "recentFocusValue", "12.25")
+        DataStore.SetUnitValue(21, "focusValueMax", "30")
+        DataStore.Save()
+        SettingUIRun.Run("SettingFocus_UI", 21, Sub(dlg)
+                                                    Find(Of SetupImageWindow)(dlg, "imgMain").Redraw()
+                                                    Assert.Equal("12.2500", Find(Of Control)(dlg, "lblFocusVal").Text)
+                                                    Assert.Equal("30.0000", Find(Of Control)(dlg, "lblFocusMaxVal").Text)
+                                                    Click(dlg, "btnDispChange")
+                                                    Assert.False(Find(Of SetupImageWindow)(dlg, "imgGraph").throughDisp)
+                                                    Assert.Equal("Showing the frozen image", Find(Of Control)(dlg, "lblthrFreese").Text)
+                                                    Click(dlg, "btnMaxValReset")
+                                                    Find(Of ValueSetControl)(dlg, "valsetLowerFocus").Value = 100
+                                                    Find(Of FigureSetControl)(dlg, "figRegion").SetFigureData(FigureSetControl.ToFigureData({1, 10, 20, 110, 120}))
+                                                    Click(dlg, "btnOK")
+                                                End Sub)
+        Assert.Equal({"0", "100", "6;65556,1,10,20,110,120"}, {"ResetFocusValue", "lowerFocus", "Figure0"}.Select(Function(n) FileValue(21, n)).ToArray())
+        SettingUIRun.Run("SettingFocus_UI", 21, Sub(dlg)
+                                                    Find(Of ValueSetControl)(dlg, "valsetLowerFocus").Value = 5
+                                                    Find(Of FigureSetControl)(dlg, "figRegion").SetFigureData(FigureSetControl.ToFigureData({1, 0, 0, 5, 5}))
+                                                    Click(dlg, "btnCancel")
+                                                End Sub)
+        Assert.Equal({"100", "6;65556,1,10,20,110,120"}, {"lowerFocus", "Figure0"}.Select(Function(n) FileValue(21, n)).ToArray())
     End Sub
 
     <Fact>
