@@ -7,7 +7,7 @@ Partial Public Class NormalForm
 
     ''' <summary>フォームのロード処理</summary>
     Private Sub NormalForm_Load(ByVal sender As System.Object, _
-                               ByVal e As System.EventArgs)
+                               ByVal e As System.EventArgs) Handles MyBase.Load
         imgMain.magnification = -1      '拡大倍率を画面の縦幅に合わせる
         imgMain.unitNo = unitNo
         imgMain.subNo = SUBNO_CURSORDISP
