@@ -74,8 +74,9 @@ namespace FZ_CustomControl
 		private void textCalculate_TextChanged(object sender, System.EventArgs e)
 		{
 			// Skips validation while StopChangeEvent is set, so text written by GetDataProc or
-			// RestoreDataProc does not reach TrySetData and raise CalculateChanged.
-			if ( StopChangeEvent == true )
+			// RestoreDataProc does not reach TrySetData and raise CalculateChanged; so does the
+			// designer's text, set before the box is created.
+			if ( StopChangeEvent == true || !Created )
 				return;
 			int ret;
 			ret = TrySetData(CalculateStr);
