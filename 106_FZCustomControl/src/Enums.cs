@@ -14,7 +14,7 @@ namespace FZ_CustomControl
 		INT = 1, Integer = 1, INT16_RANGE0_T = 1, TYP_U8 = 1, BOOL = 1, BIT = 1,
 		DT1 = 1, TYPE_LONG = 1, TYPE_BOOL = 1, S_Bool = 1, DATATYPE_WORD = 1,
 		REAL_TYPE = 2, DECIMAL = 2, FZ_MONDATSUCTRL_TYPEDATA = 2,
-		N = 2, TYPE_REAL = 2, LREAL = 2, VALUE = 2, MM = 2, ActualNumber = 2, REAL = 2, DOUBLE = 2,
+		N = 2, NUMBER = 2, TYPE_REAL = 2, LREAL = 2, VALUE = 2, MM = 2, ActualNumber = 2, REAL = 2, DOUBLE = 2,
 		STRING = 3, TEXT = 3, tString = 3, STRING_ = 3, PRC_TEXT_DATA = 3,
 		STR = 3, TYPE_STRING = 3, STRING_DT = 3,
 		NULL = 0, SYSTEM = 0,

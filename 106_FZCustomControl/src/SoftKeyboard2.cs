@@ -51,6 +51,13 @@ namespace FZ_CustomControl
 		public bool WordWrap { get { return textValue.WordWrap; } set { textValue.WordWrap = value; } }
 		public char PasswordChar { get { return textValue.PasswordChar; } set { textValue.PasswordChar = value; } }
 
+		/// <summary>A typed text is a text, whatever data type the form gives.</summary>
+		protected override void OnChangeDataType()
+		{
+			if (DataType != DATATYPE.STRING)
+				DataType = DATATYPE.STRING;
+		}
+
 		protected override bool Accept(string text)
 		{
 			if (text.Length < minLength)
