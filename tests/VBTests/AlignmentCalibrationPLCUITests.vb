@@ -73,8 +73,11 @@ Public Class AlignmentCalibrationPLCUITests
     <Fact>
     Public Sub DirectEditOfTheCalibrationDataAsksFirstAndIsKeptAfterOk()
         UseSampleData()
+        DataStore.SetUnitValue(UNIT, "calibParamA_0", "1.5")
+        DataStore.Save()
         SettingUIRun.Run("AlignmentCalibrationPLC_UI", UNIT, Sub(dlg)
                                                                  Find(Of TabControl)(dlg, "tcNormal").SelectedIndex = 3
+                                                                 Assert.Equal("1.500000", Find(Of Control)(dlg, "lblDataA").Text)
                                                                  Find(Of ValueSetControl)(dlg, "valDataNo").Value = 2
                                                                  Using no = SettingUIRun.OnDialog(Of MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnNo").PerformClick())
                                                                      FZPanDATests.Click(Find(Of Control)(dlg, "btnEdit"))
