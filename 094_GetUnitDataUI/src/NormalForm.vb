@@ -362,7 +362,7 @@ Public Class NormalForm
                 sUnitTitle = GetUnitTitle(nSceneNo, nUnitNo)
             End If
             If sUnitTitle.Length <> 0 Then
-                If Me.DisableUnit.GetDisableUnit(nSceneNo, nUnitNo) = 0 Then
+                If DisableUnit.GetDisableUnit(nSceneNo, nUnitNo) = 0 Then
                     objItem.SubItems.Add(nUnitNo.ToString + "." + sUnitTitle)
                 Else
                     objItem.SubItems.Add("*" + nUnitNo.ToString + "." + sUnitTitle)
@@ -525,7 +525,7 @@ Public Class NormalForm
             numDataNo.Value = nDataNo
 
             If unitName.Length() <> 0 Then
-                If Me.DisableUnit.GetDisableUnit(nSceneNo, nUnitNo) = 0 Then
+                If DisableUnit.GetDisableUnit(nSceneNo, nUnitNo) = 0 Then
                     lstParam.Items(LIST_INDEX).SubItems(2).Text = nUnitNo.ToString + "." + unitName
                 Else
                     lstParam.Items(LIST_INDEX).SubItems(2).Text = "*" + nUnitNo.ToString + "." + unitName

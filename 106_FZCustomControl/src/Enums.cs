@@ -8,9 +8,15 @@ namespace FZ_CustomControl
 	{
 		None = 0, NONE = 0, CNT_NONE = 0, DATA_NONE = 0, DATA_TYPE_NONE = 0, TYPE_NONE = 0,
 		Unknown = 0, Unkown = 0, OTHER = 0, System = 0, Change = 0, LABEL = 0, MRU = 0,
+		DT0 = 0,
 		INT = 1, Integer = 1, INT16_RANGE0_T = 1, TYP_U8 = 1, BOOL = 1, BIT = 1,
+		DT1 = 1,
 		REAL_TYPE = 2, DECIMAL = 2, FZ_MONDATSUCTRL_TYPEDATA = 2,
+		N = 2, NUM = 2, NUMERIC = 2,
 		STRING = 3, TEXT = 3, tString = 3, STRING_ = 3, PRC_TEXT_DATA = 3,
+		STR = 3,
+		DtNone = 0, EVENT = 0, LIST = 0, Static = 0, Doubleword = 1, SINT8 = 1, DT_DIGITAL = 1,
+		NUMBER = 2, ANALOG = 2, DT_STRING = 3, DT_INSTRUCTION = 3,
 	}
 
 	/// <summary>
@@ -23,6 +29,8 @@ namespace FZ_CustomControl
 		niu = 0, Standard = 0, STYLE_LR_COLOR = 0, Rise = 0, Kind1 = 0, ImageButtonStyle = 0,
 		CreateType = 0, Command = 0, ColorChange = 0, TwoStateButton = 0, Image = 0, HardWare = 0,
 		DropDown = 0, BUTTON_TOGGLE = 0,
+		NormalImage = 0,
+		TRANSFER = 0, RoundedBorder = 0, ft_CP = 0,
 	}
 
 	/// <summary>
@@ -31,5 +39,6 @@ namespace FZ_CustomControl
 	public enum ARRAYSTYLE
 	{
 		TILE = 0, MULTIPLE = 0, UP_TO_DOWN = 0, ROW = 0, NUMROL1 = 0, LRUD = 0,
+		Scene = 0, Each = 0,
 	}
 }

@@ -70,11 +70,20 @@ Namespace FZ_FormBase
             Return NORMAL_END
         End Function
 
-        Public Shared Function GetUnitItemIdent(ByVal unitNo As Integer, Optional ByVal sceneNo As Integer = -1) As String
+        Public Shared Function GetUnitItemIdent(ByVal unitNo As Integer) As String
+            Return GetUnitItemIdent(-1, unitNo)
+        End Function
+
+        ' The two-number forms take the scene first, as their callers pass it.
+        Public Shared Function GetUnitItemIdent(ByVal sceneNo As Integer, ByVal unitNo As Integer) As String
             Return DataStore.GetUnitValue(unitNo, DataStore.KEY_ITEM_IDENT, sceneNo)
         End Function
 
-        Public Shared Function GetUnitTitle(ByVal unitNo As Integer, Optional ByVal sceneNo As Integer = -1) As String
+        Public Shared Function GetUnitTitle(ByVal unitNo As Integer) As String
+            Return GetUnitTitle(-1, unitNo)
+        End Function
+
+        Public Shared Function GetUnitTitle(ByVal sceneNo As Integer, ByVal unitNo As Integer) As String
             Return DataStore.GetUnitValue(unitNo, DataStore.KEY_UNIT_TITLE, sceneNo)
         End Function
 

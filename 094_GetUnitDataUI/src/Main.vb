@@ -1,0 +1,12 @@
+Imports ProcItemForm
+
+Module Main
+
+    Public Sub Main()
+        If Initialize.BeginSetupUnit() = 0 Then
+            Application.Run(New NormalForm)
+        End If
+        Initialize.EndSetupUnit()
+    End Sub
+
+End Module
