@@ -9,6 +9,11 @@ Namespace FZ_FormBase
 
         Public Enum FzPathKind
             Normal
+            FZ0PATH
+            FzPath
+            FlashZilla
+            InstallPath
+            USB
             Real
             CoreRA
             RAPath
@@ -202,7 +207,9 @@ Namespace FZ_FormBase
             Select Case kind
                 Case FzPathKind.CoreRA, FzPathKind.RAPath, FzPathKind.CurrentFolder, FzPathKind.Real
                     Return WithSeparator(DataStore.ProgramFolder())
-                Case FzPathKind.Normal, FzPathKind.Data_Folder, FzPathKind.FZData, FzPathKind.SystemsDirectory, FzPathKind.FZ_PATH_System
+                Case FzPathKind.USB
+                    Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "USBDisk"))
+                Case FzPathKind.FZ0PATH, FzPathKind.FzPath, FzPathKind.FlashZilla, FzPathKind.InstallPath, FzPathKind.Normal, FzPathKind.Data_Folder, FzPathKind.FZData, FzPathKind.SystemsDirectory, FzPathKind.FZ_PATH_System
                     Return WithSeparator(DataStore.DataFolder())
                 Case FzPathKind.Net, FzPathKind.FZ_PanDA, FzPathKind.Macro, FzPathKind.LayoutRoot, FzPathKind.PathMedPackage, FzPathKind.LayoutDirectory
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "PanDA"))
