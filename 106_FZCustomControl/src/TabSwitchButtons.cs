@@ -40,12 +40,17 @@ namespace FZ_CustomControl
 				this.Controls[0].Dispose();
 			if (tabControl != null)
 			{
+				int left = 0;
 				for (int i = 0; i < tabControl.TabPages.Count; i++)
 				{
+					// A page tagged "NOT" gets no button: the form hides it.
+					if ("NOT".Equals(tabControl.TabPages[i].Tag))
+						continue;
 					ImageButton button = new ImageButton();
 					button.Text = tabControl.TabPages[i].Text;
 					button.Tag = i;
-					button.Bounds = new Rectangle(i * buttonWidth, 0, buttonWidth, this.Height);
+					button.Bounds = new Rectangle(left, 0, buttonWidth, this.Height);
+					left += buttonWidth;
 					button.Anchor = AnchorStyles.Top | AnchorStyles.Bottom | AnchorStyles.Left;
 					button.Click += button_Click;
 					this.Controls.Add(button);
