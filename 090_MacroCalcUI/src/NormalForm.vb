@@ -981,7 +981,7 @@ Public Class NormalForm
         Dim dr As DialogResult = fcSelect.ShowDialog()
         If dr = Windows.Forms.DialogResult.OK Then
             Try
-                MacroCalcFile = fcSelect.SelectedFolder + "\" + fcSelect.SelectedFile
+                MacroCalcFile = Path.Combine(fcSelect.SelectedFolder, fcSelect.SelectedFile)
                 ' Any failure while writing is reported as an access error.
                 SaveMacroData(MacroCalcFile)
             Catch ex As Exception

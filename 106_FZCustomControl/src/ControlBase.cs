@@ -292,9 +292,10 @@ namespace FZ_CustomControl
 			get { return UnitNo >= 0 ? UnitNo : ProcItemForm.Initialize.UnitNo; }
 		}
 
+		/// <summary>Bound to UnitNo's data; with UnitNo -1, where the unit being set up holds the data.</summary>
 		internal bool IsBound
 		{
-			get { return Unit >= 0 && !string.IsNullOrEmpty(DataIdent); }
+			get { return Unit >= 0 && !string.IsNullOrEmpty(DataIdent) && (UnitNo >= 0 || FZPlatform.DataStore.UnitHasValue(Unit, DataIdent, -1)); }
 		}
 
 		internal bool IsNumber

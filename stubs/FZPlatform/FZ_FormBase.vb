@@ -65,6 +65,8 @@ Namespace FZ_FormBase
         End Function
 
         Public Shared Function SetUnitData(ByVal unitNo As Integer, ByVal dataName As String, ByVal value As String) As Integer
+            Dim result As Integer
+            If MacroFileCommand(unitNo, dataName, value, result) Then Return result
             If Not DataStore.UnitHasValue(unitNo, dataName) Then Return ERROR_END
             DataStore.SetUnitValue(unitNo, dataName, value)
             Return NORMAL_END
