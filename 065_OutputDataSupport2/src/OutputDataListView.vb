@@ -40,6 +40,8 @@ Public Class OutputDataListView
         OutputString
         OutputIO
         OutputParallel
+        ExOutput = OutputIO
+        OutputDataParallel = OutputParallel
     End Enum
 
     Private Enum OutputStringListViewColumns

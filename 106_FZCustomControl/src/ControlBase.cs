@@ -286,16 +286,10 @@ namespace FZ_CustomControl
 		internal DATATYPE DataType = DATATYPE.None;
 		internal Control RefreshWindow;
 
-		/// <summary>The unit of the data: UnitNo, or where it is -1 the unit being set up.</summary>
-		internal int Unit
-		{
-			get { return UnitNo >= 0 ? UnitNo : ProcItemForm.Initialize.UnitNo; }
-		}
-
-		/// <summary>Bound to UnitNo's data; with UnitNo -1, where the unit being set up holds the data.</summary>
+		/// <summary>Bound where the unit UnitNo holds the data named DataIdent.</summary>
 		internal bool IsBound
 		{
-			get { return Unit >= 0 && !string.IsNullOrEmpty(DataIdent) && (UnitNo >= 0 || FZPlatform.DataStore.UnitHasValue(Unit, DataIdent, -1)); }
+			get { return UnitNo >= 0 && !string.IsNullOrEmpty(DataIdent) && FZPlatform.DataStore.UnitHasValue(UnitNo, DataIdent, -1); }
 		}
 
 		internal bool IsNumber
@@ -315,12 +309,12 @@ namespace FZ_CustomControl
 			if (IsNumber)
 			{
 				double number = 0;
-				if (FZ_FormBase.FZ_FormBase.GetUnitData(Unit, DataIdent, ref number) != FZ_FormBase.FZ_FormBase.NORMAL_END)
+				if (FZ_FormBase.FZ_FormBase.GetUnitData(UnitNo, DataIdent, ref number) != FZ_FormBase.FZ_FormBase.NORMAL_END)
 					return defaultValue;
 				return number.ToString(CultureInfo.InvariantCulture);
 			}
 			string text = "";
-			if (FZ_FormBase.FZ_FormBase.GetUnitData(Unit, DataIdent, ref text) != FZ_FormBase.FZ_FormBase.NORMAL_END)
+			if (FZ_FormBase.FZ_FormBase.GetUnitData(UnitNo, DataIdent, ref text) != FZ_FormBase.FZ_FormBase.NORMAL_END)
 				return defaultValue;
 			return text;
 		}
@@ -330,7 +324,7 @@ namespace FZ_CustomControl
 			if (!IsBound)
 				return defaultValue;
 			double number = 0;
-			if (FZ_FormBase.FZ_FormBase.GetUnitData(Unit, DataIdent, ref number) != FZ_FormBase.FZ_FormBase.NORMAL_END)
+			if (FZ_FormBase.FZ_FormBase.GetUnitData(UnitNo, DataIdent, ref number) != FZ_FormBase.FZ_FormBase.NORMAL_END)
 				return defaultValue;
 			return number;
 		}
@@ -346,10 +340,10 @@ namespace FZ_CustomControl
 				// A number-typed data item refuses a text that is no number.
 				if (!double.TryParse(value, NumberStyles.Float, CultureInfo.InvariantCulture, out number))
 					return FZ_FormBase.FZ_FormBase.ERROR_END;
-				result = FZ_FormBase.FZ_FormBase.SetUnitData(Unit, DataIdent, number);
+				result = FZ_FormBase.FZ_FormBase.SetUnitData(UnitNo, DataIdent, number);
 			}
 			else
-				result = FZ_FormBase.FZ_FormBase.SetUnitData(Unit, DataIdent, value ?? "");
+				result = FZ_FormBase.FZ_FormBase.SetUnitData(UnitNo, DataIdent, value ?? "");
 			return Written(result);
 		}
 
@@ -359,9 +353,9 @@ namespace FZ_CustomControl
 				return FZ_FormBase.FZ_FormBase.NORMAL_END;
 			int result;
 			if (IsString)
-				result = FZ_FormBase.FZ_FormBase.SetUnitData(Unit, DataIdent, value.ToString(CultureInfo.InvariantCulture));
+				result = FZ_FormBase.FZ_FormBase.SetUnitData(UnitNo, DataIdent, value.ToString(CultureInfo.InvariantCulture));
 			else
-				result = FZ_FormBase.FZ_FormBase.SetUnitData(Unit, DataIdent, value);
+				result = FZ_FormBase.FZ_FormBase.SetUnitData(UnitNo, DataIdent, value);
 			return Written(result);
 		}
 
@@ -374,14 +368,14 @@ namespace FZ_CustomControl
 
 		internal bool IsEditable()
 		{
-			return !IsBound || FZPlatform.DataStore.UnitExists(Unit, -1);
+			return !IsBound || FZPlatform.DataStore.UnitExists(UnitNo, -1);
 		}
 
 		/// <summary>True where the platform holds a variable assigned to the bound parameter.</summary>
 		internal bool IsVariableAssigned()
 		{
 			string variable = "";
-			return IsBound && FZPlatform.DataStore.TryGetUnitValue(Unit, VariableManager.Unit.KEY_ASSIGNED_VARIABLE + DataIdent, ref variable, -1) && variable.Length > 0;
+			return IsBound && FZPlatform.DataStore.TryGetUnitValue(UnitNo, VariableManager.Unit.KEY_ASSIGNED_VARIABLE + DataIdent, ref variable, -1) && variable.Length > 0;
 		}
 	}
 }

@@ -15,7 +15,7 @@ namespace FZ_CustomControl
 		N = 2, NUM = 2, NUMERIC = 2,
 		STRING = 3, TEXT = 3, tString = 3, STRING_ = 3, PRC_TEXT_DATA = 3,
 		STR = 3,
-		DtNone = 0, EVENT = 0, LIST = 0, Static = 0, Doubleword = 1, SINT8 = 1, DT_DIGITAL = 1,
+		DtNone = 0, EVENT = 0, LIST = 0, Static = 0, nothing = 0, Doubleword = 1, SINT8 = 1, DT_DIGITAL = 1,
 		NUMBER = 2, ANALOG = 2, DT_STRING = 3, DT_INSTRUCTION = 0, DateTime = 0,
 	}
 
