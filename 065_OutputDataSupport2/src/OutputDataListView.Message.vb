@@ -21,8 +21,9 @@ Partial Class OutputDataListView
             Me.lstOutputData.Columns(i).Text = FZ_FormBase.FZ_FormBase.GetText(handle, keys(i))
         Next
 
+        ' The prompt first and its title second, the order MessageDialog.Show takes them in.
         Me.m_strDeleteConfirmMessageInfo = New KeyValuePair(Of String, String)( _
-            FZ_FormBase.FZ_FormBase.GetText(handle, "DeleteConfirmTitle"), FZ_FormBase.FZ_FormBase.GetText(handle, "DeleteConfirmMessage"))
+            FZ_FormBase.FZ_FormBase.GetText(handle, "DeleteConfirmMessage"), FZ_FormBase.FZ_FormBase.GetText(handle, "DeleteConfirmTitle"))
         Me.m_strValueOutputNo = FZ_FormBase.FZ_FormBase.GetText(handle, "ListValueOutputNo")
 
         Me.m_dicDataTypeMessageMap = New Dictionary(Of Integer, String)

@@ -94,6 +94,11 @@ namespace FZ_CustomControl
 			return Show(owner, text, caption, buttons, false);
 		}
 
+		public static DialogResult Show(IWin32Window owner, string text, bool topMost)
+		{
+			return Show(owner, text, "", MessageBoxButtons.OK, topMost);
+		}
+
 		/// <summary>topMost keeps the dialog above every other window.</summary>
 		public static DialogResult Show(IWin32Window owner, string text, string caption, bool topMost)
 		{
