@@ -45,13 +45,6 @@ namespace FZ_CustomControl
 			}
 		}
 
-		/// <summary>A file name is a text, whatever data type the form gives.</summary>
-		protected override void OnChangeDataType()
-		{
-			if (DataType != DATATYPE.STRING)
-				DataType = DATATYPE.STRING;
-		}
-
 		protected override string Select(string current)
 		{
 			using (FileExplorer fe = new FileExplorer())

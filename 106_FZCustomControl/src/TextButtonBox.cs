@@ -56,6 +56,13 @@ namespace FZ_CustomControl
 			set { SetValue(value); }
 		}
 
+		/// <summary>The text is kept as a text, whatever data type the form gives.</summary>
+		protected override void OnChangeDataType()
+		{
+			if (DataType != DATATYPE.STRING)
+				DataType = DATATYPE.STRING;
+		}
+
 		/// <summary>Lets the user pick a new text (null: nothing picked).</summary>
 		protected abstract string Select(string current);
 

@@ -10,7 +10,6 @@ Namespace FZ_FormBase
         Public Enum FzPathKind
             Normal
             FZ0PATH
-            FzPath
             FlashZilla
             InstallPath
             USB
@@ -33,6 +32,12 @@ Namespace FZ_FormBase
             PathMedPackage
             SCENE_DATA
             TABS_DATA
+            Root
+            fzPath
+            iniPath
+            macroPath
+            pathData
+            FirstFolderPath
         End Enum
 
         Public Enum SystemInfoKind
@@ -45,6 +50,12 @@ Namespace FZ_FormBase
             HardwareID
             HardwareFunctionList
             CheckUsbDrive
+            TypeOnAF
+            Inspect
+            USE_CAMERA_NO_MAX
+            FZVersion
+            OFFLINE_FLAG
+            SYS_ACTMODE
         End Enum
 
         Public Enum OperatingMode
@@ -76,6 +87,7 @@ Namespace FZ_FormBase
 
         Public Enum UnitInfoKind
             CameraNo
+            PicLayerNum
         End Enum
 
         ''' <summary>The edges of a window being moved or sized (bit flags, as the windows' mouse modes hold them); All moves the whole window.</summary>
@@ -209,7 +221,7 @@ Namespace FZ_FormBase
                     Return WithSeparator(DataStore.ProgramFolder())
                 Case FzPathKind.USB
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "USBDisk"))
-                Case FzPathKind.FZ0PATH, FzPathKind.FzPath, FzPathKind.FlashZilla, FzPathKind.InstallPath, FzPathKind.Normal, FzPathKind.Data_Folder, FzPathKind.FZData, FzPathKind.SystemsDirectory, FzPathKind.FZ_PATH_System
+                Case FzPathKind.FZ0PATH, FzPathKind.FlashZilla, FzPathKind.InstallPath, FzPathKind.Normal, FzPathKind.Data_Folder, FzPathKind.FZData, FzPathKind.SystemsDirectory, FzPathKind.FZ_PATH_System
                     Return WithSeparator(DataStore.DataFolder())
                 Case FzPathKind.Net, FzPathKind.FZ_PanDA, FzPathKind.Macro, FzPathKind.LayoutRoot, FzPathKind.PathMedPackage, FzPathKind.LayoutDirectory
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "PanDA"))
@@ -219,6 +231,10 @@ Namespace FZ_FormBase
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "Image"))
                 Case FzPathKind.SCENE_DATA, FzPathKind.TABS_DATA
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "Scene"))
+                Case FzPathKind.fzPath
+                    Return WithSeparator(DataStore.ProgramFolder())
+                Case FzPathKind.macroPath
+                    Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "PanDA"))
             End Select
             Return WithSeparator(DataStore.DataFolder())
         End Function
