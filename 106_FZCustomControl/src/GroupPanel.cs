@@ -55,6 +55,18 @@ namespace FZ_CustomControl
 			RefreshText();
 		}
 
+		/// <summary>
+		/// Mono disables the window behind a modal dialog through its Enabled: that is no change of
+		/// the panel's state, so it raises no EnabledChanged here (as on .NET).
+		/// </summary>
+		protected override void OnParentEnabledChanged(EventArgs e)
+		{
+			Form form = this.FindForm();
+			if (form != null && !form.Enabled)
+				return;
+			base.OnParentEnabledChanged(e);
+		}
+
 		protected override void OnPaint(PaintEventArgs e)
 		{
 			try

@@ -80,7 +80,7 @@ End Class
 Public Module SettingUIRun
 
     ''' <summary>Runs the program's Main for "&lt;exe&gt; unitNo"; user acts on the dialog (and ends it); a dialog still open is closed.</summary>
-    Public Sub Run(ByVal program As String, ByVal unitNo As Integer, ByVal user As Action(Of Form))
+    Public Sub Run(ByVal program As String, ByVal unitNo As Integer, ByVal user As Action(Of Form), Optional ByVal mode As Integer = 0)
         Dim file As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, program & ".exe")
         Dim main As MethodInfo = Assembly.LoadFrom(file).GetType(program & ".Main").GetMethod("Main", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static)
         Dim done As Boolean = False
@@ -96,7 +96,7 @@ Public Module SettingUIRun
                                       End Try
                                       If Not dlg.IsDisposed AndAlso dlg.Visible Then dlg.Close()
                                   End Sub
-        ProcItemForm.Initialize.CommandLineArgs = {program & ".exe", unitNo.ToString()}
+        ProcItemForm.Initialize.CommandLineArgs = {program & ".exe", unitNo.ToString(), mode.ToString()}
         AddHandler Application.Idle, act
         Try
             main.Invoke(Nothing, Nothing)
