@@ -9,6 +9,10 @@ Namespace FZPlatform
         Private ReadOnly m_sections As New Dictionary(Of String, Dictionary(Of String, String))(StringComparer.OrdinalIgnoreCase)
         Private ReadOnly m_order As New List(Of String)
 
+        ' A value keeps its line breaks on its one line of the file as these two characters.
+        Private Const LINE_SEPARATOR As Char = ChrW(&H2028)
+        Private Const PARAGRAPH_SEPARATOR As Char = ChrW(&H2029)
+
         Public Shared Function Load(ByVal path As String) As IniFile
             Dim ini As New IniFile
             If Not File.Exists(path) Then Return ini
@@ -23,7 +27,7 @@ Namespace FZPlatform
                 End If
                 Dim pos As Integer = line.IndexOf("="c)
                 If pos <= 0 Then Continue For
-                ini.SetValue(section, line.Substring(0, pos).Trim(), line.Substring(pos + 1))
+                ini.SetValue(section, line.Substring(0, pos).Trim(), line.Substring(pos + 1).Replace(LINE_SEPARATOR, vbLf).Replace(PARAGRAPH_SEPARATOR, vbCr))
             Next
             Return ini
         End Function
@@ -33,7 +37,7 @@ Namespace FZPlatform
             For Each name As String In m_order
                 sb.Append("[").Append(name).AppendLine("]")
                 For Each kv As KeyValuePair(Of String, String) In m_sections(name)
-                    sb.Append(kv.Key).Append("=").AppendLine(kv.Value)
+                    sb.Append(kv.Key).Append("=").AppendLine(kv.Value.Replace(vbLf, LINE_SEPARATOR).Replace(vbCr, PARAGRAPH_SEPARATOR))
                 Next
                 sb.AppendLine()
             Next
