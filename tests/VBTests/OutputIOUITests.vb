@@ -111,4 +111,24 @@ Public Class OutputIOUITests
         Assert.Equal("Serial", FileValue(UNIT, "ioIdent"))
     End Sub
 
+    <Fact>
+    Public Sub PickedVariableBecomesTheValue()
+        UseSampleData()
+        SettingUIRun.Run("OutputIO_UI", UNIT, Sub(dlg)
+                                                  Using SettingUIRun.OnDialog(Of OutputIO_UI.OutputDataEditForm)(Sub(edit)
+                                                                                                                    Using SettingUIRun.OnDialog(Of VariableManager.Control.VariableAssignForm)(Sub(picker)
+                                                                                                                                                                                                  SettingUIRun.Find(Of TextBox)(picker, "txtVariable").Text = "Count1"
+                                                                                                                                                                                                  SettingUIRun.Find(Of Button)(picker, "btnOK").PerformClick()
+                                                                                                                                                                                              End Sub)
+                                                                                                                        FZPanDATests.Click(SettingUIRun.Find(Of Control)(edit, "btnSelectVariableName"))
+                                                                                                                    End Using
+                                                                                                                    Assert.Equal("Count1", SettingUIRun.Find(Of SoftKeyboard2)(edit, "skbDataValue").TextString)
+                                                                                                                    FZPanDATests.Click(SettingUIRun.Find(Of Control)(edit, "btnCancel"))
+                                                                                                                End Sub)
+                                                      FZPanDATests.Click(SettingUIRun.Find(Of Control)(dlg, "btnInsert"))
+                                                  End Using
+                                                  dlg.Close()
+                                              End Sub)
+    End Sub
+
 End Class
