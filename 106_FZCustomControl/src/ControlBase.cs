@@ -375,7 +375,7 @@ namespace FZ_CustomControl
 		internal bool IsVariableAssigned()
 		{
 			string variable = "";
-			return IsBound && FZPlatform.DataStore.TryGetUnitValue(UnitNo, VariableManager.Unit.KEY_ASSIGNED_VARIABLE + DataIdent, ref variable, -1) && variable.Length > 0;
+			return UnitNo >= 0 && !string.IsNullOrEmpty(DataIdent) && FZPlatform.DataStore.TryGetUnitValue(UnitNo, VariableManager.Unit.KEY_ASSIGNED_VARIABLE + DataIdent, ref variable, -1) && variable.Length > 0;
 		}
 	}
 }
