@@ -156,7 +156,7 @@ Partial Public Class SettingForm
 
     End Sub
 
-    Private Sub tcNormal_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tcNormal_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tcNormal.SelectedIndexChanged
         Dim selectedTab As Integer = Me.tcNormal.SelectedIndex
         If selectedTab < 0 Then
             Exit Sub
@@ -237,7 +237,7 @@ Partial Public Class SettingForm
         lstOutputDataList.CreatePreviewData()
     End Sub
 
-    Private Sub pnlPreview_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub pnlPreview_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pnlPreview.Resize
         SyncPreviewStringScrollBar(SyncPreviewScrollBarTriggers.PreviewResized)
         SyncPreviewBinaryScrollBar(SyncPreviewScrollBarTriggers.PreviewResized)
     End Sub
