@@ -54,4 +54,20 @@ Public Class FieldbusDataUITests
         Assert.Equal("1", FileValue(UNIT, "commentViewNONE3"))
     End Sub
 
+    <Fact>
+    Public Sub EtherCatSizeSplitsIntoDintAndLrealListsAndOnlyTheirTabsAreOffered()
+        UseSampleData()
+        FZPlatform.DataStore.SystemIni().SetValue("IoModule", "Module3", "EtherCAT")
+        ' Low 16 bits 32 bytes: 8 DINT; high 16 bits 16 bytes: 2 LREAL.
+        FZPlatform.DataStore.SystemIni().SetValue("EtherCAT", "outputDataSize0", (&H100020).ToString())
+        FZPlatform.DataStore.Save()
+        SettingUIRun.Run("FieldbusData_UI", UNIT, Sub(dlg)
+                                                      Assert.Equal(4, SettingUIRun.Find(Of TabControl)(dlg, "tcNormal").SelectedIndex)
+                                                      Assert.Equal(8, SettingUIRun.Find(Of CalculationList)(dlg, "calclistDINT").CalculateCount)
+                                                      Assert.Equal(2, SettingUIRun.Find(Of CalculationList)(dlg, "calclistLREAL").CalculateCount)
+                                                      Assert.Equal(2, SettingUIRun.Find(Of Control)(dlg, "tsbNormal").Controls.Count)
+                                                      dlg.Close()
+                                                  End Sub)
+    End Sub
+
 End Class
