@@ -286,9 +286,10 @@ namespace FZ_CustomControl
 		internal DATATYPE DataType = DATATYPE.None;
 		internal Control RefreshWindow;
 
+		/// <summary>Bound where the unit UnitNo holds the data named DataIdent.</summary>
 		internal bool IsBound
 		{
-			get { return UnitNo >= 0 && !string.IsNullOrEmpty(DataIdent); }
+			get { return UnitNo >= 0 && !string.IsNullOrEmpty(DataIdent) && FZPlatform.DataStore.UnitHasValue(UnitNo, DataIdent, -1); }
 		}
 
 		internal bool IsNumber
@@ -374,7 +375,7 @@ namespace FZ_CustomControl
 		internal bool IsVariableAssigned()
 		{
 			string variable = "";
-			return IsBound && FZPlatform.DataStore.TryGetUnitValue(UnitNo, VariableManager.Unit.KEY_ASSIGNED_VARIABLE + DataIdent, ref variable, -1) && variable.Length > 0;
+			return UnitNo >= 0 && !string.IsNullOrEmpty(DataIdent) && FZPlatform.DataStore.TryGetUnitValue(UnitNo, VariableManager.Unit.KEY_ASSIGNED_VARIABLE + DataIdent, ref variable, -1) && variable.Length > 0;
 		}
 	}
 }

@@ -19,6 +19,8 @@ namespace FZ_CustomControl
 		NOTYYPE = 0,
 		STR = 3, TYPE_STRING = 3, STRING_DT = 3,
 		NULL = 0, SYSTEM = 0,
+		DtNone = 0, EVENT = 0, LIST = 0, Static = 0, nothing = 0, Doubleword = 1, SINT8 = 1, DT_DIGITAL = 1,
+		ANALOG = 2, DT_STRING = 3, DT_INSTRUCTION = 0, DateTime = 0,
 	}
 
 	/// <summary>
@@ -33,6 +35,7 @@ namespace FZ_CustomControl
 		CreateType = 0, Command = 0, ColorChange = 0, TwoStateButton = 0, Image = 0, HardWare = 0,
 		DropDown = 0, BUTTON_TOGGLE = 0,
 		NormalImage = 0, ImageMode = 0, RECTANGLE = 0,
+		TRANSFER = 0, RoundedBorder = 0, ft_CP = 0,
 	}
 
 	/// <summary>
@@ -45,5 +48,6 @@ namespace FZ_CustomControl
 		TILE = 0, MULTIPLE = 0, UP_TO_DOWN = 0, ROW = 0, NUMROL1 = 0, LRUD = 0,
 		STYLE_1D = 0, ThisUnit = 0, CLASSIC = 0, NowArray = 0, VALUE = 0,
 		NULL = 0,
+		Scene = 0, Each = 0, NONE = 0,
 	}
 }

@@ -9,6 +9,10 @@ Namespace FZ_FormBase
 
         Public Enum FzPathKind
             Normal
+            FZ0PATH
+            FlashZilla
+            InstallPath
+            USB
             Real
             CoreRA
             RAPath
@@ -28,6 +32,12 @@ Namespace FZ_FormBase
             PathMedPackage
             SCENE_DATA
             TABS_DATA
+            Root
+            fzPath
+            iniPath
+            macroPath
+            pathData
+            FirstFolderPath
         End Enum
 
         Public Enum SystemInfoKind
@@ -42,6 +52,12 @@ Namespace FZ_FormBase
             CheckUsbDrive
             ModelType
             SystemVersion
+            TypeOnAF
+            Inspect
+            USE_CAMERA_NO_MAX
+            FZVersion
+            OFFLINE_FLAG
+            SYS_ACTMODE
         End Enum
 
         Public Enum OperatingMode
@@ -73,6 +89,7 @@ Namespace FZ_FormBase
 
         Public Enum UnitInfoKind
             CameraNo
+            PicLayerNum
         End Enum
 
         ''' <summary>The edges of a window being moved or sized (bit flags, as the windows' mouse modes hold them); All moves the whole window.</summary>
@@ -204,7 +221,9 @@ Namespace FZ_FormBase
             Select Case kind
                 Case FzPathKind.CoreRA, FzPathKind.RAPath, FzPathKind.CurrentFolder, FzPathKind.Real
                     Return WithSeparator(DataStore.ProgramFolder())
-                Case FzPathKind.Normal, FzPathKind.Data_Folder, FzPathKind.FZData, FzPathKind.SystemsDirectory, FzPathKind.FZ_PATH_System
+                Case FzPathKind.USB
+                    Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "USBDisk"))
+                Case FzPathKind.FZ0PATH, FzPathKind.FlashZilla, FzPathKind.InstallPath, FzPathKind.Normal, FzPathKind.Data_Folder, FzPathKind.FZData, FzPathKind.SystemsDirectory, FzPathKind.FZ_PATH_System
                     Return WithSeparator(DataStore.DataFolder())
                 Case FzPathKind.Net, FzPathKind.FZ_PanDA, FzPathKind.Macro, FzPathKind.LayoutRoot, FzPathKind.PathMedPackage, FzPathKind.LayoutDirectory
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "PanDA"))
@@ -214,6 +233,10 @@ Namespace FZ_FormBase
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "Image"))
                 Case FzPathKind.SCENE_DATA, FzPathKind.TABS_DATA
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "Scene"))
+                Case FzPathKind.fzPath
+                    Return WithSeparator(DataStore.ProgramFolder())
+                Case FzPathKind.macroPath
+                    Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "PanDA"))
             End Select
             Return WithSeparator(DataStore.DataFolder())
         End Function
