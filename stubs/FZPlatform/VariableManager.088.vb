@@ -1,7 +1,8 @@
 ' Stand-in for the controller's platform: VariableManager's unit information (the output parameters
 ' of a unit and the variables assigned to them) and its variable picker. A unit's output parameters
 ' are listed in its data as OutputParams=<ident>;<ident>..., the variable assigned to one as
-' AssignedVariable_<ident>=<variable>.
+' AssignedVariable_<ident>=<variable>. A unit whose data lists none has its item's: [OutputParams]
+' <ItemIdent>=<ident>;... of the system data.
 Imports System.Collections.Generic
 Imports FZPlatform
 
@@ -38,7 +39,9 @@ Namespace VariableManager
 
         Private Sub New(ByVal unitNo As Integer)
             m_unitNo = unitNo
-            For Each ident As String In DataStore.GetUnitValue(unitNo, KEY_OUTPUT_PARAMS).Split(New Char() {";"c}, StringSplitOptions.RemoveEmptyEntries)
+            Dim params As String = DataStore.GetUnitValue(unitNo, KEY_OUTPUT_PARAMS)
+            If params = "" Then params = DataStore.SystemIni().GetValue(KEY_OUTPUT_PARAMS, DataStore.GetUnitValue(unitNo, DataStore.KEY_ITEM_IDENT))
+            For Each ident As String In params.Split(New Char() {";"c}, StringSplitOptions.RemoveEmptyEntries)
                 ident = ident.Trim()
                 m_outputParams.Add(New UnitParam(ident, DataStore.GetUnitValue(unitNo, KEY_ASSIGNED_VARIABLE & ident)))
             Next

@@ -11,8 +11,9 @@ namespace CSTests
 	/// <summary>FZ_CustomControl (106): controls bound to a unit's data of the sample scene.</summary>
 	public class FZCustomControlTests
 	{
-		// Unit 6 of the sample scene is a Loop unit.
+		// Unit 6 of the sample scene is a Loop unit, unit 5 a Select Case unit (its "value").
 		private const int Unit = 6;
+		private const int CaseUnit = 5;
 
 		/// <summary>Each test runs on its own copy of the sample data (stubs/data), pointed at by FZ_DATA_DIR.</summary>
 		private static void UseSampleData()
@@ -26,10 +27,10 @@ namespace CSTests
 			FZPlatform.DataStore.Reload();
 		}
 
-		private static string Stored(string name)
+		private static string Stored(string name, int unit = Unit)
 		{
 			string value = null;
-			Assert.Equal(0, Base.GetUnitData(Unit, name, ref value));
+			Assert.Equal(0, Base.GetUnitData(unit, name, ref value));
 			return value;
 		}
 
@@ -82,18 +83,18 @@ namespace CSTests
 		public void NumberTypedBoxRefusesTextThatIsNoNumberAndShowsTheStoredValueAgain()
 		{
 			UseSampleData();
-			Base.SetUnitData(Unit, "loopCount", 4.0);
+			Base.SetUnitData(Unit, "expression_loopCount", 4.0);
 			CalculationBox box = new CalculationBox();
 			box.DataType = DATATYPE.REAL_TYPE;
-			box.DataIdent = "loopCount";
+			box.DataIdent = "expression_loopCount";
 			box.UnitNo = Unit;
 			using (Form form = Show(box))
 			{
 				box.CalculateStr = "abc";
-				Assert.Equal("4", Stored("loopCount"));
+				Assert.Equal("4", Stored("expression_loopCount"));
 				Assert.Equal("4", box.CalculateStr);
 				box.CalculateStr = "2.5";
-				Assert.Equal("2.5", Stored("loopCount"));
+				Assert.Equal("2.5", Stored("expression_loopCount"));
 			}
 		}
 
@@ -101,14 +102,14 @@ namespace CSTests
 		public void BoundValueSetControlShowsTheStoredValueAndStoresATypedOne()
 		{
 			UseSampleData();
-			Base.SetUnitData(Unit, "value", 5);
+			Base.SetUnitData(CaseUnit, "value", 5);
 			ValueSetControl val = new ValueSetControl();
 			val.StopChangeEvent = true;
 			val.MaxValue = 10;
 			val.MinValue = 0;
 			val.DataType = DATATYPE.FZ_MONDATSUCTRL_TYPEDATA;
 			val.DataIdent = "value";
-			val.UnitNo = Unit;
+			val.UnitNo = CaseUnit;
 			Assert.Equal(5.0, val.Value);
 
 			int changed = 0;
@@ -116,13 +117,13 @@ namespace CSTests
 			using (Form form = Show(val))
 			{
 				Type(val, "7");
-				Assert.Equal("7", Stored("value"));
+				Assert.Equal("7", Stored("value", CaseUnit));
 				Assert.Equal(1, changed);
 
 				// Out of range (and no number): refused, the stored value and the box stay.
 				Type(val, "11");
 				Type(val, "x");
-				Assert.Equal("7", Stored("value"));
+				Assert.Equal("7", Stored("value", CaseUnit));
 				Assert.Equal(7.0, val.Value);
 				Assert.Equal("7", val.Controls["textValue"].Text);
 				Assert.Equal(1, changed);
@@ -133,18 +134,18 @@ namespace CSTests
 		public void ChangeEventsWaitUntilTheControlIsCreated()
 		{
 			UseSampleData();
-			Base.SetUnitData(Unit, "value", 1);
+			Base.SetUnitData(CaseUnit, "value", 1);
 			NumericBox num = new NumericBox();
 			num.StopChangeEvent = true;
 			num.DataIdent = "value";
-			num.UnitNo = Unit;
+			num.UnitNo = CaseUnit;
 			num.Value = 2;
-			Assert.Equal("1", Stored("value"));
+			Assert.Equal("1", Stored("value", CaseUnit));
 			using (Form form = Show(num))
 			{
 				Assert.Equal(1.0, num.Value);
 				num.Value = 3;
-				Assert.Equal("3", Stored("value"));
+				Assert.Equal("3", Stored("value", CaseUnit));
 			}
 		}
 

@@ -6,18 +6,18 @@ Public Class DataStoreTests
     <Fact>
     Public Sub UnitEditsReachTheFileOnlyAfterOK()
         UseSampleData()
-        Assert.Equal(15, DataStore.UnitCount())
+        Assert.Equal(65, DataStore.UnitCount())
         Assert.Equal(-1, ProcItemForm.Initialize.BeginSetupUnit({"x", "99"}))
         Assert.Equal(1, ProcItemForm.Initialize.BeginSetupUnit({"x", "3", "1"}))
-        FZ_FormBase.FZ_FormBase.SetUnitData(3, "sample", 2.5)
+        FZ_FormBase.FZ_FormBase.SetUnitData(3, "conditionType0", 2.5)
         ProcItemForm.Initialize.EndSetupUnit()
-        Assert.Null(FileValue(3, "sample"))
+        Assert.Equal("0", FileValue(3, "conditionType0"))
         ProcItemForm.Initialize.BeginSetupUnit({"x", "3"})
-        FZ_FormBase.FZ_FormBase.SetUnitData(3, "sample", 2.5)
+        FZ_FormBase.FZ_FormBase.SetUnitData(3, "conditionType0", 2.5)
         ProcItemForm.Initialize.SetupOK = True
         ProcItemForm.Initialize.EndSetupUnit()
-        Assert.Equal("2.5", FileValue(3, "sample"))
-        Assert.Equal(FZ_FormBase.FZ_FormBase.ERROR_END, FZ_FormBase.FZ_FormBase.SetUnitData(99, "sample", 1))
+        Assert.Equal("2.5", FileValue(3, "conditionType0"))
+        Assert.Equal(FZ_FormBase.FZ_FormBase.ERROR_END, FZ_FormBase.FZ_FormBase.SetUnitData(99, "conditionType0", 1))
     End Sub
 
 End Class

@@ -95,7 +95,7 @@ Public Class FZPanDATests
         DataStore.Save()
         RunMain(Sub(w)
                     Dim flow As FZ_CustomControl.UnitFlow = SettingUIRun.Find(Of FZ_CustomControl.UnitFlow)(Panel(Of FlowWindow)(w), "Flow")
-                    Assert.Equal(15, flow.UnitCount)
+                    Assert.Equal(65, flow.UnitCount)
                     Assert.Equal("", flow.GetUnitFlowItem(2).SubText)
                     ClickMenu(w, "MeasureToolStripMenuItem")
                     Application.DoEvents()

@@ -26,6 +26,8 @@ Public Class IfUITests
                                             SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
                                         End Sub)
         Assert.Equal("1", FileValue(UNIT, "specifyCondition"))
+        ' The designer's check runs before the unit number is known: unit 0 stays as it was.
+        Assert.Null(FileValue(0, "specifyCondition"))
     End Sub
 
     <Fact>
@@ -70,8 +72,8 @@ Public Class IfUITests
                                             Calc(dlg, "CalcBoxA0").CalculateStr = "U0.X"
                                             SettingUIRun.Find(Of Button)(dlg, "btnCancel").PerformClick()
                                         End Sub)
-        Assert.Null(FileValue(UNIT, "specifyCondition"))
-        Assert.Null(FileValue(UNIT, "expressionA0"))
+        Assert.Equal("0", FileValue(UNIT, "specifyCondition"))
+        Assert.Equal("", FileValue(UNIT, "expressionA0"))
     End Sub
 
     <Fact>

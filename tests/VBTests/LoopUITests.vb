@@ -65,8 +65,19 @@ Public Class LoopUITests
                                               PickVariable(dlg, "LoopCnt")
                                               SettingUIRun.Find(Of Button)(dlg, "btnCancel").PerformClick()
                                           End Sub)
-        Assert.Null(FileValue(UNIT, "expression_loopCount"))
+        Assert.Equal("1", FileValue(UNIT, "expression_loopCount"))
         Assert.Null(FileValue(UNIT, "AssignedVariable_CNT"))
+    End Sub
+
+    <Fact>
+    Public Sub UnitWithoutOutputParamsOpensItsDialog()
+        UseSampleData()
+        DataStore.SceneIni(0).Section("Unit" & UNIT.ToString()).Remove("OutputParams")
+        DataStore.Save()
+        SettingUIRun.Run("Loop_UI", UNIT, Sub(dlg)
+                                              Assert.Equal("1", SettingUIRun.Find(Of CalculationBox)(dlg, "CalcBox").CalculateStr)
+                                              dlg.Close()
+                                          End Sub)
     End Sub
 
 End Class

@@ -15,7 +15,7 @@ Public Class ProcItemDialogTests
                                           dlg.Close()
                                       End Sub)
         Assert.False(ProcItemForm.Initialize.SetupOK)
-        Assert.Null(FileValue(3, "specifyCondition"))
+        Assert.Equal("0", FileValue(3, "specifyCondition"))
     End Sub
 
     ''' <summary>The window for unit 3, its parameter names taken from its XML node, shown on a form.</summary>
@@ -63,6 +63,8 @@ Public Class ProcItemDialogTests
     Public Sub RegistAndDeleteWriteTheirCommandsToTheUnit()
         UseSampleData()
         DataStore.SetUnitValue(3, "modelExist", "1")
+        DataStore.SetUnitValue(3, "reRegist", "0")
+        DataStore.SetUnitValue(3, "deleteModel", "1")
         Dim window As ReregisterModelWindow = ShowWindow()
         DirectCast(window.Controls("btnRegist"), Button).PerformClick()
         Assert.Equal("1", DataStore.GetUnitValue(3, "reRegist"))

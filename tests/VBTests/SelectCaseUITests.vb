@@ -63,8 +63,8 @@ Public Class SelectCaseUITests
                                                     TypeValue(dlg, "9")
                                                     SettingUIRun.Find(Of Button)(dlg, "btnCancel").PerformClick()
                                                 End Sub)
-        Assert.Null(FileValue(UNIT, "specifyValue"))
-        Assert.Null(FileValue(UNIT, "value"))
+        Assert.Equal("0", FileValue(UNIT, "specifyValue"))
+        Assert.Equal("0", FileValue(UNIT, "value"))
     End Sub
 
 End Class

@@ -36,7 +36,7 @@ Public Class SelectUITests
                                                 SettingUIRun.Find(Of CalculationBox)(dlg, "CalcBox").CalculateStr = "U0.X+1"
                                                 SettingUIRun.Find(Of Button)(dlg, "btnCancel").PerformClick()
                                             End Sub)
-        Assert.Null(FileValue(UNIT, "expression"))
+        Assert.Equal("", FileValue(UNIT, "expression"))
     End Sub
 
 End Class
