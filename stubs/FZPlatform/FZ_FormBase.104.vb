@@ -129,8 +129,20 @@ Namespace FZ_FormBase
             Return NORMAL_END
         End Function
 
+        ''' <summary>Setting sceneTemplate creates the scene: empty ("") or from the template file (FZ_PanDA\SceneTemplate or the tabs folder).</summary>
         Public Shared Function SetSceneData(ByVal sceneNo As Integer, ByVal key As String, ByVal value As String) As Integer
-            DataStore.SceneIni(If(sceneNo < 0, DataStore.CurrentSceneNo(), sceneNo)).SetValue("Scene", key, value)
+            If sceneNo < 0 Then sceneNo = DataStore.CurrentSceneNo()
+            If key = "sceneTemplate" Then
+                Dim template As New IniFile
+                If value <> "" Then
+                    Dim file As String = LocalPath(System.IO.Path.Combine(GetFzPath(FzPathKind.FZ_PanDA), "SceneTemplate", value))
+                    If Not System.IO.File.Exists(file) Then file = LocalPath(System.IO.Path.Combine(GetFzPath(FzPathKind.TABS_DATA), value))
+                    If Not System.IO.File.Exists(file) Then Return ERROR_END
+                    template = IniFile.Load(file)
+                End If
+                FZ_PanDAForm.FZ_PanDAForm.ReplaceIni(DataStore.SceneIni(sceneNo), template)
+            End If
+            DataStore.SceneIni(sceneNo).SetValue("Scene", key, value)
             Return NORMAL_END
         End Function
 

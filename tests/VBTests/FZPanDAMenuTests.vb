@@ -1,0 +1,84 @@
+Imports FZPlatform
+Imports FZ_PanDA
+Imports VBTests.FZPanDATests
+
+''' <summary>104 FZ_PanDA: the jobs of its Function, ExTool and Window menus, run from the main window on the sample data.</summary>
+Public Class FZPanDAMenuTests
+
+    Private Shared Sub Press(ByVal f As Control, ByVal name As String)
+        Click(SettingUIRun.Find(Of Control)(f, name))
+    End Sub
+
+    ''' <summary>The next MessageDialog (a YES_NO confirmation) is answered Yes.</summary>
+    Private Shared Function AnswerYes() As Func(Of Boolean)
+        Return OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnYes").PerformClick())
+    End Function
+
+    <Fact>
+    Public Sub SceneChangeCreatesASceneByCopyAndSwitchesToIt()
+        UseStartedSampleData()
+        RunMain(Sub(w)
+                    Dim switch = OnShown(Of SceneSwitchForm)(Sub(f)
+                                                                 Dim create = OnShown(Of SceneCreateForm)(Sub(c)
+                                                                                                              SettingUIRun.Find(Of RadioButton)(c, "radioCopy").Checked = True
+                                                                                                              Assert.Equal(1, SettingUIRun.Find(Of ComboBox)(c, "cmbSceneNo").SelectedIndex)
+                                                                                                              Press(c, "btnOK")
+                                                                                                          End Sub)
+                                                                 Press(f, "btnNewScene")
+                                                                 Assert.True(create())
+                                                                 Assert.Equal("1.Sample scene", SettingUIRun.Find(Of ComboBox)(f, "cmbScene").Text)
+                                                                 Press(f, "btnOK")
+                                                             End Sub)
+                    ClickMenu(w, "ScnChangeToolStripMenuItem")
+                    Assert.True(switch())
+                End Sub)
+        Assert.Equal(1, DataStore.CurrentSceneNo())
+        Assert.Equal("If", DataStore.GetUnitValue(3, "ItemIdent", 1))
+    End Sub
+
+    <Fact>
+    Public Sub SceneMaintenanceCreatesFromATemplateCopiesEditsAndClearsScenes()
+        UseStartedSampleData()
+        Dim templates As String = Path.Combine(DataStore.DataFolder(), "PanDA", "SceneTemplate")
+        Directory.CreateDirectory(templates)
+        File.WriteAllText(Path.Combine(templates, "Check.scn"), "[Scene]" & vbLf & "Title=Check" & vbLf & "[Unit0]" & vbLf & "ItemIdent=Loop" & vbLf)
+        RunMain(Sub(w)
+                    Dim maintenance = OnShown(Of SceneMaintenanceForm)(Sub(f)
+                                                                           Dim list As ListBox = SettingUIRun.Find(Of ListBox)(f, "lstScene")
+                                                                           Dim create = OnShown(Of SceneCreateForm)(Sub(c)
+                                                                                                                        SettingUIRun.Find(Of RadioButton)(c, "radioTemplate").Checked = True
+                                                                                                                        Assert.Equal("Check.scn", SettingUIRun.Find(Of ComboBox)(c, "cmbTemplate").Text)
+                                                                                                                        Press(c, "btnOK")
+                                                                                                                    End Sub)
+                                                                           Press(f, "btnNew")
+                                                                           Assert.True(create())
+                                                                           Assert.Equal(1, DataStore.CurrentSceneNo())
+                                                                           Assert.Equal("Loop", DataStore.GetUnitValue(0, "ItemIdent"))
+                                                                           list.SelectedIndex = 0
+                                                                           Press(f, "btnCopy")
+                                                                           list.SelectedIndex = 1
+                                                                           Dim yes = AnswerYes()
+                                                                           Press(f, "btnPaste")
+                                                                           Assert.True(yes())
+                                                                           Assert.Equal("If", DataStore.GetUnitValue(3, "ItemIdent", 1))
+                                                                           Dim info = OnShown(Of SceneInfoMaintenanceForm)(Sub(i)
+                                                                                                                               SettingUIRun.Find(Of TextBox)(i, "txtMaker").Text = "Me"
+                                                                                                                               Press(i, "btnOK")
+                                                                                                                           End Sub)
+                                                                           Press(f, "btnSceneEdit")
+                                                                           Assert.True(info())
+                                                                           Assert.Equal("Me", SettingUIRun.Find(Of Label)(f, "lblCreatorInfo").Text)
+                                                                           list.SelectedIndex = 1
+                                                                           yes = AnswerYes()
+                                                                           Press(f, "btnClear")
+                                                                           Assert.True(yes())
+                                                                           Assert.Equal(1, list.Items.Count)
+                                                                           Assert.Equal(0, DataStore.CurrentSceneNo())
+                                                                           Press(f, "btnClose")
+                                                                       End Sub)
+                    ClickMenu(w, "ScnMaintenanceToolStripMenuItem")
+                    Assert.True(maintenance())
+                End Sub)
+    End Sub
+
+End Class
