@@ -81,4 +81,52 @@ Public Class FZPanDAMenuTests
                 End Sub)
     End Sub
 
+    <Fact>
+    Public Sub SceneGroupMaintenanceCopiesClearsRenamesAndSwitchesGroups()
+        UseStartedSampleData()
+        RunMain(Sub(w)
+                    Dim maintenance = OnShown(Of SceneMaintenanceForm)(Sub(f)
+                                                                           Dim groups = OnShown(Of SceneGroupMaintenanceForm)(Sub(g)
+                                                                                                                                  Dim list As ListBox = SettingUIRun.Find(Of ListBox)(g, "lstSceneGroup")
+                                                                                                                                  Press(g, "btnCopy")
+                                                                                                                                  list.SelectedIndex = 1
+                                                                                                                                  Dim yes = AnswerYes()
+                                                                                                                                  Press(g, "btnPaste")
+                                                                                                                                  Assert.True(yes())
+                                                                                                                                  Assert.True(File.Exists(Path.Combine(DataStore.DataFolder(), "SceneGroup1", "scene0.ini")))
+                                                                                                                                  list.SelectedIndex = 2
+                                                                                                                                  yes = AnswerYes()
+                                                                                                                                  Press(g, "btnPaste")
+                                                                                                                                  Assert.True(yes())
+                                                                                                                                  list.SelectedIndex = 1
+                                                                                                                                  yes = AnswerYes()
+                                                                                                                                  Press(g, "btnClear")
+                                                                                                                                  Assert.True(yes())
+                                                                                                                                  Press(g, "btnClose")
+                                                                                                                              End Sub)
+                                                                           Press(f, "btnEdit")
+                                                                           Assert.True(groups())
+                                                                           Dim rename = OnShown(Of SgpNameEditForm)(Sub(r)
+                                                                                                                        SettingUIRun.Find(Of FZ_CustomControl.SoftKeyboard2)(r, "skbSceneGroup").TextString = "Line A"
+                                                                                                                        Press(r, "btnOK")
+                                                                                                                    End Sub)
+                                                                           Press(f, "btnSgpNameEdit")
+                                                                           Assert.True(rename())
+                                                                           Assert.Equal("0.Line A", SettingUIRun.Find(Of Control)(f, "txtSceneGroup").Text)
+                                                                           Dim switch = OnShown(Of SceneGroupSwitchForm)(Sub(s)
+                                                                                                                             SettingUIRun.Find(Of FZ_CustomControl.SceneGroupComboBox)(s, "cmbSceneGroup").SceneGroupNo = 2
+                                                                                                                             Press(s, "btnOK")
+                                                                                                                         End Sub)
+                                                                           Press(f, "btnSwitch")
+                                                                           Assert.True(switch())
+                                                                           Press(f, "btnClose")
+                                                                       End Sub)
+                    ClickMenu(w, "ScnMaintenanceToolStripMenuItem")
+                    Assert.True(maintenance())
+                End Sub)
+        Assert.Equal(2, FZ_PanDAForm.FZ_PanDAForm.GetSceneGroupNo())
+        Assert.Equal("If", DataStore.GetUnitValue(3, "ItemIdent"))
+        Assert.False(File.Exists(Path.Combine(DataStore.DataFolder(), "SceneGroup1", "scene0.ini")))
+    End Sub
+
 End Class
