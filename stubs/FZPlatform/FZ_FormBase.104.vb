@@ -233,6 +233,9 @@ Namespace FZ_FormBase
         End Function
 
         Public Shared Function GetAbsolutePath(ByVal path As String) As String
+            ' A drive of the controller (<RAMDisk>, <USBDisk>, ...) is the folder of that name in the data folder.
+            Dim drive As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(path, "^<(\w+)>")
+            If drive.Success Then Return System.IO.Path.Combine(DataStore.DataFolder(), drive.Groups(1).Value) & path.Substring(drive.Length)
             If System.IO.Path.IsPathRooted(LocalPath(path)) Then Return path
             Return System.IO.Path.Combine(GetCoreRAPath(), path)
         End Function

@@ -146,8 +146,12 @@ Namespace FZ_PanDAForm
             If form Is Nothing AndAlso Application.OpenForms.Count > 0 Then form = Application.OpenForms(0)
             If form Is Nothing Then Return ErrorCode.Failure
             Try
+                System.IO.Directory.CreateDirectory(System.IO.Path.GetDirectoryName(LocalPath(file)))
                 Using bmp As New Bitmap(form.Width, form.Height)
-                    form.DrawToBitmap(bmp, New Rectangle(0, 0, form.Width, form.Height))
+                    ' What the screen shows of the window (DrawToBitmap draws no panels under Mono).
+                    Using g As Graphics = Graphics.FromImage(bmp)
+                        g.CopyFromScreen(form.Location, Point.Empty, form.Size)
+                    End Using
                     bmp.Save(LocalPath(file), System.Drawing.Imaging.ImageFormat.Bmp)
                 End Using
             Catch ex As Exception

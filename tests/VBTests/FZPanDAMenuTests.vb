@@ -129,4 +129,38 @@ Public Class FZPanDAMenuTests
         Assert.False(File.Exists(Path.Combine(DataStore.DataFolder(), "SceneGroup1", "scene0.ini")))
     End Sub
 
+    <Fact>
+    Public Sub FunctionMenuClearsMeasurementsCapturesTheScreenAndSavesTheLastImageAndTheData()
+        UseStartedSampleData()
+        Dim ramDisk As String = Path.Combine(DataStore.DataFolder(), "RAMDisk")
+        RunMain(Sub(w)
+                    Dim flow As FZ_CustomControl.UnitFlow = SettingUIRun.Find(Of FZ_CustomControl.UnitFlow)(Panel(Of FlowWindow)(w), "Flow")
+                    ClickMenu(w, "MeasureToolStripMenuItem")
+                    Application.DoEvents()
+                    Assert.Equal("OK", flow.GetUnitFlowItem(0).SubText)
+                    Dim ok = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
+                    ClickMenu(w, "MeasDataClrToolStripMenuItem")
+                    Assert.True(ok())
+                    Application.DoEvents()
+                    Assert.Equal("", flow.GetUnitFlowItem(0).SubText)
+
+                    ClickMenu(w, "MeasureToolStripMenuItem")
+                    ClickMenu(w, "CaptureToolStripMenuItem")
+                    Using capture As New System.Drawing.Bitmap(Directory.GetFiles(Path.Combine(ramDisk, "Capture"), "*.bmp").Single())
+                        Assert.Equal(w.Size, capture.Size)
+                        Assert.NotEqual(capture.GetPixel(5, 5).ToArgb(), capture.GetPixel(w.Width \ 2, w.Height \ 2).ToArgb())
+                    End Using
+                    Dim explorer = OnShown(Of FZ_CustomControl.FileExplorer)(Sub(f) Press(f, "btnOK"))
+                    ClickMenu(w, "SaveLastImageToolStripMenuItem")
+                    Assert.True(explorer())
+                    Assert.Single(Directory.GetFiles(ramDisk, "*.ifz"))
+
+                    DataStore.SystemIni().SetValue("PanDA", "Layout3_Title", "Saved")
+                    ok = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
+                    ClickMenu(w, "SaveDataToolStripMenuItem")
+                    Assert.True(ok())
+                    Assert.Equal("Saved", IniFile.Load(Path.Combine(DataStore.DataFolder(), "system.ini")).GetValue("PanDA", "Layout3_Title"))
+                End Sub)
+    End Sub
+
 End Class
