@@ -163,4 +163,48 @@ Public Class FZPanDAMenuTests
                 End Sub)
     End Sub
 
+    ''' <summary>Until the returned handler is removed from Application.Idle, each MessageDialog shown is answered OK.</summary>
+    Private Shared Function AnswerOk() As EventHandler
+        Dim idle As EventHandler = Sub(sender, e)
+                                       For Each m As Form In Application.OpenForms.OfType(Of FZ_CustomControl.MessageDialog)().Where(Function(d) d.Visible).ToList()
+                                           SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick()
+                                       Next
+                                   End Sub
+        AddHandler Application.Idle, idle
+        Return idle
+    End Function
+
+    <Fact>
+    Public Sub FileSaveWritesEachKindOfSettingFileAndFileLoadReadsItBack()
+        UseStartedSampleData()
+        Dim folder As String = Path.Combine(DataStore.DataFolder(), "USBDisk")
+        Directory.CreateDirectory(folder)
+        RunMain(Sub(w)
+                    Dim ok As EventHandler = AnswerOk()
+                    For Each kind As String() In {({"rdoSystem", "sys.ini"}), ({"rdoScene", "scene.scn"}), ({"rdoSceneGroup", "group.sgp"}), ({"rdoBackup", "all.bkd"})}
+                        Dim save = OnShown(Of FileSaveForm)(Sub(f)
+                                                                SettingUIRun.Find(Of RadioButton)(f, kind(0)).Checked = True
+                                                                SettingUIRun.Find(Of FZ_CustomControl.FileDialog)(f, "dlgSettingFile").FileName = Path.Combine(folder, kind(1))
+                                                                Press(f, "btnOK")
+                                                            End Sub)
+                        ClickMenu(w, "FileSaveToolStripMenuItem")
+                        Assert.True(save())
+                        Assert.True(File.Exists(Path.Combine(folder, kind(1))), kind(1))
+                    Next
+                    For Each file As String In {"sys.ini", "scene.scn", "group.sgp", "all.bkd"}
+                        DataStore.SystemIni().SetValue("PanDA", "Layout3_Title", "Edited")
+                        DataStore.SetUnitValue(3, "expressionA0", "U0.X")
+                        Dim load = OnShown(Of FileLoadForm)(Sub(f)
+                                                                SettingUIRun.Find(Of FZ_CustomControl.FileDialog)(f, "dlgFileDialog").FileName = Path.Combine(folder, file)
+                                                                Press(f, "btnOK")
+                                                            End Sub)
+                        ClickMenu(w, "FileLoadToolStripMenuItem")
+                        Assert.True(load())
+                        If file.EndsWith(".ini") OrElse file.EndsWith(".bkd") Then Assert.NotEqual("Edited", DataStore.SystemIni().GetValue("PanDA", "Layout3_Title"))
+                        If Not file.EndsWith(".ini") Then Assert.Equal("", DataStore.GetUnitValue(3, "expressionA0"))
+                    Next
+                    RemoveHandler Application.Idle, ok
+                End Sub)
+    End Sub
+
 End Class
