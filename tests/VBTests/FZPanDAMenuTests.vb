@@ -207,4 +207,41 @@ Public Class FZPanDAMenuTests
                 End Sub)
     End Sub
 
+    <Fact>
+    Public Sub FileSaveWritesTheLoggingImagesAndCopiesAFileAskingBeforeItOverwrites()
+        UseStartedSampleData()
+        Dim folder As String = Path.Combine(DataStore.DataFolder(), "USBDisk")
+        Directory.CreateDirectory(folder)
+        Dim source As String = Path.Combine(DataStore.DataFolder(), "note.txt")
+        File.WriteAllText(source, "1")
+        RunMain(Sub(w)
+                    ClickMenu(w, "MeasureToolStripMenuItem")
+                    ClickMenu(w, "MeasureToolStripMenuItem")
+                    Dim save = OnShown(Of FileSaveForm)(Sub(f)
+                                                            SettingUIRun.Find(Of TabControl)(f, "tabFileSave").SelectedIndex = 1
+                                                            SettingUIRun.Find(Of RadioButton)(f, "rdoLogAll").Checked = True
+                                                            SettingUIRun.Find(Of FZ_CustomControl.FolderBrowser)(f, "fldLogFolder").FolderName = folder
+                                                            Press(f, "btnOK")
+                                                        End Sub)
+                    ClickMenu(w, "FileSaveToolStripMenuItem")
+                    Assert.True(save())
+                    Assert.Equal(2, Directory.GetFiles(folder, "LoggingImage*.ifz").Length)
+                    For Each content As String In {"1", "2"}
+                        File.WriteAllText(source, content)
+                        Dim overwrite As Func(Of Boolean) = If(content = "2", AnswerYes(), Nothing)
+                        save = OnShown(Of FileSaveForm)(Sub(f)
+                                                            SettingUIRun.Find(Of TabControl)(f, "tabFileSave").SelectedIndex = 2
+                                                            SettingUIRun.Find(Of RadioButton)(f, "rdoFile").Checked = True
+                                                            SettingUIRun.Find(Of FZ_CustomControl.FileDialog)(f, "dlgFile").FileName = source
+                                                            SettingUIRun.Find(Of FZ_CustomControl.FolderBrowser)(f, "fldFileFolder").FolderName = folder
+                                                            Press(f, "btnOK")
+                                                        End Sub)
+                        ClickMenu(w, "FileSaveToolStripMenuItem")
+                        Assert.True(save())
+                        If overwrite IsNot Nothing Then Assert.True(overwrite())
+                        Assert.Equal(content, File.ReadAllText(Path.Combine(folder, "note.txt")))
+                    Next
+                End Sub)
+    End Sub
+
 End Class
