@@ -130,7 +130,7 @@ Namespace FZ_PanDAForm
             MeasureInit.RaiseAll()
         End Sub
 
-        ''' <summary>Clears the settings (system and scene data) back to their defaults; they reach the files on SaveData.</summary>
+        ''' <summary>Clears the settings (system and scene data) back to their defaults, in the files too (the reset that follows reads them).</summary>
         Public Shared Sub ClearSettingData()
             Dim sys As IniFile = DataStore.SystemIni()
             For Each name As String In sys.SectionNames
@@ -139,6 +139,7 @@ Namespace FZ_PanDAForm
             For no As Integer = 0 To DataStore.SceneCount() - 1
                 If IsSceneUsed(no) Then ClearScene(no)
             Next
+            DataStore.Save()
         End Sub
 
         Public Shared Function ScreenCapture(ByVal file As String) As Integer

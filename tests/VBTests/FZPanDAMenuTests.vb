@@ -244,4 +244,40 @@ Public Class FZPanDAMenuTests
                 End Sub)
     End Sub
 
+    <Fact>
+    Public Sub RebootDropsWhatIsNotSavedInitializeClearsTheSettingsAndTransferReportsNoOtherController()
+        UseStartedSampleData()
+        DataStore.SystemIni().SetValue("SystemInfo", "OperatingMode", CInt(FZ_FormBase.FZ_FormBase.OperatingMode.WithController).ToString())
+        DataStore.Save()
+        RunMain(Sub(w)
+                    DataStore.SetUnitValue(3, "expressionA0", "U0.X")
+                    Dim reboot = OnShown(Of RestartForm)(Sub(f) Press(f, "btnOK"))
+                    ClickMenu(w, "RebootToolStripMenuItem")
+                    Assert.True(reboot())
+                    Assert.Equal("", DataStore.GetUnitValue(3, "expressionA0"))
+
+                    For Each item As String In {"MenuDataTransToolStripMenuItem", "MenuNonstopSyncToolStripMenuItem"}
+                        Dim failed = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
+                        ClickMenu(w, item)
+                        Assert.True(failed())
+                    Next
+
+                    Dim logging = OnShown(Of OperationLogForm)(Sub(f) Press(f, "btnAction"))
+                    ClickMenu(w, "OperationLogToolStripMenuItem")
+                    Assert.True(logging())
+                    Assert.Equal("1", DataStore.SystemIni().GetValue("OperationLog", "enabled"))
+
+                    Dim init = OnShown(Of InitializeForm)(Sub(f)
+                                                              Dim ok = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
+                                                              Press(f, "btnExecute")
+                                                              Assert.True(ok())
+                                                          End Sub)
+                    ClickMenu(w, "InitSystemToolStripMenuItem")
+                    Assert.True(init())
+                    Assert.Equal(0, DataStore.UnitCount())
+                End Sub)
+        Assert.False(IniFile.Load(DataStore.SceneFile(0)).HasSection("Unit3"))
+        Assert.Equal("", IniFile.Load(Path.Combine(DataStore.DataFolder(), "system.ini")).GetValue("OperationLog", "enabled"))
+    End Sub
+
 End Class
