@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports FZPlatform
 Imports FZ_PanDA
 Imports VBTests.FZPanDATests
@@ -278,6 +279,39 @@ Public Class FZPanDAMenuTests
                 End Sub)
         Assert.False(IniFile.Load(DataStore.SceneFile(0)).HasSection("Unit3"))
         Assert.Equal("", IniFile.Load(Path.Combine(DataStore.DataFolder(), "system.ini")).GetValue("OperationLog", "enabled"))
+    End Sub
+
+    <Fact>
+    Public Sub SystemInformationShowsTheVersionsTheDrivesAndRefusesAVersionUpToolNotMadeForIt()
+        UseStartedSampleData()
+        DataStore.SystemIni().SetValue("SystemInfo", "VeryVeryAdvanced", "1")
+        DataStore.Save()
+        GetType(FZ_SharedClass).GetField("_isPC", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, 0)
+        Dim folder As String = Path.Combine(DataStore.DataFolder(), "USBDisk")
+        Directory.CreateDirectory(folder)
+        File.Copy(Path.Combine(DataStore.ProgramFolder(), "If_UI.exe"), Path.Combine(folder, "VerupXP.exe"))
+        RunMain(Sub(w)
+                    Dim info = OnShown(Of InformationForm)(Sub(f)
+                                                               Assert.NotEqual("", SettingUIRun.Find(Of Control)(f, "lblVersionLocal").Text.Trim())
+                                                               Dim drives = OnShown(Of DriveInfoForm)(Sub(d) Press(d, "btnClose"))
+                                                               Press(f, "btnDriveInfo")
+                                                               Assert.True(drives())
+                                                               Dim confirm = OnShown(Of VersionUpConfirmForm)(Sub(v) Press(v, "btnOK"))
+                                                               Dim explorer = OnShown(Of FZ_CustomControl.FileExplorer)(Sub(x)
+                                                                                                                            x.SelectedFolder = folder
+                                                                                                                            x.SelectedFile = "VerupXP.exe"
+                                                                                                                            Press(x, "btnOK")
+                                                                                                                        End Sub)
+                                                               Dim refused = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
+                                                               Press(f, "btnRunVersionup")
+                                                               Assert.True(confirm())
+                                                               Assert.True(explorer())
+                                                               Assert.True(refused())
+                                                               Press(f, "btnClose")
+                                                           End Sub)
+                    ClickMenu(w, "SystemInfoToolStripMenuItem")
+                    Assert.True(info())
+                End Sub)
     End Sub
 
 End Class
