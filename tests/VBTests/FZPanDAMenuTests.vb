@@ -314,4 +314,37 @@ Public Class FZPanDAMenuTests
                 End Sub)
     End Sub
 
+    ''' <summary>The processes running a program of bin/ (under Mono its command line names the exe).</summary>
+    Private Shared Function Running(ByVal exe As String) As Integer()
+        Return Directory.GetDirectories("/proc").Where(Function(d) File.Exists(Path.Combine(d, "cmdline")) AndAlso Integer.TryParse(Path.GetFileName(d), Nothing)) _
+            .Where(Function(d)
+                       Try
+                           Return File.ReadAllText(Path.Combine(d, "cmdline")).Contains(exe)
+                       Catch ex As IOException
+                           Return False
+                       End Try
+                   End Function).Select(Function(d) Integer.Parse(Path.GetFileName(d))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ExToolListsTheAddInsOfToolMenuIniAndStartsOneFlowEditAndTheUserDialogToolAreAbsent()
+        UseStartedSampleData()
+        Dim toolMenu As String = Path.Combine(DataStore.ProgramFolder(), "ToolMenu.ini")
+        File.WriteAllText(toolMenu, "[FZ-Simulator]" & vbLf & "1=Loop,Loop_UI.exe 6,MODELESS" & vbLf & "2=Select,Select_UI.exe 4" & vbLf)
+        Try
+            RunMain(Sub(w)
+                        Dim exTool As ToolStripMenuItem = MenuItem(w.MainMenuStrip.Items, "ExToolToolStripMenuItem")
+                        Assert.NotNull(MenuItem(exTool.DropDownItems, "MenuSelect"))
+                        MenuItem(exTool.DropDownItems, "MenuLoop").PerformClick()
+                        Dim started As Integer() = Running("Loop_UI.exe")
+                        Assert.Single(started)
+                        Process.GetProcessById(started(0)).Kill()
+                        ClickMenu(w, "FlowEditToolStripMenuItem")
+                        ClickMenu(w, "MenuCustomDialog.exe")
+                    End Sub)
+        Finally
+            File.Delete(toolMenu)
+        End Try
+    End Sub
+
 End Class
