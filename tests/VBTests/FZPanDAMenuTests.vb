@@ -347,4 +347,35 @@ Public Class FZPanDAMenuTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub FlowWindowDoubleClickRunsTheUnitsUIAndShowsTheUnitAsTheUISavedIt()
+        UseStartedSampleData()
+        Dim args As String = Nothing
+        RunMain(Sub(w)
+                    Dim flow As FZ_CustomControl.UnitFlow = SettingUIRun.Find(Of FZ_CustomControl.UnitFlow)(Panel(Of FlowWindow)(w), "Flow")
+                    Dim list As ListBox = flow.Controls.OfType(Of ListBox)().Single()
+                    list.SelectedIndex = 3
+                    ' The UI program, started for unit 3: its OK saved a new title; it ends.
+                    Dim ui As New Threading.Thread(Sub()
+                                                       Dim started As Integer() = {}
+                                                       For i As Integer = 1 To 300
+                                                           started = Running("If_UI.exe")
+                                                           If started.Length > 0 Then Exit For
+                                                           Threading.Thread.Sleep(100)
+                                                       Next
+                                                       args = File.ReadAllText("/proc/" & started(0).ToString() & "/cmdline").Replace(ChrW(0), " ").Trim()
+                                                       Dim scene As IniFile = IniFile.Load(DataStore.SceneFile(0))
+                                                       scene.SetValue("Unit3", "UnitTitle", "Checked")
+                                                       scene.Save(DataStore.SceneFile(0))
+                                                       Process.GetProcessById(started(0)).Kill()
+                                                   End Sub)
+                    ui.Start()
+                    GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, New Object() {EventArgs.Empty})
+                    ui.Join()
+                    Application.DoEvents()
+                    Assert.Equal("Checked", flow.GetUnitFlowItem(3).Title)
+                End Sub)
+        Assert.EndsWith("If_UI.exe 3 0", args)
+    End Sub
+
 End Class
