@@ -610,8 +610,8 @@ Partial Public Class MainWindow
                     Using z As Ionic.Zip.ZipFile = Ionic.Zip.ZipFile.Read(LoadFileName, New Ionic.Zip.ReadOptions With {.Encoding = System.Text.Encoding.GetEncoding(932)})
                         '展開する
                         drcData = IO.Path.GetTempPath() & "FZ-DEMO"
-                        fb = drcData & "\FZ-Demo.exe"
-                        ff = drcData & "\" & IO.Path.GetFileNameWithoutExtension(LoadFileName) & "\FZ-Demo.exe"
+                        fb = IO.Path.Combine(drcData, "FZ-Demo.exe")
+                        ff = IO.Path.Combine(drcData, IO.Path.GetFileNameWithoutExtension(LoadFileName), "FZ-Demo.exe")
 
                         ' 展開先フォルダの外を指すエントリがあれば展開しない
                         For Each entry As Ionic.Zip.ZipEntry In z

@@ -378,4 +378,39 @@ Public Class FZPanDAMenuTests
         Assert.EndsWith("If_UI.exe 3 0", args)
     End Sub
 
+    ''' <summary>Drops a file onto a panel as the user drags it there.</summary>
+    Private Shared Sub Drop(ByVal panel As Control, ByVal file As String)
+        Dim data As New DataObject(DataFormats.FileDrop, New String() {file})
+        Dim e As New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+        GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(panel, New Object() {e})
+    End Sub
+
+    <Fact>
+    Public Sub ADroppedSceneFileIsLoadedAndADroppedZipIsRunUnlessAnEntryLeavesItsFolder()
+        UseStartedSampleData()
+        Dim scene As String = Path.Combine(DataStore.DataFolder(), "dropped.scn")
+        File.WriteAllText(scene, "[Scene]" & vbLf & "Title=Dropped" & vbLf)
+        Dim demo As String = Path.Combine(Path.GetTempPath(), "FZ-DEMO")
+        Dim bad As String = Path.Combine(DataStore.DataFolder(), "bad.zip")
+        Dim good As String = Path.Combine(DataStore.DataFolder(), "good.zip")
+        Using z As New Ionic.Zip.ZipFile()
+            z.AddEntry("../outside.exe", "x")
+            z.Save(bad)
+        End Using
+        Using z As New Ionic.Zip.ZipFile()
+            z.AddFile(Path.Combine(DataStore.ProgramFolder(), "If_UI.exe"), "").FileName = "FZ-Demo.exe"
+            z.Save(good)
+        End Using
+        If Directory.Exists(demo) Then Directory.Delete(demo, True)
+        RunMain(Sub(w)
+                    Dim flowWindow As FlowWindow = Panel(Of FlowWindow)(w)
+                    Drop(flowWindow, scene)
+                    Assert.Equal("Dropped", FZ_FormBase.FZ_FormBase.GetSceneTitle(0))
+                    Drop(flowWindow, bad)
+                    Assert.False(Directory.Exists(demo))
+                    Drop(flowWindow, good)
+                    Assert.True(File.Exists(Path.Combine(demo, "FZ-Demo.exe")))
+                End Sub)
+    End Sub
+
 End Class
