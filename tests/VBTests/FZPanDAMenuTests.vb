@@ -413,4 +413,26 @@ Public Class FZPanDAMenuTests
                 End Sub)
     End Sub
 
+    <Fact>
+    Public Sub LayoutMacroLoadsRunsASubroutineKeepsItsVariablesAndSavesTheProgram()
+        UseStartedSampleData()
+        Dim folder As String = Path.Combine(DataStore.DataFolder(), "MacroProgram")
+        Directory.CreateDirectory(folder)
+        File.WriteAllLines(Path.Combine(folder, "check.mcr"), {"*START", "A = 5", "RETURN"})
+        RunMain(Sub(w)
+                    Assert.Equal(0, w.Macro_CreateMacro("check.mcr"))
+                    Assert.Equal({"START"}, w.Macro_SubroutineList())
+                    Assert.Equal(0, w.Macro_Gosub("START"))
+                    Dim value As Object = Nothing
+                    Assert.Equal(0, w.Macro_GetVariable("A", value))
+                    Assert.Equal(5.0, value)
+                    w.Macro_SetVariable("B", 2)
+                    Assert.Equal(0, w.Macro_DirectExecute("C = B"))
+                    w.Macro_GetVariable("C", value)
+                    Assert.Equal(2, value)
+                    Assert.Equal(0, w.Macro_SaveProgram("copy.mcr"))
+                End Sub)
+        Assert.Equal({"*START", "A = 5", "RETURN"}, File.ReadAllLines(Path.Combine(folder, "copy.mcr")))
+    End Sub
+
 End Class
