@@ -173,6 +173,8 @@ Namespace FZ_PanDAForm
 
 #Region "Measurement"
         Public Shared Function MeasureStart() As Integer
+            ' A current scene group that this controller does not hold (past its scene-group count) is the environment's error.
+            If GetSceneGroupNo() >= GetSceneGroupCount() Then ErrorProc.RaiseAll(ErrorProc.ErrorKind.SceneGroupNo_InvalidEnvironment)
             Measurement.Start()
             Return ErrorCode.Success
         End Function
@@ -192,6 +194,14 @@ Namespace FZ_PanDAForm
 
         ''' <summary>Measures on the camera image.</summary>
         Public Shared Function Measure(ByVal wait As MeasureWait) As Integer
+            ' The cameras' state: [CameraInfo] cameraError "ch:clk,lval,dma;..."; a value not 0 is a camera not connected.
+            For Each entry As String In DataStore.SystemIni().GetValue("CameraInfo", "cameraError", "").Split(";"c)
+                Dim values() As String = entry.Substring(entry.IndexOf(":"c) + 1).Split(","c)
+                If values.Length > 1 AndAlso Array.Exists(values, Function(v) v.Trim() <> "0") Then
+                    ErrorProc.RaiseAll(ErrorProc.ErrorKind.CameraConnectError)
+                    Return ErrorCode.Failure
+                End If
+            Next
             Return Measurement.Run("", wait)
         End Function
 

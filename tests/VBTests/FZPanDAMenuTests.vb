@@ -435,4 +435,41 @@ Public Class FZPanDAMenuTests
         Assert.Equal({"*START", "A = 5", "RETURN"}, File.ReadAllLines(Path.Combine(folder, "copy.mcr")))
     End Sub
 
+    <Fact>
+    Public Sub ACameraNotConnectedShowsItsErrorFormUnlessItsErrorKindIsSetToHide()
+        UseStartedSampleData()
+        DataStore.SystemIni().SetValue("CameraInfo", "cameraError", "0:1,0,0;1:0,0,0")
+        DataStore.Save()
+        RunMain(Sub(w)
+                    Dim detail As String = Nothing
+                    Dim shown = OnShown(Of CameraConnectErrorForm)(Sub(f)
+                                                                       detail = CStr(SettingUIRun.Find(Of DataGridView)(f, "dgvErrorDetail").Rows(0).Cells(1).Value)
+                                                                       Press(f, "btnOK")
+                                                                   End Sub)
+                    ClickMenu(w, "MeasureToolStripMenuItem")
+                    Assert.True(shown())
+                    Assert.Equal("NG", detail)
+                    DataStore.SystemIni().SetValue("ErrorProc", "ErrorKind00010", "1,0")
+                    Threading.Thread.Sleep(1100)
+                    ClickMenu(w, "MeasureToolStripMenuItem")
+                    Application.DoEvents()
+                    Assert.Empty(Application.OpenForms.OfType(Of CameraConnectErrorForm)())
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ARestartOnASceneGroupTheControllerDoesNotHoldShowsTheSceneGroupErrorWhoseOkTakesTheInitialGroup()
+        UseStartedSampleData()
+        RunMain(Sub(w)
+                    DataStore.SystemIni().SetValue("Scene", "CurrentSceneGroup", "40")
+                    DataStore.Save()
+                    Dim reboot = OnShown(Of RestartForm)(Sub(f) Press(f, "btnOK"))
+                    Dim shown = OnShown(Of SceneGroupLoadErrorForm)(Sub(f) Press(f, "btnOK"))
+                    ClickMenu(w, "RebootToolStripMenuItem")
+                    Assert.True(reboot())
+                    Assert.True(shown())
+                End Sub)
+        Assert.Equal(0, FZ_PanDAForm.FZ_PanDAForm.GetSceneGroupNo())
+    End Sub
+
 End Class
