@@ -366,6 +366,7 @@ Namespace FZ_FormBase
             Try
                 Using p As Process = StartProgram(file, arguments)
                     If p Is Nothing Then Return ERROR_END
+                    ReleaseMouseCapture()
                     p.WaitForExit()
                     DataStore.Reload()
                     Return p.ExitCode
