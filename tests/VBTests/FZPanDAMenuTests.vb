@@ -19,20 +19,20 @@ Public Class FZPanDAMenuTests
     Public Sub SceneChangeCreatesASceneByCopyAndSwitchesToIt()
         UseStartedSampleData()
         RunMain(Sub(w)
-                    Dim switch = OnShown(Of SceneSwitchForm)(Sub(f)
-                                                                 Dim create = OnShown(Of SceneCreateForm)(Sub(c)
-                                                                                                              SettingUIRun.Find(Of RadioButton)(c, "radioCopy").Checked = True
-                                                                                                              Assert.Equal(1, SettingUIRun.Find(Of ComboBox)(c, "cmbSceneNo").SelectedIndex)
-                                                                                                              Press(c, "btnOK")
-                                                                                                          End Sub)
-                                                                 Press(f, "btnNewScene")
-                                                                 Assert.True(create())
-                                                                 Assert.Equal("1.Sample scene", SettingUIRun.Find(Of ComboBox)(f, "cmbScene").Text)
-                                                                 Press(f, "btnOK")
-                                                             End Sub)
-                    ClickMenu(w, "ScnChangeToolStripMenuItem")
-                    Assert.True(switch())
+            Dim switch = OnShown(Of SceneSwitchForm)(Sub(f)
+                Dim create = OnShown(Of SceneCreateForm)(Sub(c)
+                    SettingUIRun.Find(Of RadioButton)(c, "radioCopy").Checked = True
+                    Assert.Equal(1, SettingUIRun.Find(Of ComboBox)(c, "cmbSceneNo").SelectedIndex)
+                    Press(c, "btnOK")
                 End Sub)
+                Press(f, "btnNewScene")
+                Assert.True(create())
+                Assert.Equal("1.Sample scene", SettingUIRun.Find(Of ComboBox)(f, "cmbScene").Text)
+                Press(f, "btnOK")
+            End Sub)
+            ClickMenu(w, "ScnChangeToolStripMenuItem")
+            Assert.True(switch())
+        End Sub)
         Assert.Equal(1, DataStore.CurrentSceneNo())
         Assert.Equal("If", DataStore.GetUnitValue(3, "ItemIdent", 1))
     End Sub
@@ -44,87 +44,87 @@ Public Class FZPanDAMenuTests
         Directory.CreateDirectory(templates)
         File.WriteAllText(Path.Combine(templates, "Check.scn"), "[Scene]" & vbLf & "Title=Check" & vbLf & "[Unit0]" & vbLf & "ItemIdent=Loop" & vbLf)
         RunMain(Sub(w)
-                    Dim maintenance = OnShown(Of SceneMaintenanceForm)(Sub(f)
-                                                                           Dim list As ListBox = SettingUIRun.Find(Of ListBox)(f, "lstScene")
-                                                                           Dim create = OnShown(Of SceneCreateForm)(Sub(c)
-                                                                                                                        SettingUIRun.Find(Of RadioButton)(c, "radioTemplate").Checked = True
-                                                                                                                        Assert.Equal("Check.scn", SettingUIRun.Find(Of ComboBox)(c, "cmbTemplate").Text)
-                                                                                                                        Press(c, "btnOK")
-                                                                                                                    End Sub)
-                                                                           Press(f, "btnNew")
-                                                                           Assert.True(create())
-                                                                           Assert.Equal(1, DataStore.CurrentSceneNo())
-                                                                           Assert.Equal("Loop", DataStore.GetUnitValue(0, "ItemIdent"))
-                                                                           list.SelectedIndex = 0
-                                                                           Press(f, "btnCopy")
-                                                                           list.SelectedIndex = 1
-                                                                           Dim yes = AnswerYes()
-                                                                           Press(f, "btnPaste")
-                                                                           Assert.True(yes())
-                                                                           Assert.Equal("If", DataStore.GetUnitValue(3, "ItemIdent", 1))
-                                                                           Dim info = OnShown(Of SceneInfoMaintenanceForm)(Sub(i)
-                                                                                                                               SettingUIRun.Find(Of TextBox)(i, "txtMaker").Text = "Me"
-                                                                                                                               Press(i, "btnOK")
-                                                                                                                           End Sub)
-                                                                           Press(f, "btnSceneEdit")
-                                                                           Assert.True(info())
-                                                                           Assert.Equal("Me", SettingUIRun.Find(Of Label)(f, "lblCreatorInfo").Text)
-                                                                           list.SelectedIndex = 1
-                                                                           yes = AnswerYes()
-                                                                           Press(f, "btnClear")
-                                                                           Assert.True(yes())
-                                                                           Assert.Equal(1, list.Items.Count)
-                                                                           Assert.Equal(0, DataStore.CurrentSceneNo())
-                                                                           Press(f, "btnClose")
-                                                                       End Sub)
-                    ClickMenu(w, "ScnMaintenanceToolStripMenuItem")
-                    Assert.True(maintenance())
+            Dim maintenance = OnShown(Of SceneMaintenanceForm)(Sub(f)
+                Dim list As ListBox = SettingUIRun.Find(Of ListBox)(f, "lstScene")
+                Dim create = OnShown(Of SceneCreateForm)(Sub(c)
+                    SettingUIRun.Find(Of RadioButton)(c, "radioTemplate").Checked = True
+                    Assert.Equal("Check.scn", SettingUIRun.Find(Of ComboBox)(c, "cmbTemplate").Text)
+                    Press(c, "btnOK")
                 End Sub)
+                Press(f, "btnNew")
+                Assert.True(create())
+                Assert.Equal(1, DataStore.CurrentSceneNo())
+                Assert.Equal("Loop", DataStore.GetUnitValue(0, "ItemIdent"))
+                list.SelectedIndex = 0
+                Press(f, "btnCopy")
+                list.SelectedIndex = 1
+                Dim yes = AnswerYes()
+                Press(f, "btnPaste")
+                Assert.True(yes())
+                Assert.Equal("If", DataStore.GetUnitValue(3, "ItemIdent", 1))
+                Dim info = OnShown(Of SceneInfoMaintenanceForm)(Sub(i)
+                    SettingUIRun.Find(Of TextBox)(i, "txtMaker").Text = "Me"
+                    Press(i, "btnOK")
+                End Sub)
+                Press(f, "btnSceneEdit")
+                Assert.True(info())
+                Assert.Equal("Me", SettingUIRun.Find(Of Label)(f, "lblCreatorInfo").Text)
+                list.SelectedIndex = 1
+                yes = AnswerYes()
+                Press(f, "btnClear")
+                Assert.True(yes())
+                Assert.Equal(1, list.Items.Count)
+                Assert.Equal(0, DataStore.CurrentSceneNo())
+                Press(f, "btnClose")
+            End Sub)
+            ClickMenu(w, "ScnMaintenanceToolStripMenuItem")
+            Assert.True(maintenance())
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub SceneGroupMaintenanceCopiesClearsRenamesAndSwitchesGroups()
         UseStartedSampleData()
         RunMain(Sub(w)
-                    Dim maintenance = OnShown(Of SceneMaintenanceForm)(Sub(f)
-                                                                           Dim groups = OnShown(Of SceneGroupMaintenanceForm)(Sub(g)
-                                                                                                                                  Dim list As ListBox = SettingUIRun.Find(Of ListBox)(g, "lstSceneGroup")
-                                                                                                                                  Press(g, "btnCopy")
-                                                                                                                                  list.SelectedIndex = 1
-                                                                                                                                  Dim yes = AnswerYes()
-                                                                                                                                  Press(g, "btnPaste")
-                                                                                                                                  Assert.True(yes())
-                                                                                                                                  Assert.True(File.Exists(Path.Combine(DataStore.DataFolder(), "SceneGroup1", "scene0.ini")))
-                                                                                                                                  list.SelectedIndex = 2
-                                                                                                                                  yes = AnswerYes()
-                                                                                                                                  Press(g, "btnPaste")
-                                                                                                                                  Assert.True(yes())
-                                                                                                                                  list.SelectedIndex = 1
-                                                                                                                                  yes = AnswerYes()
-                                                                                                                                  Press(g, "btnClear")
-                                                                                                                                  Assert.True(yes())
-                                                                                                                                  Press(g, "btnClose")
-                                                                                                                              End Sub)
-                                                                           Press(f, "btnEdit")
-                                                                           Assert.True(groups())
-                                                                           Dim rename = OnShown(Of SgpNameEditForm)(Sub(r)
-                                                                                                                        SettingUIRun.Find(Of FZ_CustomControl.SoftKeyboard2)(r, "skbSceneGroup").TextString = "Line A"
-                                                                                                                        Press(r, "btnOK")
-                                                                                                                    End Sub)
-                                                                           Press(f, "btnSgpNameEdit")
-                                                                           Assert.True(rename())
-                                                                           Assert.Equal("0.Line A", SettingUIRun.Find(Of Control)(f, "txtSceneGroup").Text)
-                                                                           Dim switch = OnShown(Of SceneGroupSwitchForm)(Sub(s)
-                                                                                                                             SettingUIRun.Find(Of FZ_CustomControl.SceneGroupComboBox)(s, "cmbSceneGroup").SceneGroupNo = 2
-                                                                                                                             Press(s, "btnOK")
-                                                                                                                         End Sub)
-                                                                           Press(f, "btnSwitch")
-                                                                           Assert.True(switch())
-                                                                           Press(f, "btnClose")
-                                                                       End Sub)
-                    ClickMenu(w, "ScnMaintenanceToolStripMenuItem")
-                    Assert.True(maintenance())
+            Dim maintenance = OnShown(Of SceneMaintenanceForm)(Sub(f)
+                Dim groups = OnShown(Of SceneGroupMaintenanceForm)(Sub(g)
+                    Dim list As ListBox = SettingUIRun.Find(Of ListBox)(g, "lstSceneGroup")
+                    Press(g, "btnCopy")
+                    list.SelectedIndex = 1
+                    Dim yes = AnswerYes()
+                    Press(g, "btnPaste")
+                    Assert.True(yes())
+                    Assert.True(File.Exists(Path.Combine(DataStore.DataFolder(), "SceneGroup1", "scene0.ini")))
+                    list.SelectedIndex = 2
+                    yes = AnswerYes()
+                    Press(g, "btnPaste")
+                    Assert.True(yes())
+                    list.SelectedIndex = 1
+                    yes = AnswerYes()
+                    Press(g, "btnClear")
+                    Assert.True(yes())
+                    Press(g, "btnClose")
                 End Sub)
+                Press(f, "btnEdit")
+                Assert.True(groups())
+                Dim rename = OnShown(Of SgpNameEditForm)(Sub(r)
+                    SettingUIRun.Find(Of FZ_CustomControl.SoftKeyboard2)(r, "skbSceneGroup").TextString = "Line A"
+                    Press(r, "btnOK")
+                End Sub)
+                Press(f, "btnSgpNameEdit")
+                Assert.True(rename())
+                Assert.Equal("0.Line A", SettingUIRun.Find(Of Control)(f, "txtSceneGroup").Text)
+                Dim switch = OnShown(Of SceneGroupSwitchForm)(Sub(s)
+                    SettingUIRun.Find(Of FZ_CustomControl.SceneGroupComboBox)(s, "cmbSceneGroup").SceneGroupNo = 2
+                    Press(s, "btnOK")
+                End Sub)
+                Press(f, "btnSwitch")
+                Assert.True(switch())
+                Press(f, "btnClose")
+            End Sub)
+            ClickMenu(w, "ScnMaintenanceToolStripMenuItem")
+            Assert.True(maintenance())
+        End Sub)
         Assert.Equal(2, FZ_PanDAForm.FZ_PanDAForm.GetSceneGroupNo())
         Assert.Equal("If", DataStore.GetUnitValue(3, "ItemIdent"))
         Assert.False(File.Exists(Path.Combine(DataStore.DataFolder(), "SceneGroup1", "scene0.ini")))
@@ -135,42 +135,42 @@ Public Class FZPanDAMenuTests
         UseStartedSampleData()
         Dim ramDisk As String = Path.Combine(DataStore.DataFolder(), "RAMDisk")
         RunMain(Sub(w)
-                    Dim flow As FZ_CustomControl.UnitFlow = SettingUIRun.Find(Of FZ_CustomControl.UnitFlow)(Panel(Of FlowWindow)(w), "Flow")
-                    ClickMenu(w, "MeasureToolStripMenuItem")
-                    Application.DoEvents()
-                    Assert.Equal("OK", flow.GetUnitFlowItem(0).SubText)
-                    Dim ok = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
-                    ClickMenu(w, "MeasDataClrToolStripMenuItem")
-                    Assert.True(ok())
-                    Application.DoEvents()
-                    Assert.Equal("", flow.GetUnitFlowItem(0).SubText)
+            Dim flow As FZ_CustomControl.UnitFlow = SettingUIRun.Find(Of FZ_CustomControl.UnitFlow)(Panel(Of FlowWindow)(w), "Flow")
+            ClickMenu(w, "MeasureToolStripMenuItem")
+            Application.DoEvents()
+            Assert.Equal("OK", flow.GetUnitFlowItem(0).SubText)
+            Dim ok = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
+            ClickMenu(w, "MeasDataClrToolStripMenuItem")
+            Assert.True(ok())
+            Application.DoEvents()
+            Assert.Equal("", flow.GetUnitFlowItem(0).SubText)
 
-                    ClickMenu(w, "MeasureToolStripMenuItem")
-                    ClickMenu(w, "CaptureToolStripMenuItem")
-                    Using capture As New System.Drawing.Bitmap(Directory.GetFiles(Path.Combine(ramDisk, "Capture"), "*.bmp").Single())
-                        Assert.Equal(w.Size, capture.Size)
-                        Assert.NotEqual(capture.GetPixel(5, 5).ToArgb(), capture.GetPixel(w.Width \ 2, w.Height \ 2).ToArgb())
-                    End Using
-                    Dim explorer = OnShown(Of FZ_CustomControl.FileExplorer)(Sub(f) Press(f, "btnOK"))
-                    ClickMenu(w, "SaveLastImageToolStripMenuItem")
-                    Assert.True(explorer())
-                    Assert.Single(Directory.GetFiles(ramDisk, "*.ifz"))
+            ClickMenu(w, "MeasureToolStripMenuItem")
+            ClickMenu(w, "CaptureToolStripMenuItem")
+            Using capture As New System.Drawing.Bitmap(Directory.GetFiles(Path.Combine(ramDisk, "Capture"), "*.bmp").Single())
+                Assert.Equal(w.Size, capture.Size)
+                Assert.NotEqual(capture.GetPixel(5, 5).ToArgb(), capture.GetPixel(w.Width \ 2, w.Height \ 2).ToArgb())
+            End Using
+            Dim explorer = OnShown(Of FZ_CustomControl.FileExplorer)(Sub(f) Press(f, "btnOK"))
+            ClickMenu(w, "SaveLastImageToolStripMenuItem")
+            Assert.True(explorer())
+            Assert.Single(Directory.GetFiles(ramDisk, "*.ifz"))
 
-                    DataStore.SystemIni().SetValue("PanDA", "Layout3_Title", "Saved")
-                    ok = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
-                    ClickMenu(w, "SaveDataToolStripMenuItem")
-                    Assert.True(ok())
-                    Assert.Equal("Saved", IniFile.Load(Path.Combine(DataStore.DataFolder(), "system.ini")).GetValue("PanDA", "Layout3_Title"))
-                End Sub)
+            DataStore.SystemIni().SetValue("PanDA", "Layout3_Title", "Saved")
+            ok = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
+            ClickMenu(w, "SaveDataToolStripMenuItem")
+            Assert.True(ok())
+            Assert.Equal("Saved", IniFile.Load(Path.Combine(DataStore.DataFolder(), "system.ini")).GetValue("PanDA", "Layout3_Title"))
+        End Sub)
     End Sub
 
     ''' <summary>Until the returned handler is removed from Application.Idle, each MessageDialog shown is answered OK.</summary>
     Private Shared Function AnswerOk() As EventHandler
         Dim idle As EventHandler = Sub(sender, e)
-                                       For Each m As Form In Application.OpenForms.OfType(Of FZ_CustomControl.MessageDialog)().Where(Function(d) d.Visible).ToList()
-                                           SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick()
-                                       Next
-                                   End Sub
+            For Each m As Form In Application.OpenForms.OfType(Of FZ_CustomControl.MessageDialog)().Where(Function(d) d.Visible).ToList()
+                SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick()
+            Next
+        End Sub
         AddHandler Application.Idle, idle
         Return idle
     End Function
@@ -181,31 +181,31 @@ Public Class FZPanDAMenuTests
         Dim folder As String = Path.Combine(DataStore.DataFolder(), "USBDisk")
         Directory.CreateDirectory(folder)
         RunMain(Sub(w)
-                    Dim ok As EventHandler = AnswerOk()
-                    For Each kind As String() In {({"rdoSystem", "sys.ini"}), ({"rdoScene", "scene.scn"}), ({"rdoSceneGroup", "group.sgp"}), ({"rdoBackup", "all.bkd"})}
-                        Dim save = OnShown(Of FileSaveForm)(Sub(f)
-                                                                SettingUIRun.Find(Of RadioButton)(f, kind(0)).Checked = True
-                                                                SettingUIRun.Find(Of FZ_CustomControl.FileDialog)(f, "dlgSettingFile").FileName = Path.Combine(folder, kind(1))
-                                                                Press(f, "btnOK")
-                                                            End Sub)
-                        ClickMenu(w, "FileSaveToolStripMenuItem")
-                        Assert.True(save())
-                        Assert.True(File.Exists(Path.Combine(folder, kind(1))), kind(1))
-                    Next
-                    For Each file As String In {"sys.ini", "scene.scn", "group.sgp", "all.bkd"}
-                        DataStore.SystemIni().SetValue("PanDA", "Layout3_Title", "Edited")
-                        DataStore.SetUnitValue(3, "expressionA0", "U0.X")
-                        Dim load = OnShown(Of FileLoadForm)(Sub(f)
-                                                                SettingUIRun.Find(Of FZ_CustomControl.FileDialog)(f, "dlgFileDialog").FileName = Path.Combine(folder, file)
-                                                                Press(f, "btnOK")
-                                                            End Sub)
-                        ClickMenu(w, "FileLoadToolStripMenuItem")
-                        Assert.True(load())
-                        If file.EndsWith(".ini") OrElse file.EndsWith(".bkd") Then Assert.NotEqual("Edited", DataStore.SystemIni().GetValue("PanDA", "Layout3_Title"))
-                        If Not file.EndsWith(".ini") Then Assert.Equal("", DataStore.GetUnitValue(3, "expressionA0"))
-                    Next
-                    RemoveHandler Application.Idle, ok
+            Dim ok As EventHandler = AnswerOk()
+            For Each kind As String() In {({"rdoSystem", "sys.ini"}), ({"rdoScene", "scene.scn"}), ({"rdoSceneGroup", "group.sgp"}), ({"rdoBackup", "all.bkd"})}
+                Dim save = OnShown(Of FileSaveForm)(Sub(f)
+                    SettingUIRun.Find(Of RadioButton)(f, kind(0)).Checked = True
+                    SettingUIRun.Find(Of FZ_CustomControl.FileDialog)(f, "dlgSettingFile").FileName = Path.Combine(folder, kind(1))
+                    Press(f, "btnOK")
                 End Sub)
+                ClickMenu(w, "FileSaveToolStripMenuItem")
+                Assert.True(save())
+                Assert.True(File.Exists(Path.Combine(folder, kind(1))), kind(1))
+            Next
+            For Each file As String In {"sys.ini", "scene.scn", "group.sgp", "all.bkd"}
+                DataStore.SystemIni().SetValue("PanDA", "Layout3_Title", "Edited")
+                DataStore.SetUnitValue(3, "expressionA0", "U0.X")
+                Dim load = OnShown(Of FileLoadForm)(Sub(f)
+                    SettingUIRun.Find(Of FZ_CustomControl.FileDialog)(f, "dlgFileDialog").FileName = Path.Combine(folder, file)
+                    Press(f, "btnOK")
+                End Sub)
+                ClickMenu(w, "FileLoadToolStripMenuItem")
+                Assert.True(load())
+                If file.EndsWith(".ini") OrElse file.EndsWith(".bkd") Then Assert.NotEqual("Edited", DataStore.SystemIni().GetValue("PanDA", "Layout3_Title"))
+                If Not file.EndsWith(".ini") Then Assert.Equal("", DataStore.GetUnitValue(3, "expressionA0"))
+            Next
+            RemoveHandler Application.Idle, ok
+        End Sub)
     End Sub
 
     <Fact>
@@ -216,36 +216,36 @@ Public Class FZPanDAMenuTests
         Dim source As String = Path.Combine(DataStore.DataFolder(), "note.txt")
         File.WriteAllText(source, "1")
         RunMain(Sub(w)
-                    Dim clear = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
-                    ClickMenu(w, "LoggingImgClrToolStripMenuItem")
-                    Assert.True(clear())
-                    ClickMenu(w, "MeasureToolStripMenuItem")
-                    ClickMenu(w, "MeasureToolStripMenuItem")
-                    Dim save = OnShown(Of FileSaveForm)(Sub(f)
-                                                            SettingUIRun.Find(Of TabControl)(f, "tabFileSave").SelectedIndex = 1
-                                                            SettingUIRun.Find(Of RadioButton)(f, "rdoLogAll").Checked = True
-                                                            SettingUIRun.Find(Of FZ_CustomControl.FolderBrowser)(f, "fldLogFolder").FolderName = folder
-                                                            Press(f, "btnOK")
-                                                        End Sub)
-                    ClickMenu(w, "FileSaveToolStripMenuItem")
-                    Assert.True(save())
-                    Assert.Equal(2, Directory.GetFiles(folder, "LoggingImage*.ifz").Length)
-                    For Each content As String In {"1", "2"}
-                        File.WriteAllText(source, content)
-                        Dim overwrite As Func(Of Boolean) = If(content = "2", AnswerYes(), Nothing)
-                        save = OnShown(Of FileSaveForm)(Sub(f)
-                                                            SettingUIRun.Find(Of TabControl)(f, "tabFileSave").SelectedIndex = 2
-                                                            SettingUIRun.Find(Of RadioButton)(f, "rdoFile").Checked = True
-                                                            SettingUIRun.Find(Of FZ_CustomControl.FileDialog)(f, "dlgFile").FileName = source
-                                                            SettingUIRun.Find(Of FZ_CustomControl.FolderBrowser)(f, "fldFileFolder").FolderName = folder
-                                                            Press(f, "btnOK")
-                                                        End Sub)
-                        ClickMenu(w, "FileSaveToolStripMenuItem")
-                        Assert.True(save())
-                        If overwrite IsNot Nothing Then Assert.True(overwrite())
-                        Assert.Equal(content, File.ReadAllText(Path.Combine(folder, "note.txt")))
-                    Next
+            Dim clear = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
+            ClickMenu(w, "LoggingImgClrToolStripMenuItem")
+            Assert.True(clear())
+            ClickMenu(w, "MeasureToolStripMenuItem")
+            ClickMenu(w, "MeasureToolStripMenuItem")
+            Dim save = OnShown(Of FileSaveForm)(Sub(f)
+                SettingUIRun.Find(Of TabControl)(f, "tabFileSave").SelectedIndex = 1
+                SettingUIRun.Find(Of RadioButton)(f, "rdoLogAll").Checked = True
+                SettingUIRun.Find(Of FZ_CustomControl.FolderBrowser)(f, "fldLogFolder").FolderName = folder
+                Press(f, "btnOK")
+            End Sub)
+            ClickMenu(w, "FileSaveToolStripMenuItem")
+            Assert.True(save())
+            Assert.Equal(2, Directory.GetFiles(folder, "LoggingImage*.ifz").Length)
+            For Each content As String In {"1", "2"}
+                File.WriteAllText(source, content)
+                Dim overwrite As Func(Of Boolean) = If(content = "2", AnswerYes(), Nothing)
+                save = OnShown(Of FileSaveForm)(Sub(f)
+                    SettingUIRun.Find(Of TabControl)(f, "tabFileSave").SelectedIndex = 2
+                    SettingUIRun.Find(Of RadioButton)(f, "rdoFile").Checked = True
+                    SettingUIRun.Find(Of FZ_CustomControl.FileDialog)(f, "dlgFile").FileName = source
+                    SettingUIRun.Find(Of FZ_CustomControl.FolderBrowser)(f, "fldFileFolder").FolderName = folder
+                    Press(f, "btnOK")
                 End Sub)
+                ClickMenu(w, "FileSaveToolStripMenuItem")
+                Assert.True(save())
+                If overwrite IsNot Nothing Then Assert.True(overwrite())
+                Assert.Equal(content, File.ReadAllText(Path.Combine(folder, "note.txt")))
+            Next
+        End Sub)
     End Sub
 
     <Fact>
@@ -254,32 +254,32 @@ Public Class FZPanDAMenuTests
         DataStore.SystemIni().SetValue("SystemInfo", "OperatingMode", CInt(FZ_FormBase.FZ_FormBase.OperatingMode.WithController).ToString())
         DataStore.Save()
         RunMain(Sub(w)
-                    DataStore.SetUnitValue(3, "expressionA0", "U0.X")
-                    Dim reboot = OnShown(Of RestartForm)(Sub(f) Press(f, "btnOK"))
-                    ClickMenu(w, "RebootToolStripMenuItem")
-                    Assert.True(reboot())
-                    Assert.Equal("", DataStore.GetUnitValue(3, "expressionA0"))
+            DataStore.SetUnitValue(3, "expressionA0", "U0.X")
+            Dim reboot = OnShown(Of RestartForm)(Sub(f) Press(f, "btnOK"))
+            ClickMenu(w, "RebootToolStripMenuItem")
+            Assert.True(reboot())
+            Assert.Equal("", DataStore.GetUnitValue(3, "expressionA0"))
 
-                    For Each item As String In {"MenuDataTransToolStripMenuItem", "MenuNonstopSyncToolStripMenuItem"}
-                        Dim failed = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
-                        ClickMenu(w, item)
-                        Assert.True(failed())
-                    Next
+            For Each item As String In {"MenuDataTransToolStripMenuItem", "MenuNonstopSyncToolStripMenuItem"}
+                Dim failed = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
+                ClickMenu(w, item)
+                Assert.True(failed())
+            Next
 
-                    Dim logging = OnShown(Of OperationLogForm)(Sub(f) Press(f, "btnAction"))
-                    ClickMenu(w, "OperationLogToolStripMenuItem")
-                    Assert.True(logging())
-                    Assert.Equal("1", DataStore.SystemIni().GetValue("OperationLog", "enabled"))
+            Dim logging = OnShown(Of OperationLogForm)(Sub(f) Press(f, "btnAction"))
+            ClickMenu(w, "OperationLogToolStripMenuItem")
+            Assert.True(logging())
+            Assert.Equal("1", DataStore.SystemIni().GetValue("OperationLog", "enabled"))
 
-                    Dim init = OnShown(Of InitializeForm)(Sub(f)
-                                                              Dim ok = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
-                                                              Press(f, "btnExecute")
-                                                              Assert.True(ok())
-                                                          End Sub)
-                    ClickMenu(w, "InitSystemToolStripMenuItem")
-                    Assert.True(init())
-                    Assert.Equal(0, DataStore.UnitCount())
-                End Sub)
+            Dim init = OnShown(Of InitializeForm)(Sub(f)
+                Dim ok = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
+                Press(f, "btnExecute")
+                Assert.True(ok())
+            End Sub)
+            ClickMenu(w, "InitSystemToolStripMenuItem")
+            Assert.True(init())
+            Assert.Equal(0, DataStore.UnitCount())
+        End Sub)
         Assert.False(IniFile.Load(DataStore.SceneFile(0)).HasSection("Unit3"))
         Assert.Equal("", IniFile.Load(Path.Combine(DataStore.DataFolder(), "system.ini")).GetValue("OperationLog", "enabled"))
     End Sub
@@ -294,39 +294,39 @@ Public Class FZPanDAMenuTests
         Directory.CreateDirectory(folder)
         File.Copy(Path.Combine(DataStore.ProgramFolder(), "If_UI.exe"), Path.Combine(folder, "VerupXP.exe"))
         RunMain(Sub(w)
-                    Dim info = OnShown(Of InformationForm)(Sub(f)
-                                                               Assert.NotEqual("", SettingUIRun.Find(Of Control)(f, "lblVersionLocal").Text.Trim())
-                                                               Dim drives = OnShown(Of DriveInfoForm)(Sub(d) Press(d, "btnClose"))
-                                                               Press(f, "btnDriveInfo")
-                                                               Assert.True(drives())
-                                                               Dim confirm = OnShown(Of VersionUpConfirmForm)(Sub(v) Press(v, "btnOK"))
-                                                               Dim explorer = OnShown(Of FZ_CustomControl.FileExplorer)(Sub(x)
-                                                                                                                            x.SelectedFolder = folder
-                                                                                                                            x.SelectedFile = "VerupXP.exe"
-                                                                                                                            Press(x, "btnOK")
-                                                                                                                        End Sub)
-                                                               Dim refused = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
-                                                               Press(f, "btnRunVersionup")
-                                                               Assert.True(confirm())
-                                                               Assert.True(explorer())
-                                                               Assert.True(refused())
-                                                               Press(f, "btnClose")
-                                                           End Sub)
-                    ClickMenu(w, "SystemInfoToolStripMenuItem")
-                    Assert.True(info())
+            Dim info = OnShown(Of InformationForm)(Sub(f)
+                Assert.NotEqual("", SettingUIRun.Find(Of Control)(f, "lblVersionLocal").Text.Trim())
+                Dim drives = OnShown(Of DriveInfoForm)(Sub(d) Press(d, "btnClose"))
+                Press(f, "btnDriveInfo")
+                Assert.True(drives())
+                Dim confirm = OnShown(Of VersionUpConfirmForm)(Sub(v) Press(v, "btnOK"))
+                Dim explorer = OnShown(Of FZ_CustomControl.FileExplorer)(Sub(x)
+                    x.SelectedFolder = folder
+                    x.SelectedFile = "VerupXP.exe"
+                    Press(x, "btnOK")
                 End Sub)
+                Dim refused = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
+                Press(f, "btnRunVersionup")
+                Assert.True(confirm())
+                Assert.True(explorer())
+                Assert.True(refused())
+                Press(f, "btnClose")
+            End Sub)
+            ClickMenu(w, "SystemInfoToolStripMenuItem")
+            Assert.True(info())
+        End Sub)
     End Sub
 
     ''' <summary>The processes running a program of bin/ (under Mono its command line names the exe).</summary>
     Private Shared Function Running(ByVal exe As String) As Integer()
         Return Directory.GetDirectories("/proc").Where(Function(d) File.Exists(Path.Combine(d, "cmdline")) AndAlso Integer.TryParse(Path.GetFileName(d), Nothing)) _
             .Where(Function(d)
-                       Try
-                           Return File.ReadAllText(Path.Combine(d, "cmdline")).Contains(exe)
-                       Catch ex As IOException
-                           Return False
-                       End Try
-                   End Function).Select(Function(d) Integer.Parse(Path.GetFileName(d))).ToArray()
+                Try
+                    Return File.ReadAllText(Path.Combine(d, "cmdline")).Contains(exe)
+                Catch ex As IOException
+                    Return False
+                End Try
+            End Function).Select(Function(d) Integer.Parse(Path.GetFileName(d))).ToArray()
     End Function
 
     <Fact>
@@ -336,15 +336,15 @@ Public Class FZPanDAMenuTests
         File.WriteAllText(toolMenu, "[FZ-Simulator]" & vbLf & "1=Loop,Loop_UI.exe 6,MODELESS" & vbLf & "2=Select,Select_UI.exe 4" & vbLf)
         Try
             RunMain(Sub(w)
-                        Dim exTool As ToolStripMenuItem = MenuItem(w.MainMenuStrip.Items, "ExToolToolStripMenuItem")
-                        Assert.NotNull(MenuItem(exTool.DropDownItems, "MenuSelect"))
-                        MenuItem(exTool.DropDownItems, "MenuLoop").PerformClick()
-                        Dim started As Integer() = Running("Loop_UI.exe")
-                        Assert.Single(started)
-                        Process.GetProcessById(started(0)).Kill()
-                        ClickMenu(w, "FlowEditToolStripMenuItem")
-                        ClickMenu(w, "MenuCustomDialog.exe")
-                    End Sub)
+                Dim exTool As ToolStripMenuItem = MenuItem(w.MainMenuStrip.Items, "ExToolToolStripMenuItem")
+                Assert.NotNull(MenuItem(exTool.DropDownItems, "MenuSelect"))
+                MenuItem(exTool.DropDownItems, "MenuLoop").PerformClick()
+                Dim started As Integer() = Running("Loop_UI.exe")
+                Assert.Single(started)
+                Process.GetProcessById(started(0)).Kill()
+                ClickMenu(w, "FlowEditToolStripMenuItem")
+                ClickMenu(w, "MenuCustomDialog.exe")
+            End Sub)
         Finally
             File.Delete(toolMenu)
         End Try
@@ -355,29 +355,29 @@ Public Class FZPanDAMenuTests
         UseStartedSampleData()
         Dim args As String = Nothing
         RunMain(Sub(w)
-                    Dim flow As FZ_CustomControl.UnitFlow = SettingUIRun.Find(Of FZ_CustomControl.UnitFlow)(Panel(Of FlowWindow)(w), "Flow")
-                    Dim list As ListBox = flow.Controls.OfType(Of ListBox)().Single()
-                    list.SelectedIndex = 3
-                    ' The UI program, started for unit 3: its OK saved a new title; it ends.
-                    Dim ui As New Threading.Thread(Sub()
-                                                       Dim started As Integer() = {}
-                                                       For i As Integer = 1 To 300
-                                                           started = Running("If_UI.exe")
-                                                           If started.Length > 0 Then Exit For
-                                                           Threading.Thread.Sleep(100)
-                                                       Next
-                                                       args = File.ReadAllText("/proc/" & started(0).ToString() & "/cmdline").Replace(ChrW(0), " ").Trim()
-                                                       Dim scene As IniFile = IniFile.Load(DataStore.SceneFile(0))
-                                                       scene.SetValue("Unit3", "UnitTitle", "Checked")
-                                                       scene.Save(DataStore.SceneFile(0))
-                                                       Process.GetProcessById(started(0)).Kill()
-                                                   End Sub)
-                    ui.Start()
-                    GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, New Object() {EventArgs.Empty})
-                    ui.Join()
-                    Application.DoEvents()
-                    Assert.Equal("Checked", flow.GetUnitFlowItem(3).Title)
-                End Sub)
+            Dim flow As FZ_CustomControl.UnitFlow = SettingUIRun.Find(Of FZ_CustomControl.UnitFlow)(Panel(Of FlowWindow)(w), "Flow")
+            Dim list As ListBox = flow.Controls.OfType(Of ListBox)().Single()
+            list.SelectedIndex = 3
+            ' The UI program, started for unit 3: its OK saved a new title; it ends.
+            Dim ui As New Threading.Thread(Sub()
+                Dim started As Integer() = {}
+                For i As Integer = 1 To 300
+                    started = Running("If_UI.exe")
+                    If started.Length > 0 Then Exit For
+                    Threading.Thread.Sleep(100)
+                Next
+                args = File.ReadAllText("/proc/" & started(0).ToString() & "/cmdline").Replace(ChrW(0), " ").Trim()
+                Dim scene As IniFile = IniFile.Load(DataStore.SceneFile(0))
+                scene.SetValue("Unit3", "UnitTitle", "Checked")
+                scene.Save(DataStore.SceneFile(0))
+                Process.GetProcessById(started(0)).Kill()
+            End Sub)
+            ui.Start()
+            GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, New Object() {EventArgs.Empty})
+            ui.Join()
+            Application.DoEvents()
+            Assert.Equal("Checked", flow.GetUnitFlowItem(3).Title)
+        End Sub)
         Assert.EndsWith("If_UI.exe 3 0", args)
     End Sub
 
@@ -406,14 +406,14 @@ Public Class FZPanDAMenuTests
         End Using
         If Directory.Exists(demo) Then Directory.Delete(demo, True)
         RunMain(Sub(w)
-                    Dim flowWindow As FlowWindow = Panel(Of FlowWindow)(w)
-                    Drop(flowWindow, scene)
-                    Assert.Equal("Dropped", FZ_FormBase.FZ_FormBase.GetSceneTitle(0))
-                    Drop(flowWindow, bad)
-                    Assert.False(Directory.Exists(demo))
-                    Drop(flowWindow, good)
-                    Assert.True(File.Exists(Path.Combine(demo, "FZ-Demo.exe")))
-                End Sub)
+            Dim flowWindow As FlowWindow = Panel(Of FlowWindow)(w)
+            Drop(flowWindow, scene)
+            Assert.Equal("Dropped", FZ_FormBase.FZ_FormBase.GetSceneTitle(0))
+            Drop(flowWindow, bad)
+            Assert.False(Directory.Exists(demo))
+            Drop(flowWindow, good)
+            Assert.True(File.Exists(Path.Combine(demo, "FZ-Demo.exe")))
+        End Sub)
     End Sub
 
     <Fact>
@@ -423,18 +423,18 @@ Public Class FZPanDAMenuTests
         Directory.CreateDirectory(folder)
         File.WriteAllLines(Path.Combine(folder, "check.mcr"), {"*START", "A = 5", "RETURN"})
         RunMain(Sub(w)
-                    Assert.Equal(0, w.Macro_CreateMacro("check.mcr"))
-                    Assert.Equal({"START"}, w.Macro_SubroutineList())
-                    Assert.Equal(0, w.Macro_Gosub("START"))
-                    Dim value As Object = Nothing
-                    Assert.Equal(0, w.Macro_GetVariable("A", value))
-                    Assert.Equal(5.0, value)
-                    w.Macro_SetVariable("B", 2)
-                    Assert.Equal(0, w.Macro_DirectExecute("C = B"))
-                    w.Macro_GetVariable("C", value)
-                    Assert.Equal(2, value)
-                    Assert.Equal(0, w.Macro_SaveProgram("copy.mcr"))
-                End Sub)
+            Assert.Equal(0, w.Macro_CreateMacro("check.mcr"))
+            Assert.Equal({"START"}, w.Macro_SubroutineList())
+            Assert.Equal(0, w.Macro_Gosub("START"))
+            Dim value As Object = Nothing
+            Assert.Equal(0, w.Macro_GetVariable("A", value))
+            Assert.Equal(5.0, value)
+            w.Macro_SetVariable("B", 2)
+            Assert.Equal(0, w.Macro_DirectExecute("C = B"))
+            w.Macro_GetVariable("C", value)
+            Assert.Equal(2, value)
+            Assert.Equal(0, w.Macro_SaveProgram("copy.mcr"))
+        End Sub)
         Assert.Equal({"*START", "A = 5", "RETURN"}, File.ReadAllLines(Path.Combine(folder, "copy.mcr")))
     End Sub
 
@@ -444,34 +444,34 @@ Public Class FZPanDAMenuTests
         DataStore.SystemIni().SetValue("CameraInfo", "cameraError", "0:1,0,0;1:0,0,0")
         DataStore.Save()
         RunMain(Sub(w)
-                    Dim detail As String = Nothing
-                    Dim shown = OnShown(Of CameraConnectErrorForm)(Sub(f)
-                                                                       detail = CStr(SettingUIRun.Find(Of DataGridView)(f, "dgvErrorDetail").Rows(0).Cells(1).Value)
-                                                                       Press(f, "btnOK")
-                                                                   End Sub)
-                    ClickMenu(w, "MeasureToolStripMenuItem")
-                    Assert.True(shown())
-                    Assert.Equal("NG", detail)
-                    DataStore.SystemIni().SetValue("ErrorProc", "ErrorKind00010", "1,0")
-                    Threading.Thread.Sleep(1100)
-                    ClickMenu(w, "MeasureToolStripMenuItem")
-                    Application.DoEvents()
-                    Assert.Empty(Application.OpenForms.OfType(Of CameraConnectErrorForm)())
-                End Sub)
+            Dim detail As String = Nothing
+            Dim shown = OnShown(Of CameraConnectErrorForm)(Sub(f)
+                detail = CStr(SettingUIRun.Find(Of DataGridView)(f, "dgvErrorDetail").Rows(0).Cells(1).Value)
+                Press(f, "btnOK")
+            End Sub)
+            ClickMenu(w, "MeasureToolStripMenuItem")
+            Assert.True(shown())
+            Assert.Equal("NG", detail)
+            DataStore.SystemIni().SetValue("ErrorProc", "ErrorKind00010", "1,0")
+            Threading.Thread.Sleep(1100)
+            ClickMenu(w, "MeasureToolStripMenuItem")
+            Application.DoEvents()
+            Assert.Empty(Application.OpenForms.OfType(Of CameraConnectErrorForm)())
+        End Sub)
     End Sub
 
     <Fact>
     Public Sub ARestartOnASceneGroupTheControllerDoesNotHoldShowsTheSceneGroupErrorWhoseOkTakesTheInitialGroup()
         UseStartedSampleData()
         RunMain(Sub(w)
-                    DataStore.SystemIni().SetValue("Scene", "CurrentSceneGroup", "40")
-                    DataStore.Save()
-                    Dim reboot = OnShown(Of RestartForm)(Sub(f) Press(f, "btnOK"))
-                    Dim shown = OnShown(Of SceneGroupLoadErrorForm)(Sub(f) Press(f, "btnOK"))
-                    ClickMenu(w, "RebootToolStripMenuItem")
-                    Assert.True(reboot())
-                    Assert.True(shown())
-                End Sub)
+            DataStore.SystemIni().SetValue("Scene", "CurrentSceneGroup", "40")
+            DataStore.Save()
+            Dim reboot = OnShown(Of RestartForm)(Sub(f) Press(f, "btnOK"))
+            Dim shown = OnShown(Of SceneGroupLoadErrorForm)(Sub(f) Press(f, "btnOK"))
+            ClickMenu(w, "RebootToolStripMenuItem")
+            Assert.True(reboot())
+            Assert.True(shown())
+        End Sub)
         Assert.Equal(0, FZ_PanDAForm.FZ_PanDAForm.GetSceneGroupNo())
     End Sub
 
