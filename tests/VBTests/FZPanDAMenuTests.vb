@@ -317,12 +317,12 @@ Public Class FZPanDAMenuTests
         End Sub)
     End Sub
 
-    ''' <summary>The processes running a program of bin/ (under Mono its command line names the exe).</summary>
+    ''' <summary>The processes running a program of this bin/ (under Mono its command line names the exe).</summary>
     Private Shared Function Running(ByVal exe As String) As Integer()
         Return Directory.GetDirectories("/proc").Where(Function(d) File.Exists(Path.Combine(d, "cmdline")) AndAlso Integer.TryParse(Path.GetFileName(d), Nothing)) _
             .Where(Function(d)
                 Try
-                    Return File.ReadAllText(Path.Combine(d, "cmdline")).Contains(exe)
+                    Return File.ReadAllText(Path.Combine(d, "cmdline")).Contains(Path.Combine(DataStore.ProgramFolder(), exe))
                 Catch ex As IOException
                     Return False
                 End Try
