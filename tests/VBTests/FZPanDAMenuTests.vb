@@ -16,25 +16,32 @@ Public Class FZPanDAMenuTests
     End Function
 
     <Fact>
-    Public Sub SceneChangeCreatesASceneByCopyAndSwitchesToIt()
+    Public Sub SceneChangeCreatesScenesEmptyFromAFileAndByCopyAndSwitchesToOne()
         UseStartedSampleData()
+        Dim file As String = Path.Combine(DataStore.DataFolder(), "filed.scn")
+        IO.File.WriteAllText(file, "[Scene]" & vbLf & "Title=Filed" & vbLf)
         RunMain(Sub(w)
             Dim switch = OnShown(Of SceneSwitchForm)(Sub(f)
-                Dim create = OnShown(Of SceneCreateForm)(Sub(c)
-                    SettingUIRun.Find(Of RadioButton)(c, "radioCopy").Checked = True
-                    Assert.Equal(1, SettingUIRun.Find(Of ComboBox)(c, "cmbSceneNo").SelectedIndex)
-                    Press(c, "btnOK")
-                End Sub)
-                Press(f, "btnNewScene")
-                Assert.True(create())
-                Assert.Equal("1.Sample scene", SettingUIRun.Find(Of ComboBox)(f, "cmbScene").Text)
+                For Each kind As String In {"radioDefault", "radioFileLoad", "radioCopy"}
+                    Dim create = OnShown(Of SceneCreateForm)(Sub(c)
+                        SettingUIRun.Find(Of RadioButton)(c, kind).Checked = True
+                        SettingUIRun.Find(Of FZ_CustomControl.FileDialog)(c, "dlgFileDialog").FileName = file
+                        Press(c, "btnOK")
+                    End Sub)
+                    Press(f, "btnNewScene")
+                    Assert.True(create())
+                Next
+                Assert.Equal("3.Sample scene", SettingUIRun.Find(Of ComboBox)(f, "cmbScene").Text)
                 Press(f, "btnOK")
             End Sub)
             ClickMenu(w, "ScnChangeToolStripMenuItem")
             Assert.True(switch())
         End Sub)
-        Assert.Equal(1, DataStore.CurrentSceneNo())
-        Assert.Equal("If", DataStore.GetUnitValue(3, "ItemIdent", 1))
+        Assert.Equal(3, DataStore.CurrentSceneNo())
+        Assert.Equal("If", DataStore.GetUnitValue(3, "ItemIdent", 3))
+        Assert.True(DataStore.SceneIni(1).HasSection("Scene"))
+        Assert.Equal(0, DataStore.UnitCount(1))
+        Assert.Equal("Filed", FZ_FormBase.FZ_FormBase.GetSceneTitle(2))
     End Sub
 
     <Fact>
