@@ -216,7 +216,7 @@ Public Class FZPanDAMenuTests
     End Sub
 
     <Fact>
-    Public Sub FileSaveWritesTheLoggingImagesAndCopiesAFileAskingBeforeItOverwrites()
+    Public Sub FileSaveWritesTheLoggingImagesCopiesAFolderAndAFileAskingBeforeItOverwrites()
         UseStartedSampleData()
         Dim folder As String = Path.Combine(DataStore.DataFolder(), "USBDisk")
         Directory.CreateDirectory(folder)
@@ -237,6 +237,19 @@ Public Class FZPanDAMenuTests
             ClickMenu(w, "FileSaveToolStripMenuItem")
             Assert.True(save())
             Assert.Equal(2, Directory.GetFiles(folder, "LoggingImage*.ifz").Length)
+            Dim copies As String = Path.Combine(DataStore.DataFolder(), "RAMDisk")
+            Directory.CreateDirectory(copies)
+            save = OnShown(Of FileSaveForm)(Sub(f)
+                SettingUIRun.Find(Of TabControl)(f, "tabFileSave").SelectedIndex = 2
+                SettingUIRun.Find(Of RadioButton)(f, "rdoFolder").Checked = True
+                SettingUIRun.Find(Of FZ_CustomControl.FolderBrowser)(f, "fldFile").FolderName = folder
+                SettingUIRun.Find(Of ComboBox)(f, "cmbFileExt").SelectedIndex = 1
+                SettingUIRun.Find(Of FZ_CustomControl.FolderBrowser)(f, "fldFileFolder").FolderName = copies
+                Press(f, "btnOK")
+            End Sub)
+            ClickMenu(w, "FileSaveToolStripMenuItem")
+            Assert.True(save())
+            Assert.Equal(2, Directory.GetFiles(copies, "LoggingImage*.ifz").Length)
             For Each content As String In {"1", "2"}
                 File.WriteAllText(source, content)
                 Dim overwrite As Func(Of Boolean) = If(content = "2", AnswerYes(), Nothing)
