@@ -130,7 +130,7 @@ Namespace FZ_PanDAForm
             MeasureInit.RaiseAll()
         End Sub
 
-        ''' <summary>Clears the settings (system and scene data) back to their defaults; they reach the files on SaveData.</summary>
+        ''' <summary>Clears the settings (system and scene data) back to their defaults, in the files too (the reset that follows reads them).</summary>
         Public Shared Sub ClearSettingData()
             Dim sys As IniFile = DataStore.SystemIni()
             For Each name As String In sys.SectionNames
@@ -139,6 +139,7 @@ Namespace FZ_PanDAForm
             For no As Integer = 0 To DataStore.SceneCount() - 1
                 If IsSceneUsed(no) Then ClearScene(no)
             Next
+            DataStore.Save()
         End Sub
 
         Public Shared Function ScreenCapture(ByVal file As String) As Integer
@@ -146,8 +147,12 @@ Namespace FZ_PanDAForm
             If form Is Nothing AndAlso Application.OpenForms.Count > 0 Then form = Application.OpenForms(0)
             If form Is Nothing Then Return ErrorCode.Failure
             Try
+                System.IO.Directory.CreateDirectory(System.IO.Path.GetDirectoryName(LocalPath(file)))
                 Using bmp As New Bitmap(form.Width, form.Height)
-                    form.DrawToBitmap(bmp, New Rectangle(0, 0, form.Width, form.Height))
+                    ' What the screen shows of the window (DrawToBitmap draws no panels under Mono).
+                    Using g As Graphics = Graphics.FromImage(bmp)
+                        g.CopyFromScreen(form.Location, Point.Empty, form.Size)
+                    End Using
                     bmp.Save(LocalPath(file), System.Drawing.Imaging.ImageFormat.Bmp)
                 End Using
             Catch ex As Exception
@@ -168,6 +173,8 @@ Namespace FZ_PanDAForm
 
 #Region "Measurement"
         Public Shared Function MeasureStart() As Integer
+            ' A current scene group that this controller does not hold (past its scene-group count) is the environment's error.
+            If GetSceneGroupNo() >= GetSceneGroupCount() Then ErrorProc.RaiseAll(ErrorProc.ErrorKind.SceneGroupNo_InvalidEnvironment)
             Measurement.Start()
             Return ErrorCode.Success
         End Function
@@ -187,6 +194,14 @@ Namespace FZ_PanDAForm
 
         ''' <summary>Measures on the camera image.</summary>
         Public Shared Function Measure(ByVal wait As MeasureWait) As Integer
+            ' The cameras' state: [CameraInfo] cameraError "ch:clk,lval,dma;..."; a value not 0 is a camera not connected.
+            For Each entry As String In DataStore.SystemIni().GetValue("CameraInfo", "cameraError", "").Split(";"c)
+                Dim values() As String = entry.Substring(entry.IndexOf(":"c) + 1).Split(","c)
+                If values.Length > 1 AndAlso Array.Exists(values, Function(v) v.Trim() <> "0") Then
+                    ErrorProc.RaiseAll(ErrorProc.ErrorKind.CameraConnectError)
+                    Return ErrorCode.Failure
+                End If
+            Next
             Return Measurement.Run("", wait)
         End Function
 
