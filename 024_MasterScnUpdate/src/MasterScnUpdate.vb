@@ -118,8 +118,8 @@ Public Class MasterScnUpdate
         title = GetText("WarnTitle")
         msg = GetText("WarnMsg1") & vbCrLf & GetText("WarnMsg2")
         result = FZ_PanDASupport.FZ_SharedClass.ShowMsg(title, msg, BUTTON_TYPE.btYESNO, False)
-        ' Only a Cancel result stops here; any other answer goes on to delete the old scene files.
-        If (result = DialogResult.Cancel) Then
+        ' Only Yes goes on to delete the old scene files.
+        If (result <> DialogResult.Yes) Then
             Exit Sub
         End If
 

@@ -12,6 +12,9 @@ Public Class ConfirmForm
         ALL_YES_NO_CANCEL
         CLOSE
         EXECUTE_CANCEL
+        btFix = OK
+        btYESNO = YES_NO
+        BT_OK = OK
     End Enum
 
     Private ReadOnly buttonType As BUTTON_TYPE

@@ -33,12 +33,14 @@ Public Class FZ_SharedClass
         JPGTYPE = 17
         PNGTYPE = 18
         ALLTYPE = 19
+        FILE_EXT_SCN = SCN
     End Enum
 
     Public Enum FOLDERNAME
         [Root]
         [RAMDisk]
         [USBDisk]
+        FLD_SCENEDATA = Root
     End Enum
 
 #End Region

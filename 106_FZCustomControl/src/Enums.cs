@@ -24,6 +24,7 @@ namespace FZ_CustomControl
 		niu = 0, Standard = 0, STYLE_LR_COLOR = 0, Rise = 0, Kind1 = 0, ImageButtonStyle = 0,
 		CreateType = 0, Command = 0, ColorChange = 0, TwoStateButton = 0, Image = 0, HardWare = 0,
 		DropDown = 0, BUTTON_TOGGLE = 0,
+		BS_PUSH = 0,
 	}
 
 	/// <summary>

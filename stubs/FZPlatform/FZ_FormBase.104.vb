@@ -20,6 +20,7 @@ Namespace FZ_FormBase
             SETTING_USER_SETTING
             SystemsDirectory
             FZ_PATH_System
+            PATH_COREPATH
             FZ_GLASS
             FZ_PanDA
             Net
@@ -202,7 +203,7 @@ Namespace FZ_FormBase
         ''' </summary>
         Public Shared Function GetFzPath(ByVal kind As FzPathKind) As String
             Select Case kind
-                Case FzPathKind.CoreRA, FzPathKind.RAPath, FzPathKind.CurrentFolder, FzPathKind.Real
+                Case FzPathKind.CoreRA, FzPathKind.RAPath, FzPathKind.CurrentFolder, FzPathKind.Real, FzPathKind.PATH_COREPATH
                     Return WithSeparator(DataStore.ProgramFolder())
                 Case FzPathKind.Normal, FzPathKind.Data_Folder, FzPathKind.FZData, FzPathKind.SystemsDirectory, FzPathKind.FZ_PATH_System
                     Return WithSeparator(DataStore.DataFolder())

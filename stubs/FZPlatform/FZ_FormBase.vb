@@ -104,6 +104,8 @@ Namespace FZ_FormBase
         End Function
 
         Public Shared Function SetSystemData(ByVal section As String, ByVal key As String, ByVal value As String) As Integer
+            Dim result As Integer
+            If MacroIOCommand(section, key, value, result) Then Return result
             DataStore.SystemIni().SetValue(section, key, value)
             Return NORMAL_END
         End Function
