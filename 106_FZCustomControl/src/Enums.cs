@@ -36,6 +36,7 @@ namespace FZ_CustomControl
 		DropDown = 0, BUTTON_TOGGLE = 0,
 		NormalImage = 0, ImageMode = 0, RECTANGLE = 0,
 		TRANSFER = 0, RoundedBorder = 0, ft_CP = 0,
+		BS_PUSH = 0,
 	}
 
 	/// <summary>
