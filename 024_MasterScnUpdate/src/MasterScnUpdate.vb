@@ -99,7 +99,7 @@ Public Class MasterScnUpdate
             End If
         Else
             'Defaultを洗い替えを行う
-            backupitemPath = SetTerminateBackslash(dlgLoadingFolder.FolderName) & "Default" & GetFileExtension(FILE_EXT.FILE_EXT_SCN)
+            backupitemPath = Path.Combine(dlgLoadingFolder.FolderName, "Default" & GetFileExtension(FILE_EXT.FILE_EXT_SCN))
             ' IsExistFile returns 0 when the file is absent, as also used when deleting below.
             If (IsExistFile(backupitemPath) = 0) Then
                 ' マスタシーン更新の対象となるファイルが含まれていない場合
