@@ -71,6 +71,7 @@ Namespace FZ_FormBase
 
         Public Enum UnitInfoKind
             CameraNo
+            PicLayerNum
         End Enum
 
         ''' <summary>The edges of a window being moved or sized (bit flags, as the windows' mouse modes hold them); All moves the whole window.</summary>

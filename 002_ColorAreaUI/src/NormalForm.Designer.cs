@@ -1,0 +1,160 @@
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+using FZ_CustomControl;
+
+namespace ColorArea_UI
+{
+	public partial class NormalForm : ProcItemForm.ProcItemForm
+	{
+		private SetupImageWindow imgMain;
+		private ComboBoxEx chkchoose;
+		private CheckBoxEx chkExtractImg;
+		private CheckBoxEx chkExtractImage;
+		private CheckBoxEx chkMaskSet;
+		private GroupPanel grpMask;
+		private RadioButtonEx rdStaticMask;
+		private RadioButtonEx rdDynamicMask;
+		private RadioButtonEx rdAnyMask;
+		private RadioButtonEx rdImgMask;
+		private UnitComboBox ucbStaticMaskUnit;
+		private ValueSetControl vscStaticImageNum;
+		private LabelEx lblStaticErrorMes;
+		private UnitComboBox ucbDynMaskUnit;
+		private ValueSetControl vscDynImageNum;
+		private LabelEx lblDynErrorMes;
+		private GroupPanel grpMaskSetting;
+		private FigureSetControl figSetMask;
+		private Button btnMaskEdit;
+		private Button btnMaskUndo;
+		private Button btnMaskClear;
+		private Button btnFreeHandEdit;
+		private Panel pnlFreeHandEdit;
+		private ValueSetControl ValSetFreeHandEdit;
+		private RadioButtonEx rdoFreeHandEditOR;
+		private RadioButtonEx rdoFreeHandEditNOT;
+		private Button btnFreeHandEditFinish;
+		private CheckBoxEx chkMaskReverse;
+		private SliderSet sliDilateErosion;
+		private Button btnOK;
+		private Button btnCancel;
+
+		private void InitializeComponent()
+		{
+			this.imgMain = new SetupImageWindow();
+			this.chkchoose = new ComboBoxEx();
+			this.chkExtractImg = new CheckBoxEx();
+			this.chkExtractImage = new CheckBoxEx();
+			this.chkMaskSet = new CheckBoxEx();
+			this.grpMask = new GroupPanel();
+			this.rdStaticMask = new RadioButtonEx();
+			this.rdDynamicMask = new RadioButtonEx();
+			this.rdAnyMask = new RadioButtonEx();
+			this.rdImgMask = new RadioButtonEx();
+			this.ucbStaticMaskUnit = new UnitComboBox();
+			this.vscStaticImageNum = new ValueSetControl();
+			this.lblStaticErrorMes = new LabelEx();
+			this.ucbDynMaskUnit = new UnitComboBox();
+			this.vscDynImageNum = new ValueSetControl();
+			this.lblDynErrorMes = new LabelEx();
+			this.grpMaskSetting = new GroupPanel();
+			this.figSetMask = new FigureSetControl();
+			this.btnMaskEdit = new Button();
+			this.btnMaskUndo = new Button();
+			this.btnMaskClear = new Button();
+			this.btnFreeHandEdit = new Button();
+			this.pnlFreeHandEdit = new Panel();
+			this.ValSetFreeHandEdit = new ValueSetControl();
+			this.rdoFreeHandEditOR = new RadioButtonEx();
+			this.rdoFreeHandEditNOT = new RadioButtonEx();
+			this.btnFreeHandEditFinish = new Button();
+			this.chkMaskReverse = new CheckBoxEx();
+			this.sliDilateErosion = new SliderSet();
+			this.btnOK = new Button();
+			this.btnCancel = new Button();
+			this.SuspendLayout();
+			this.imgMain.Name = "imgMain";
+			this.imgMain.Location = new Point(8, 8);
+			this.imgMain.Size = new Size(400, 300);
+			this.imgMain.MouseDown += new MouseEventHandler(this.imgMain_MouseDown);
+			this.imgMain.MouseMove += new MouseEventHandler(this.imgMain_MouseMove);
+			this.imgMain.MouseUp += new MouseEventHandler(this.imgMain_MouseUp);
+			Place(this, this.chkchoose, "chkchoose", 416, 8, 200, 22);
+			this.chkchoose.DropDownStyle = ComboBoxStyle.DropDownList;
+			this.chkchoose.SelectedIndexChanged += new EventHandler(this.chkchoose_SelectedIndexChanged);
+			Place(this, this.chkExtractImg, "chkExtractImg", 624, 8, 160, 22);
+			this.chkExtractImg.CheckStateChanged += new EventHandler(this.chkExtractImg_CheckStateChanged);
+			Place(this, this.chkExtractImage, "chkExtractImage", 624, 32, 160, 22);
+			Place(this, this.chkMaskSet, "chkMaskSet", 416, 40, 200, 22);
+			this.chkMaskSet.DataIdent = "isMask";
+			this.chkMaskSet.CheckStateChanged += new EventHandler(this.chkMaskSet_CheckStateChanged);
+			Place(this, this.grpMask, "grpMask", 416, 64, 368, 156);
+			Place(this.grpMask, this.rdStaticMask, "rdStaticMask", 8, 18, 170, 22);
+			this.rdStaticMask.CheckedChanged += new EventHandler(this.rdStaticMask_CheckedChanged);
+			Place(this.grpMask, this.rdDynamicMask, "rdDynamicMask", 188, 18, 170, 22);
+			this.rdDynamicMask.CheckedChanged += new EventHandler(this.rdStaticMask_CheckedChanged);
+			Place(this.grpMask, this.rdAnyMask, "rdAnyMask", 8, 44, 170, 22);
+			this.rdAnyMask.CheckedChanged += new EventHandler(this.rdAnyMask_CheckedChanged);
+			Place(this.grpMask, this.rdImgMask, "rdImgMask", 8, 68, 170, 22);
+			Place(this.grpMask, this.ucbStaticMaskUnit, "ucbStaticMaskUnit", 8, 94, 170, 22);
+			this.ucbStaticMaskUnit.DataIdent = "StaticUnitNo";
+			this.ucbStaticMaskUnit.SelectedIndexChanged += new EventHandler(this.ucbStaticMaskUnit_SelectedIndexChanged);
+			Place(this.grpMask, this.vscStaticImageNum, "vscStaticImageNum", 8, 120, 170, 25);
+			this.vscStaticImageNum.ValueChanged += new EventHandler(this.vscStaticImageNum_ValueChanged);
+			Place(this.grpMask, this.ucbDynMaskUnit, "ucbDynMaskUnit", 188, 94, 170, 22);
+			this.ucbDynMaskUnit.DataIdent = "DynUnitNo";
+			this.ucbDynMaskUnit.SelectedIndexChanged += new EventHandler(this.ucbDynMaskUnit_SelectedIndexChanged);
+			Place(this.grpMask, this.vscDynImageNum, "vscDynImageNum", 188, 120, 170, 25);
+			this.vscDynImageNum.ValueChanged += new EventHandler(this.vscDynImageNum_ValueChanged);
+			Place(this, this.lblStaticErrorMes, "lblStaticErrorMes", 416, 224, 180, 20);
+			Place(this, this.lblDynErrorMes, "lblDynErrorMes", 604, 224, 180, 20);
+			Place(this, this.grpMaskSetting, "grpMaskSetting", 416, 248, 368, 96);
+			Place(this.grpMaskSetting, this.figSetMask, "figSetMask", 8, 18, 200, 28);
+			this.figSetMask.DataIdentNum_Figure = 1;
+			this.figSetMask.FigureChanged += new EventHandler(this.figSetMask_FigureChanged);
+			Place(this.grpMaskSetting, this.btnMaskEdit, "btnMaskEdit", 8, 54, 84, 28);
+			this.btnMaskEdit.Click += new EventHandler(this.btnMaskEdit_Click);
+			Place(this.grpMaskSetting, this.btnMaskUndo, "btnMaskUndo", 96, 54, 84, 28);
+			this.btnMaskUndo.Click += new EventHandler(this.btnMaskUndo_Click);
+			Place(this.grpMaskSetting, this.btnMaskClear, "btnMaskClear", 184, 54, 84, 28);
+			this.btnMaskClear.Click += new EventHandler(this.btnMaskClear_Click);
+			Place(this.grpMaskSetting, this.btnFreeHandEdit, "btnFreeHandEdit", 272, 54, 84, 28);
+			this.btnFreeHandEdit.Click += new EventHandler(this.btnFreeHandEdit_Click);
+			Place(this, this.pnlFreeHandEdit, "pnlFreeHandEdit", 8, 316, 400, 60);
+			this.pnlFreeHandEdit.Visible = false;
+			Place(this.pnlFreeHandEdit, this.ValSetFreeHandEdit, "ValSetFreeHandEdit", 4, 4, 150, 25);
+			this.ValSetFreeHandEdit.MinValue = 1;
+			this.ValSetFreeHandEdit.MaxValue = 64;
+			this.ValSetFreeHandEdit.DataIdent = "paintSize";
+			Place(this.pnlFreeHandEdit, this.rdoFreeHandEditOR, "rdoFreeHandEditOR", 160, 4, 70, 22);
+			this.rdoFreeHandEditOR.Checked = true;
+			Place(this.pnlFreeHandEdit, this.rdoFreeHandEditNOT, "rdoFreeHandEditNOT", 232, 4, 70, 22);
+			Place(this.pnlFreeHandEdit, this.btnFreeHandEditFinish, "btnFreeHandEditFinish", 308, 2, 88, 28);
+			this.btnFreeHandEditFinish.Click += new EventHandler(this.btnFreeHandEditFinish_Click);
+			Place(this, this.chkMaskReverse, "chkMaskReverse", 416, 350, 200, 22);
+			this.chkMaskReverse.CheckStateChanged += new EventHandler(this.chkMaskReverse_CheckStateChanged);
+			Place(this, this.sliDilateErosion, "sliDilateErosion", 416, 376, 368, 48);
+			this.sliDilateErosion.MinValue = -10;
+			this.sliDilateErosion.MaxValue = 10;
+			this.sliDilateErosion.ValueChanged += new EventHandler(this.sliDilateErosion_ValueChanged);
+			Place(this, this.btnOK, "btnOK", 600, 432, 88, 28);
+			this.btnOK.Click += new EventHandler(this.btnOK_Click);
+			Place(this, this.btnCancel, "btnCancel", 696, 432, 88, 28);
+			this.btnCancel.Click += new EventHandler(this.btnCancel_Click);
+			this.Controls.Add(this.imgMain);
+			this.ClientSize = new Size(792, 468);
+			this.Name = "NormalForm";
+			this.Text = "Color Area";
+			this.Load += new EventHandler(this.NormalForm_Load);
+			this.ResumeLayout(false);
+		}
+
+		private static void Place(Control parent, Control control, string name, int x, int y, int width, int height)
+		{
+			control.Name = name;
+			control.Location = new Point(x, y);
+			control.Size = new Size(width, height);
+			parent.Controls.Add(control);
+		}
+	}
+}

@@ -1,0 +1,61 @@
+using System.Windows.Forms;
+using FZ_CustomControl;
+using Xunit;
+using static CSTests.ProcItemUIRun;
+
+namespace CSTests
+{
+	/// <summary>002 ColorAreaUI: the mask settings of the ColorArea unit (ColorArea_UI.exe 46).</summary>
+	public class ColorAreaUITests
+	{
+		private const int Unit = 46;
+
+		[Fact]
+		public void StaticMaskOfAnAreaIsKeptAfterOkAndNotAfterCancel()
+		{
+			UseSampleData();
+			Run("ColorArea_UI", Unit, form =>
+			{
+				Find<CheckBox>(form, "chkMaskSet").CheckState = CheckState.Checked;
+				Find<RadioButton>(form, "rdImgMask").Checked = true;
+				Find<RadioButton>(form, "rdAnyMask").Checked = true;
+				Find<CheckBox>(form, "chkMaskReverse").CheckState = CheckState.Checked;
+				Assert.True(Find<GroupPanel>(form, "grpMaskSetting").Enabled);
+				Click(form, "btnOK");
+			});
+			Assert.Equal("1", FileValue(Unit, "isMask"));
+			Assert.Equal("0", FileValue(Unit, "maskType"));
+			Assert.Equal("0", FileValue(Unit, "staticMaskType"));
+			Assert.Equal("1", FileValue(Unit, "InvertMask"));
+			Run("ColorArea_UI", Unit, form =>
+			{
+				Find<CheckBox>(form, "chkMaskSet").CheckState = CheckState.Unchecked;
+				Click(form, "btnCancel");
+			});
+			Assert.Equal("1", FileValue(Unit, "isMask"));
+		}
+
+		[Fact]
+		public void ImageNumberOfTheReferenceUnitIsBoundToItsImages()
+		{
+			UseSampleData();
+			Run("ColorArea_UI", Unit, form =>
+			{
+				Find<CheckBox>(form, "chkMaskSet").CheckState = CheckState.Checked;
+				Find<RadioButton>(form, "rdImgMask").Checked = true;
+				ValueSetControl number = Find<ValueSetControl>(form, "vscStaticImageNum");
+				// Unit 60 holds 4 images: 0..3 may be chosen.
+				Find<UnitComboBox>(form, "ucbStaticMaskUnit").ItemNo = 60;
+				Assert.True(number.Enabled);
+				Assert.Equal(3, number.MaxValue);
+				number.Value = 3;
+				// Unit 6 holds none: the reference is dropped.
+				Find<UnitComboBox>(form, "ucbStaticMaskUnit").ItemNo = 6;
+				Assert.False(number.Enabled);
+				Click(form, "btnOK");
+			});
+			Assert.Equal("-1", FileValue(Unit, "StaticUnitNo"));
+			Assert.Equal("0", FileValue(Unit, "StaticImageNo"));
+		}
+	}
+}
