@@ -109,8 +109,8 @@ namespace ColorArea_UI
 		/// <summary>Drops every figure of the mask area.</summary>
 		private void ClearMaskSeedFigure()
 		{
-			figSetMask.SetFigureData(new int[0]);
-			FZ_FormBase.FZ_FormBase.SetUnitFigure(unitNo, figSetMask.DataIdentNum_Figure, new int[0]);
+			figSetMask.SetFigureData(new int[] { 0 });
+			FZ_FormBase.FZ_FormBase.SetUnitFigure(unitNo, figSetMask.DataIdentNum_Figure, new int[] { 0 });
 			FreeHandEnabled();
 		}
 
@@ -119,8 +119,9 @@ namespace ColorArea_UI
 		{
 			int[] data = new int[0];
 			figSetMask.GetFigureData(ref data);
-			int keep = all ? 0 : Math.Max(0, data.Length - FigureSetControl.FIGURE_SIZE);
-			Array.Resize(ref data, keep);
+			int[] words = new int[all ? 0 : Math.Max(0, data.Length - 1 - FigureSetControl.FIGURE_SIZE)];
+			Array.Copy(data, 1, words, 0, words.Length);
+			data = FigureSetControl.ToFigureData(words);
 			figSetMask.SetFigureData(data);
 			FZ_FormBase.FZ_FormBase.SetUnitFigure(unitNo, figSetMask.DataIdentNum_Figure, data);
 			FreeHandEnabled();
