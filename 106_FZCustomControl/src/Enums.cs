@@ -11,6 +11,7 @@ namespace FZ_CustomControl
 		INT = 1, Integer = 1, INT16_RANGE0_T = 1, TYP_U8 = 1, BOOL = 1, BIT = 1,
 		REAL_TYPE = 2, DECIMAL = 2, FZ_MONDATSUCTRL_TYPEDATA = 2,
 		STRING = 3, TEXT = 3, tString = 3, STRING_ = 3, PRC_TEXT_DATA = 3,
+		Cls = 0, EXTERNAL = 0, TypeBYTE = 0, DATA_BOOL = 0, SETTING = 2, TypeBYTE_ARRAY = 2, DATA_REAL = 2, DOUBLE = 2, TYPE_DOUBLE = 2, STR = 3, string_type = 3,
 	}
 
 	/// <summary>
@@ -23,6 +24,7 @@ namespace FZ_CustomControl
 		niu = 0, Standard = 0, STYLE_LR_COLOR = 0, Rise = 0, Kind1 = 0, ImageButtonStyle = 0,
 		CreateType = 0, Command = 0, ColorChange = 0, TwoStateButton = 0, Image = 0, HardWare = 0,
 		DropDown = 0, BUTTON_TOGGLE = 0,
+		Brush = 0, CommandButton4 = 0, Radio = 0, ToolBarButton = 0, none = 0,
 	}
 
 	/// <summary>
@@ -31,5 +33,6 @@ namespace FZ_CustomControl
 	public enum ARRAYSTYLE
 	{
 		TILE = 0, MULTIPLE = 0, UP_TO_DOWN = 0, ROW = 0, NUMROL1 = 0, LRUD = 0,
+		ASCENDSTYLE = 0, Calculate = 0, HORIZONTAL = 0, SELECTSTYLE = 0, SLIDER_MODE_NORDER = 0, SLIDER_MODE_NORMAL = 0, STYLE_1BYTE = 0, VERTICAL = 0,
 	}
 }
