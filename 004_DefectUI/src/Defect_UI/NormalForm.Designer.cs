@@ -58,8 +58,10 @@ namespace Defect_UI
             this.cbRegionColor.Items.Add(GetText("ColorGreen"));
             this.cbRegionColor.Items.Add(GetText("ColorBlue"));
 
-            this.MakeStaticFigureList((int)Math.Round(this.get_UnitDataN("staticUnitNo")),ref this.vscStaticImageNum);
-            this.MakeDynFigureList((int)Math.Round(this.get_UnitDataN("dynUnitNo")),ref this.vscDynImageNum);
+            var staticValueSet = this.vscStaticImageNum;
+            this.MakeStaticFigureList((int)Math.Round(this.get_UnitDataN("staticUnitNo")),ref staticValueSet);
+            var dynValueSet = this.vscDynImageNum;
+            this.MakeDynFigureList((int)Math.Round(this.get_UnitDataN("dynUnitNo")),ref dynValueSet);
 
             if (this.get_UnitDataN("invertMask") == 0.0)
             {
