@@ -82,5 +82,7 @@ Public Class TypeCommonMacro
         OUT_IMAGE_TEXTURE = 4
         OUT_IMAGE_GRADX = 5
         OUT_IMAGE_GRADY = 6
+        OUT_IMAGE_FULLLIGHT_20 = IN_IMAGE_FULLLIGHT4
+        OUT_IMAGE_FULLLIGHT_24 = IN_IMAGE_FULLLIGHT8
     End Enum
 End Class

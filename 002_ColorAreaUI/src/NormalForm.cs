@@ -100,9 +100,9 @@ namespace ColorArea_UI
 				grpMaskSetting.Enabled = false;
 			else
 				RefreshMaskWindow();
-			if (mode == 5 && figSetMask.EditMode == FigEditMode.MEASURE)
+			if (mode == 5 && figSetMask.EditMode == FigEditMode.None)
 				figSetMask.SwitchEditMode();
-			else if (mode != 5 && figSetMask.EditMode != FigEditMode.MEASURE)
+			else if (mode != 5 && figSetMask.EditMode != FigEditMode.None)
 				figSetMask.SwitchEditMode();
 		}
 

@@ -28,6 +28,12 @@ Namespace FZ_FormBase
             PathMedPackage
             SCENE_DATA
             TABS_DATA
+            Root
+            fzPath
+            iniPath
+            macroPath
+            pathData
+            FirstFolderPath
         End Enum
 
         Public Enum SystemInfoKind
@@ -40,6 +46,12 @@ Namespace FZ_FormBase
             HardwareID
             HardwareFunctionList
             CheckUsbDrive
+            TypeOnAF
+            Inspect
+            USE_CAMERA_NO_MAX
+            FZVersion
+            OFFLINE_FLAG
+            SYS_ACTMODE
         End Enum
 
         Public Enum OperatingMode
@@ -213,6 +225,10 @@ Namespace FZ_FormBase
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "Image"))
                 Case FzPathKind.SCENE_DATA, FzPathKind.TABS_DATA
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "Scene"))
+                Case FzPathKind.fzPath
+                    Return WithSeparator(DataStore.ProgramFolder())
+                Case FzPathKind.macroPath
+                    Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "PanDA"))
             End Select
             Return WithSeparator(DataStore.DataFolder())
         End Function
