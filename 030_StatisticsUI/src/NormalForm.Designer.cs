@@ -592,11 +592,11 @@ namespace Statistics_UI
 		
 		private void IndexChanged(object sender, EventArgs e)
 		{
-			this.isIndexChanged = true;
 			if (this.lstView.SelectedIndices.Count == 0)
 			{
 				return;
 			}
+			this.isIndexChanged = true;
 			this.currentIndex = this.calclistSet.SelectedIndex;
 			double num = base.get_UnitDataN("resultNowData" + this.currentIndex.ToString());
 			this.lblCulcResult.Text = num.ToString("F4");
