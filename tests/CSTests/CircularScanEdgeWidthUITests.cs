@@ -58,6 +58,7 @@ namespace CSTests
 			Run("CircularScanEdgeWidth_UI", Unit, form =>
 			{
 				Find<RadioButton>(form, "rdoDiff").Checked = true;
+				Find<TabControl>(form, "tcNormal").SelectedIndex = 2;
 				LimitSlider level = Find<LimitSlider>(form, "limEdgeLevel");
 				level.LowValue = 60;
 				level.UppValue = 40;
