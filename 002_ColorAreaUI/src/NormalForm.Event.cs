@@ -375,7 +375,7 @@ namespace ColorArea_UI
         {
             // 領域抽出処理選択コンボボックス
 
-            set_UnitDataN("ChkChoose", chkchoose.SelectedIndex);
+            set_UnitDataN("chkChoose", chkchoose.SelectedIndex);
 
             if (chkchoose.SelectedIndex == 1)
             {

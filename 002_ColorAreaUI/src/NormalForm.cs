@@ -58,7 +58,7 @@ namespace ColorArea_UI
 			ValSetFreeHandEdit.UnitNo = unitNo;
 			ucbStaticMaskUnit.UnitNo = unitNo;
 			ucbDynMaskUnit.UnitNo = unitNo;
-			chkchoose.SelectedIndex = Math.Max(0, Math.Min(2, (int)Math.Round(get_UnitDataN("ChkChoose"))));
+			chkchoose.SelectedIndex = Math.Max(0, Math.Min(2, (int)Math.Round(get_UnitDataN("chkChoose"))));
 			chkMaskReverse.Checked = get_UnitDataN("InvertMask") != 0;
 			sliDilateErosion.StopChangeEvent = true;
 			sliDilateErosion.Value = get_UnitDataN("dilateErodeLevel");
