@@ -57,5 +57,39 @@ namespace CSTests
 			Assert.Equal("-1", FileValue(Unit, "StaticUnitNo"));
 			Assert.Equal("0", FileValue(Unit, "StaticImageNo"));
 		}
+		[Fact]
+		public void FreeHandPaintingWritesThePointsDraggedOnTheImage()
+		{
+			UseSampleData();
+			Run("ColorArea_UI", Unit, form =>
+			{
+				Find<CheckBox>(form, "chkMaskSet").CheckState = CheckState.Checked;
+				Click(form, "btnFreeHandEdit");
+				Assert.True(Find<Panel>(form, "pnlFreeHandEdit").Visible);
+				Find<ValueSetControl>(form, "ValSetFreeHandEdit").Value = 5;
+				Find<RadioButton>(form, "rdoFreeHandEditNOT").Checked = true;
+				Control image = Find<Control>(form, "imgMain");
+				System.Reflection.MethodInfo down = typeof(Control).GetMethod("OnMouseDown", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance);
+				down.Invoke(image, new object[] { new MouseEventArgs(MouseButtons.Left, 1, 50, 40, 0) });
+				Click(form, "btnOK");
+			});
+			Assert.Equal("5", FileValue(Unit, "paintSize"));
+			Assert.Equal("0", FileValue(Unit, "paintVal"));
+			Assert.Equal("50", FileValue(Unit, "paintX"));
+			Assert.Equal("40", FileValue(Unit, "paintY"));
+		}
+
+		[Fact]
+		public void BinaryExtractionDisablesTheExtractedImage()
+		{
+			UseSampleData();
+			Run("ColorArea_UI", Unit, form =>
+			{
+				Find<ComboBox>(form, "chkchoose").SelectedIndex = 1;
+				Assert.False(Find<CheckBox>(form, "chkExtractImg").Enabled);
+				Click(form, "btnOK");
+			});
+			Assert.Equal("1", FileValue(Unit, "chkChoose"));
+		}
 	}
 }
