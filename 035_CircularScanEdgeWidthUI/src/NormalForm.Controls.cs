@@ -246,6 +246,7 @@ namespace CircularScanEdgeWidth_UI
 			this.valScanWidth.MaxValue = 179.999;
 			this.valScanWidth.DataType = DATATYPE.TYPE_DOUBLE;
 			this.valScanWidth.DataIdent = "notch_angle";
+			this.valScanWidth.Enabled = false;
 			this.valScanWidth.ValueChanged += new EventHandler(this.valScanWidth_ValueChanged);
 			Place(this.grpAreaSet, this.LabelEx1, "LabelEx1", 8, 164, 130, 20);
 			Place(this.grpAreaSet, this.valScanStartAngle, "valScanStartAngle", 142, 160, 160, 25);
