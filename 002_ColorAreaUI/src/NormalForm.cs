@@ -66,6 +66,8 @@ namespace ColorArea_UI
 			chkMaskSet.UnitNo = unitNo;
 			if (get_UnitDataN("isMask") == 0)
 				ChangeMaskEditMode(0);
+			else
+				chkMaskSet_CheckStateChanged(chkMaskSet, EventArgs.Empty);
 			bInit = true;
 		}
 

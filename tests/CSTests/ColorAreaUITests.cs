@@ -29,6 +29,8 @@ namespace CSTests
 			Assert.Equal("1", FileValue(Unit, "InvertMask"));
 			Run("ColorArea_UI", Unit, form =>
 			{
+				Assert.True(Find<RadioButton>(form, "rdAnyMask").Checked);
+				Assert.True(Find<GroupPanel>(form, "grpMaskSetting").Enabled);
 				Find<CheckBox>(form, "chkMaskSet").CheckState = CheckState.Unchecked;
 				Click(form, "btnCancel");
 			});
