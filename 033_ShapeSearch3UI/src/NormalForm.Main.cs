@@ -36,6 +36,9 @@ namespace ShapeSearch3_UI
 			figsetModel.ImageWindow = imgMain;
 			ColorSetCreateImage.ImageWindow = imgMain;
 			ColorSetCreateImage.Enabled = false;
+			chkEqualXY_CheckStateChanged(null, null);
+			chkMidEmpty_CheckStateChanged(null, null);
+			chkShowInputImage_CheckStateChanged(null, null);
 			lblModelRegWarnMsg.Visible = false;
 			lblModelRegWarnMsg2.Visible = false;
 			setOverLayArea_Enable();
