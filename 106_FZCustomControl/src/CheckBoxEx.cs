@@ -69,7 +69,15 @@ namespace FZ_CustomControl
 				RefreshData();
 				return;
 			}
-			base.OnCheckedChanged(e);
+			// Showing the unit's value is no change by the user: no event.
+			if (!loading)
+				base.OnCheckedChanged(e);
+		}
+
+		protected override void OnCheckStateChanged(EventArgs e)
+		{
+			if (!loading)
+				base.OnCheckStateChanged(e);
 		}
 
 		protected override void OnCreateControl()

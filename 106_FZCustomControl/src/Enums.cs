@@ -21,6 +21,7 @@ namespace FZ_CustomControl
 		NULL = 0, SYSTEM = 0,
 		DtNone = 0, EVENT = 0, LIST = 0, Static = 0, nothing = 0, Doubleword = 1, SINT8 = 1, DT_DIGITAL = 1,
 		ANALOG = 2, DT_STRING = 3, DT_INSTRUCTION = 0, DateTime = 0,
+		Cls = 0, EXTERNAL = 0, TypeBYTE = 0, DATA_BOOL = 0, SETTING = 2, TypeBYTE_ARRAY = 2, DATA_REAL = 2, TYPE_DOUBLE = 2, string_type = 3,
 	}
 
 	/// <summary>
@@ -37,6 +38,7 @@ namespace FZ_CustomControl
 		NormalImage = 0, ImageMode = 0, RECTANGLE = 0,
 		TRANSFER = 0, RoundedBorder = 0, ft_CP = 0,
 		BS_PUSH = 0,
+		Brush = 0, CommandButton4 = 0, Radio = 0, ToolBarButton = 0, none = 0,
 	}
 
 	/// <summary>
@@ -50,5 +52,6 @@ namespace FZ_CustomControl
 		STYLE_1D = 0, ThisUnit = 0, CLASSIC = 0, NowArray = 0, VALUE = 0,
 		NULL = 0,
 		Scene = 0, Each = 0, NONE = 0,
+		ASCENDSTYLE = 0, Calculate = 0, HORIZONTAL = 0, SELECTSTYLE = 0, SLIDER_MODE_NORDER = 0, SLIDER_MODE_NORMAL = 0, STYLE_1BYTE = 0,
 	}
 }
