@@ -4,6 +4,10 @@ Imports FZ_CustomControl
 Public Class NormalForm
     Inherits ProcItemForm.ProcItemForm
 
+    ' chkTimeout's unit data and its value when unchecked.
+    Private Const IDENT_TimeOut As String = "timeout"
+    Private Const UNCHECKED As Integer = 0
+
 
 #Region "フォーム処理"
     '----------------------------------------------------------------------
