@@ -262,10 +262,12 @@ Public Class NormalForm
             End If
         Next nI
         ' Puts row 0 into the editor controls to match the focus set below.
+        bFuncFlg = True
         lblLineNo.Text = "0"
         valDataNo.Value = CDbl(get_UnitDataS("expression0"))
-        cmbBranchYES.SelectedIndex = FindString(cmbBranchYES, MunitNo(0).ToString() & "." & GetUnitTitle(MunitNo(0)))
+        cmbBranchYES.SelectedIndex = FindString(cmbBranchYES, lstCondotion.Items(0).SubItems(2).Text)
         sftComment.TextString = get_UnitDataS("comment0")
+        bFuncFlg = False
 
         lstCondotion.Items(0).Focused = True
         lstCondotion.Focus()
@@ -330,7 +332,7 @@ Public Class NormalForm
             lblLineNo.Text = nI.ToString()
             valDataNo.Value = CDbl(lstCondotion.Items(nI).SubItems(1).Text)
             MunitNo(nI) = CInt(get_UnitDataN("unitBranchOK" & nI.ToString()))
-            cmbBranchYES.SelectedIndex = FindString(cmbBranchYES, MunitNo(nI).ToString() & "." & GetUnitTitle(MunitNo(nI)))
+            cmbBranchYES.SelectedIndex = FindString(cmbBranchYES, lstCondotion.Items(nI).SubItems(2).Text)
             sftComment.TextString = lstCondotion.Items(nI).SubItems(3).Text
         Catch ex As System.Exception
 
@@ -553,11 +555,13 @@ Public Class NormalForm
     End Sub
 
     Private Sub rdoOK_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoOK.CheckedChanged
-        set_UnitDataN("unitJudgeDefault", 1)
+        ' Only the button that became checked writes; the designer's settings before the window shows write nothing.
+        If rdoOK.Checked AndAlso Me.Visible Then set_UnitDataN("unitJudgeDefault", 1)
     End Sub
 
     Private Sub rdoNG_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoNG.CheckedChanged
-        set_UnitDataN("unitJudgeDefault", 0)
+        ' Only the button that became checked writes; the designer's settings before the window shows write nothing.
+        If rdoNG.Checked AndAlso Me.Visible Then set_UnitDataN("unitJudgeDefault", 0)
     End Sub
 
     ''' <summary>
