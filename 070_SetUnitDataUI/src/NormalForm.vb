@@ -5,6 +5,11 @@ Imports UnitDataControl
 
 Public Class NormalForm
 
+    ' A unit's disable setting as DisableUnit.GetDisableUnit returns it.
+    Private Enum DISABLE_STAT
+        DISABLE_OFF = 0
+    End Enum
+
     Public Sub New()
         MyBase.New()
 
@@ -44,7 +49,7 @@ Public Class NormalForm
 
         'ユニットデータリストに親の背景色を設定
         UnitDataListView1.BackColor = UnitDataListView1.Parent.BackColor
-        UnitDataListView1.UnitIdent = GetUnitItemIdent(UnitDataN("targetUnitNo"))
+        UnitDataListView1.UnitIdent = GetUnitItemIdent(UnitDataN("targetUnitNo" & lstParamSelectIndex.ToString("00")))
 
         Call RefreshSelectedData()
 
@@ -282,7 +287,7 @@ Public Class NormalForm
         _isEvent = False
 
         'データ一覧の選択データSET
-        UnitDataListView1.SelectedUnitDataNo = UnitDataN("targetDataNo")
+        UnitDataListView1.SelectedUnitDataNo = UnitDataN("targetDataNo" & lstParamSelectIndex.ToString("00"))
 
         _isEvent = True
     End Sub
