@@ -8,9 +8,10 @@ namespace FZ_CustomControl
 	{
 		None = 0, NONE = 0, CNT_NONE = 0, DATA_NONE = 0, DATA_TYPE_NONE = 0, TYPE_NONE = 0,
 		Unknown = 0, Unkown = 0, OTHER = 0, System = 0, Change = 0, LABEL = 0, MRU = 0,
-		NUL = 0, COMMON = 0, DATAMEMORY = 0, Data = 0,
+		NUL = 0, COMMON = 0, DATAMEMORY = 0, Data = 0, IB_NONE = 0,
 		INT = 1, Integer = 1, INT16_RANGE0_T = 1, TYP_U8 = 1, BOOL = 1, BIT = 1,
 		REAL_TYPE = 2, DECIMAL = 2, FZ_MONDATSUCTRL_TYPEDATA = 2,
+		IB_DOUBLE = 2,
 		STRING = 3, TEXT = 3, tString = 3, STRING_ = 3, PRC_TEXT_DATA = 3,
 	}
 
@@ -24,7 +25,7 @@ namespace FZ_CustomControl
 		niu = 0, Standard = 0, STYLE_LR_COLOR = 0, Rise = 0, Kind1 = 0, ImageButtonStyle = 0,
 		CreateType = 0, Command = 0, ColorChange = 0, TwoStateButton = 0, Image = 0, HardWare = 0,
 		DropDown = 0, BUTTON_TOGGLE = 0,
-		Icon = 0, Dialog = 0,
+		Icon = 0, Dialog = 0, BS_NOMAL = 0,
 	}
 
 	/// <summary>
@@ -33,6 +34,6 @@ namespace FZ_CustomControl
 	public enum ARRAYSTYLE
 	{
 		TILE = 0, MULTIPLE = 0, UP_TO_DOWN = 0, ROW = 0, NUMROL1 = 0, LRUD = 0,
-		NORMAL = 0,
+		NORMAL = 0, DSUB_HORIZONTAL = 0,
 	}
 }
