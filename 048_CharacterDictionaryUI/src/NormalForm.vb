@@ -215,7 +215,10 @@ Public Class NormalForm
         btnLL.Enabled = False
         btnL.Enabled = False
 
+        ' Selecting the combo at load must not move a pattern ("code"), so its handler is held off.
+        isLoading = True
         cmbCode.SelectedIndex = CInt(UnitDataN("codeNo"))
+        isLoading = False
         UpdateListCode()
         UpdateListIndex()
         UpdateOperationStatus()

@@ -25,7 +25,7 @@ namespace FZ_CustomControl
 		niu = 0, Standard = 0, STYLE_LR_COLOR = 0, Rise = 0, Kind1 = 0, ImageButtonStyle = 0,
 		CreateType = 0, Command = 0, ColorChange = 0, TwoStateButton = 0, Image = 0, HardWare = 0,
 		DropDown = 0, BUTTON_TOGGLE = 0,
-		Icon = 0, Dialog = 0, BS_NOMAL = 0,
+		Icon = 0, Dialog = 0, BS_NOMAL = 0, GTBUTTON = 0,
 	}
 
 	/// <summary>
@@ -34,6 +34,6 @@ namespace FZ_CustomControl
 	public enum ARRAYSTYLE
 	{
 		TILE = 0, MULTIPLE = 0, UP_TO_DOWN = 0, ROW = 0, NUMROL1 = 0, LRUD = 0,
-		NORMAL = 0, DSUB_HORIZONTAL = 0,
+		NORMAL = 0, DSUB_HORIZONTAL = 0, ByReal = 0, ByInteger = 0,
 	}
 }

@@ -28,6 +28,7 @@ Namespace FZ_FormBase
             PathMedPackage
             SCENE_DATA
             TABS_DATA
+            Root
         End Enum
 
         Public Enum SystemInfoKind
@@ -202,7 +203,7 @@ Namespace FZ_FormBase
             Select Case kind
                 Case FzPathKind.CoreRA, FzPathKind.RAPath, FzPathKind.CurrentFolder, FzPathKind.Real
                     Return WithSeparator(DataStore.ProgramFolder())
-                Case FzPathKind.Normal, FzPathKind.Data_Folder, FzPathKind.FZData, FzPathKind.SystemsDirectory, FzPathKind.FZ_PATH_System
+                Case FzPathKind.Normal, FzPathKind.Data_Folder, FzPathKind.FZData, FzPathKind.SystemsDirectory, FzPathKind.FZ_PATH_System, FzPathKind.Root
                     Return WithSeparator(DataStore.DataFolder())
                 Case FzPathKind.Net, FzPathKind.FZ_PanDA, FzPathKind.Macro, FzPathKind.LayoutRoot, FzPathKind.PathMedPackage, FzPathKind.LayoutDirectory
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "PanDA"))
