@@ -7,7 +7,9 @@ Partial Public Class NormalForm
     Inherits ProcItemForm.ProcItemForm
 
 #Region " Form Load "
-    Private Sub NormalForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NormalForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Building the lists selects their first unit; the stored reference unit is selected again below.
+        Dim refUnitNo As Double = get_UnitDataN("unitNo")
 
         ' Order matters here. MakeSceneList may reset sceneNo to -1. RefreshUnitList reads sceneNo
         ' to build the unit items. SelectRefUnitNo can only match against items that already
@@ -23,6 +25,7 @@ Partial Public Class NormalForm
         'UnitListメイク
         '----------------------------------------------------------------------
         Call RefreshUnitList()
+        set_UnitDataN("unitNo", refUnitNo)
 
         '----------------------------------------------------------------------
         '基準ユニットのデータをセット

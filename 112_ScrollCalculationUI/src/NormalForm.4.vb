@@ -375,8 +375,8 @@ Partial Public Class NormalForm
 
         Else
             'ＸＹθのコントロールを表示
-            Me.lblMovingX1.Text = Me.UnitDataN("moveX").ToString("0.0000")
-            Me.lblMovingY1.Text = Me.UnitDataN("moveY").ToString("0.0000")
+            Me.lblMovingX3.Text = Me.UnitDataN("moveX").ToString("0.0000")
+            Me.lblMovingY3.Text = Me.UnitDataN("moveY").ToString("0.0000")
             Me.lblMoveTheta.Text = Me.UnitDataN("moveTheta").ToString("0.0000")
         End If
 

@@ -382,7 +382,7 @@ Partial Class NormalForm
         '
         'lblMovingY2
         '
-        Me.lblMovingY2.DataIdent = "moveX"
+        Me.lblMovingY2.DataIdent = "moveY"
         Me.lblMovingY2.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_STRING
         Me.lblMovingY2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMovingY2.Location = New System.Drawing.Point(155, 66)
@@ -563,7 +563,7 @@ Partial Class NormalForm
         '
         'lblMoveLinearTheta
         '
-        Me.lblMoveLinearTheta.DataIdent = "currentPosTheta"
+        Me.lblMoveLinearTheta.DataIdent = "moveLinearTheta"
         Me.lblMoveLinearTheta.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_STRING
         Me.lblMoveLinearTheta.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMoveLinearTheta.Location = New System.Drawing.Point(155, 115)

@@ -204,7 +204,7 @@ Partial Public Class NormalForm
         '
         'lblMovingW2
         '
-        Me.lblMovingW2.DataIdent = "movingW"
+        Me.lblMovingW2.DataIdent = "moveW"
         Me.lblMovingW2.DataType = FZ_CustomControl.DATATYPE.CTRL_REAL_TYPE
         Me.lblMovingW2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMovingW2.Location = New System.Drawing.Point(155, 115)
@@ -222,7 +222,7 @@ Partial Public Class NormalForm
         '
         'lblMovingV2
         '
-        Me.lblMovingV2.DataIdent = "movingV"
+        Me.lblMovingV2.DataIdent = "moveV"
         Me.lblMovingV2.DataType = FZ_CustomControl.DATATYPE.CTRL_REAL_TYPE
         Me.lblMovingV2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMovingV2.Location = New System.Drawing.Point(155, LOCATION_Y)
@@ -240,7 +240,7 @@ Partial Public Class NormalForm
         '
         'lblMovingU2
         '
-        Me.lblMovingU2.DataIdent = "movingU"
+        Me.lblMovingU2.DataIdent = "moveU"
         Me.lblMovingU2.DataType = FZ_CustomControl.DATATYPE.CTRL_REAL_TYPE
         Me.lblMovingU2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMovingU2.Location = New System.Drawing.Point(155, 28)
@@ -430,7 +430,7 @@ Partial Public Class NormalForm
         '
         'lblMovingR
         '
-        Me.lblMovingR.DataIdent = "movingR"
+        Me.lblMovingR.DataIdent = "moveR"
         Me.lblMovingR.DataType = FZ_CustomControl.DATATYPE.CTRL_REAL_TYPE
         Me.lblMovingR.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMovingR.Location = New System.Drawing.Point(155, 159)
@@ -448,7 +448,7 @@ Partial Public Class NormalForm
         '
         'lblMovingW1
         '
-        Me.lblMovingW1.DataIdent = "movingW"
+        Me.lblMovingW1.DataIdent = "moveW"
         Me.lblMovingW1.DataType = FZ_CustomControl.DATATYPE.CTRL_REAL_TYPE
         Me.lblMovingW1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMovingW1.Location = New System.Drawing.Point(155, 115)
@@ -466,7 +466,7 @@ Partial Public Class NormalForm
         '
         'lblMovingV1
         '
-        Me.lblMovingV1.DataIdent = "movingV"
+        Me.lblMovingV1.DataIdent = "moveV"
         Me.lblMovingV1.DataType = FZ_CustomControl.DATATYPE.CTRL_REAL_TYPE
         Me.lblMovingV1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMovingV1.Location = New System.Drawing.Point(155, LOCATION_Y)
@@ -484,7 +484,7 @@ Partial Public Class NormalForm
         '
         'lblMovingU1
         '
-        Me.lblMovingU1.DataIdent = "movingU"
+        Me.lblMovingU1.DataIdent = "moveU"
         Me.lblMovingU1.DataType = FZ_CustomControl.DATATYPE.CTRL_REAL_TYPE
         Me.lblMovingU1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMovingU1.Location = New System.Drawing.Point(155, 28)
