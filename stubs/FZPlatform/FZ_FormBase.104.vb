@@ -352,6 +352,7 @@ Namespace FZ_FormBase
             Try
                 Using p As Process = StartProgram(file, arguments)
                     If p Is Nothing Then Return ERROR_END
+                    ReleaseMouse(System.Windows.Forms.Application.OpenForms)
                     p.WaitForExit()
                     DataStore.Reload()
                     Return p.ExitCode
