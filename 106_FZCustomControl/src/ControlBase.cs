@@ -21,9 +21,9 @@ namespace FZ_CustomControl
 		/// <summary>
 		/// Set while the control writes its value itself (data load), so no change event is
 		/// raised; the designer sets it during InitializeComponent and the control clears it
-		/// once it is created.
+		/// once it is created. It is set from the start, since the designer gives values before it.
 		/// </summary>
-		private bool stopChangeEvent = false;
+		private bool stopChangeEvent = true;
 
 		protected ContextMenu menu;
 		protected DataIdentMenuItem menuDataIdent;
@@ -112,6 +112,13 @@ namespace FZ_CustomControl
 		/******************/
 		/*  データ連携    */
 		/******************/
+
+		/// <summary>True: the control keeps its data as a text whatever DataType says (an expression).</summary>
+		protected bool TextData
+		{
+			get { return link.TextOnly; }
+			set { link.TextOnly = value; }
+		}
 
 		/// <summary>Shows the unit's value: override to put GetData(...) into the control.</summary>
 		protected virtual void GetDataProc()
@@ -285,6 +292,8 @@ namespace FZ_CustomControl
 		internal string DataIdent = "";
 		internal DATATYPE DataType = DATATYPE.None;
 		internal Control RefreshWindow;
+		/// <summary>Set by a control whose data is always a text (an expression), whatever DataType says.</summary>
+		internal bool TextOnly;
 
 		/// <summary>Bound where the unit UnitNo holds the data named DataIdent.</summary>
 		internal bool IsBound
@@ -294,7 +303,7 @@ namespace FZ_CustomControl
 
 		internal bool IsNumber
 		{
-			get { return DataType == DATATYPE.INT || DataType == DATATYPE.REAL_TYPE; }
+			get { return !TextOnly && (DataType == DATATYPE.INT || DataType == DATATYPE.REAL_TYPE); }
 		}
 
 		internal bool IsString

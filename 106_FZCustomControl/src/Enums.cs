@@ -22,6 +22,8 @@ namespace FZ_CustomControl
 		DtNone = 0, EVENT = 0, LIST = 0, Static = 0, nothing = 0, Doubleword = 1, SINT8 = 1, DT_DIGITAL = 1,
 		ANALOG = 2, DT_STRING = 3, DT_INSTRUCTION = 0, DateTime = 0,
 		Cls = 0, EXTERNAL = 0, TypeBYTE = 0, DATA_BOOL = 0, SETTING = 2, TypeBYTE_ARRAY = 2, DATA_REAL = 2, TYPE_DOUBLE = 2, string_type = 3,
+		NUL = 0, COMMON = 0, DATAMEMORY = 0, Data = 0, IB_NONE = 0, TYPE_DEF = 0, CTRL_NO_TYPE = 0, DATA_TYPE_INTEGER = 1, IB_DOUBLE = 2, DT_REAL = 2, CTRL_REAL_TYPE = 2,
+		DATA_TYPE_STRING = 3, AsString = 3, Ascii = 3, DisplayOnlyString = 3,
 	}
 
 	/// <summary>
@@ -39,6 +41,7 @@ namespace FZ_CustomControl
 		TRANSFER = 0, RoundedBorder = 0, ft_CP = 0,
 		BS_PUSH = 0,
 		Brush = 0, CommandButton4 = 0, Radio = 0, ToolBarButton = 0, none = 0,
+		Icon = 0, Dialog = 0, BS_NOMAL = 0, GTBUTTON = 0, TextButton = 0,
 	}
 
 	/// <summary>
@@ -53,5 +56,6 @@ namespace FZ_CustomControl
 		NULL = 0,
 		Scene = 0, Each = 0, NONE = 0,
 		ASCENDSTYLE = 0, Calculate = 0, HORIZONTAL = 0, SELECTSTYLE = 0, SLIDER_MODE_NORDER = 0, SLIDER_MODE_NORMAL = 0, STYLE_1BYTE = 0,
+		DSUB_HORIZONTAL = 0, ByReal = 0, ByInteger = 0, AS_ScalarMode = 0, CtrlScalarMode = 0, ARRAYSTYLE_NONE = 0,
 	}
 }

@@ -236,7 +236,7 @@ Namespace FZ_FormBase
                     Return WithSeparator(DataStore.ProgramFolder())
                 Case FzPathKind.USB
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "USBDisk"))
-                Case FzPathKind.FZ0PATH, FzPathKind.FlashZilla, FzPathKind.InstallPath, FzPathKind.Normal, FzPathKind.Data_Folder, FzPathKind.FZData, FzPathKind.SystemsDirectory, FzPathKind.FZ_PATH_System
+                Case FzPathKind.FZ0PATH, FzPathKind.FlashZilla, FzPathKind.InstallPath, FzPathKind.Normal, FzPathKind.Data_Folder, FzPathKind.FZData, FzPathKind.SystemsDirectory, FzPathKind.FZ_PATH_System, FzPathKind.Root
                     Return WithSeparator(DataStore.DataFolder())
                 Case FzPathKind.Net, FzPathKind.FZ_PanDA, FzPathKind.Macro, FzPathKind.LayoutRoot, FzPathKind.PathMedPackage, FzPathKind.LayoutDirectory
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "PanDA"))
