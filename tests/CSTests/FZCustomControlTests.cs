@@ -84,16 +84,19 @@ namespace CSTests
 		{
 			UseSampleData();
 			Base.SetUnitData(Unit, "expression_loopCount", 4.0);
-			CalculationBox box = new CalculationBox();
+			TextBoxEx box = new TextBoxEx();
 			box.DataType = DATATYPE.REAL_TYPE;
 			box.DataIdent = "expression_loopCount";
 			box.UnitNo = Unit;
+			var validated = typeof(Control).GetMethod("OnValidated", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance);
 			using (Form form = Show(box))
 			{
-				box.CalculateStr = "abc";
+				box.Text = "abc";
+				validated.Invoke(box, new object[] { EventArgs.Empty });
 				Assert.Equal("4", Stored("expression_loopCount"));
-				Assert.Equal("4", box.CalculateStr);
-				box.CalculateStr = "2.5";
+				Assert.Equal("4", box.Text);
+				box.Text = "2.5";
+				validated.Invoke(box, new object[] { EventArgs.Empty });
 				Assert.Equal("2.5", Stored("expression_loopCount"));
 			}
 		}
