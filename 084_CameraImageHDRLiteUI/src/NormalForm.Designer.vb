@@ -114,11 +114,11 @@ Partial Class NormalForm
 #End Region
 
     Private Const HELPFILE As String = "img_hdr_image+.html"
-    Private Const CAMERA_SET_INDEX As Integer = 0
+    Private Const FNO_CAMERA As Integer = 0
     Private Const HDR_INDEX As Integer = 1
-    Private Const ADJUST_SET_INDEX As Integer = 2
-    Private Const WHITEBALANCE_INDEX As Integer = 3
-    Private Const CALIBRATION_INDEX As Integer = 4
+    Private Const FNO_SCREENX As Integer = 2
+    Private Const FNO_WHITEBALANCEX As Integer = 3
+    Private Const FNO_CALIBX As Integer = 4
     Private Const MAX_POINT As Integer = 3
     Private Const MAX_CAMERA As Integer = 8
     Private Const MAX_DYNAMICRANGELEVEL As Integer = 4
