@@ -88,8 +88,8 @@ Public Class DetailSettingFrom : Inherits ProcItemForm.ProcItemForm
 
     Me.stdsetPos.PositionX = posX
     Me.stdsetPos.PositionY = posY
-    Me.stdsetPos.DataIdentPosX = "detectionPosX" & m_dataNo.ToString("00")
-    Me.stdsetPos.DataIdentPosY = "detectionPosY" & m_dataNo.ToString("00")
+    Me.stdsetPos.DataIdentPosX = "detectionPosX" & m_dataNo.ToString("0000")
+    Me.stdsetPos.DataIdentPosY = "detectionPosY" & m_dataNo.ToString("0000")
 
   End Sub
 

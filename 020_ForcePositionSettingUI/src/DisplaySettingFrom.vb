@@ -128,9 +128,9 @@ Public Class DisplaySettingFrom
 
         ' DataIdent uses a two-digit suffix, while the UnitDataN keys use four digits. For
         ' example, dataNo 5 gives "angle05" against "angle0005".
-        Me.chkImageGuideDisplay.DataIdent = "imageGuideDisplay" & m_dataNo.ToString("00")
-        Me.sldTransmittance.DataIdent = "transmittance" & m_dataNo.ToString("00")
-        Me.sldAngle.DataIdent = "angle" & m_dataNo.ToString("00")
+        Me.chkImageGuideDisplay.DataIdent = "imageGuideDisplay" & m_dataNo.ToString("0000")
+        Me.sldTransmittance.DataIdent = "transmittance" & m_dataNo.ToString("0000")
+        Me.sldAngle.DataIdent = "angle" & m_dataNo.ToString("0000")
     End Sub
 
     Private Sub BackupSetupData()

@@ -163,7 +163,7 @@ Partial Class NormalForm
         Me.skbComment.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.skbComment.Caption = " "
         Me.skbComment.DataIdent = "comment"
-        Me.skbComment.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.skbComment.DataType = FZ_CustomControl.DATATYPE.STRING
         Me.skbComment.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
         Me.skbComment.ForFileName = False
         Me.skbComment.JapaneseEnabled = True
@@ -920,7 +920,7 @@ Partial Class NormalForm
         Me.skbCommentSimple.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.skbCommentSimple.Caption = " "
         Me.skbCommentSimple.DataIdent = "comment"
-        Me.skbCommentSimple.DataType = FZ_CustomControl.DATATYPE.INTEGER
+        Me.skbCommentSimple.DataType = FZ_CustomControl.DATATYPE.STRING
         Me.skbCommentSimple.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
         Me.skbCommentSimple.ForFileName = False
         Me.skbCommentSimple.JapaneseEnabled = True

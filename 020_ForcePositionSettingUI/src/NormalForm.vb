@@ -355,7 +355,7 @@ Public Class NormalForm
                 ' unshown.
                 Dim idx As Integer = lstSettingDataSimple.SelectedIndices(0)
                 ' Kept in a field because paramName_Click runs later and jumps to this identifier.
-                _jumpIdent = "enableFlag" + idx.ToString("00")
+                _jumpIdent = "enableFlag" + idx.ToString("0000")
 
                 Dim name As String = GetListedParameterName(_jumpIdent)
 
@@ -539,7 +539,7 @@ Public Class NormalForm
                 Me.lstSettingDataSimple.Items.Item(i).BackColor = Color.White
 
                 'ENABLEフラグ設定が未変更（行データそのまま）の場合のデータ行背景色設定
-                If isVariableSet("enableFlag" & i.ToString("00")) = True Then
+                If isVariableSet("enableFlag" & i.ToString("0000")) = True Then
                     ' SubItem colours apply only with UseItemStyleForSubItems off; otherwise the
                     ' row style overrides them.
                     Me.lstSettingDataSimple.Items(i).UseItemStyleForSubItems = False
@@ -570,8 +570,8 @@ Public Class NormalForm
         Me.lblNoValueSimple.Text = IndexSettingDataSimple.ToString
 
         ' Rebinds the simple view's unit selector and comment box to the current entry.
-        Me.ucbMeasurementUnitNoSimple.DataIdent = "measurementUnitNo" & IndexSettingDataSimple.ToString("00")
-        Me.skbCommentSimple.DataIdent = "comment" & IndexSettingDataSimple.ToString("00")
+        Me.ucbMeasurementUnitNoSimple.DataIdent = "measurementUnitNo" & IndexSettingDataSimple.ToString("0000")
+        Me.skbCommentSimple.DataIdent = "comment" & IndexSettingDataSimple.ToString("0000")
 
         StopChangeEvent = False
     End Sub
@@ -615,7 +615,7 @@ Public Class NormalForm
         Try
             If e.Button = System.Windows.Forms.MouseButtons.Right Then
                 Dim idx As Integer = Me.lstSettingData.SelectedIndices(0)
-                _jumpIdent = "enableFlag" + idx.ToString("00")
+                _jumpIdent = "enableFlag" + idx.ToString("0000")
 
                 Dim name As String = GetListedParameterName(_jumpIdent)
 
@@ -638,6 +638,15 @@ Public Class NormalForm
     End Sub
     Private Sub paramName_Click(sender As Object, e As System.EventArgs) Handles paramName.Click
         JumpToParameterList(_jumpIdent)
+    End Sub
+    ''' <summary>
+    ''' リストのチェック: the row's check is the entry's enable flag.
+    ''' </summary>
+    Private Sub lstSettingData_ItemCheck(ByVal sender As Object, ByVal e As ItemCheckEventArgs)
+        Me(e.Index) = (e.NewValue = CheckState.Checked)
+    End Sub
+    Private Sub lstSettingDataSimple_ItemCheck(ByVal sender As Object, ByVal e As ItemCheckEventArgs)
+        Me(e.Index) = (e.NewValue = CheckState.Checked)
     End Sub
     Private Sub ucbMeasurementUnitNo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ucbMeasurementUnitNo.SelectedIndexChanged
         Dim nUnitNo As Integer = Me.UnitDataN("measurementUnitNo" & IndexSettingData.ToString("0000"))
@@ -891,7 +900,7 @@ Public Class NormalForm
                 Me.lstSettingData.Items.Item(i).BackColor = Color.White
 
                 'ENABLEフラグ設定が未変更（行データそのまま）の場合のデータ行背景色設定
-                If isVariableSet("enableFlag" & i.ToString("00")) = True Then
+                If isVariableSet("enableFlag" & i.ToString("0000")) = True Then
                     Me.lstSettingData.Items(i).UseItemStyleForSubItems = False
                     Me.lstSettingData.Items(i).SubItems(0).BackColor = Color.Cyan
                 End If
@@ -918,32 +927,32 @@ Public Class NormalForm
         Me.lblNoValue.Text = IndexSettingData.ToString
         ' Rebinds every detail control to the current entry's data identifiers, so editing a
         ' control writes into the selected entry only.
-        Me.ucbMeasurementUnitNo.DataIdent = "measurementUnitNo" & IndexSettingData.ToString("00")
-        Me.rdoOnePoint.DataIdent = "posSettingType" & IndexSettingData.ToString("00")
-        Me.rdoTwoLineIntersection.DataIdent = "posSettingType" & IndexSettingData.ToString("00")
-        Me.calExpPositionX.DataIdent = "expPositionX" & IndexSettingData.ToString("00")
-        Me.calExpPositionY.DataIdent = "expPositionY" & IndexSettingData.ToString("00")
-        Me.calExpJudge.DataIdent = "expJudge" & IndexSettingData.ToString("00")
-        Me.limJudgeCondition.DataIdentLow = "lowerJudge" & IndexSettingData.ToString("00")
-        Me.limJudgeCondition.DataIdentUpp = "upperJudge" & IndexSettingData.ToString("00")
-        Me.skbComment.DataIdent = "comment" & IndexSettingData.ToString("00")
+        Me.ucbMeasurementUnitNo.DataIdent = "measurementUnitNo" & IndexSettingData.ToString("0000")
+        Me.rdoOnePoint.DataIdent = "posSettingType" & IndexSettingData.ToString("0000")
+        Me.rdoTwoLineIntersection.DataIdent = "posSettingType" & IndexSettingData.ToString("0000")
+        Me.calExpPositionX.DataIdent = "expPositionX" & IndexSettingData.ToString("0000")
+        Me.calExpPositionY.DataIdent = "expPositionY" & IndexSettingData.ToString("0000")
+        Me.calExpJudge.DataIdent = "expJudge" & IndexSettingData.ToString("0000")
+        Me.limJudgeCondition.DataIdentLow = "lowerJudge" & IndexSettingData.ToString("0000")
+        Me.limJudgeCondition.DataIdentUpp = "upperJudge" & IndexSettingData.ToString("0000")
+        Me.skbComment.DataIdent = "comment" & IndexSettingData.ToString("0000")
 
-        Me.chkDisplayImageGuide.DataIdent = "ImageGuideSetting" & IndexSettingData.ToString("00")
-        Me.rdoModelImage.DataIdent = "ImageGuideSettingType" & IndexSettingData.ToString("00")
-        Me.rdoFileImage.DataIdent = "ImageGuideSettingType" & IndexSettingData.ToString("00")
-        Me.fdlImageFilePath.FileName = Me.UnitDataS("imageFilePath" & IndexSettingData.ToString("00"))
-        Me.fdlImageFilePath.DataIdent = "imageFilePath" & IndexSettingData.ToString("00")
+        Me.chkDisplayImageGuide.DataIdent = "ImageGuideSetting" & IndexSettingData.ToString("0000")
+        Me.rdoModelImage.DataIdent = "ImageGuideSettingType" & IndexSettingData.ToString("0000")
+        Me.rdoFileImage.DataIdent = "ImageGuideSettingType" & IndexSettingData.ToString("0000")
+        Me.fdlImageFilePath.FileName = Me.UnitDataS("imageFilePath" & IndexSettingData.ToString("0000"))
+        Me.fdlImageFilePath.DataIdent = "imageFilePath" & IndexSettingData.ToString("0000")
         ' Assumes the file dialog's first child control is its ImageButton; the implicit
         ' conversion throws otherwise.
         Dim btnIcon As ImageButton = fdlImageFilePath.Controls(0)
         'ImageButtonのIdentの設定（テキストで左上に表示）
-        btnIcon.DataIdent = "imageFilePath" & IndexSettingData.ToString("00")
+        btnIcon.DataIdent = "imageFilePath" & IndexSettingData.ToString("0000")
         btnIcon.DataType = DATATYPE.OTHER
 
-        Me.valCaptureNo.DataIdent = "captureNo" & IndexSettingData.ToString("00")
-        Me.valCameraNo.DataIdent = "cameraNo" & IndexSettingData.ToString("00")
-        Me.btnDisplaySetting.DataIdent = "display_Setting" & IndexSettingData.ToString("00")
-        Me.btnDetailSetting.DataIdent = "detail_Setting" & IndexSettingData.ToString("00")
+        Me.valCaptureNo.DataIdent = "captureNo" & IndexSettingData.ToString("0000")
+        Me.valCameraNo.DataIdent = "cameraNo" & IndexSettingData.ToString("0000")
+        Me.btnDisplaySetting.DataIdent = "display_Setting" & IndexSettingData.ToString("0000")
+        Me.btnDetailSetting.DataIdent = "detail_Setting" & IndexSettingData.ToString("0000")
 
         StopChangeEvent = False
     End Sub

@@ -981,6 +981,20 @@ Public Class NormalForm
         Return
     End Sub
 
+    ''' <summary>
+    ''' 画像クリック時: the figures the unit defines are offered in the figure menu at the clicked
+    ''' point; a single one is selected at once.
+    ''' </summary>
+    Private Sub imgMain_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
+        figureNoList = 0
+        For i As Integer = 0 To MAX_FIGURE_NUM - 1
+            If figureInfoTable.ContainsKey(CInt(get_UnitDataN("figureType" & CStr(i)))) Then figureNoList = figureNoList Or (1 << i)
+        Next
+        menuPoint = e.Location
+        DisplayFigureMenu(figureNoList)
+        If cmFigure.MenuItems.Count = 1 Then MenuItem_Click(cmFigure.MenuItems(0), EventArgs.Empty)
+    End Sub
+
     Private Sub DisplayFigureMenu(ByVal figureNoList As Integer)
         cmFigure.MenuItems.Clear()
 

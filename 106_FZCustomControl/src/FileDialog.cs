@@ -9,7 +9,7 @@ namespace FZ_CustomControl
 	/// ファイル選択: a file name (FileName) typed in or picked in the FileExplorer (below RootFolder,
 	/// filtered by Filter; ModeOpen for a file that is there).
 	/// </summary>
-	public class FileDialog : TextButtonBox
+	public partial class FileDialog : TextButtonBox
 	{
 		private string textIdentFilter = "";
 

@@ -12,7 +12,7 @@ namespace FZ_CustomControl
 	public abstract class TextButtonBox : ControlBase
 	{
 		protected TextBox textValue;
-		protected Button btnSelect;
+		protected ImageButton btnSelect;
 		private string value = "";
 		private System.EventHandler valueChanged;
 
@@ -25,7 +25,7 @@ namespace FZ_CustomControl
 		protected TextButtonBox()
 		{
 			this.textValue = new TextBox();
-			this.btnSelect = new Button();
+			this.btnSelect = new ImageButton();
 			this.textValue.Dock = DockStyle.Fill;
 			this.textValue.Name = "textValue";
 			this.textValue.KeyDown += new KeyEventHandler(this.textValue_KeyDown);
