@@ -21,9 +21,9 @@ namespace FZ_CustomControl
 		/// <summary>
 		/// Set while the control writes its value itself (data load), so no change event is
 		/// raised; the designer sets it during InitializeComponent and the control clears it
-		/// once it is created.
+		/// once it is created. It is set from the start, since the designer gives values before it.
 		/// </summary>
-		private bool stopChangeEvent = false;
+		private bool stopChangeEvent = true;
 
 		protected ContextMenu menu;
 		protected DataIdentMenuItem menuDataIdent;
