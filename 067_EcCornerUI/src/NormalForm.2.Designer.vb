@@ -1888,7 +1888,7 @@ Partial Class NormalForm
         '
         'lblMeasAngle
         '
-        Me.lblMeasAngle.DataIdent = "correlation"
+        Me.lblMeasAngle.DataIdent = "angle"
         Me.lblMeasAngle.DataType = FZ_CustomControl.DATATYPE.GenericDataType
         Me.lblMeasAngle.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasAngle.Location = New System.Drawing.Point(139, 120)
@@ -1973,7 +1973,7 @@ Partial Class NormalForm
         '
         'lblMeasCornerCount
         '
-        Me.lblMeasCornerCount.DataIdent = "angle"
+        Me.lblMeasCornerCount.DataIdent = "cornerCount"
         Me.lblMeasCornerCount.DataType = FZ_CustomControl.DATATYPE.GenericDataType
         Me.lblMeasCornerCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasCornerCount.Location = New System.Drawing.Point(139, 172)
@@ -2009,7 +2009,7 @@ Partial Class NormalForm
         '
         'lblMeasY
         '
-        Me.lblMeasY.DataIdent = "positionY"
+        Me.lblMeasY.DataIdent = "cornerY"
         Me.lblMeasY.DataType = FZ_CustomControl.DATATYPE.GenericDataType
         Me.lblMeasY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasY.Location = New System.Drawing.Point(139, 70)
@@ -2027,7 +2027,7 @@ Partial Class NormalForm
         '
         'lblMeasX
         '
-        Me.lblMeasX.DataIdent = "positionX"
+        Me.lblMeasX.DataIdent = "cornerX"
         Me.lblMeasX.DataType = FZ_CustomControl.DATATYPE.GenericDataType
         Me.lblMeasX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
         Me.lblMeasX.Location = New System.Drawing.Point(139, 21)

@@ -9,7 +9,7 @@ namespace FZ_CustomControl
 	/// コンボボックス: selects the item of the unit's value (its index; its text where DataType is a
 	/// string type); a user's choice is written back.
 	/// </summary>
-	public class ComboBoxEx : ComboBox
+	public partial class ComboBoxEx : ComboBox
 	{
 		private UnitDataLink link = new UnitDataLink();
 		private bool loading;
