@@ -466,7 +466,7 @@ Partial Public Class NormalForm
 
             btnDetMaskMOdelDisp.Text = GetText("ModelDispEnd")
             imgMain.subNo = 5
-            iSmallSerchFigNo = 2
+            iSmallSerchFigNo = 4
             figsetSetting.FigureMax = 8
             figsetSetting.DataIdentNum_Figure = 4
             figsetSetting.OrNotEnabled = True

@@ -176,4 +176,32 @@ Public Class ProcItemUIBatchCTests
         Assert.Equal({"1", "1", "1", "1", "-45"}, Values(35, "changeSize", "detSettingType", "isMulti", "rotation", "startAngle"))
     End Sub
 
+    <Fact>
+    Public Sub EcmSearchModelThenMaskAreRegisteredAndParametersAndMeasurementReachTheUnit()
+        UseSampleData()
+        Store(36, "correlation", "91.5", "positionX", "12", "positionY", "34", "angle", "-2")
+        SettingUIRun.Run("EcmSearch_UI", 36, Sub(dlg)
+                                                  Dim fig As FigureSetControl = Find(Of FigureSetControl)(dlg, "figsetSetting")
+                                                  Assert.Equal(FigEditMode.FigMakeMode, fig.EditMode)
+                                                  Drag(Find(Of Control)(dlg, "imgMain"), 20, 20, 80, 60)
+                                                  fig.SwitchEditMode()
+                                                  Assert.True(Find(Of Control)(dlg, "btnMask").Enabled)
+                                                  Click(dlg, "btnMask")
+                                                  Assert.Equal(2, fig.DataIdentNum_Figure)
+                                                  Assert.Equal(8, fig.FigureMax)
+                                                  Click(dlg, "chkRotation")
+                                                  Assert.True(Find(Of Control)(dlg, "limTurnAlngle").Enabled)
+                                                  Click(dlg, "chkSizechange")
+                                                  Find(Of ComboBox)(dlg, "cmbUmu").SelectedIndex = 2
+                                                  ShowTab(dlg, "tcNormal", 5)
+                                                  Click(dlg, "btnMeassure")
+                                                  Assert.Equal({"91.5000", "12.0000", "34.0000", "-2.0000"}, {"lblMeasCorr", "lblMeasSearchX", "lblMeasSearchY", "lblMeassureAngle"}.Select(Function(n) Find(Of Control)(dlg, n).Text).ToArray())
+                                                  Click(dlg, "btnOK")
+                                              End Sub)
+        Assert.Equal({"1", "3"}, Values(36, "rotation", "chgsize"))
+        Dim kind As Integer, data As Integer() = Nothing
+        FZ_FormBase.FZ_FormBase.GetUnitFigure(36, 0, kind, data)
+        Assert.Equal(1, data(0) >> 16)
+    End Sub
+
 End Class
