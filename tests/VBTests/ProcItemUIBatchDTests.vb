@@ -1,0 +1,91 @@
+Imports System.Reflection
+Imports FZPlatform
+Imports FZ_CustomControl
+
+''' <summary>The setting windows of 020 ForcePositionSettingUI, 034 SetUnitFigureUI, 068 Panorama2UI, 078 SettingBrightUI and 084 CameraImageHDRLiteUI (units 37-41), run as their setup starts them.</summary>
+Public Class ProcItemUIBatchDTests
+
+    Private Shared Function Find(Of T As Control)(ByVal dlg As Form, ByVal name As String) As T
+        Return SettingUIRun.Find(Of T)(dlg, name)
+    End Function
+
+    Private Shared Sub Click(ByVal dlg As Form, ByVal name As String)
+        FZPanDATests.Click(dlg.Controls.Find(name, True)(0))
+    End Sub
+
+    Private Shared Function Values(ByVal unitNo As Integer, ByVal ParamArray names As String()) As String()
+        Return names.Select(Function(n) FileValue(unitNo, n)).ToArray()
+    End Function
+
+    ''' <summary>Runs the program's Main for "&lt;exe&gt; unitNo 1" (the nonstop window); user acts on it.</summary>
+    Private Shared Sub RunNonstop(ByVal program As String, ByVal unitNo As Integer, ByVal user As Action(Of Form))
+        Dim main As MethodInfo = Assembly.LoadFrom(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, program & ".exe")).GetType(program & ".Main").GetMethod("Main")
+        Dim failure As Exception = Nothing
+        Dim act As EventHandler = Sub(sender, e)
+                                      If Application.OpenForms.Count = 0 OrElse Not Application.OpenForms(0).Visible Then Return
+                                      Dim dlg As Form = Application.OpenForms(0)
+                                      Try
+                                          user(dlg)
+                                      Catch ex As Exception
+                                          failure = ex
+                                      End Try
+                                      If Not dlg.IsDisposed Then dlg.Close()
+                                  End Sub
+        ProcItemForm.Initialize.CommandLineArgs = {program & ".exe", unitNo.ToString(), "1"}
+        AddHandler Application.Idle, act
+        Try
+            main.Invoke(Nothing, Nothing)
+        Finally
+            RemoveHandler Application.Idle, act
+            ProcItemForm.Initialize.CommandLineArgs = Nothing
+        End Try
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    <Fact>
+    Public Sub SettingBrightRangeJudgementAndRegionAreKeptAfterOkNotAfterCancel()
+        UseSampleData()
+        ProcItemUIBatchCTests.Store(40, "recentCount", "12.5", "recentAverage", "100")
+        SettingUIRun.Run("SettingBright_UI", 40, Sub(dlg)
+                                                      Assert.True(Find(Of Control)(dlg, "grpJudgeMonochro").Visible)
+                                                      Assert.False(Find(Of Control)(dlg, "grpJudgeRGB").Visible)
+                                                      Find(Of SetupImageWindow)(dlg, "imgGraph").Redraw()
+                                                      Assert.Equal({"12.5000", "100.0000"}, {Find(Of Control)(dlg, "lblCountVal").Text, Find(Of Control)(dlg, "lblBright").Text})
+                                                      Dim live As String = Find(Of Control)(dlg, "lblthrFreese").Text
+                                                      Click(dlg, "btnDispChange")
+                                                      Assert.NotEqual(live, Find(Of Control)(dlg, "lblthrFreese").Text)
+                                                      Find(Of LimitBox)(dlg, "lmtBrightRange").LowValue = 20
+                                                      Find(Of LimitBox)(dlg, "lmtBright").UppValue = 180
+                                                      Find(Of NumericBox)(dlg, "ValueSetControl1").Value = 30
+                                                      Find(Of TabControl)(dlg, "tcNormal").SelectedIndex = 1
+                                                      FZPanDATests.Click(Find(Of Control)(dlg, "figRegion").Controls.Find("btnEdit", True)(0))
+                                                      ProcItemUIBatchCTests.Drag(Find(Of Control)(dlg, "imgMain"), 10, 10, 50, 50)
+                                                      Find(Of TabControl)(dlg, "tcNormal").SelectedIndex = 2
+                                                      Find(Of RadioButton)(dlg, "rdoUndo").Checked = True
+                                                      Click(dlg, "btnOK")
+                                                  End Sub)
+        Assert.Equal({"20", "180", "30", "1"}, Values(40, "minBright", "upperAverage", "lowerCount", "overallJudge"))
+        Assert.NotNull(FileValue(40, "Figure0"))
+        SettingUIRun.Run("SettingBright_UI", 40, Sub(dlg)
+                                                      Find(Of LimitBox)(dlg, "lmtBrightRange").LowValue = 50
+                                                      Click(dlg, "btnCancel")
+                                                  End Sub)
+        Assert.Equal("20", FileValue(40, "minBright"))
+    End Sub
+
+    <Fact>
+    Public Sub SettingBrightNonstopWindowShowsTheResultsAndWritesTheLimitsOnOk()
+        UseSampleData()
+        ProcItemUIBatchCTests.Store(40, "count", "3", "average", "77.5", "cameraColor", "1")
+        RunNonstop("SettingBright_UI", 40, Sub(dlg)
+                                                Assert.Equal("SettingBright_UI.NonstopForm", dlg.GetType().FullName)
+                                                Assert.Equal("77.5000", Find(Of Control)(dlg, "lblBright").Text)
+                                                Assert.True(Find(Of Control)(dlg, "GroupPanel2").Visible)
+                                                Find(Of LimitBox)(dlg, "limBrightR").LowValue = 40
+                                                Find(Of NumericBox)(dlg, "valsetLowerBright").Value = 5
+                                                Click(dlg, "btnOK")
+                                            End Sub)
+        Assert.Equal({"40", "5"}, Values(40, "lowerAverageR", "lowerCount"))
+    End Sub
+
+End Class
