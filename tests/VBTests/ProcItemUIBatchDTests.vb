@@ -88,4 +88,30 @@ Public Class ProcItemUIBatchDTests
         Assert.Equal({"40", "5"}, Values(40, "lowerAverageR", "lowerCount"))
     End Sub
 
+    <Fact>
+    Public Sub PanoramaCamerasArrangementAndOffsetsReachTheUnitAndErrorsAreShown()
+        UseSampleData()
+        ProcItemUIBatchCTests.Store(39, "sizeLimit", "1", "autoMeasure", "1")
+        SettingUIRun.Run("Panorama2_UI", 39, Sub(dlg)
+                                                  Dim list As ListView = Find(Of ListView)(dlg, "lstParam")
+                                                  Find(Of NumericBox)(dlg, "valCameraNum").Value = 3
+                                                  Assert.Equal(3, list.Items.Count)
+                                                  list.Items(2).Focused = True
+                                                  list.Items(2).Selected = True
+                                                  Find(Of NumericBox)(dlg, "valCameraNo").Value = 6
+                                                  Assert.Equal("6", list.Items(2).SubItems(1).Text)
+                                                  Find(Of RadioButton)(dlg, "rdoTwoLine").Checked = True
+                                                  ProcItemUIBatchCTests.ShowTab(dlg, "tcNormal", 1)
+                                                  Assert.False(Find(Of Control)(dlg, "sldOffsetX").Enabled)
+                                                  Find(Of RadioButton)(dlg, "rdoSelectImage1").Checked = True
+                                                  Assert.True(Find(Of Control)(dlg, "sldOffsetX").Enabled)
+                                                  Find(Of NumericBox)(dlg, "sldOffsetX").Value = 10
+                                                  Assert.Equal("The combined image is too large.", Find(Of Control)(dlg, "lblMessage").Text)
+                                                  Click(dlg, "btnMosaic")
+                                                  Assert.Equal("The images could not be matched.", Find(Of Control)(dlg, "lblMessage2").Text)
+                                                  Click(dlg, "btnOK")
+                                              End Sub)
+        Assert.Equal({"3", "6", "1", "1", "10", "1"}, Values(39, "selectCamera", "cameraNo2", "arrangeKind", "selectImageNo", "offsetX", "measFlg"))
+    End Sub
+
 End Class
