@@ -46,11 +46,11 @@ Public Class DisplaySettingFrom
         InitializeComponent()
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
         Me.parentForm = parentForm
-        parentForm.UnitDataN("displaySettingX" & m_dataNo.ToString("0000")) = parentForm.UnitDataN("forcePositionX" & m_dataNo.ToString("0000"))
-        parentForm.UnitDataN("displaySettingY" & m_dataNo.ToString("0000")) = parentForm.UnitDataN("forcePositionY" & m_dataNo.ToString("0000"))
     End Sub
 
     Private Sub DisplaySettingFrom_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        parentForm.UnitDataN("displaySettingX" & m_dataNo.ToString("0000")) = parentForm.UnitDataN("forcePositionX" & m_dataNo.ToString("0000"))
+        parentForm.UnitDataN("displaySettingY" & m_dataNo.ToString("0000")) = parentForm.UnitDataN("forcePositionY" & m_dataNo.ToString("0000"))
         InitControl()
         BackupSetupData()
         ' Read after InitControl and BackupSetupData. Both OK and Cancel write these back.

@@ -59,6 +59,8 @@ namespace FZ_CustomControl
 		public CalculationBox ()
 		{
 			InitializeComponent();
+			// An expression is a text, whatever type its result has.
+			TextData = true;
 			textCalculate.BackColor = System.Drawing.Color.White;
 			textCalculate.ContextMenu = null;
 			btnCalculate.ContextMenu = null;

@@ -113,6 +113,13 @@ namespace FZ_CustomControl
 		/*  データ連携    */
 		/******************/
 
+		/// <summary>True: the control keeps its data as a text whatever DataType says (an expression).</summary>
+		protected bool TextData
+		{
+			get { return link.TextOnly; }
+			set { link.TextOnly = value; }
+		}
+
 		/// <summary>Shows the unit's value: override to put GetData(...) into the control.</summary>
 		protected virtual void GetDataProc()
 		{
@@ -285,6 +292,8 @@ namespace FZ_CustomControl
 		internal string DataIdent = "";
 		internal DATATYPE DataType = DATATYPE.None;
 		internal Control RefreshWindow;
+		/// <summary>Set by a control whose data is always a text (an expression), whatever DataType says.</summary>
+		internal bool TextOnly;
 
 		internal bool IsBound
 		{
@@ -293,7 +302,7 @@ namespace FZ_CustomControl
 
 		internal bool IsNumber
 		{
-			get { return DataType == DATATYPE.INT || DataType == DATATYPE.REAL_TYPE; }
+			get { return !TextOnly && (DataType == DATATYPE.INT || DataType == DATATYPE.REAL_TYPE); }
 		}
 
 		internal bool IsString

@@ -17,6 +17,20 @@ Public Class ProcItemUIBatchDTests
         Return names.Select(Function(n) FileValue(unitNo, n)).ToArray()
     End Function
 
+    ''' <summary>When the window named name opens (once): user acts on it (and ends it).</summary>
+    Private Shared Function OnForm(ByVal name As String, ByVal user As Action(Of Form)) As SettingUIRun.DialogWaiter
+        Dim waiter As New SettingUIRun.DialogWaiter
+        waiter.Handler = Sub(sender, e)
+                             Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.Name = name AndAlso o.Visible)
+                             If f Is Nothing Then Return
+                             waiter.Dispose()
+                             waiter.Shown = True
+                             user(f)
+                         End Sub
+        AddHandler Application.Idle, waiter.Handler
+        Return waiter
+    End Function
+
     ''' <summary>Runs the program's Main for "&lt;exe&gt; unitNo 1" (the nonstop window); user acts on it.</summary>
     Private Shared Sub RunNonstop(ByVal program As String, ByVal unitNo As Integer, ByVal user As Action(Of Form))
         Dim main As MethodInfo = Assembly.LoadFrom(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, program & ".exe")).GetType(program & ".Main").GetMethod("Main")
@@ -112,6 +126,56 @@ Public Class ProcItemUIBatchDTests
                                                   Click(dlg, "btnOK")
                                               End Sub)
         Assert.Equal({"3", "6", "1", "1", "10", "1"}, Values(39, "selectCamera", "cameraNo2", "arrangeKind", "selectImageNo", "offsetX", "measFlg"))
+    End Sub
+
+    <Fact>
+    Public Sub ForcePositionEntriesTheirUnitsAndEnableFlagsAreKeptAfterOk()
+        UseSampleData()
+        SettingUIRun.Run("ForcePositionSetting_UI", 37, Sub(dlg)
+                                                             Dim list As ListView = Find(Of ListView)(dlg, "lstSettingDataSimple")
+                                                             Assert.Equal(2, list.Items.Count)
+                                                             list.Items(1).Focused = True
+                                                             list.Items(1).Selected = True
+                                                             Find(Of UnitComboBox)(dlg, "ucbMeasurementUnitNoSimple").ItemNo = 33
+                                                             Assert.Equal("33.Ec Cross", list.Items(1).SubItems(1).Text)
+                                                             list.Items(0).Checked = False
+                                                             Find(Of NumericBox)(dlg, "valDataNumSimple").Value = 3
+                                                             Assert.Equal(3, list.Items.Count)
+                                                             Click(dlg, "btnOK")
+                                                         End Sub)
+        Assert.Equal({"33", "U33.X", "U33.Y", "U33.JG", "0", "1", "3"}, Values(37, "measurementUnitNo0001", "expPositionX0001", "expPositionY0001", "expJudge0001", "enableFlag0000", "enableFlag0001", "dataNum"))
+    End Sub
+
+    <Fact>
+    Public Sub ForcePositionDetailViewAndItsDisplayAndAreaDialogsWriteTheSelectedEntry()
+        UseSampleData()
+        ProcItemUIBatchCTests.Store(37, "forcePositionX0001", "64", "transmittance0001", "50")
+        SettingUIRun.Run("ForcePositionSetting_UI", 37, Sub(dlg)
+                                                             Click(dlg, "chkDetailSettingSimple")
+                                                             Dim list As ListView = Find(Of ListView)(dlg, "lstSettingData")
+                                                             list.Items(1).Focused = True
+                                                             list.Items(1).Selected = True
+                                                             Find(Of RadioButton)(dlg, "rdoTwoLineIntersection").Checked = True
+                                                             Find(Of CalculationBox)(dlg, "calExpPositionX").CalculateStr = "U33.X+1"
+                                                             Find(Of LimitBox)(dlg, "limJudgeCondition").UppValue = 50
+                                                             Using display = OnForm("DisplaySettingFrom", Sub(d)
+                                                                                                               Assert.Equal("64", DataStore.GetUnitValue(37, "displaySettingX0001"))
+                                                                                                               Find(Of NumericBox)(d, "sldTransmittance").Value = 80
+                                                                                                               Click(d, "btnOK")
+                                                                                                           End Sub)
+                                                                 Click(dlg, "btnDisplaySetting")
+                                                                 Assert.True(display.Shown)
+                                                             End Using
+                                                             Using area = OnForm("DetailSettingFrom", Sub(d)
+                                                                                                            Find(Of StandardSet)(d, "stdsetPos").PositionX = 120
+                                                                                                            Click(d, "btnCancel")
+                                                                                                        End Sub)
+                                                                 Click(dlg, "btnDetailSetting")
+                                                                 Assert.True(area.Shown)
+                                                             End Using
+                                                             Click(dlg, "btnOK")
+                                                         End Sub)
+        Assert.Equal({"1", "1", "U33.X+1", "50", "80", "0"}, Values(37, "detailSetting", "posSettingType0001", "expPositionX0001", "upperJudge0001", "transmittance0001", "detectionPosX0001"))
     End Sub
 
 End Class
