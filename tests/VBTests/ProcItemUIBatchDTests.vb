@@ -178,4 +178,40 @@ Public Class ProcItemUIBatchDTests
         Assert.Equal({"1", "1", "U33.X+1", "50", "80", "0"}, Values(37, "detailSetting", "posSettingType0001", "expPositionX0001", "upperJudge0001", "transmittance0001", "detectionPosX0001"))
     End Sub
 
+    ''' <summary>Selects row index of the list as the user's click does (the list has the focus).</summary>
+    Private Shared Sub SelectRow(ByVal list As ListView, ByVal index As Integer)
+        list.Focus()
+        list.Items(index).Focused = True
+        list.Items(index).Selected = True
+    End Sub
+
+    <Fact>
+    Public Sub SetUnitFigureSlotTargetFigureAndExpressionAreKeptAfterOk()
+        UseSampleData()
+        SettingUIRun.Run("SetUnitFigure_UI", 38, Sub(dlg)
+                                                      Dim slots As ListView = Find(Of ListView)(dlg, "listSetTargetData")
+                                                      SelectRow(slots, 0)
+                                                      slots.Items(0).Checked = True
+                                                      Assert.True(Find(Of Control)(dlg, "grpDataSet").Enabled)
+                                                      Find(Of UnitComboBox)(dlg, "UnitcmbUnit").ItemNo = 34
+                                                      Assert.Equal("34.Ec Corner", slots.Items(0).SubItems(1).Text)
+                                                      Dim img As Control = Find(Of Control)(dlg, "imgMain")
+                                                      GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(img, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 20, 20, 0)})
+                                                      Assert.True(Find(Of ListView)(dlg, "listTarget").Items(0).Selected)
+                                                      Dim rows As ListView = Find(Of ListView)(dlg, "listSetData")
+                                                      Assert.Equal(4, rows.Items.Count)
+                                                      SelectRow(rows, 1)
+                                                      Using calc = SettingUIRun.OnDialog(Of CalcDialog)(Sub(d)
+                                                                                                            d.CalculateStr = "U33.Y+5"
+                                                                                                            Find(Of Button)(d, "btnOK").PerformClick()
+                                                                                                        End Sub)
+                                                          Click(dlg, "btnEdit")
+                                                          Assert.True(calc.Shown)
+                                                      End Using
+                                                      Assert.Equal("U33.Y+5", rows.Items(1).SubItems(1).Text)
+                                                      Click(dlg, "btnOK")
+                                                  End Sub)
+        Assert.Equal({"1", "34", "U33.Y+5"}, Values(38, "targetUnitCheck_0", "targetUnitNo_0", "setupData00_1"))
+    End Sub
+
 End Class
