@@ -214,4 +214,46 @@ Public Class ProcItemUIBatchDTests
         Assert.Equal({"1", "34", "U33.Y+5"}, Values(38, "targetUnitCheck_0", "targetUnitNo_0", "setupData00_1"))
     End Sub
 
+    <Fact>
+    Public Sub CameraImageHdrLevelAutoSettingWhiteBalanceAndCalibrationReachTheUnit()
+        UseSampleData()
+        SettingUIRun.Run("CameraImageHDRLite_UI", 41, Sub(dlg)
+                                                           ProcItemUIBatchCTests.ShowTab(dlg, "tcNormal2", 1)
+                                                           Dim level As ComboBox = Find(Of ComboBox)(dlg, "cmbDynamicRangeLevel")
+                                                           level.SelectedIndex = 2
+                                                           Click(dlg, "btnAutoHdrSetting")
+                                                           Assert.Equal("1", DataStore.GetUnitValue(41, "hdrAutoState"))
+                                                           DataStore.SetUnitValue(41, "drLevel", "3")
+                                                           DataStore.SetUnitValue(41, "hdrAutoState", "0")
+                                                           Dim wait As Stopwatch = Stopwatch.StartNew()
+                                                           While level.SelectedIndex <> 3 AndAlso wait.ElapsedMilliseconds < 5000
+                                                               Application.DoEvents()
+                                                           End While
+                                                           Assert.Equal(3, level.SelectedIndex)
+                                                           ProcItemUIBatchCTests.ShowTab(dlg, "tcNormal2", 3)
+                                                           Find(Of NumericBox)(dlg, "sldRed").Value = 1.5
+                                                           Assert.Equal("1.5,1,1", DataStore.GetUnitValue(41, "whiteBalance0"))
+                                                           ProcItemUIBatchCTests.ShowTab(dlg, "tcNormal2", 4)
+                                                           Find(Of RadioButton)(dlg, "rdoPoint").Checked = True
+                                                           For Each p As System.Drawing.Point In {New System.Drawing.Point(10, 20), New System.Drawing.Point(60, 20)}
+                                                               Using dlgPoint = OnForm("PointSetting", Sub(d)
+                                                                                                            Find(Of StandardSet)(d, "stdActual").PositionX = p.X / 10
+                                                                                                            Click(d, "btnOK")
+                                                                                                        End Sub)
+                                                                   GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Find(Of Control)(dlg, "imgMain"), New Object() {New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0)})
+                                                                   Assert.True(dlgPoint.Shown)
+                                                               End Using
+                                                           Next
+                                                           Assert.Equal(2, Find(Of ListView)(dlg, "lstPointSet").Items.Count)
+                                                           Click(dlg, "btnMakeCalib")
+                                                           Assert.StartsWith("2,", DataStore.GetUnitValue(41, "calibSpecifyingPoint"))
+                                                           Find(Of RadioButton)(dlg, "rdoVal").Checked = True
+                                                           Find(Of ComboBox)(dlg, "cmbPoint").SelectedIndex = 1
+                                                           Find(Of NumericBox)(dlg, "numBai").Value = 2.5
+                                                           Click(dlg, "btnMakeCalib")
+                                                           Click(dlg, "btnOK")
+                                                       End Sub)
+        Assert.Equal({"3", "1.5,1,1", "1,0,2.5"}, Values(41, "drLevel", "whiteBalance0", "calibParameterInput"))
+    End Sub
+
 End Class
