@@ -8,11 +8,12 @@ Public Class Sampling
     Public positionX As Double
     Public positionY As Double
 
-    Private WithEvents stdActual As New FZ_CustomControl.StandardSet With {.Location = New Point(12, 12), .DecimalDigits = 4, .MinX = -99999.9999, .MaxX = 99999.9999, .MinY = -99999.9999, .MaxY = 99999.9999}
-    Private WithEvents btnOK As New Button With {.Location = New Point(12, 48), .Size = New Size(80, 28), .DialogResult = DialogResult.OK}
-    Private WithEvents btnCancel As New Button With {.Location = New Point(104, 48), .Size = New Size(80, 28), .DialogResult = DialogResult.Cancel}
+    Private WithEvents stdActual As New FZ_CustomControl.StandardSet With {.Name = "stdActual", .Location = New Point(12, 12), .DecimalDigits = 4, .MinX = -99999.9999, .MaxX = 99999.9999, .MinY = -99999.9999, .MaxY = 99999.9999}
+    Private WithEvents btnOK As New Button With {.Name = "btnOK", .Location = New Point(12, 48), .Size = New Size(80, 28), .DialogResult = DialogResult.OK}
+    Private WithEvents btnCancel As New Button With {.Name = "btnCancel", .Location = New Point(104, 48), .Size = New Size(80, 28), .DialogResult = DialogResult.Cancel}
 
     Public Sub New()
+        Me.Name = "Sampling"
         Me.FormBorderStyle = FormBorderStyle.FixedSingle
         Me.ClientSize = New Size(200, 88)
         Me.Controls.AddRange(New Control() {stdActual, btnOK, btnCancel})

@@ -256,4 +256,29 @@ Public Class ProcItemUIBatchDTests
         Assert.Equal({"3", "1.5,1,1", "1,0,2.5"}, Values(41, "drLevel", "whiteBalance0", "calibParameterInput"))
     End Sub
 
+    <Fact>
+    Public Sub CameraImageSamplingTakesTheRealPositionOfTheSampledPointOrDropsIt()
+        UseSampleData()
+        ProcItemUIBatchCTests.Store(41, "samplingPositionX", "100", "samplingPositionY", "50")
+        SettingUIRun.Run("CameraImageHDRLite_UI", 41, Sub(dlg)
+                                                           ProcItemUIBatchCTests.ShowTab(dlg, "tcNormal2", 4)
+                                                           Find(Of RadioButton)(dlg, "rdoSampling").Checked = True
+                                                           Using sampling = OnForm("Sampling", Sub(d)
+                                                                                                   Find(Of StandardSet)(d, "stdActual").PositionX = 12.5
+                                                                                                   Click(d, "btnOK")
+                                                                                               End Sub)
+                                                               Click(dlg, "btnSampling")
+                                                               Assert.True(sampling.Shown)
+                                                           End Using
+                                                           Dim list As ListView = Find(Of ListView)(dlg, "lstPointSet")
+                                                           Assert.Equal({"(100,50)", "(12.5,0)"}, {list.Items(0).SubItems(1).Text, list.Items(0).SubItems(2).Text})
+                                                           Using sampling = OnForm("Sampling", Sub(d) Click(d, "btnCancel"))
+                                                               Click(dlg, "btnSampling")
+                                                           End Using
+                                                           Assert.Equal(1, list.Items.Count)
+                                                           Click(dlg, "btnOK")
+                                                       End Sub)
+        Assert.Equal("12.5", FileValue(41, "realPositionX"))
+    End Sub
+
 End Class
