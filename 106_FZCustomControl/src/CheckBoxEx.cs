@@ -33,6 +33,13 @@ namespace FZ_CustomControl
 			set { textIdent = value ?? ""; RefreshText(); }
 		}
 
+		/// <summary>Set through CheckState, so that CheckStateChanged follows as on .NET (Mono's Checked raises only CheckedChanged).</summary>
+		public new bool Checked
+		{
+			get { return base.Checked; }
+			set { this.CheckState = value ? CheckState.Checked : CheckState.Unchecked; }
+		}
+
 		private void RefreshText()
 		{
 			string text = ControlBase.GetFormText(this, textIdent);
@@ -62,7 +69,15 @@ namespace FZ_CustomControl
 				RefreshData();
 				return;
 			}
-			base.OnCheckedChanged(e);
+			// Showing the unit's value is no change by the user: no event.
+			if (!loading)
+				base.OnCheckedChanged(e);
+		}
+
+		protected override void OnCheckStateChanged(EventArgs e)
+		{
+			if (!loading)
+				base.OnCheckStateChanged(e);
 		}
 
 		protected override void OnCreateControl()

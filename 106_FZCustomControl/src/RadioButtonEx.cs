@@ -66,7 +66,9 @@ namespace FZ_CustomControl
 				RefreshData();
 				return;
 			}
-			base.OnCheckedChanged(e);
+			// Showing the unit's value is no change by the user: no event.
+			if (!loading)
+				base.OnCheckedChanged(e);
 		}
 
 		protected override void OnCreateControl()

@@ -16,7 +16,7 @@ Namespace CameraImageSupport
     End Class
 
     ''' <summary>A settings panel of one camera of the form that holds it.</summary>
-    Public Class CameraPanel
+    Partial Public Class CameraPanel
         Inherits UserControl
 
         Protected m_owner As Form
@@ -38,7 +38,7 @@ Namespace CameraImageSupport
 
     End Class
 
-    Public Class CameraSettingControlDigitalFH
+    Partial Public Class CameraSettingControlDigitalFH
         Inherits CameraPanel
 
         Public Sub HideShutterSpeedLite()
@@ -46,11 +46,11 @@ Namespace CameraImageSupport
 
     End Class
 
-    Public Class LightSettingControlFH
+    Partial Public Class LightSettingControlFH
         Inherits CameraPanel
     End Class
 
-    Public Class LineBrightControl
+    Partial Public Class LineBrightControl
         Inherits CameraPanel
 
         Private m_image As Control

@@ -29,6 +29,11 @@ Namespace FZ_FormBase
             SCENE_DATA
             TABS_DATA
             Root
+            fzPath
+            iniPath
+            macroPath
+            pathData
+            FirstFolderPath
         End Enum
 
         Public Enum SystemInfoKind
@@ -42,6 +47,11 @@ Namespace FZ_FormBase
             HardwareFunctionList
             CheckUsbDrive
             TypeOnAF
+            Inspect
+            USE_CAMERA_NO_MAX
+            FZVersion
+            OFFLINE_FLAG
+            SYS_ACTMODE
         End Enum
 
         Public Enum OperatingMode
@@ -73,6 +83,7 @@ Namespace FZ_FormBase
 
         Public Enum UnitInfoKind
             CameraNo
+            PicLayerNum
         End Enum
 
         ''' <summary>The edges of a window being moved or sized (bit flags, as the windows' mouse modes hold them); All moves the whole window.</summary>
@@ -214,6 +225,10 @@ Namespace FZ_FormBase
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "Image"))
                 Case FzPathKind.SCENE_DATA, FzPathKind.TABS_DATA
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "Scene"))
+                Case FzPathKind.fzPath
+                    Return WithSeparator(DataStore.ProgramFolder())
+                Case FzPathKind.macroPath
+                    Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "PanDA"))
             End Select
             Return WithSeparator(DataStore.DataFolder())
         End Function

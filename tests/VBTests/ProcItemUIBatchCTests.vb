@@ -56,7 +56,7 @@ Public Class ProcItemUIBatchCTests
         Dim kind As Integer, data As Integer() = Nothing
         FZ_FormBase.FZ_FormBase.GetUnitFigure(33, 0, kind, data)
         Assert.Equal(&H10000, data(0) And &HFFFF0000)
-        SettingUIRun.Run("EcCross_UI", 33, Sub(dlg) Assert.Equal(FigEditMode.MEASURE, Find(Of FigureSetControl)(dlg, "figsetAria").EditMode))
+        SettingUIRun.Run("EcCross_UI", 33, Sub(dlg) Assert.Equal(FigEditMode.None, Find(Of FigureSetControl)(dlg, "figsetAria").EditMode))
     End Sub
 
     <Fact>
