@@ -435,7 +435,7 @@ Public Class NormalForm
                 listItem.SubItems.Add(get_UnitDataS("setupData" & uindex & targetFigureNo & "_" & i))
                 listSetData.Items.Add(listItem)
 
-                If isVariableSet("setupData" & uindex.ToString("0") & targetFigureNo.ToString("0") & "_" & i.ToString("00")) Then
+                If isVariableSet("setupData" & uindex.ToString("0") & targetFigureNo.ToString("0") & "_" & i.ToString("0")) Then
                     listSetData.Items(i).UseItemStyleForSubItems = False
                     listSetData.Items(i).SubItems(0).BackColor = Drawing.Color.Cyan
                 Else
@@ -455,7 +455,7 @@ Public Class NormalForm
                 listItem.SubItems.Add(get_UnitDataS("setupData" & uindex & targetFigureNo & "_" & i))
                 listSetData.Items.Add(listItem)
 
-                If isVariableSet("setupData" & uindex.ToString("0") & targetFigureNo.ToString("0") & "_" & i.ToString("00")) Then
+                If isVariableSet("setupData" & uindex.ToString("0") & targetFigureNo.ToString("0") & "_" & i.ToString("0")) Then
                     listSetData.Items(i).UseItemStyleForSubItems = False
                     listSetData.Items(i).SubItems(1).BackColor = Drawing.Color.Cyan
                 Else
