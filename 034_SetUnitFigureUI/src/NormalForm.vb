@@ -435,7 +435,7 @@ Public Class NormalForm
                 listItem.SubItems.Add(get_UnitDataS("setupData" & uindex & targetFigureNo & "_" & i))
                 listSetData.Items.Add(listItem)
 
-                If isVariableSet("setupData" & uindex.ToString("0") & targetFigureNo.ToString("0") & "_" & i.ToString("00")) Then
+                If isVariableSet("setupData" & uindex.ToString("0") & targetFigureNo.ToString("0") & "_" & i.ToString("0")) Then
                     listSetData.Items(i).UseItemStyleForSubItems = False
                     listSetData.Items(i).SubItems(0).BackColor = Drawing.Color.Cyan
                 Else
@@ -455,7 +455,7 @@ Public Class NormalForm
                 listItem.SubItems.Add(get_UnitDataS("setupData" & uindex & targetFigureNo & "_" & i))
                 listSetData.Items.Add(listItem)
 
-                If isVariableSet("setupData" & uindex.ToString("0") & targetFigureNo.ToString("0") & "_" & i.ToString("00")) Then
+                If isVariableSet("setupData" & uindex.ToString("0") & targetFigureNo.ToString("0") & "_" & i.ToString("0")) Then
                     listSetData.Items(i).UseItemStyleForSubItems = False
                     listSetData.Items(i).SubItems(1).BackColor = Drawing.Color.Cyan
                 Else
@@ -979,6 +979,20 @@ Public Class NormalForm
         imgMain.Refresh()
         DisplayFigureMenu(figureNoList)
         Return
+    End Sub
+
+    ''' <summary>
+    ''' 画像クリック時: the figures the unit defines are offered in the figure menu at the clicked
+    ''' point; a single one is selected at once.
+    ''' </summary>
+    Private Sub imgMain_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
+        figureNoList = 0
+        For i As Integer = 0 To MAX_FIGURE_NUM - 1
+            If figureInfoTable.ContainsKey(CInt(get_UnitDataN("figureType" & CStr(i)))) Then figureNoList = figureNoList Or (1 << i)
+        Next
+        menuPoint = e.Location
+        DisplayFigureMenu(figureNoList)
+        If cmFigure.MenuItems.Count = 1 Then MenuItem_Click(cmFigure.MenuItems(0), EventArgs.Empty)
     End Sub
 
     Private Sub DisplayFigureMenu(ByVal figureNoList As Integer)
