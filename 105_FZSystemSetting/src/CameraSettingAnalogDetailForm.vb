@@ -29,7 +29,7 @@ Public Class CameraSettingAnalogDetailForm
             ' Exceptions from the report or the close are swallowed here so the handler itself
             ' cannot throw out of Load.
             Try
-                SharedClass.ExceptionOutOfMemory(exMem, True)
+                FZ_CustomControl.SharedClass.ExceptionOutOfMemory(exMem, True)
                 Me.Close()
             Catch
             End Try

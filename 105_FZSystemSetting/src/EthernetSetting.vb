@@ -27,6 +27,13 @@ Partial Public Class EthernetSetting
 
     Public Event SettingChanged As SettingChangedEventHandler
 
+    Private ownerform As FZ_PanDAForm.FZ_PanDAForm
+    Private IoModuleName As String
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
 #End Region
 
 #Region " Method "

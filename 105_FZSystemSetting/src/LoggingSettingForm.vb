@@ -75,24 +75,24 @@ Public Class LoggingSettingForm
 
         ' The defaults must use the same encodings that SetLoggingData reads: "0" means do not
         ' save, and an empty directory means system memory.
-        FZ_FormBase.AddSystemData("Logging", "imageLogging", "0")
-        FZ_FormBase.AddSystemData("Logging", "imageLoggingDirectory", "")
-        FZ_FormBase.AddSystemData("Logging", "imageLoggingHeader", "")
-        FZ_FormBase.AddSystemData("Logging", "imageLoggingJudge", "0")
-        FZ_FormBase.AddSystemData("Logging", "imageLoggingScene", "0")
-        FZ_FormBase.AddSystemData("Logging", "imageLoggingPriority", "0")
-        FZ_FormBase.AddSystemData("Logging", "dataLogging", "0")
+        FZ_FormBase.FZ_FormBase.AddSystemData("Logging", "imageLogging", "0")
+        FZ_FormBase.FZ_FormBase.AddSystemData("Logging", "imageLoggingDirectory", "")
+        FZ_FormBase.FZ_FormBase.AddSystemData("Logging", "imageLoggingHeader", "")
+        FZ_FormBase.FZ_FormBase.AddSystemData("Logging", "imageLoggingJudge", "0")
+        FZ_FormBase.FZ_FormBase.AddSystemData("Logging", "imageLoggingScene", "0")
+        FZ_FormBase.FZ_FormBase.AddSystemData("Logging", "imageLoggingPriority", "0")
+        FZ_FormBase.FZ_FormBase.AddSystemData("Logging", "dataLogging", "0")
         ' The data folder default is "?", the same text the image folder shows when no directory
         ' is stored off Windows CE.
-        FZ_FormBase.AddSystemData("Logging", "dataLoggingDirectory", "?")
-        FZ_FormBase.AddSystemData("FtpImageLogging", "enabled", "0")
-        FZ_FormBase.AddSystemData("FtpImageLogging", "serverIpAddress", "")
-        FZ_FormBase.AddSystemData("FtpImageLogging", "userName", "Anonymous")
-        FZ_FormBase.AddSystemData("FtpImageLogging", "password", "")
-        FZ_FormBase.AddSystemData("FtpImageLogging", "portNo", "21")
-        FZ_FormBase.AddSystemData("FtpImageLogging", "proxyName", "")
-        FZ_FormBase.AddSystemData("FtpImageLogging", "passiveMode", "0")
-        FZ_FormBase.AddSystemData("FtpImageLogging", "targetDirectory", "")
+        FZ_FormBase.FZ_FormBase.AddSystemData("Logging", "dataLoggingDirectory", "?")
+        FZ_FormBase.FZ_FormBase.AddSystemData("FtpImageLogging", "enabled", "0")
+        FZ_FormBase.FZ_FormBase.AddSystemData("FtpImageLogging", "serverIpAddress", "")
+        FZ_FormBase.FZ_FormBase.AddSystemData("FtpImageLogging", "userName", "Anonymous")
+        FZ_FormBase.FZ_FormBase.AddSystemData("FtpImageLogging", "password", "")
+        FZ_FormBase.FZ_FormBase.AddSystemData("FtpImageLogging", "portNo", "21")
+        FZ_FormBase.FZ_FormBase.AddSystemData("FtpImageLogging", "proxyName", "")
+        FZ_FormBase.FZ_FormBase.AddSystemData("FtpImageLogging", "passiveMode", "0")
+        FZ_FormBase.FZ_FormBase.AddSystemData("FtpImageLogging", "targetDirectory", "")
 
     End Sub
 
@@ -345,7 +345,7 @@ Public Class LoggingSettingForm
     Friend Sub SetLoggingData()
 
         Dim tmpStr As String = ""
-        FZ_FormBase.GetSystemData("Logging", "imageLogging", tmpStr)
+        FZ_FormBase.FZ_FormBase.GetSystemData("Logging", "imageLogging", tmpStr)
         ' 0 = do not save, 1 = save on NG, 2 = save all. Any other value leaves the designer
         ' default, "Do not save".
         If tmpStr = "0" Then
@@ -357,7 +357,7 @@ Public Class LoggingSettingForm
         End If
 
         '[FTP IMAGE Logging Setting] チェック
-        FZ_FormBase.GetSystemData("FtpImageLogging", "enabled", tmpStr)
+        FZ_FormBase.FZ_FormBase.GetSystemData("FtpImageLogging", "enabled", tmpStr)
         ' The FTP flag is checked before the directory, so FTP wins even if a directory is also
         ' stored. Otherwise an empty directory selects system memory and a non-empty one selects
         ' storage.
@@ -366,7 +366,7 @@ Public Class LoggingSettingForm
             '画像記録先にFTPを設定
             Me.rdoSaveFtp.Checked = True
         Else
-            FZ_FormBase.GetSystemData("Logging", "imageLoggingDirectory", tmpStr)
+            FZ_FormBase.FZ_FormBase.GetSystemData("Logging", "imageLoggingDirectory", tmpStr)
             If tmpStr = "" Or tmpStr = Nothing Then
 
                 '画像記録先に本体メモリを設定
@@ -380,7 +380,7 @@ Public Class LoggingSettingForm
 
         ' If the directory is empty, "?" is shown, except on Windows CE, where the browser starts
         ' at the RAMDisk folder.
-        FZ_FormBase.GetSystemData("Logging", "imageLoggingDirectory", tmpStr)
+        FZ_FormBase.FZ_FormBase.GetSystemData("Logging", "imageLoggingDirectory", tmpStr)
         'Image Folder
         If tmpStr = "" Then
             If Environment.OSVersion.Platform <> PlatformID.WinCE Then
@@ -392,10 +392,10 @@ Public Class LoggingSettingForm
         Else
             Me.fldImagePath.FolderName = tmpStr
         End If
-        FZ_FormBase.GetSystemData("Logging", "imageLoggingHeader", tmpStr)
+        FZ_FormBase.FZ_FormBase.GetSystemData("Logging", "imageLoggingHeader", tmpStr)
         Me.skbImagePrefix.TextString = tmpStr
         'Image Switch Judge/Scene
-        FZ_FormBase.GetSystemData("Logging", "imageLoggingJudge", tmpStr)
+        FZ_FormBase.FZ_FormBase.GetSystemData("Logging", "imageLoggingJudge", tmpStr)
         ' Integer.Parse throws on empty or non-numeric text. Any nonzero number turns judge
         ' switching on.
         If Integer.Parse(tmpStr) = 0 Then
@@ -404,7 +404,7 @@ Public Class LoggingSettingForm
             Me.chkSwitchJudge.Checked = True
         End If
 
-        FZ_FormBase.GetSystemData("Logging", "imageLoggingScene", tmpStr)
+        FZ_FormBase.FZ_FormBase.GetSystemData("Logging", "imageLoggingScene", tmpStr)
         ' Scene switching is encoded as 0 = off, 1 = switch folder by scene, 2 = switch and name
         ' the folder by scene. Any other number clears both boxes. This must match the encoding in
         ' SaveLoggingData.
@@ -421,7 +421,7 @@ Public Class LoggingSettingForm
         End Select
 
 
-        FZ_FormBase.GetSystemData("Logging", "imageLoggingPriority", tmpStr)
+        FZ_FormBase.FZ_FormBase.GetSystemData("Logging", "imageLoggingPriority", tmpStr)
         ' 0 = logging priority, 1 = measurement priority. Other values leave the designer default,
         ' logging priority.
         If tmpStr = "0" Then
@@ -432,10 +432,10 @@ Public Class LoggingSettingForm
 
 
         'Data Folder
-        FZ_FormBase.GetSystemData("Logging", "dataLoggingDirectory", tmpStr)
+        FZ_FormBase.FZ_FormBase.GetSystemData("Logging", "dataLoggingDirectory", tmpStr)
         Me.fldDataPath.FolderName = tmpStr
 
-        FZ_FormBase.GetSystemData("Logging", "dataLogging", tmpStr)
+        FZ_FormBase.FZ_FormBase.GetSystemData("Logging", "dataLogging", tmpStr)
         ' Same 0/1/2 encoding as image logging.
         If tmpStr = "0" Then
             Me.rdoDataNotSave.Checked = True
@@ -447,7 +447,7 @@ Public Class LoggingSettingForm
         End If
 
         '*** Image Logging Format ***
-        FZ_FormBase.GetSystemData("Logging", "imageLoggingFormat", tmpStr)
+        FZ_FormBase.FZ_FormBase.GetSystemData("Logging", "imageLoggingFormat", tmpStr)
         ' The format is matched case-insensitively, and an unknown or empty value falls back to
         ' IFZ. The save always writes lowercase.
         Select Case tmpStr.ToLower
@@ -465,17 +465,17 @@ Public Class LoggingSettingForm
         ' The stored text is converted on assignment. A value that fails keeps the designer
         ' default of 100 for quality, and the error is ignored.
         Try
-            FZ_FormBase.GetSystemData("Logging", "imageLoggingJpegQuality", tmpStr)
+            FZ_FormBase.FZ_FormBase.GetSystemData("Logging", "imageLoggingJpegQuality", tmpStr)
             Me.sldJpegQuality.Measurement = tmpStr
         Catch
         End Try
         ' A value that fails keeps the designer default of 0, within the slider range of 0 to 9.
         Try
-            FZ_FormBase.GetSystemData("Logging", "imageLoggingPngLevel", tmpStr)
+            FZ_FormBase.FZ_FormBase.GetSystemData("Logging", "imageLoggingPngLevel", tmpStr)
             Me.sldPNGLevel.Measurement = tmpStr
         Catch
         End Try
-        FZ_FormBase.GetSystemData("Logging", "imageLoggingType", tmpStr)
+        FZ_FormBase.FZ_FormBase.GetSystemData("Logging", "imageLoggingType", tmpStr)
         ' Anything other than "multiple", in any case, reads as single.
         If tmpStr.ToLower = "multiple" Then
             Me.rdoimageLoggingTypeMultiple.Checked = True
@@ -485,7 +485,7 @@ Public Class LoggingSettingForm
 
         'IP Address
         Dim tmp() As String
-        FZ_FormBase.GetSystemData("FtpImageLogging", "serverIpAddress", tmpStr)
+        FZ_FormBase.FZ_FormBase.GetSystemData("FtpImageLogging", "serverIpAddress", tmpStr)
         Try
             tmp = tmpStr.Split(".")
             Me.numFtpIP1.Value = tmp(0)
@@ -499,17 +499,17 @@ Public Class LoggingSettingForm
             Me.numFtpIP4.Value = 0
         End Try
         'User name
-        FZ_FormBase.GetSystemData("FtpImageLogging", "userName", tmpStr)
+        FZ_FormBase.FZ_FormBase.GetSystemData("FtpImageLogging", "userName", tmpStr)
         Me.skbFtpUserName.TextString = tmpStr
         'Password
-        FZ_FormBase.GetSystemData("FtpImageLogging", "password", tmpStr)
+        FZ_FormBase.FZ_FormBase.GetSystemData("FtpImageLogging", "password", tmpStr)
         Me.skbFtpPassword.TextString = tmpStr
         'Port No.
-        FZ_FormBase.GetSystemData("FtpImageLogging", "portNo", tmpStr)
+        FZ_FormBase.FZ_FormBase.GetSystemData("FtpImageLogging", "portNo", tmpStr)
         ' The stored port text is converted to a number on assignment.
         Me.numFtpPortNumber.Value = tmpStr
         '[FTP IMAGE Logging Setting] ConnectMode
-        FZ_FormBase.GetSystemData("FtpImageLogging", "passiveMode", tmpStr)
+        FZ_FormBase.FZ_FormBase.GetSystemData("FtpImageLogging", "passiveMode", tmpStr)
         ' 0 = active, 1 = passive. Other values leave the designer default, active.
         If tmpStr = "0" Then
             Me.rdoFtpConnectModeActive.Checked = True
@@ -517,7 +517,7 @@ Public Class LoggingSettingForm
             Me.rdoFtpConnectModePassive.Checked = True
         End If
         '[FTP IMAGE Logging Setting] Folder
-        FZ_FormBase.GetSystemData("FtpImageLogging", "targetDirectory", tmpStr)
+        FZ_FormBase.FZ_FormBase.GetSystemData("FtpImageLogging", "targetDirectory", tmpStr)
         Me.skbFtpSaveTargetDirectory.TextString = tmpStr
 
     End Sub
@@ -551,7 +551,7 @@ Public Class LoggingSettingForm
         ElseIf Me.rdoImgSaveAll.Checked = True Then
             tmpStr = "2"
         End If
-        FZ_FormBase.SetSystemData("Logging", "imageLogging", tmpStr)
+        FZ_FormBase.FZ_FormBase.SetSystemData("Logging", "imageLogging", tmpStr)
 
         Dim tmpSubDirectoryStr As String = ""
         Dim ftpEnableStr As String = "0"
@@ -574,19 +574,19 @@ Public Class LoggingSettingForm
             tmpSubDirectoryStr = Me.fldImagePath.FolderName
             ftpEnableStr = "1"
         End If
-        FZ_FormBase.SetSystemData("Logging", "imageLoggingDirectory", tmpStr)
+        FZ_FormBase.FZ_FormBase.SetSystemData("Logging", "imageLoggingDirectory", tmpStr)
         ' The browser folder is written for every destination, not only for file saving.
-        FZ_FormBase.SetSystemData("PanDA", "imageLoggingDirectorySub", tmpSubDirectoryStr)
-        FZ_FormBase.SetSystemData("FtpImageLogging", "enabled", ftpEnableStr)
+        FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "imageLoggingDirectorySub", tmpSubDirectoryStr)
+        FZ_FormBase.FZ_FormBase.SetSystemData("FtpImageLogging", "enabled", ftpEnableStr)
 
-        FZ_FormBase.SetSystemData("Logging", "imageLoggingHeader", Me.skbImagePrefix.TextString)
+        FZ_FormBase.FZ_FormBase.SetSystemData("Logging", "imageLoggingHeader", Me.skbImagePrefix.TextString)
 
         If chkSwitchJudge.Checked Then
             tmpStr = CStr(1)
         Else
             tmpStr = CStr(0)
         End If
-        FZ_FormBase.SetSystemData("Logging", "imageLoggingJudge", tmpStr)
+        FZ_FormBase.FZ_FormBase.SetSystemData("Logging", "imageLoggingJudge", tmpStr)
 
         ' Scene-name folders only count when scene switching is on, which gives the 0/1/2 value
         ' read back by SetLoggingData.
@@ -599,14 +599,14 @@ Public Class LoggingSettingForm
         Else
             tmpStr = CStr(0)
         End If
-        FZ_FormBase.SetSystemData("Logging", "imageLoggingScene", tmpStr)
+        FZ_FormBase.FZ_FormBase.SetSystemData("Logging", "imageLoggingScene", tmpStr)
 
         If Me.rdoLoggingPriority.Checked Then
             tmpStr = "0"
         ElseIf Me.rdoMeasurePriority.Checked Then
             tmpStr = "1"
         End If
-        FZ_FormBase.SetSystemData("Logging", "imageLoggingPriority", tmpStr)
+        FZ_FormBase.FZ_FormBase.SetSystemData("Logging", "imageLoggingPriority", tmpStr)
 
         If Me.rdoDataNotSave.Checked = True Then
             tmpStr = "0"
@@ -615,42 +615,42 @@ Public Class LoggingSettingForm
         ElseIf Me.rdoDataSaveAll.Checked = True Then
             tmpStr = "2"
         End If
-        FZ_FormBase.SetSystemData("Logging", "dataLogging", tmpStr)
+        FZ_FormBase.FZ_FormBase.SetSystemData("Logging", "dataLogging", tmpStr)
 
         ' An empty data folder name leaves the stored directory unchanged.
         If Me.fldDataPath.FolderName <> "" Then
-            FZ_FormBase.SetSystemData("Logging", "dataLoggingDirectory", Me.fldDataPath.FolderName)
+            FZ_FormBase.FZ_FormBase.SetSystemData("Logging", "dataLoggingDirectory", Me.fldDataPath.FolderName)
         End If
 
 
         ' The first checked format radio wins, and IFZ is written if none is checked.
         Select Case True
             Case rdoFileFormatIFZ.Checked
-                FZ_FormBase.SetSystemData("Logging", "imageLoggingFormat", "ifz")
+                FZ_FormBase.FZ_FormBase.SetSystemData("Logging", "imageLoggingFormat", "ifz")
             Case rdoFileFormatBFZ.Checked
-                FZ_FormBase.SetSystemData("Logging", "imageLoggingFormat", "bfz")
+                FZ_FormBase.FZ_FormBase.SetSystemData("Logging", "imageLoggingFormat", "bfz")
             Case rdoFileFormatJFZ.Checked
-                FZ_FormBase.SetSystemData("Logging", "imageLoggingFormat", "jfz")
+                FZ_FormBase.FZ_FormBase.SetSystemData("Logging", "imageLoggingFormat", "jfz")
             Case rdoFileFormatPFZ.Checked
-                FZ_FormBase.SetSystemData("Logging", "imageLoggingFormat", "pfz")
+                FZ_FormBase.FZ_FormBase.SetSystemData("Logging", "imageLoggingFormat", "pfz")
             Case Else
-                FZ_FormBase.SetSystemData("Logging", "imageLoggingFormat", "ifz")
+                FZ_FormBase.FZ_FormBase.SetSystemData("Logging", "imageLoggingFormat", "ifz")
         End Select
         ' Quality and level are saved whatever the format, so they survive switching between
         ' formats.
-        FZ_FormBase.SetSystemData("Logging", "imageLoggingJpegQuality", Me.sldJpegQuality.Measurement.ToString)
-        FZ_FormBase.SetSystemData("Logging", "imageLoggingPngLevel", Me.sldPNGLevel.Measurement.ToString)
+        FZ_FormBase.FZ_FormBase.SetSystemData("Logging", "imageLoggingJpegQuality", Me.sldJpegQuality.Measurement.ToString)
+        FZ_FormBase.FZ_FormBase.SetSystemData("Logging", "imageLoggingPngLevel", Me.sldPNGLevel.Measurement.ToString)
 
         If Me.rdoimageLoggingTypeMultiple.Checked Then
             'Format:"multiple"
-            FZ_FormBase.SetSystemData("Logging", "imageLoggingType", "multiple")
+            FZ_FormBase.FZ_FormBase.SetSystemData("Logging", "imageLoggingType", "multiple")
         Else
             'Format:"single"
-            FZ_FormBase.SetSystemData("Logging", "imageLoggingType", "single")
+            FZ_FormBase.FZ_FormBase.SetSystemData("Logging", "imageLoggingType", "single")
         End If
         'IP Address
         '[FTP IMAGE Logging Setting] 
-        FZ_FormBase.SetSystemData("FtpImageLogging", "serverIpAddress", _
+        FZ_FormBase.FZ_FormBase.SetSystemData("FtpImageLogging", "serverIpAddress", _
                                         makeIPstr(CInt(Me.numFtpIP1.Value), _
                                                    CInt(Me.numFtpIP2.Value), _
                                                    CInt(Me.numFtpIP3.Value), _
@@ -658,15 +658,15 @@ Public Class LoggingSettingForm
                                         )
         'User name
         '[FTP IMAGE Logging Setting] 
-        FZ_FormBase.SetSystemData("FtpImageLogging", "userName", _
+        FZ_FormBase.FZ_FormBase.SetSystemData("FtpImageLogging", "userName", _
                                    Me.skbFtpUserName.TextString)
         'Password
         '[FTP IMAGE Logging Setting] 
-        FZ_FormBase.SetSystemData("FtpImageLogging", "password", _
+        FZ_FormBase.FZ_FormBase.SetSystemData("FtpImageLogging", "password", _
                                                 Me.skbFtpPassword.TextString)
         'Port No.
         '[FTP IMAGE Logging Setting] 
-        FZ_FormBase.SetSystemData("FtpImageLogging", "portNo", _
+        FZ_FormBase.FZ_FormBase.SetSystemData("FtpImageLogging", "portNo", _
                                                 Me.numFtpPortNumber.Value.ToString)
         'ConnectMode
         '[FTP IMAGE Logging Setting] 
@@ -675,10 +675,10 @@ Public Class LoggingSettingForm
         ElseIf Me.rdoFtpConnectModePassive.Checked = True Then
             tmpStr = "1"
         End If
-        FZ_FormBase.SetSystemData("FtpImageLogging", "passiveMode", tmpStr)
+        FZ_FormBase.FZ_FormBase.SetSystemData("FtpImageLogging", "passiveMode", tmpStr)
         'Folder
         '[FTP IMAGE Logging Setting] 
-        FZ_FormBase.SetSystemData("FtpImageLogging", "targetDirectory", _
+        FZ_FormBase.FZ_FormBase.SetSystemData("FtpImageLogging", "targetDirectory", _
                                                     Me.skbFtpSaveTargetDirectory.TextString)
 
     End Sub

@@ -26,7 +26,7 @@ Partial Public Class PasswordInputForm
             errormessage = Me.GetText("PasswordVerifyError")
         Catch ex As OutOfMemoryException
             Try
-                SharedClass.ExceptionOutOfMemory(ex, True)
+                FZ_CustomControl.SharedClass.ExceptionOutOfMemory(ex, True)
                 Me.Close()
             Catch
             End Try

@@ -315,12 +315,12 @@ Public Class UdpPlcLinkY
     End Function
 
     Private Sub SetItemEnabled()
-        Dim Mode As FZ_FormBase.OperatingMode = GetOperatingMode()
+        Dim Mode As FZ_FormBase.FZ_FormBase.OperatingMode = GetOperatingMode()
         Dim RANo As Integer = GetCoreRANo()
 
         ' The network panel is locked only while running with a non-zero RA number. In other modes
         ' it stays editable.
-        If RANo <> 0 AndAlso Mode = FZ_FormBase.OperatingMode.Runnning Then
+        If RANo <> 0 AndAlso Mode = FZ_FormBase.FZ_FormBase.OperatingMode.Runnning Then
             If (GetSystemInfo(SystemInfoKind.SIA_CFG1) And 64) <> 0 Then
                 EthernetSetting2.Enabled = False
             Else

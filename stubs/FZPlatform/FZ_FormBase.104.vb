@@ -9,6 +9,10 @@ Namespace FZ_FormBase
 
         Public Enum FzPathKind
             Normal
+            FZ0PATH
+            FlashZilla
+            InstallPath
+            USB
             Real
             CoreRA
             RAPath
@@ -28,6 +32,14 @@ Namespace FZ_FormBase
             PathMedPackage
             SCENE_DATA
             TABS_DATA
+            Root
+            fzPath
+            iniPath
+            macroPath
+            pathData
+            FirstFolderPath
+            DATA_FOLDER_PATH
+            System
         End Enum
 
         Public Enum SystemInfoKind
@@ -40,6 +52,27 @@ Namespace FZ_FormBase
             HardwareID
             HardwareFunctionList
             CheckUsbDrive
+            TypeOnAF
+            Inspect
+            USE_CAMERA_NO_MAX
+            FZVersion
+            OFFLINE_FLAG
+            SYS_ACTMODE
+            FS_SYSTEM_CAMTYPE
+            UI_JiBo
+            CoaxiaLinkCamNum
+            FZ_CTRL_INFO
+            Capability
+            SystemType
+            STS_COMMUNICATION
+            IoModuleUseInfo
+            SystemBitData
+            IO_MODULE_INFO
+            ModelCode
+            Hardware_Option
+            SupportedFeature
+            machineKind
+            SIA_CFG1
         End Enum
 
         Public Enum OperatingMode
@@ -56,6 +89,23 @@ Namespace FZ_FormBase
             offline_dual
             online_single
             online_dual
+            SemiEA
+            Maintenance
+            ONLINE_MODE
+            MultiLine
+            goRobot
+            Run
+            Release
+            OPE_MODE_PAUSE
+            Software
+            OPERATING_MODE_SLAVE
+            Teaching
+            OPERATING_MODE_RUN
+            RunMode
+            GAI
+            Inspection
+            CoreControl
+            Runnning
         End Enum
 
         Public Enum MemoryInfoKind
@@ -71,6 +121,7 @@ Namespace FZ_FormBase
 
         Public Enum UnitInfoKind
             CameraNo
+            PicLayerNum
         End Enum
 
         ''' <summary>The edges of a window being moved or sized (bit flags, as the windows' mouse modes hold them); All moves the whole window.</summary>
@@ -202,7 +253,9 @@ Namespace FZ_FormBase
             Select Case kind
                 Case FzPathKind.CoreRA, FzPathKind.RAPath, FzPathKind.CurrentFolder, FzPathKind.Real
                     Return WithSeparator(DataStore.ProgramFolder())
-                Case FzPathKind.Normal, FzPathKind.Data_Folder, FzPathKind.FZData, FzPathKind.SystemsDirectory, FzPathKind.FZ_PATH_System
+                Case FzPathKind.USB
+                    Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "USBDisk"))
+                Case FzPathKind.FZ0PATH, FzPathKind.FlashZilla, FzPathKind.InstallPath, FzPathKind.Normal, FzPathKind.Data_Folder, FzPathKind.FZData, FzPathKind.SystemsDirectory, FzPathKind.FZ_PATH_System
                     Return WithSeparator(DataStore.DataFolder())
                 Case FzPathKind.Net, FzPathKind.FZ_PanDA, FzPathKind.Macro, FzPathKind.LayoutRoot, FzPathKind.PathMedPackage, FzPathKind.LayoutDirectory
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "PanDA"))
@@ -212,6 +265,10 @@ Namespace FZ_FormBase
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "Image"))
                 Case FzPathKind.SCENE_DATA, FzPathKind.TABS_DATA
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "Scene"))
+                Case FzPathKind.fzPath
+                    Return WithSeparator(DataStore.ProgramFolder())
+                Case FzPathKind.macroPath
+                    Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "PanDA"))
             End Select
             Return WithSeparator(DataStore.DataFolder())
         End Function
@@ -421,7 +478,7 @@ Namespace FZ_FormBase
         End Function
 
         Public Shared Function GetIoModuleIdent(ByVal moduleNo As Integer) As String
-            Return DataStore.SystemIni().GetValue("IoModule", "Module" & moduleNo.ToString(), "")
+            Return DataStore.SystemIni().GetValue("IoModule", "ioIdent" & moduleNo.ToString(), "")
         End Function
 
         Public Shared Function GetUnitInfo(ByVal unitNo As Integer, ByVal kind As UnitInfoKind) As Integer
