@@ -115,6 +115,62 @@ Public Class FZSystemSettingTests
     End Sub
 
 
+
+    <Fact>
+    Public Sub CameraPagesShowTheConnectedCamerasAndKeepTheDelaySpeedAndOutputSignal()
+        UseSampleData()
+        Run(Sub(f)
+                Dim connect As CameraConnectForm = Open(Of CameraConnectForm)(f, "CameraConnectForm")
+                Assert.Equal("Monochrome 0.3M", SettingUIRun.Find(Of Label)(connect, "lblConnect0").Text)
+                Assert.Equal("Color 2M", SettingUIRun.Find(Of Label)(connect, "lblConnect1").Text)
+                Dim delay As CameraSettingForm = Open(Of CameraSettingForm)(f, "CameraSetting")
+                Dim cameras As ListView = SettingUIRun.Find(Of ListView)(delay, "listCamera")
+                cameras.Items(1).Focused = True
+                cameras.Items(1).Selected = True
+                SettingUIRun.Find(Of FZ_CustomControl.NumericBox)(delay, "numCount").Value = 10
+                SettingUIRun.Find(Of ComboBox)(delay, "cmbSpeed").SelectedIndex = 1
+                Assert.False(Update(delay))
+                Assert.Equal("10", DataStore.SystemIni().GetValue("CameraControl", "cameraDelay1"))
+                Assert.Equal("2", DataStore.SystemIni().GetValue("CameraControl", "transferRate1"))
+                Dim signal As CameraOutSignalSettingForm = Open(Of CameraOutSignalSettingForm)(f, "CameraOutSignalSettingForm")
+                SettingUIRun.Find(Of ComboBox)(signal, "cmbOutputSignal").SelectedIndex = 1
+                Assert.False(Update(signal))
+                Assert.Equal("1", DataStore.SystemIni().GetValue("CameraControl", "timingSignal"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheCameraSettingNodeOpensThePageOfTheCameraTypeWhichChecksItsValues()
+        UseSampleData()
+        DataStore.SystemIni().SetValue("SystemInfo", "FS_SYSTEM_CAMTYPE", "2")
+        DataStore.SystemIni().SetValue("CameraConnect", "ID0", "5")
+        Run(Sub(f)
+                Dim ieee As CameraSettingIEEE1394Form = Open(Of CameraSettingIEEE1394Form)(f, "CameraSetting")
+                SettingUIRun.Find(Of FZ_CustomControl.SoftKeyboard2)(ieee, "skbCameraID1").TextString = "1a"
+                Assert.True(Update(ieee))
+                Assert.NotEqual("1a", DataStore.SystemIni().GetValue("CameraIEEE13941", "cameraID"))
+                Dim pick = FZ_PanDA_T.OnShown(Of CameraSettingIEEE1394DetailForm)(Sub(d)
+                                                                                       SettingUIRun.Find(Of ListBox)(d, "lstCameraID").SelectedIndex = 0
+                                                                                       SettingUIRun.Find(Of Button)(d, "btnOK").PerformClick()
+                                                                                   End Sub)
+                FZ_PanDA_T.Click(SettingUIRun.Find(Of Control)(ieee, "btnSelectList0"))
+                Assert.True(pick())
+                SettingUIRun.Find(Of FZ_CustomControl.SoftKeyboard2)(ieee, "skbCameraID1").TextString = "7"
+                Assert.False(Update(ieee))
+                Assert.Equal("5", DataStore.SystemIni().GetValue("CameraIEEE13940", "cameraID"))
+                ' An analog camera: its Others type has the detail dialog.
+                Open(Of CameraConnectForm)(f, "CameraConnectForm")
+                DataStore.SystemIni().SetValue("SystemInfo", "FS_SYSTEM_CAMTYPE", "1")
+                Dim analog As CameraSettingAnalogForm = Open(Of CameraSettingAnalogForm)(f, "CameraSetting")
+                SettingUIRun.Find(Of ComboBox)(analog, "cmbCameraType0").SelectedIndex = 5
+                Dim detail = FZ_PanDA_T.OnShown(Of CameraSettingDetailForm)(Sub(d) FZ_PanDA_T.Click(SettingUIRun.Find(Of Control)(d, "btnOK")))
+                FZ_PanDA_T.Click(SettingUIRun.Find(Of Control)(analog, "btnSet0"))
+                Assert.True(detail())
+                Assert.False(Update(analog))
+                Assert.Equal("5", DataStore.SystemIni().GetValue("CameraAnalog0", "cameraType"))
+            End Sub)
+    End Sub
+
 End Class
 
 ''' <summary>An outside settings page as a plug-in DLL beside the program holds it (here VBTests.dll): it needs a restart.</summary>
