@@ -171,6 +171,144 @@ Public Class FZSystemSettingTests
             End Sub)
     End Sub
 
+
+    <Fact>
+    Public Sub EncoderTriggerRefusesAPositionBeyondTheResolution()
+        UseSampleData()
+        Run(Sub(f)
+                Dim page As SetEncoderDataForm = Open(Of SetEncoderDataForm)(f, "SetEncoderDataForm")
+                FZ_PanDA_T.Click(SettingUIRun.Find(Of CheckBox)(page, "chkE0IsUseEncoderTrigger"))
+                SettingUIRun.Find(Of ComboBox)(page, "cmbE0TriggerPattern").SelectedIndex = 0
+                SettingUIRun.Find(Of ComboBox)(page, "cmbE0StartTiming").SelectedIndex = 0
+                SettingUIRun.Find(Of ComboBox)(page, "cmbE0ResetTiming").SelectedIndex = 1
+                SettingUIRun.Find(Of FZ_CustomControl.NumericBox)(page, "nbE0Resolution").Value = 100
+                SettingUIRun.Find(Of FZ_CustomControl.NumericBox)(page, "nbE0TriggerA0").Value = 200
+                Assert.True(Update(page))
+                Assert.NotEqual("1", DataStore.SystemIni().GetValue("Trigger", "encoderEnabled"))
+                SettingUIRun.Find(Of FZ_CustomControl.NumericBox)(page, "nbE0TriggerA0").Value = 100
+                Assert.False(Update(page))
+                Assert.Equal("1", DataStore.SystemIni().GetValue("Trigger", "encoderEnabled"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NetworkDriveEditRefusesASlashAndTheDriveIsSaved()
+        UseSampleData()
+        Run(Sub(f)
+                Dim page As NetworkDriveSetting = Open(Of NetworkDriveSetting)(f, "NetworkDriveSetting")
+                SettingUIRun.Find(Of ListView)(page, "listFolder").Items(0).Selected = True
+                Dim refused As Boolean
+                Dim edit = FZ_PanDA_T.OnShown(Of NetworkDriveEditDlg)(Sub(d)
+                                                                          Dim folder As FZ_CustomControl.SoftKeyboard2 = SettingUIRun.Find(Of FZ_CustomControl.SoftKeyboard2)(d, "txtShareFolder")
+                                                                          folder.TextString = "server/share"
+                                                                          Dim err = FZ_PanDA_T.OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) m.Close())
+                                                                          FZ_PanDA_T.Click(SettingUIRun.Find(Of Control)(d, "btnOK"))
+                                                                          refused = err() AndAlso d.Visible
+                                                                          folder.TextString = "\\server\share"
+                                                                          FZ_PanDA_T.Click(SettingUIRun.Find(Of Control)(d, "btnOK"))
+                                                                      End Sub)
+                FZ_PanDA_T.Click(SettingUIRun.Find(Of Control)(page, "btnEditFolder"))
+                Assert.True(edit())
+                Assert.True(refused)
+                Assert.False(Update(page))
+                Assert.Contains("\\server\share", DataStore.SystemIni().GetValue("NetworkDrive", "Drive0"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ThePasswordPageAppearsWhereAPasswordIsSetAndTakesOnlyAConfirmedOne()
+        UseSampleData()
+        Run(Sub(f) Assert.DoesNotContain(Nodes(f), Function(n) CStr(n.Tag) = "PasswordSettingForm"))
+        DataStore.SystemIni().SetValue("PanDA", "passwordOperator", "old")
+        Run(Sub(f)
+                Dim page As PasswordSettingForm = Open(Of PasswordSettingForm)(f, "PasswordSettingForm")
+                For Each confirm As String In {"other", "new"}
+                    Dim refused As Boolean
+                    Dim input = FZ_PanDA_T.OnShown(Of PasswordInputForm)(Sub(d)
+                                                                             SettingUIRun.Find(Of FZ_CustomControl.SoftKeyboard2)(d, "skbNewPassword").TextString = "new"
+                                                                             SettingUIRun.Find(Of FZ_CustomControl.SoftKeyboard2)(d, "skbConfirmPassword").TextString = confirm
+                                                                             Dim err = FZ_PanDA_T.OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) m.Close())
+                                                                             FZ_PanDA_T.Click(SettingUIRun.Find(Of Control)(d, "btnOK"))
+                                                                             refused = err()
+                                                                             If d.Visible Then FZ_PanDA_T.Click(SettingUIRun.Find(Of Control)(d, "btnCancel"))
+                                                                         End Sub)
+                    FZ_PanDA_T.Click(SettingUIRun.Find(Of Control)(page, "btnInputPasswordOpe"))
+                    Assert.True(input())
+                    Assert.Equal(confirm = "other", refused)
+                Next
+                Assert.False(Update(page))
+                Assert.Equal("new", DataStore.SystemIni().GetValue("PanDA", "passwordOperator"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LoggingRefusesAPrefixWithAFileNameCharacter()
+        UseSampleData()
+        Run(Sub(f)
+                Dim page As LoggingSettingForm = Open(Of LoggingSettingForm)(f, "LoggingSettingForm")
+                Dim prefix As FZ_CustomControl.SoftKeyboard2 = SettingUIRun.Find(Of FZ_CustomControl.SoftKeyboard2)(page, "skbImagePrefix")
+                prefix.TextString = "A:B"
+                Assert.Equal("", prefix.TextString)
+                prefix.TextString = "AB"
+                Assert.False(Update(page))
+                Assert.Equal("AB", DataStore.SystemIni().GetValue("Logging", "imageLoggingHeader"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheOtherPagesSaveTheirSettings()
+        UseSampleData()
+        Run(Sub(f)
+                Dim fan As FanControlForm = Open(Of FanControlForm)(f, "FanControlForm")
+                SettingUIRun.Find(Of RadioButton)(fan, "rdoFanRotateHigh").Checked = True
+                Update(fan)
+                Dim stepInput As STEPSettingForm = Open(Of STEPSettingForm)(f, "STEPSettingForm")
+                SettingUIRun.Find(Of ComboBox)(stepInput, "cmbDigitalFilter").SelectedIndex = 4
+                Update(stepInput)
+                Dim measure As MeasureSettingForm = Open(Of MeasureSettingForm)(f, "MeasureSettingForm")
+                SettingUIRun.Find(Of RadioButton)(measure, "rbtErrorOFF").Checked = True
+                Update(measure)
+                Dim capture As CaptureSettingForm = Open(Of CaptureSettingForm)(f, "CaptureSettingForm")
+                SettingUIRun.Find(Of FZ_CustomControl.FolderBrowser)(capture, "fldCapturePath").FolderName = "Capture"
+                Update(capture)
+                Dim oplog As OperationLoggingSettingForm = Open(Of OperationLoggingSettingForm)(f, "OperationLoggingSettingForm")
+                SettingUIRun.Find(Of CheckBox)(oplog, "chkStartedBoot").Checked = True
+                Update(oplog)
+                Dim keyboard As ScreenKeyboardSettingForm = Open(Of ScreenKeyboardSettingForm)(f, "ScreenKeyboardSettingForm")
+                SettingUIRun.Find(Of RadioButton)(keyboard, "rdoHideOnScreenKeyboardAlways").Checked = True
+                Update(keyboard)
+                Dim macro As MacroSettingForm = Open(Of MacroSettingForm)(f, "MacroSettingForm")
+                SettingUIRun.Find(Of ComboBox)(macro, "cmbCharacterCode").SelectedIndex = 1
+                Update(macro)
+                Dim errors As ErrorSettingForm = Open(Of ErrorSettingForm)(f, "ErrorSettingForm")
+                SettingUIRun.Find(Of RadioButton)(errors, "rdoOff").Checked = True
+                Update(errors)
+            End Sub)
+        Dim sys As IniFile = DataStore.SystemIni()
+        Assert.Equal("1", sys.GetValue("Measure", "fanControl"))
+        Assert.Equal("30", sys.GetValue("Trigger", "digitalFilter"))
+        Assert.Equal("0", sys.GetValue("Measure", "stepError"))
+        Assert.Equal("Capture", sys.GetValue("Measure", "captureDirectory"))
+        Assert.Equal("1", sys.GetValue("OperationLog", "autoEnabled"))
+        Assert.Equal("2", sys.GetValue("PanDA", "ScreenKeyboard"))
+        Assert.Equal("65001", sys.GetValue("Macro", "codePage"))
+        Assert.StartsWith("0,", sys.GetValue("ErrorProc", "3"))
+    End Sub
+
+    <Fact>
+    Public Sub TheControllerClockIsSetToTheTimeChosen()
+        UseSampleData()
+        Run(Sub(f)
+                Dim page As DateTimeSettingForm = Open(Of DateTimeSettingForm)(f, "DateTimeSettingForm")
+                SettingUIRun.Find(Of RadioButton)(page, "rdoSetSpecified").Checked = True
+                SettingUIRun.Find(Of DateTimePicker)(page, "dtpSpecifiedDate").Value = New Date(2030, 1, 2)
+                FZ_PanDA_T.Click(SettingUIRun.Find(Of Control)(page, "btnDateTimeSetting"))
+                Dim st As FZ_FormBase.FZ_FormBase.SystemTime
+                FZ_FormBase.FZ_FormBase.GetTime(FZ_FormBase.FZ_FormBase.TimeKind.ControllerTime, st)
+                Assert.Equal(New Date(2030, 1, 2), New Date(st.Year, st.Month, st.Day))
+            End Sub)
+    End Sub
+
 End Class
 
 ''' <summary>An outside settings page as a plug-in DLL beside the program holds it (here VBTests.dll): it needs a restart.</summary>
