@@ -1,5 +1,5 @@
 ''' <summary>The start of the system settings program: its main window.</summary>
-Module Main
+Public Module Main
 
     Sub Main()
         Application.Run(New FZ_SystemSettingForm())

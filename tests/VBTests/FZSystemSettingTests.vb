@@ -309,6 +309,79 @@ Public Class FZSystemSettingTests
             End Sub)
     End Sub
 
+
+    <Fact>
+    Public Sub StartupRefusesTwoLayoutsOfTheCoexistenceTypeAndSetsAndClearsTheSplashImage()
+        UseSampleData()
+        DataStore.SystemIni().SetValue("PanDA", "Layout1_Type", "-3")
+        DataStore.SystemIni().SetValue("PanDA", "Layout2_Type", "-3")
+        Using b As New Drawing.Bitmap(4, 4)
+            b.Save(Path.Combine(DataStore.DataFolder(), "splash.bmp"), Drawing.Imaging.ImageFormat.Bmp)
+        End Using
+        Dim splash As String = Path.Combine(DataStore.DataFolder(), "CommonData", "FZ-Splash.bmp")
+        Run(Sub(f)
+                Dim page As StartupForm = Open(Of StartupForm)(f, "StartupForm")
+                SettingUIRun.Find(Of ComboBox)(page, "cmbLayout_Remote").SelectedIndex = 1
+                Dim local As ComboBox = SettingUIRun.Find(Of ComboBox)(page, "cmbLayout")
+                Dim refused = FZ_PanDA_T.OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) m.Close())
+                local.SelectedIndex = 2
+                Assert.True(refused())
+                Assert.Equal(0, local.SelectedIndex)
+                Dim pick = FZ_PanDA_T.OnShown(Of FZ_CustomControl.FileExplorer)(Sub(d)
+                                                                                    SettingUIRun.Find(Of ListBox)(d, "lstEntries").SelectedItem = "splash.bmp"
+                                                                                    SettingUIRun.Find(Of Button)(d, "btnOK").PerformClick()
+                                                                                End Sub)
+                Dim done = FZ_PanDA_T.OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
+                FZ_PanDA_T.Click(SettingUIRun.Find(Of Control)(page, "btnSplashImageSet"))
+                Assert.True(pick() AndAlso done())
+                Assert.True(File.Exists(splash))
+                Dim clear = FZ_PanDA_T.OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnYes").PerformClick())
+                FZ_PanDA_T.Click(SettingUIRun.Find(Of Control)(page, "btnSplashImageClear"))
+                Assert.True(clear())
+                Assert.False(File.Exists(splash))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LeavingAChangedPageAsksWhetherToApplyIt()
+        UseSampleData()
+        Run(Sub(f)
+                Dim fan As FanControlForm = Open(Of FanControlForm)(f, "FanControlForm")
+                SettingUIRun.Find(Of RadioButton)(fan, "rdoFanRotateHigh").Checked = True
+                For Each answer As String In {"btnCancel", "btnNo"}
+                    Dim asked = FZ_PanDA_T.OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, answer).PerformClick())
+                    SettingUIRun.Find(Of TreeView)(f, "mainTree").SelectedNode = Nodes(f).First(Function(n) CStr(n.Tag) = "STEPSettingForm")
+                    Assert.True(asked())
+                    Assert.Equal(answer = "btnCancel", fan.Visible)
+                Next
+                Assert.Equal("0", DataStore.SystemIni().GetValue("Measure", "fanControl"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheProgramWritesTheSystemDataItsPagesUpdatedAtItsEnd()
+        UseSampleData()
+        Dim done As Boolean = False
+        Dim act As EventHandler = Sub(sender, e)
+                                      Dim f As FZ_SystemSettingForm = Application.OpenForms.OfType(Of FZ_SystemSettingForm)().FirstOrDefault()
+                                      If done OrElse f Is Nothing OrElse Not f.Visible Then Return
+                                      done = True
+                                      f.BeginInvoke(New MethodInvoker(Sub()
+                                                                          Dim fan As FanControlForm = Open(Of FanControlForm)(f, "FanControlForm")
+                                                                          SettingUIRun.Find(Of RadioButton)(fan, "rdoFanRotateHigh").Checked = True
+                                                                          Update(fan)
+                                                                          f.Close()
+                                                                      End Sub))
+                                  End Sub
+        AddHandler Application.Idle, act
+        Try
+            FZ_SystemSetting.Main.Main()
+        Finally
+            RemoveHandler Application.Idle, act
+        End Try
+        Assert.Equal("1", FileValue("Measure", "fanControl"))
+    End Sub
+
 End Class
 
 ''' <summary>An outside settings page as a plug-in DLL beside the program holds it (here VBTests.dll): it needs a restart.</summary>
