@@ -26,6 +26,13 @@ Public Class MDIPanelTests
         End Using
     End Sub
 
+    ''' <summary>The macro program panel.mcr (the data folder's MacroProgram), which layout 0 is given in the tests.</summary>
+    Private Shared Sub WriteMacro(ByVal ParamArray lines() As String)
+        Dim macroFolder As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.Data_Folder), "MacroProgram")
+        Directory.CreateDirectory(macroFolder)
+        File.WriteAllLines(Path.Combine(macroFolder, "panel.mcr"), lines)
+    End Sub
+
     Private Shared Sub OK(ByVal f As Form)
         FZ_PanDA_T.Click(SettingUIRun.Find(Of Control)(f, "btnOK"))
     End Sub
@@ -34,7 +41,9 @@ Public Class MDIPanelTests
     Public Sub NumBoxShowsTheChosenDataJudgedAndWritesATypedValueBack()
         FZ_PanDA_T.UseStartedSampleData()
         DataStore.SystemIni().SetValue("Variables", "Count", "12.34")
+        WriteMacro("*OnEdit", "Edited=1", "RETURN")
         FZ_PanDA_T.RunMain(Sub(w)
+                               DataStore.SystemIni().SetValue("PanDA", "Layout0_Program", "panel.mcr")
                                FZ_PanDA_T.EditLayout0(w)
                                Dim box As MDI_NumBox.NumBox_3 = AddPanel(Of MDI_NumBox.NumBox_3)(w)
                                SetPanel(Of MDI_NumBox.NumBox_3_setting)(box, Sub(f)
@@ -43,15 +52,18 @@ Public Class MDIPanelTests
                                                                                SettingUIRun.Find(Of VariableManager.Control.VariableSet)(f, "varSystem").Variable = "Count"
                                                                                SettingUIRun.Find(Of FZ_CustomControl.SoftKeyboard)(f, "skDataJudgeMax").TextString = "10"
                                                                                SettingUIRun.Find(Of FZ_CustomControl.NumericBox)(f, "nbDigits").Value = 1
+                                                                               SettingUIRun.Find(Of FZ_CustomControl.SoftKeyboard)(f, "skEditCallback").TextString = "*OnEdit"
                                                                                OK(f)
                                                                            End Sub)
+                               FZ_PanDA_T.EndEditing(w)
                                Dim value As FZ_CustomControl.NumericBox = SettingUIRun.Find(Of FZ_CustomControl.NumericBox)(box, "nbValue")
                                Assert.Equal(12.3, value.Value)
                                Assert.Equal(Color.Red, value.ForeColor)
                                value.Value = 5
                                Assert.Equal("5", DataStore.SystemIni().GetValue("Variables", "Count"))
                                Assert.Equal(Color.Black, value.ForeColor)
-                               FZ_PanDA_T.EndEditing(w)
+                               Dim edited As Object = Nothing
+                               Assert.Equal(0, w.Macro_GetVariable("Edited", edited))
                            End Sub)
         Dim stored As MDI_NumBox.NumBox.DataDef = MDI_NumBox.NumBox.StringToObj(FZ_PanDA_T.StoredPanel(0, "NumBox_3").Split("\"c).First(Function(part) part.StartsWith("<DataDef")))
         Assert.Equal(4, stored.DataType)
@@ -155,9 +167,7 @@ Public Class MDIPanelTests
     <Fact>
     Public Sub ExecuteBtnRunsTheMacroSubroutineAndKeepsItsSettingAfterSaveAndRestart()
         FZ_PanDA_T.UseStartedSampleData()
-        Dim macroFolder As String = Path.Combine(FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.Data_Folder), "MacroProgram")
-        Directory.CreateDirectory(macroFolder)
-        File.WriteAllLines(Path.Combine(macroFolder, "panel.mcr"), {"*Go", "Done=1", "RETURN"})
+        WriteMacro("*Go", "Done=1", "RETURN")
         FZ_PanDA_T.RunMain(Sub(w)
                                ' The macro program of layout 0 (its property in the layout manager).
                                DataStore.SystemIni().SetValue("PanDA", "Layout0_Program", "panel.mcr")
