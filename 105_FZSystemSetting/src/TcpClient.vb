@@ -25,6 +25,7 @@ Public Class TcpClient
 
     '初期設定ファイル作成
     Protected Overrides Sub InitializeSetting()
+        FZ_FormBase.FZ_FormBase.GetSystemData("IoModule", "ioIdent2", IoModuleName)
         FZ_FormBase.FZ_FormBase.AddSystemData(IoModuleName, "enableDhcp", "0")
         FZ_FormBase.FZ_FormBase.AddSystemData(IoModuleName, "ipAddress", "0.0.0.0")
         FZ_FormBase.FZ_FormBase.AddSystemData(IoModuleName, "subnetMask", "0.0.0.0")

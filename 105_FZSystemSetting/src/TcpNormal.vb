@@ -33,6 +33,7 @@ Public Class TcpNormal
 
     '-----------------------------------------------------------------------
     Protected Overrides Sub InitializeSetting()
+        GetSystemData("IoModule", "ioIdent2", IoModuleName)
 
         AddSystemData(IoModuleName, "enableDhcp", "0")
         AddSystemData(IoModuleName, "ipAddress", "0.0.0.0")

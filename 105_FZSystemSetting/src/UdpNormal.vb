@@ -28,6 +28,7 @@ Public Class UdpNormal
     End Sub
 
     Protected Overrides Sub InitializeSetting()
+        GetSystemData("IoModule", "ioIdent2", IoModuleName)
         AddSystemData(IoModuleName, "enableDhcp", "0")
         Me.AddSystemData(Me.IoModuleName, "ipAddress", "0.0.0.0")
         Me.AddSystemData(Me.IoModuleName, "subnetMask", "0.0.0.0")

@@ -35,6 +35,7 @@ Public Class UdpNormal2
     End Sub
 
     Protected Overrides Sub InitializeSetting()
+        GetSystemData("IoModule", "ioIdent2", IoModuleName)
 
         ' These defaults are registered under IoModuleName.
         AddSystemData(IoModuleName, "enableDhcp", "0")

@@ -1,7 +1,8 @@
 ' Stand-in for the controller's platform: the members the system settings program (105) calls.
 ' The cameras connected are listed in system.ini [CameraConnect] Camera<n>=<type name>; the
 ' controller clock is this machine's clock shifted by [SystemInfo] ControllerTimeOffset (seconds),
-' which SetTime writes. There is no serial or network device: SendData and ReceiveData fail.
+' which SetTime writes. An I/O module's line ends in a loopback plug: what SendData sends on a module,
+' ReceiveData receives back from it.
 Imports FZPlatform
 
 Namespace FZ_FormBase
@@ -49,13 +50,25 @@ Namespace FZ_FormBase
             Return NORMAL_END
         End Function
 
+        ''' <summary>The bytes sent on each I/O module, not yet received back.</summary>
+        Private Shared ReadOnly s_loopback As New Dictionary(Of String, List(Of Byte))
+
         Public Shared Function SendData(ByVal ioModule As String, ByRef data As Byte(), ByVal length As Integer, ByVal target As String, ByVal timeout As Integer) As Integer
-            Return ERROR_END
+            SyncLock s_loopback
+                If Not s_loopback.ContainsKey(ioModule) Then s_loopback(ioModule) = New List(Of Byte)
+                s_loopback(ioModule).AddRange(data.Take(length))
+            End SyncLock
+            Return NORMAL_END
         End Function
 
         Public Shared Function ReceiveData(ByVal ioModule As String, ByRef data As Byte(), ByRef length As Integer, ByVal target As String, ByVal timeout As Integer) As Integer
-            length = 0
-            Return ERROR_END
+            SyncLock s_loopback
+                Dim line As List(Of Byte) = Nothing
+                data = If(s_loopback.TryGetValue(ioModule, line), line.ToArray(), New Byte() {})
+                length = data.Length
+                s_loopback.Remove(ioModule)
+            End SyncLock
+            Return NORMAL_END
         End Function
 
     End Class
