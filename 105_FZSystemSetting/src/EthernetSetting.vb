@@ -74,8 +74,9 @@ Partial Public Class EthernetSetting
     End Sub
 
     Sub SaveSetting()
-        ' A disabled panel saves nothing, and the stored values stay as they were.
-        If Me.Enabled = False Then Exit Sub
+        ' A disabled panel saves nothing, and the stored values stay as they were. (Mono disables
+        ' the window behind the save's progress window too: that leaves the panel's own setting.)
+        If Me.Enabled = False AndAlso Me.TopLevelControl.Enabled Then Exit Sub
 
         Dim wins As String = ""
         Dim wins2 As String = ""
