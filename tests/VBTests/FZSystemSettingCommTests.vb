@@ -9,8 +9,16 @@ Partial Public Class FZSystemSettingTests
         Return DataStore.SystemIni().GetValue(section, key, Nothing)
     End Function
 
+    ''' <summary>Hooks earlier tests left waiting for a message that never came take one shown here, not the next prompt.</summary>
+    Private Shared Sub TakeLeftoverMessageHooks()
+        Using leftover As New FZ_CustomControl.MessageDialog("", "", MessageBoxButtons.OK), closer As New Timer With {.Interval = 300, .Enabled = True}
+            AddHandler closer.Tick, Sub() leftover.Close()
+            leftover.ShowDialog()
+        End Using
+    End Sub
+
     <Fact>
-    Public Sub SerialPageSavesTheLineAndItsMonitorReceivesTheTestStringSent()
+    Public Sub SerialPageSavesTheLineItsMonitorReceivesTheTestStringSentAndLeavingPutsBackTheSavedLine()
         UseSampleData()
         DataStore.SystemIni().SetValue("IoModule", "ioIdent1", "SerialNormal")
         Run(Sub(f)
@@ -20,7 +28,10 @@ Partial Public Class FZSystemSettingTests
                 Assert.False(Update(page))
                 Assert.Equal("9600", Sys("SerialNormal", "baudRate"))
                 Assert.Equal("30", Sys("SerialNormal", "timeout"))
+                ' The monitor runs on the values shown; leaving the page without applying them puts back the saved ones.
+                SettingUIRun.Find(Of ComboBox)(page, "cmbBPS").SelectedIndex = 0
                 SettingUIRun.Find(Of TabControl)(page, "tabSerial").SelectedIndex = 1
+                Assert.Equal("2400", Sys("SerialNormal", "baudRate"))
                 FZ_PanDA_T.Click(SettingUIRun.Find(Of Control)(page, "btnTestSend"))
                 Dim monitor As TextBox = SettingUIRun.Find(Of TextBox)(page, "txtMonitor")
                 Dim until As Date = Date.Now.AddSeconds(5)
@@ -30,6 +41,11 @@ Partial Public Class FZSystemSettingTests
                 End While
                 Assert.Contains("Send: TEST STRING", monitor.Text)
                 Assert.Contains("Receive: TEST STRING", monitor.Text)
+                TakeLeftoverMessageHooks()
+                Dim asked = FZ_PanDA_T.OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnNo").PerformClick())
+                Open(Of StartupForm)(f, "StartupForm")
+                Assert.True(asked())
+                Assert.Equal("9600", Sys("SerialNormal", "baudRate"))
             End Sub)
     End Sub
 
@@ -88,11 +104,7 @@ Partial Public Class FZSystemSettingTests
         Run(Sub(f)
                 Dim page As TcpNormal = Open(Of TcpNormal)(f, "TcpNormal")
                 SettingUIRun.Find(Of FZ_CustomControl.NumericBox)(page, "numPortNumber").Value = 9700
-                ' Hooks earlier tests left waiting for a message that never came take this one, not the prompt.
-                Using leftover As New FZ_CustomControl.MessageDialog("", "", MessageBoxButtons.OK), closer As New Timer With {.Interval = 300, .Enabled = True}
-                    AddHandler closer.Tick, Sub() leftover.Close()
-                    leftover.ShowDialog()
-                End Using
+                TakeLeftoverMessageHooks()
                 Assert.True(Update(page, "btnYes"))
             End Sub)
         Assert.Equal("9700", FileValue("TcpNormal", "portNo"))
