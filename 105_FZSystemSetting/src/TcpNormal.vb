@@ -65,7 +65,7 @@ Public Class TcpNormal
 
         Try
             SetupMenuLabel()
-            ' IoModuleName is only filled here, so LoadSetting must run before any read or write
+            ' IoModuleName is filled here and in InitializeSetting, so those must run before any read or write
             ' of the module keys.
             GetSystemData("IoModule", "ioIdent2", IoModuleName)
             ' Bit 64 of IoModuleUseInfo selects EthernetSetting2. The same test recurs in
