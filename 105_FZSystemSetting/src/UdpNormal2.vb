@@ -7,7 +7,7 @@ Public Class UdpNormal2
     Inherits FZ_SysSetFormBase
 
     ''' <summary>
-    ''' This is filled by LoadSetting from IoModule/ioIdent2 and is the section name for every
+    ''' This is filled by InitializeSetting and LoadSetting from IoModule/ioIdent2 and is the section name for every
     ''' Ethernet key read or written here.
     ''' </summary>
     Dim IoModuleName As String = ""
