@@ -27,6 +27,13 @@ Partial Public Class EthernetSetting
 
     Public Event SettingChanged As SettingChangedEventHandler
 
+    Private ownerform As FZ_PanDAForm.FZ_PanDAForm
+    Private IoModuleName As String
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
 #End Region
 
 #Region " Method "
@@ -67,8 +74,9 @@ Partial Public Class EthernetSetting
     End Sub
 
     Sub SaveSetting()
-        ' A disabled panel saves nothing, and the stored values stay as they were.
-        If Me.Enabled = False Then Exit Sub
+        ' A disabled panel saves nothing, and the stored values stay as they were. (Mono disables
+        ' the window behind the save's progress window too: that leaves the panel's own setting.)
+        If Me.Enabled = False AndAlso Me.TopLevelControl.Enabled Then Exit Sub
 
         Dim wins As String = ""
         Dim wins2 As String = ""

@@ -24,6 +24,7 @@ namespace FZ_CustomControl
 		Cls = 0, EXTERNAL = 0, TypeBYTE = 0, DATA_BOOL = 0, SETTING = 2, TypeBYTE_ARRAY = 2, DATA_REAL = 2, TYPE_DOUBLE = 2, string_type = 3,
 		NUL = 0, COMMON = 0, DATAMEMORY = 0, Data = 0, IB_NONE = 0, TYPE_DEF = 0, CTRL_NO_TYPE = 0, DATA_TYPE_INTEGER = 1, IB_DOUBLE = 2, DT_REAL = 2, CTRL_REAL_TYPE = 2,
 		DATA_TYPE_STRING = 3, AsString = 3, Ascii = 3, DisplayOnlyString = 3,
+		Undefined = 0, UNDEFINED = 0, NONE_DATATYPE = 0, DT_NONE = 0, NOTYPE = 0, DATANONE = 0, DATATYPE_NONE = 0, NOCHECK = 0, X = 0, NOMAL = 0, LOCALREG = 0, IO_DATA_LOCAL = 0, LOCAL_DATA = 0, DATA_WORD_D = 1, t_Byte = 1, INTEGER_TYPE = 1, SHORT = 1, INT1 = 1, SIGN = 1, NUMERICVALUE = 2, StringType = 3, Str = 3, CHAR = 3,
 	}
 
 	/// <summary>
@@ -42,6 +43,7 @@ namespace FZ_CustomControl
 		BS_PUSH = 0,
 		Brush = 0, CommandButton4 = 0, Radio = 0, ToolBarButton = 0, none = 0,
 		Icon = 0, Dialog = 0, BS_NOMAL = 0, GTBUTTON = 0, TextButton = 0,
+		DETAIL = 0, buttonNormal = 0, quickoff = 0, Simple = 0, Indeterminacy = 0, TriState = 0, Standard1 = 0, CHANGE_BUTTON = 0,
 	}
 
 	/// <summary>
@@ -57,5 +59,6 @@ namespace FZ_CustomControl
 		Scene = 0, Each = 0, NONE = 0,
 		ASCENDSTYLE = 0, Calculate = 0, HORIZONTAL = 0, SELECTSTYLE = 0, SLIDER_MODE_NORDER = 0, SLIDER_MODE_NORMAL = 0, STYLE_1BYTE = 0,
 		DSUB_HORIZONTAL = 0, ByReal = 0, ByInteger = 0, AS_ScalarMode = 0, CtrlScalarMode = 0, ARRAYSTYLE_NONE = 0,
+		t_FixedDecimal = 0, ASC = 0, Nomal = 0, LEFTHORIZONTAL = 0, DEC = 0, BINARY = 0, AllLeft = 0,
 	}
 }

@@ -39,6 +39,8 @@ Namespace FZ_FormBase
             macroPath
             pathData
             FirstFolderPath
+            DATA_FOLDER_PATH
+            System
         End Enum
 
         Public Enum SystemInfoKind
@@ -59,6 +61,21 @@ Namespace FZ_FormBase
             FZVersion
             OFFLINE_FLAG
             SYS_ACTMODE
+            FS_SYSTEM_CAMTYPE
+            UI_JiBo
+            CoaxiaLinkCamNum
+            FZ_CTRL_INFO
+            Capability
+            SystemType
+            STS_COMMUNICATION
+            IoModuleUseInfo
+            SystemBitData
+            IO_MODULE_INFO
+            ModelCode
+            Hardware_Option
+            SupportedFeature
+            machineKind
+            SIA_CFG1
         End Enum
 
         Public Enum OperatingMode
@@ -75,6 +92,23 @@ Namespace FZ_FormBase
             offline_dual
             online_single
             online_dual
+            SemiEA
+            Maintenance
+            ONLINE_MODE
+            MultiLine
+            goRobot
+            Run
+            Release
+            OPE_MODE_PAUSE
+            Software
+            OPERATING_MODE_SLAVE
+            Teaching
+            OPERATING_MODE_RUN
+            RunMode
+            GAI
+            Inspection
+            CoreControl
+            Runnning
         End Enum
 
         Public Enum MemoryInfoKind
@@ -463,7 +497,7 @@ Namespace FZ_FormBase
         End Function
 
         Public Shared Function GetIoModuleIdent(ByVal moduleNo As Integer) As String
-            Return DataStore.SystemIni().GetValue("IoModule", "Module" & moduleNo.ToString(), "")
+            Return DataStore.SystemIni().GetValue("IoModule", "ioIdent" & moduleNo.ToString(), "")
         End Function
 
         Public Shared Function GetUnitInfo(ByVal unitNo As Integer, ByVal kind As UnitInfoKind) As Integer
