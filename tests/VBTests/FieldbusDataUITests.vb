@@ -57,7 +57,7 @@ Public Class FieldbusDataUITests
     <Fact>
     Public Sub EtherCatSizeSplitsIntoDintAndLrealListsAndOnlyTheirTabsAreOffered()
         UseSampleData()
-        FZPlatform.DataStore.SystemIni().SetValue("IoModule", "Module3", "EtherCAT")
+        FZPlatform.DataStore.SystemIni().SetValue("IoModule", "ioIdent3", "EtherCAT")
         ' Low 16 bits 32 bytes: 8 DINT; high 16 bits 16 bytes: 2 LREAL.
         FZPlatform.DataStore.SystemIni().SetValue("EtherCAT", "outputDataSize0", (&H100020).ToString())
         FZPlatform.DataStore.Save()
