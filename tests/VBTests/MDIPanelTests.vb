@@ -145,19 +145,42 @@ Public Class MDIPanelTests
     <Fact>
     Public Sub DispSetupBtnOpensTheSetupOfItsUnit()
         FZ_PanDA_T.UseStartedSampleData()
-        ' The unit's setup program is not there: the button tells that the screen could not be opened.
-        DataStore.SceneIni(0).SetValue("Unit5", DataStore.KEY_ITEM_IDENT, "NoProgram")
+        ' The setup of unit 3 runs If_UI.exe 3 0 as a program of its own: it is ended once it runs.
+        Dim started As String = Nothing
+        Dim watcher As New Threading.Thread(Sub()
+                                                Dim until As Date = Date.Now.AddSeconds(60)
+                                                While started Is Nothing AndAlso Date.Now < until
+                                                    For Each proc As String In Directory.GetDirectories("/proc").Select(Function(d) Path.GetFileName(d)).Where(Function(d) d.All(AddressOf Char.IsDigit))
+                                                        Try
+                                                            Dim cmd As String = File.ReadAllText("/proc/" & proc & "/cmdline").Replace(ChrW(0), " ")
+                                                            Dim parent As String = File.ReadAllText("/proc/" & proc & "/stat").Split(")"c).Last().Split(" "c)(2)
+                                                            If cmd.Contains("If_UI.exe") AndAlso CInt(parent) = Process.GetCurrentProcess().Id Then
+                                                                started = cmd
+                                                                Process.GetProcessById(CInt(proc)).Kill()
+                                                            End If
+                                                        Catch
+                                                        End Try
+                                                    Next
+                                                    Threading.Thread.Sleep(100)
+                                                End While
+                                            End Sub)
         FZ_PanDA_T.RunMain(Sub(w)
                                FZ_PanDA_T.EditLayout0(w)
                                Dim button As MDI_DispSetupBtn.DispSetupBtn_40 = AddPanel(Of MDI_DispSetupBtn.DispSetupBtn_40)(w)
                                SetPanel(Of MDI_DispSetupBtn.DispSetupBtn_40_setting)(button, Sub(f)
-                                                                                                SettingUIRun.Find(Of FZ_CustomControl.UnitComboBox)(f, "cmbUnit").ItemNo = 5
-                                                                                                SettingUIRun.Find(Of TextBox)(f, "txtCaption").Text = "Setup 5"
+                                                                                                SettingUIRun.Find(Of FZ_CustomControl.UnitComboBox)(f, "cmbUnit").ItemNo = 3
+                                                                                                SettingUIRun.Find(Of TextBox)(f, "txtCaption").Text = "Setup If"
                                                                                                 OK(f)
                                                                                             End Sub)
                                FZ_PanDA_T.EndEditing(w)
                                Dim setup As Button = SettingUIRun.Find(Of Button)(button, "btnSetup")
-                               Assert.Equal("Setup 5", setup.Text)
+                               Assert.Equal("Setup If", setup.Text)
+                               watcher.Start()
+                               setup.PerformClick()
+                               watcher.Join()
+                               Assert.EndsWith("If_UI.exe 3 0 ", started)
+                               ' A unit whose setup program is not there: the screen could not be opened.
+                               DataStore.SceneIni(0).SetValue("Unit3", DataStore.KEY_ITEM_IDENT, "NoProgram")
                                Dim failed = FZ_PanDA_T.OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) m.Close())
                                setup.PerformClick()
                                Assert.True(failed())
