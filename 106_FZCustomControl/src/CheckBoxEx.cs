@@ -76,7 +76,10 @@ namespace FZ_CustomControl
 
 		protected override void OnCheckStateChanged(EventArgs e)
 		{
-			if (!loading)
+			// No change event while the window is being built: the designer sets the state before
+			// the window's lists are filled.
+			Form form = FindForm();
+			if (!loading && form != null && form.Visible)
 				base.OnCheckStateChanged(e);
 		}
 

@@ -59,7 +59,7 @@ Public Class FZSystemSettingTests
                 Assert.Equal({"Startup", "Camera", "Communication", "Other", "User custom"}, sections)
                 Assert.IsType(Of StartupForm)(SettingUIRun.Find(Of Panel)(f, "pnlSettingForm").Controls(0))
                 Dim pages As List(Of TreeNode) = Nodes(f).Where(Function(n) n.Nodes.Count = 0 AndAlso CStr(n.Tag) <> "").ToList()
-                Assert.Equal(17, pages.Count)
+                Assert.Equal(19, pages.Count)
                 For Each node As TreeNode In pages
                     Dim errorShown = FZ_PanDA_T.OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) m.Close())
                     SettingUIRun.Find(Of TreeView)(f, "mainTree").SelectedNode = node
