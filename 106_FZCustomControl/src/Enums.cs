@@ -11,6 +11,7 @@ namespace FZ_CustomControl
 		INT = 1, Integer = 1, INT16_RANGE0_T = 1, TYP_U8 = 1, BOOL = 1, BIT = 1,
 		REAL_TYPE = 2, DECIMAL = 2, FZ_MONDATSUCTRL_TYPEDATA = 2,
 		STRING = 3, TEXT = 3, tString = 3, STRING_ = 3, PRC_TEXT_DATA = 3,
+		NULL = 0, SYSTEM = 0,
 	}
 
 	/// <summary>
@@ -31,5 +32,6 @@ namespace FZ_CustomControl
 	public enum ARRAYSTYLE
 	{
 		TILE = 0, MULTIPLE = 0, UP_TO_DOWN = 0, ROW = 0, NUMROL1 = 0, LRUD = 0,
+		NULL = 0,
 	}
 }
