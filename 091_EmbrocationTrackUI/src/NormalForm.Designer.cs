@@ -962,6 +962,7 @@ namespace EmbrocationTrack_UI
             {
                 tcNormal.TabPages[2].Controls.Add(grpDispSetting);
                 grpDispSetting.Location = new System.Drawing.Point(13, 381 + 179);
+                figsetEmbrocationTrack.ImageWindow = imgMain;
                 // 2値化画像の有無でチェックボックスの状態を変更
                 CheckBoxEx10.Checked = get_UnitDataN("binaryImage") != 0d;
             }
