@@ -381,6 +381,7 @@ namespace EmbrocationTrack_UI
 			this.cmbInspectionKind.Name = "cmbInspectionKind";
 			this.cmbInspectionKind.Location = new System.Drawing.Point(8, 48);
 			this.cmbInspectionKind.Size = new System.Drawing.Size(200, 24);
+			this.cmbInspectionKind.Items.AddRange(new object[] { "Width", "Length" });
 			this.cmbInspectionKind.DataIdent = "inspectionKind";
 			this.grpJudgeCond.Controls.Add(this.cmbInspectionKind);
 			this.lmtLenLong.Name = "lmtLenLong";

@@ -1,0 +1,67 @@
+using System.Windows.Forms;
+using FZ_CustomControl;
+using Xunit;
+
+namespace CSTests
+{
+	/// <summary>046 EcCircleSearch_UI (EcCircleSearch_UI.exe 52): the circle search's setting window.</summary>
+	public class EcCircleSearchUITests
+	{
+		private const int Unit = 52;
+
+		[Fact]
+		public void JudgementTabWithoutAFigureShowsTheWarningsInstead()
+		{
+			ItemUIRun.UseSampleData();
+			ItemUIRun.Run("EcCircleSearch_UI", Unit, form =>
+			{
+				ItemUIRun.Find<TabControl>(form, "tcNormal").SelectedIndex = 4;
+				Assert.True(ItemUIRun.Find<LabelEx>(form, "lblWarning").Visible);
+				Assert.False(ItemUIRun.Find<GroupPanel>(form, "grpJudgeCondition").Visible);
+				Assert.Equal(4, ItemUIRun.Find<SetupImageWindow>(form, "imgMain").subNo);
+			});
+		}
+
+		[Fact]
+		public void RadiusOutOfRangeIsRefusedAndTheSettingIsKeptAfterOkOnly()
+		{
+			ItemUIRun.UseSampleData();
+			ItemUIRun.Run("EcCircleSearch_UI", Unit, form =>
+			{
+				ItemUIRun.Find<TabControl>(form, "tcNormal").SelectedIndex = 4;
+				ValueSetControl radius = ItemUIRun.Find<ValueSetControl>(form, "ValRadius1");
+				ItemUIRun.Type(radius, "10000");
+				Assert.Equal(50, radius.Value);
+				ItemUIRun.Type(radius, "120");
+				Assert.Equal(120, ItemUIRun.Find<ValueSetControl>(form, "ValRadius2").Value);
+				ItemUIRun.Click(form, "rdoCircleType2");
+				ItemUIRun.Click(form, "btnOK");
+			});
+			Assert.Equal("120", ItemUIRun.FileValue(Unit, "setRadius"));
+			Assert.Equal("2", ItemUIRun.FileValue(Unit, "circleType"));
+			ItemUIRun.Run("EcCircleSearch_UI", Unit, form =>
+			{
+				ItemUIRun.Find<TabControl>(form, "tcNormal").SelectedIndex = 4;
+				ItemUIRun.Click(form, "rdoCircleType1");
+				ItemUIRun.Click(form, "btnCancel");
+			});
+			Assert.Equal("2", ItemUIRun.FileValue(Unit, "circleType"));
+		}
+
+		[Fact]
+		public void ReferenceUnitTypeEnablesTheUnitChoice()
+		{
+			ItemUIRun.UseSampleData();
+			ItemUIRun.Run("EcCircleSearch_UI", Unit, form =>
+			{
+				ItemUIRun.Find<TabControl>(form, "tcNormal").SelectedIndex = 2;
+				Assert.False(ItemUIRun.Find<GroupPanel>(form, "grpRefUnit").Enabled);
+				ItemUIRun.Click(form, "rdoRefUnitType");
+				Assert.True(ItemUIRun.Find<GroupPanel>(form, "grpRefUnit").Enabled);
+				Assert.False(ItemUIRun.Find<StandardSet>(form, "stdsetRefPos").Enabled);
+				ItemUIRun.Click(form, "btnOK");
+			});
+			Assert.Equal("1", ItemUIRun.FileValue(Unit, "refType"));
+		}
+	}
+}
