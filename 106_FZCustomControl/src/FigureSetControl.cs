@@ -28,7 +28,9 @@ namespace FZ_CustomControl
 	/// drawn over ImageWindow. In the edit mode (SwitchEditMode) a drag on the image draws a new
 	/// figure of FigureKind (0 rectangle, 1 circle), the delete button drops the last one; each change
 	/// is written to the unit (SetUnitFigure) and raises FigureChanged. The data of the figures is
-	/// one integer array, five numbers a figure: kind, x1, y1, x2, y2 (image points).
+	/// one integer array: a header word (the number of figures in the upper 16 bits, the size of
+	/// the figure words in bytes in the lower 16), then five words a figure: kind, x1, y1, x2, y2
+	/// (image points). No figure is {0}.
 	/// </summary>
 	public partial class FigureSetControl : ControlBase
 	{
@@ -117,16 +119,30 @@ namespace FZ_CustomControl
 
 		public void GetFigureData(ref int[] data)
 		{
-			data = figures.ToArray();
+			data = ToFigureData(figures);
 		}
 
 		public void SetFigureData(int[] data)
 		{
-			figures = new List<int>(data ?? new int[0]);
-			if (figures.Count % FIGURE_SIZE != 0)
-				figures.RemoveRange(figures.Count - figures.Count % FIGURE_SIZE, figures.Count % FIGURE_SIZE);
+			figures = new List<int>();
+			if (data != null && data.Length > 0)
+			{
+				int words = Math.Min(data.Length - 1, ((data[0] & 0xFFFF) + 3) / 4);
+				words -= words % FIGURE_SIZE;
+				for (int i = 1; i <= words; i++)
+					figures.Add(data[i]);
+			}
 			if (imageWindow != null)
 				imageWindow.Invalidate();
+		}
+
+		/// <summary>The figure data of the figure words: the header, then the words.</summary>
+		public static int[] ToFigureData(IList<int> words)
+		{
+			int[] data = new int[words.Count + 1];
+			data[0] = ((words.Count / FIGURE_SIZE) << 16) | (words.Count * 4);
+			words.CopyTo(data, 1);
+			return data;
 		}
 
 		/// <summary>Switches between showing the figures and drawing them.</summary>
@@ -171,7 +187,7 @@ namespace FZ_CustomControl
 		private void Changed()
 		{
 			if (UnitNo >= 0 && figureNo >= 0)
-				FZ_FormBase.FZ_FormBase.SetUnitFigure(UnitNo, figureNo, figures.ToArray());
+				FZ_FormBase.FZ_FormBase.SetUnitFigure(UnitNo, figureNo, ToFigureData(figures));
 			if (imageWindow != null)
 				imageWindow.Invalidate();
 			if (!StopChangeEvent && FigureChanged != null)

@@ -30,7 +30,7 @@ namespace FZ_CustomControl
 			this.SetStyle(ControlStyles.AllPaintingInWmPaint | ControlStyles.OptimizedDoubleBuffer | ControlStyles.ResizeRedraw | ControlStyles.UserPaint, true);
 			this.BackColor = Color.Black;
 			this.Size = new Size(320, 240);
-			this.ImageSize = new Size(640, 480);
+			this.ImageSize = FZPlatform.Measurement.ImageSize();
 			this.DrawColor = Color.Yellow;
 			this.DrawWidth = 1;
 		}

@@ -42,7 +42,7 @@ namespace FZ_CustomControl
 		public bool ZeroPaddingIgnored { get; set; }
 		public int SmallChange { get { return trackBar.SmallChange; } set { trackBar.SmallChange = value; } }
 		public int LargeChange { get { return trackBar.LargeChange; } set { trackBar.LargeChange = value; } }
-		public int TickFrequency { get { return trackBar.TickFrequency; } set { trackBar.TickFrequency = value; } }
+		public double TickFrequency { get { return trackBar.TickFrequency; } set { trackBar.TickFrequency = (int)Math.Round(value); } }
 		public TickStyle TickStyle { get { return trackBar.TickStyle; } set { trackBar.TickStyle = value; } }
 
 		/// <summary>The track covers MinValue..MaxValue in steps of the last decimal.</summary>

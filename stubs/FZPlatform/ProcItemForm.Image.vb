@@ -20,7 +20,7 @@ Namespace ProcItemForm
             Return FZ_FormBase.FZ_FormBase.GetUnitFigure(unitNo, figNo, kind, data)
         End Function
 
-        Public Function SetUnitFigure(ByVal figNo As Integer, ByVal data() As Integer) As Integer
+        Public Function SetUnitFigure(ByVal figNo As Integer, ByRef data() As Integer) As Integer
             Return FZ_FormBase.FZ_FormBase.SetUnitFigure(unitNo, figNo, data)
         End Function
 
