@@ -647,7 +647,7 @@ namespace CameraImageHDR_UI
 			// _updateFlag stays 1 while stored data is reloaded into the controls and is cleared
 			// before additional parameters are fetched.
 			_updateFlag = 1;
-			cmbCameraNo.SelectedIndex = (int)Math.Round(get_UnitDataN("cameraNo"));
+			cmbCameraNo.SelectedValue = (int)Math.Round(get_UnitDataN("cameraNo"));
 			switch (iMachineKind)
 			{
 				case 1:

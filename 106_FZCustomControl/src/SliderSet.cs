@@ -40,7 +40,7 @@ namespace FZ_CustomControl
 		public int Interval { get; set; }
 		public int PushMargin { get; set; }
 		public bool ZeroPaddingIgnored { get; set; }
-		public int SmallChange { get { return trackBar.SmallChange; } set { trackBar.SmallChange = value; } }
+		public double SmallChange { get { return trackBar.SmallChange; } set { trackBar.SmallChange = (int)Math.Round(value); } }
 		public int LargeChange { get { return trackBar.LargeChange; } set { trackBar.LargeChange = value; } }
 		public double TickFrequency { get { return trackBar.TickFrequency; } set { trackBar.TickFrequency = (int)Math.Round(value); } }
 		public TickStyle TickStyle { get { return trackBar.TickStyle; } set { trackBar.TickStyle = value; } }

@@ -28,6 +28,7 @@ Namespace FZ_FormBase
             PathMedPackage
             SCENE_DATA
             TABS_DATA
+            Root
         End Enum
 
         Public Enum SystemInfoKind
@@ -40,6 +41,8 @@ Namespace FZ_FormBase
             HardwareID
             HardwareFunctionList
             CheckUsbDrive
+            TypeOnAF
+            Inspect
         End Enum
 
         Public Enum OperatingMode
