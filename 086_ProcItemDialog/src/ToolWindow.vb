@@ -2,7 +2,7 @@
 ''' A tool window of a processing item's setting dialog: a panel bound to one unit, which the
 ''' dialog loads with the node of the item's UI definition and tells of focus and value changes.
 ''' </summary>
-Public Class ToolWindow
+Partial Public Class ToolWindow
     Inherits UserControl
 
     Private m_unitNo As Integer = -1

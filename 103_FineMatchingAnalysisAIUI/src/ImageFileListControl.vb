@@ -19,9 +19,9 @@ Public Class ImageFileListControl
 
 
     Private m_model As Model
-    Private m_imageFileGridViews As List(Of ImageFileGridView)
+    Private m_imageFileGridViews As New List(Of ImageFileGridView)
     Private m_listType As ListTypeValue
-    Private m_childToolWindowForms As List(Of ToolWindowForm)
+    Private m_childToolWindowForms As New List(Of ToolWindowForm)
     Private m_selectedToolWindowForm As ToolWindowForm
     Private m_viewImageWindow As ViewImageWindow
     Private m_figureSetDialogSize As Size

@@ -45,7 +45,7 @@ Partial Class ImageFileSettingPage
 		Me.tslNumberOfImageFile = New System.Windows.Forms.ToolStripLabel()
 		Me.tslImageFile = New System.Windows.Forms.ToolStripLabel()
 		Me.tspImageFileListTop = New FineMatchingAnalysisAI_UI.ImageFileListControl()
-		Me.dgvImageFileList = New FZ_CustomControlXP.ImageFileGridView()
+		Me.dgvImageFileList = New ImageFileGridView()
 		Me.tsmFixReferenceErrorWindowEnabledTimer = New System.Windows.Forms.Timer(Me.components)
 		Me.menuMain.SuspendLayout()
 		Me.tspImageListBottom.SuspendLayout()
@@ -285,6 +285,6 @@ Partial Class ImageFileSettingPage
     Friend WithEvents tslImageFileNG As System.Windows.Forms.ToolStripLabel
     Friend WithEvents tslImageFileOK As System.Windows.Forms.ToolStripLabel
     Friend WithEvents tspImageFileListTop As ImageFileListControl
-    Friend WithEvents dgvImageFileList As FZ_CustomControlXP.ImageFileGridView
+    Friend WithEvents dgvImageFileList As ImageFileGridView
     Friend WithEvents tsmFixReferenceErrorWindowEnabledTimer As System.Windows.Forms.Timer
 End Class

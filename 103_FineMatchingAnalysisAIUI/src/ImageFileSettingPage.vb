@@ -165,7 +165,7 @@ Public Class ImageFileSettingPage
 		dgvImageFileList.UseAnnotationEnable = False
 		dgvImageFileList.CustomContextMenuStrip = Nothing
 
-		Dim ctrls = New List(Of FZ_CustomControlXP.ImageFileGridView)
+		Dim ctrls = New List(Of ImageFileGridView)
 		ctrls.Add(dgvImageFileList)
 
 		tspImageFileListTop.InitializeControl(m_model, ctrls, True)
@@ -340,7 +340,7 @@ Public Class ImageFileSettingPage
 		OnUpdate(UpdateType.ToolWindow)
 	End Sub
 	Public Sub dgvImageFileList_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dgvImageFileList.CellEnter
-		Dim dgv = DirectCast(sender, FZ_CustomControlXP.ImageFileGridView)
+		Dim dgv = DirectCast(sender, ImageFileGridView)
 		' Header cells raise CellEnter with index -1, and they are ignored here.
 		If e.ColumnIndex < 0 Or dgv.Columns.Count <= e.ColumnIndex Then
 			Exit Sub

@@ -53,6 +53,20 @@ Public MustInherit Class Model
 		End Get
 	End Property
 
+	'画像ファイル (リスト内の位置で)
+	Public Overridable ReadOnly Property ImageFileList(ByVal index As Integer) As ImageFile
+		Get
+			Return Me.ImageFileList()(index)
+		End Get
+	End Property
+
+	'画像ファイル (種類で)
+	Default Public ReadOnly Property Item(ByVal imageType As ImageFile.ImageTypeValue) As List(Of ImageFile)
+		Get
+			Return Me.ImageFileList(imageType)
+		End Get
+	End Property
+
 	'画像ファイル数
 	Public Overridable ReadOnly Property ImageFileCount() As Integer
 		Get

@@ -434,7 +434,7 @@ Public Class ViewImageWindow
         Dim resultY As Double = Common.GetDoubleValue(m_model.UnitNo, "dispDefect.y")
         Dim xMag As Double = x
         Dim retMag As Double
-        Dim origin As System.Drawing.Point = CType(imgFileImage.SetupImageWindow, FZ_FormBase.ImageWindowS).origin
+        Dim origin As System.Drawing.Point = imgFileImage.SetupImageWindow.origin
         Dim p As Double = imgFileImage.SetupImageWindow.GetMagnification
         Dim wd As Integer
         Dim ht As Integer

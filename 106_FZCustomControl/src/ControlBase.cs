@@ -12,7 +12,7 @@ namespace FZ_CustomControl
 	/// writes a change back through the platform (TrySetData); TextIdent names its caption in the
 	/// text table of the form that opens it.
 	/// </summary>
-	public class ControlBase : UserControl
+	public partial class ControlBase : UserControl
 	{
 		private UnitDataLink link = new UnitDataLink();
 		private string textIdent = "";

@@ -12,6 +12,7 @@ namespace FZ_CustomControl
 		REAL_TYPE = 2, DECIMAL = 2, FZ_MONDATSUCTRL_TYPEDATA = 2,
 		STRING = 3, TEXT = 3, tString = 3, STRING_ = 3, PRC_TEXT_DATA = 3,
 		NULL = 0, SYSTEM = 0,
+		System_String = 3, IMAGE = 0, Figure = 0,
 	}
 
 	/// <summary>

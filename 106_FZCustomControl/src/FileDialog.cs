@@ -76,7 +76,7 @@ namespace FZ_CustomControl
 	/// <summary>
 	/// フォルダ選択: a folder (FolderName) typed in or picked in the FileExplorer below RootFolder.
 	/// </summary>
-	public class FolderBrowser : TextButtonBox
+	public partial class FolderBrowser : TextButtonBox
 	{
 		public string RootFolder = "";
 		public string[] ExSupportFolder;

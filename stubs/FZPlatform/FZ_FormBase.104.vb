@@ -29,6 +29,11 @@ Namespace FZ_FormBase
             SCENE_DATA
             TABS_DATA
             Root
+            fzPath
+            iniPath
+            macroPath
+            pathData
+            FirstFolderPath
         End Enum
 
         Public Enum SystemInfoKind
@@ -215,6 +220,10 @@ Namespace FZ_FormBase
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "Image"))
                 Case FzPathKind.SCENE_DATA, FzPathKind.TABS_DATA
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "Scene"))
+                Case FzPathKind.fzPath
+                    Return WithSeparator(DataStore.ProgramFolder())
+                Case FzPathKind.macroPath
+                    Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "PanDA"))
             End Select
             Return WithSeparator(DataStore.DataFolder())
         End Function
