@@ -77,6 +77,10 @@ Public Class SettingPageDialog
     End Sub
 
     Protected Overrides Sub OnFormClosed(ByVal e As FormClosedEventArgs)
+        ' The pages' tool windows close with the dialog.
+        For Each tool As Form In Me.OwnedForms
+            tool.Dispose()
+        Next
         If Not Me.Modal AndAlso Me.Owner Is Nothing Then ProcItemForm.Initialize.SetupOK = (Me.DialogResult = DialogResult.OK)
         MyBase.OnFormClosed(e)
     End Sub

@@ -301,7 +301,7 @@ Public Class ImageFileSettingPage
 		tsmFixReferenceErrorWindow.Enabled = False
 	End Sub
 
-	Private Sub tsmFixReferenceErrorWindow_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmFixReferenceErrorWindow.Click, tsmFixReferenceErrorWindow.Click
+	Private Sub tsmFixReferenceErrorWindow_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmFixReferenceErrorWindow.Click
 		tsmSelectImageWindow.Enabled = False
 		ShowTool(DirectCast(DirectCast(sender, ToolStripMenuItem).Tag, ToolWindowForm))
 	End Sub

@@ -222,8 +222,6 @@ Namespace FZ_FormBase
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "Scene"))
                 Case FzPathKind.fzPath
                     Return WithSeparator(DataStore.ProgramFolder())
-                Case FzPathKind.macroPath
-                    Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "PanDA"))
             End Select
             Return WithSeparator(DataStore.DataFolder())
         End Function
@@ -233,6 +231,9 @@ Namespace FZ_FormBase
         End Function
 
         Public Shared Function GetAbsolutePath(ByVal path As String) As String
+            ' The disks of the controller ("<RAMDisk>\...", "<USBDisk>\...") are folders of the data folder.
+            Dim disk As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(If(path, ""), "^<(RAMDisk|USBDisk)>")
+            If disk.Success Then Return GetFzPath(FzPathKind.FirstFolderPath) & disk.Groups(1).Value & path.Substring(disk.Length)
             If System.IO.Path.IsPathRooted(LocalPath(path)) Then Return path
             Return System.IO.Path.Combine(GetCoreRAPath(), path)
         End Function

@@ -1,0 +1,84 @@
+Imports System.Reflection
+
+''' <summary>103 FineMatchingAnalysisAI_UI (FineMatchingAnalysisAI_UI.exe 64): the pages of the fine matching AI item in their dialog.</summary>
+Public Class FineMatchingAnalysisAIUITests
+
+    Private Const UNIT As Integer = 64
+
+    ''' <summary>Three images in the folder Parts of the data folder's USBDisk.</summary>
+    Private Shared Sub MakeImages(ByVal folder As String)
+        Dim parts As String = Path.Combine(folder, "USBDisk", "Parts")
+        Directory.CreateDirectory(parts)
+        For i As Integer = 1 To 3
+            Using bmp As New System.Drawing.Bitmap(32, 24)
+                bmp.Save(Path.Combine(parts, "part" & i.ToString() & ".bmp"), System.Drawing.Imaging.ImageFormat.Bmp)
+            End Using
+        Next
+    End Sub
+
+    Private Shared Function Page(ByVal dlg As Form, ByVal index As Integer) As ProcItemDialog.ProcItemSettingPage
+        Return DirectCast(dlg, ProcItemDialog.SettingPageDialog).Pages(index)
+    End Function
+
+    ''' <summary>The content of the tool window that the page's menu item opens.</summary>
+    Private Shared Function OpenTool(ByVal dlg As Form, ByVal pageIndex As Integer, ByVal menuItem As String) As Control
+        Dim menu As MenuStrip = SettingUIRun.Find(Of MenuStrip)(Page(dlg, pageIndex), "menuMain")
+        Dim item As ToolStripMenuItem = DirectCast(menu.Items(menuItem), ToolStripMenuItem)
+        item.PerformClick()
+        Return DirectCast(item.Tag, ProcItemDialog.ToolWindowForm).Content
+    End Function
+
+    ''' <summary>An item of the grid's context menu.</summary>
+    Private Shared Function MenuItem(ByVal grid As DataGridView, ByVal name As String) As ToolStripMenuItem
+        Return DirectCast(grid.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(grid, Nothing), ToolStripMenuItem)
+    End Function
+
+    ''' <summary>Ticks the node's check box as the user's click on it does.</summary>
+    Private Shared Sub Tick(ByVal tree As TreeView, ByVal node As TreeNode)
+        Dim y As Integer = node.Bounds.Top + node.Bounds.Height \ 2
+        For x As Integer = 0 To node.Bounds.Left
+            If tree.HitTest(x, y).Location = TreeViewHitTestLocations.StateImage Then
+                tree.GetType().GetMethod("FileExplorerEx_NodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tree, {tree, New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, x, y)})
+                Return
+            End If
+        Next
+        Throw New Exception("no check box")
+    End Sub
+
+    ''' <summary>Opens the image selection, ticks USBDisk/Parts; the grid of the page.</summary>
+    Private Shared Function SelectParts(ByVal dlg As Form) As DataGridView
+        Dim window As Control = OpenTool(dlg, 0, "tsmSelectImageWindow")
+        Dim tree As TreeView = SettingUIRun.Find(Of TreeView)(window, "tvExplorer")
+        Dim usb As TreeNode = tree.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text.EndsWith("USBDisk"))
+        usb.Expand()
+        Tick(tree, usb.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text.EndsWith("Parts")))
+        Return SettingUIRun.Find(Of DataGridView)(Page(dlg, 0), "dgvImageFileList")
+    End Function
+
+    <Fact>
+    Public Sub TickedFolderAddsItsImagesWhoseTypesAreKeptAfterOk()
+        MakeImages(UseSampleData())
+        SettingUIRun.Run("FineMatchingAnalysisAI_UI", UNIT, Sub(dlg)
+                                                              Dim grid As DataGridView = SelectParts(dlg)
+                                                              Assert.Equal(3, grid.Rows.Count)
+                                                              grid.Rows(0).Selected = True
+                                                              MenuItem(grid, "cmsImageTypeOK").PerformClick()
+                                                              SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
+                                                          End Sub)
+        Dim files() As String = FileValue(UNIT, "settingOptimization.imageFileList.fileNameList").Split(ControlChars.Tab)
+        Assert.Equal({"<USBDisk>\Parts\part1.bmp", "<USBDisk>\Parts\part2.bmp", "<USBDisk>\Parts\part3.bmp"}, files.OrderBy(Function(f) f).ToArray())
+        ' One image is OK (0), the others still unknown (3).
+        Assert.Equal({"0", "3", "3"}, FileValue(UNIT, "settingOptimization.imageFileList.imageTypeList").Split(ControlChars.Tab).OrderBy(Function(t) t).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub CancelLeavesTheImageListAsItWas()
+        MakeImages(UseSampleData())
+        SettingUIRun.Run("FineMatchingAnalysisAI_UI", UNIT, Sub(dlg)
+                                                              Assert.Equal(3, SelectParts(dlg).Rows.Count)
+                                                              SettingUIRun.Find(Of Button)(dlg, "btnCancel").PerformClick()
+                                                          End Sub)
+        Assert.Equal("", FileValue(UNIT, "settingOptimization.imageFileList.fileNameList"))
+    End Sub
+
+End Class
