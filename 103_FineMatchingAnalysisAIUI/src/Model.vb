@@ -318,6 +318,7 @@ Public MustInherit Class Model
 				count += 1
 			End If
 		Next
+		FZ_FormBase.FZ_FormBase.SetUnitData(unitNo, "learningData.imageFileList.number", count)
 	End Sub
 
 	Public Sub SaveAnnotationEnable()

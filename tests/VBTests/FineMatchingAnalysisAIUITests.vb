@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports FZPlatform
 
 ''' <summary>103 FineMatchingAnalysisAI_UI (FineMatchingAnalysisAI_UI.exe 64): the pages of the fine matching AI item in their dialog.</summary>
 Public Class FineMatchingAnalysisAIUITests
@@ -79,6 +80,26 @@ Public Class FineMatchingAnalysisAIUITests
                                                               SettingUIRun.Find(Of Button)(dlg, "btnCancel").PerformClick()
                                                           End Sub)
         Assert.Equal("", FileValue(UNIT, "settingOptimization.imageFileList.fileNameList"))
+    End Sub
+
+    <Fact>
+    Public Sub ImageChosenForLearningIsKeptWithTheCountAfterOk()
+        MakeImages(UseSampleData())
+        DataStore.SetUnitValue(UNIT, "settingOptimization.imageFileList.fileNameList", "<USBDisk>\Parts\part1.bmp" & ControlChars.Tab & "<USBDisk>\Parts\part2.bmp")
+        DataStore.SetUnitValue(UNIT, "settingOptimization.imageFileList.imageTypeList", "0" & ControlChars.Tab & "0")
+        DataStore.SetUnitValue(UNIT, "settingOptimization.imageFileList.annotationEnableList", "0" & ControlChars.Tab & "0")
+        DataStore.Save()
+        SettingUIRun.Run("FineMatchingAnalysisAI_UI", UNIT, Sub(dlg)
+                                                              SettingUIRun.Find(Of TabControl)(dlg, "tabPages").SelectedIndex = 1
+                                                              Dim grid As DataGridView = SettingUIRun.Find(Of DataGridView)(Page(dlg, 1), "dgvImageFileList")
+                                                              Assert.Equal(2, grid.Rows.Count)
+                                                              grid.ClearSelection()
+                                                              grid.Rows(1).Selected = True
+                                                              MenuItem(grid, "cmsLearningEnable").PerformClick()
+                                                              SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
+                                                          End Sub)
+        Assert.Equal("1", FileValue(UNIT, "learningData.imageFileList.number"))
+        Assert.StartsWith("<USBDisk>\Parts\part", FileValue(UNIT, "learningData.imageFileList.property000"))
     End Sub
 
 End Class
