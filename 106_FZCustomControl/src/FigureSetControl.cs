@@ -5,11 +5,11 @@ using System.Windows.Forms;
 
 namespace FZ_CustomControl
 {
-	/// <summary>図形編集モード: MEASURE (None) shows the figures, FigMakeMode (Edit) draws them.</summary>
+	/// <summary>図形編集モード: None shows the figures, FigMakeMode (Edit, MEASURE: the region being drawn) draws them.</summary>
 	public enum FigEditMode
 	{
-		None = 0, MEASURE = 0, SELECT_MODE = 0,
-		FigMakeMode = 1, Edit = 1,
+		None = 0, SELECT_MODE = 0,
+		FigMakeMode = 1, Edit = 1, MEASURE = 1,
 		Delete = 2,
 	}
 
@@ -37,7 +37,7 @@ namespace FZ_CustomControl
 		public const int FIGURE_SIZE = 5;
 		private List<int> figures = new List<int>();
 		private SetupImageWindow imageWindow;
-		private FigEditMode mode = FigEditMode.MEASURE;
+		private FigEditMode mode = FigEditMode.None;
 		private int figureNo = -1;
 		private Point dragStart;
 		private Rectangle dragRect = Rectangle.Empty;
@@ -148,7 +148,7 @@ namespace FZ_CustomControl
 		/// <summary>Switches between showing the figures and drawing them.</summary>
 		public void SwitchEditMode()
 		{
-			mode = mode == FigEditMode.MEASURE ? FigEditMode.FigMakeMode : FigEditMode.MEASURE;
+			mode = mode == FigEditMode.None ? FigEditMode.FigMakeMode : FigEditMode.None;
 			ShowMode();
 			if (ModeChanged != null)
 				ModeChanged(this, new FigEditModeEventArgs(mode));
@@ -163,9 +163,9 @@ namespace FZ_CustomControl
 
 		private void ShowMode()
 		{
-			btnEdit.Text = mode == FigEditMode.MEASURE ? GetControlText("FigureEdit", "Edit") : GetControlText("FigureEnd", "End");
-			btnDelete.Enabled = mode != FigEditMode.MEASURE && !DeleteDisable;
-			btnCancel.Enabled = mode != FigEditMode.MEASURE;
+			btnEdit.Text = mode == FigEditMode.None ? GetControlText("FigureEdit", "Edit") : GetControlText("FigureEnd", "End");
+			btnDelete.Enabled = mode != FigEditMode.None && !DeleteDisable;
+			btnCancel.Enabled = mode != FigEditMode.None;
 		}
 
 		private void LoadFigure()
@@ -208,13 +208,13 @@ namespace FZ_CustomControl
 			LoadFigure();
 			if (FigureCanceled != null)
 				FigureCanceled(this, EventArgs.Empty);
-			if (mode != FigEditMode.MEASURE)
+			if (mode != FigEditMode.None)
 				SwitchEditMode();
 		}
 
 		private void imageWindow_MouseDown(object sender, MouseEventArgs e)
 		{
-			if (mode == FigEditMode.MEASURE || !this.Enabled || e.Button != MouseButtons.Left)
+			if (mode == FigEditMode.None || !this.Enabled || e.Button != MouseButtons.Left)
 				return;
 			dragging = true;
 			dragStart = imageWindow.GetLawPoint(e.X, e.Y);

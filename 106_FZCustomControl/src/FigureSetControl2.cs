@@ -30,7 +30,7 @@ namespace FZ_CustomControl
 			};
 			this.ModeChanged += delegate(object s, FigEditModeEventArgs e)
 			{
-				if (e.Mode == FigEditMode.MEASURE && FigureEndEdit != null)
+				if (e.Mode == FigEditMode.None && FigureEndEdit != null)
 					FigureEndEdit(this, EventArgs.Empty);
 			};
 		}

@@ -7,7 +7,8 @@ namespace FZ_CustomControl
 	/// <summary>
 	/// 上下限設定: a lower and an upper number, each bound to the unit's value of DataIdentLow and
 	/// DataIdentUpp. A typed value outside MinValue..MaxValue is refused. ValueChangedLow/Upp are
-	/// raised for each change unless StopChangeEvent is set (the value is written all the same).
+	/// raised for each change once the control is created, unless StopChangeEvent is set (the value
+	/// is written all the same): the designer sets the values before StopChangeEvent.
 	/// </summary>
 	public partial class LimitBox : ControlBase
 	{
@@ -36,8 +37,8 @@ namespace FZ_CustomControl
 			this.boxUpp.Name = "boxUpp";
 			this.boxLow.Dock = DockStyle.Left;
 			this.boxUpp.Dock = DockStyle.Right;
-			this.boxLow.ValueChanged += delegate(object s, EventArgs e) { if (!StopChangeEvent && valueChangedLow != null) valueChangedLow(this, e); };
-			this.boxUpp.ValueChanged += delegate(object s, EventArgs e) { if (!StopChangeEvent && valueChangedUpp != null) valueChangedUpp(this, e); };
+			this.boxLow.ValueChanged += delegate(object s, EventArgs e) { if (!StopChangeEvent && Created && valueChangedLow != null) valueChangedLow(this, e); };
+			this.boxUpp.ValueChanged += delegate(object s, EventArgs e) { if (!StopChangeEvent && Created && valueChangedUpp != null) valueChangedUpp(this, e); };
 			this.Controls.Add(this.boxLow);
 			this.Controls.Add(this.boxUpp);
 			this.Size = new Size(180, 22);

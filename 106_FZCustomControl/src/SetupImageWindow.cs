@@ -48,7 +48,7 @@ namespace FZ_CustomControl
 		public uint FrameWidth { get; set; }
 		public int ZoomPosX { get; set; }
 		public int ZoomPosY { get; set; }
-		public double ZoomRate { get { return magnification; } set { magnification = value; } }
+		public double ZoomRate { get { return magnification * 100; } set { magnification = value / 100; } }
 		public bool HandMode { get; set; }
 		public bool IgnoreHandMode { get; set; }
 		public bool TransparentBackground { get; set; }

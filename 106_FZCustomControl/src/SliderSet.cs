@@ -14,6 +14,7 @@ namespace FZ_CustomControl
 		private Label labelTitle;
 		private bool trackBarOnly = false;
 		private bool moving;
+		private double smallChange = 1;
 
 		public SliderSet()
 		{
@@ -40,7 +41,8 @@ namespace FZ_CustomControl
 		public int Interval { get; set; }
 		public int PushMargin { get; set; }
 		public bool ZeroPaddingIgnored { get; set; }
-		public double SmallChange { get { return trackBar.SmallChange; } set { trackBar.SmallChange = (int)Math.Round(value); } }
+		/// <summary>The step of the track's arrow keys, in the unit of the value.</summary>
+		public double SmallChange { get { return smallChange; } set { smallChange = value; ShowTrack(); } }
 		public int LargeChange { get { return trackBar.LargeChange; } set { trackBar.LargeChange = value; } }
 		public double TickFrequency { get { return trackBar.TickFrequency; } set { trackBar.TickFrequency = (int)Math.Round(value); } }
 		public TickStyle TickStyle { get { return trackBar.TickStyle; } set { trackBar.TickStyle = value; } }
@@ -56,6 +58,7 @@ namespace FZ_CustomControl
 				trackBar.Minimum = (int)Math.Round(MinValue * Scale);
 				trackBar.Maximum = Math.Max(trackBar.Minimum, (int)Math.Round(MaxValue * Scale));
 				trackBar.Value = Math.Max(trackBar.Minimum, Math.Min(trackBar.Maximum, (int)Math.Round(Value * Scale)));
+				trackBar.SmallChange = Math.Max(1, (int)Math.Round(smallChange * Scale));
 			}
 			finally
 			{

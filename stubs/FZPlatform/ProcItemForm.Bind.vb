@@ -1,8 +1,8 @@
 ' Stand-in for the controller's platform: a processing item's setting window binds its data
 ' controls to the unit it sets up. The designer leaves each control's UnitNo at -1; when the window
 ' loads, every control with a UnitNo of -1 gets the window's unitNo, so that the control shows and
-' writes that unit's data named by its DataIdent. Once the window's own Load handlers have run
-' (they fill the lists), the bound controls show the unit's data again.
+' writes that unit's data named by its DataIdent. A bound list that the window's own Load
+' handlers filled, and so shows no choice yet, then shows the unit's value.
 Imports System.Reflection
 Imports System.Windows.Forms
 
@@ -15,7 +15,7 @@ Namespace ProcItemForm
             If unitNo >= 0 Then BindUnitNo(Me.Controls, bound)
             MyBase.OnLoad(e)
             For Each ctl As Control In bound
-                ctl.GetType().GetProperty("UnitNo", GetType(Integer)).SetValue(ctl, unitNo, Nothing)
+                If TypeOf ctl Is ComboBox AndAlso DirectCast(ctl, ComboBox).SelectedIndex = -1 Then ctl.GetType().GetProperty("UnitNo", GetType(Integer)).SetValue(ctl, unitNo, Nothing)
             Next
         End Sub
 
