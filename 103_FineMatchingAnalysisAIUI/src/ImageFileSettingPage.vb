@@ -165,7 +165,7 @@ Public Class ImageFileSettingPage
 		dgvImageFileList.UseAnnotationEnable = False
 		dgvImageFileList.CustomContextMenuStrip = Nothing
 
-		Dim ctrls = New List(Of FZ_CustomControlXP.ImageFileGridView)
+		Dim ctrls = New List(Of ImageFileGridView)
 		ctrls.Add(dgvImageFileList)
 
 		tspImageFileListTop.InitializeControl(m_model, ctrls, True)
@@ -301,7 +301,7 @@ Public Class ImageFileSettingPage
 		tsmFixReferenceErrorWindow.Enabled = False
 	End Sub
 
-	Private Sub tsmFixReferenceErrorWindow_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmFixReferenceErrorWindow.Click, tsmFixReferenceErrorWindow.Click
+	Private Sub tsmFixReferenceErrorWindow_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmFixReferenceErrorWindow.Click
 		tsmSelectImageWindow.Enabled = False
 		ShowTool(DirectCast(DirectCast(sender, ToolStripMenuItem).Tag, ToolWindowForm))
 	End Sub
@@ -340,7 +340,7 @@ Public Class ImageFileSettingPage
 		OnUpdate(UpdateType.ToolWindow)
 	End Sub
 	Public Sub dgvImageFileList_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dgvImageFileList.CellEnter
-		Dim dgv = DirectCast(sender, FZ_CustomControlXP.ImageFileGridView)
+		Dim dgv = DirectCast(sender, ImageFileGridView)
 		' Header cells raise CellEnter with index -1, and they are ignored here.
 		If e.ColumnIndex < 0 Or dgv.Columns.Count <= e.ColumnIndex Then
 			Exit Sub

@@ -25,6 +25,7 @@ namespace FZ_CustomControl
 		NUL = 0, COMMON = 0, DATAMEMORY = 0, Data = 0, IB_NONE = 0, TYPE_DEF = 0, CTRL_NO_TYPE = 0, DATA_TYPE_INTEGER = 1, IB_DOUBLE = 2, DT_REAL = 2, CTRL_REAL_TYPE = 2,
 		DATA_TYPE_STRING = 3, AsString = 3, Ascii = 3, DisplayOnlyString = 3,
 		Undefined = 0, UNDEFINED = 0, NONE_DATATYPE = 0, DT_NONE = 0, NOTYPE = 0, DATANONE = 0, DATATYPE_NONE = 0, NOCHECK = 0, X = 0, NOMAL = 0, LOCALREG = 0, IO_DATA_LOCAL = 0, LOCAL_DATA = 0, DATA_WORD_D = 1, t_Byte = 1, INTEGER_TYPE = 1, SHORT = 1, INT1 = 1, SIGN = 1, NUMERICVALUE = 2, StringType = 3, Str = 3, CHAR = 3,
+		System_String = 3, IMAGE = 0, Figure = 0,
 	}
 
 	/// <summary>
