@@ -10,6 +10,8 @@ Public Module SampleData
         Next
         Environment.SetEnvironmentVariable(FZPlatform.DataStore.ENV_DATA_DIR, folder)
         FZPlatform.DataStore.Reload()
+        ' A new controller: no measurement of an earlier test is kept.
+        FZPlatform.Measurement.Clear()
         Return folder
     End Function
 
