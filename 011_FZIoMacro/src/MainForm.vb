@@ -265,7 +265,7 @@ Public Class MainForm
         _form = New FunctionInputForm(IO_MACRO_IDENT)
         _form.MacroTempFile = TEMP_EDIT_FILE
         _form.Text = _sourceMgr.GetCommandName(idx) ' 関数名を表示する
-        _form.FirstLineNum = _sourceMgr.Item(idx) + 2 ' コメントの２行は戻さない。
+        _form.FirstLineNum = _sourceMgr(idx) + 2 ' コメントの２行は戻さない。
         _form.MaxCharNum = CharacterCount
         _form.ShowDialog()
 
@@ -671,8 +671,8 @@ Public Class MainForm
         form.IsUSBMemory = True
         form.Filter = "IoCommandFile|*.mcr"
 
-        form.RootFolder = FZ_FormBase.GetFzPath(FZ_FormBase.FzPathKind.Execute)
-        form.SelectedFolder = FZ_FormBase.GetFzPath(FZ_FormBase.FzPathKind.Execute) + "RAMDisk\"
+        form.RootFolder = FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.Execute)
+        form.SelectedFolder = FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.Execute) + "RAMDisk\"
         form.FilterIndex = 0
     End Sub
 

@@ -29,7 +29,7 @@ namespace FZ_CustomControl
 		internal bool FolderMode;
 
 		// Where the files are offered from (controller drives); this file system shows RootFolder.
-		public string[] ExSupportFolder;
+		public string[] ExSupportFolder { get; set; }
 		public bool IsImage;
 		public bool IsLocalPC;
 		public bool IsMem;

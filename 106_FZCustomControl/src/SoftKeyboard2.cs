@@ -49,6 +49,7 @@ namespace FZ_CustomControl
 		public bool MultiLine { get { return textValue.Multiline; } set { textValue.Multiline = value; } }
 		public bool ReadOnly { get { return textValue.ReadOnly; } set { textValue.ReadOnly = value; btnSelect.Enabled = !value; } }
 		public bool WordWrap { get { return textValue.WordWrap; } set { textValue.WordWrap = value; } }
+		public ScrollBars ScrollBars { get { return textValue.ScrollBars; } set { textValue.ScrollBars = value; } }
 		public char PasswordChar { get { return textValue.PasswordChar; } set { textValue.PasswordChar = value; } }
 
 		protected override bool Accept(string text)

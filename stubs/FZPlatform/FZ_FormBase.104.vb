@@ -13,6 +13,7 @@ Namespace FZ_FormBase
             CoreRA
             RAPath
             CurrentFolder
+            Execute
             Data_Folder
             FZData
             Macro

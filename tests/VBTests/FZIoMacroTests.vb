@@ -1,0 +1,74 @@
+''' <summary>011 FZ-IoMacro as its Main runs it, over the IO macro of the platform stand-in (Macro_IO.mcr of the data folder).</summary>
+Public Class FZIoMacroTests
+
+    Private Shared Function Main() As Integer
+        Return FZ_IoMacro.Main.Main({})
+    End Function
+
+    Private Shared Sub OnMainForm(ByVal user As Action(Of FZ_IoMacro.MainForm))
+        Using waiter = SettingUIRun.OnDialog(Of FZ_IoMacro.MainForm)(user)
+            Assert.Equal(0, Main())
+            Assert.True(waiter.Shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OkStoresTheEditedCommandAndItsCodeAsTheIoMacro()
+        Dim folder As String = UseSampleData()
+        OnMainForm(
+            Sub(f)
+                Dim list As ListView = SettingUIRun.Find(Of ListView)(f, "lstCutomCommand")
+                list.Items(2).Selected = True
+                SettingUIRun.Find(Of FZ_CustomControl.SoftKeyboard2)(f, "txtCmdName").TextString = "SEND"
+                SettingUIRun.Find(Of FZ_CustomControl.SoftKeyboard2)(f, "txtFuncName").TextString = "SendData"
+                list.Items(2).Checked = True
+                Using editor = SettingUIRun.OnDialog(Of FZ_MacroUISupport.FunctionInputForm)(
+                    Sub(e)
+                        SettingUIRun.Find(Of TextBox)(e, "txtCode").Text = "    Put ""data"""
+                        FZPanDATests.Click(SettingUIRun.Find(Of Button)(e, "btnOK"))
+                    End Sub)
+                    FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnEdit"))
+                    Assert.True(editor.Shown)
+                End Using
+                FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnOK"))
+            End Sub)
+        Dim macro As String = File.ReadAllText(Path.Combine(folder, "Macro_IO.mcr"))
+        Assert.Contains("CMD$(2) = ""SEND""", macro)
+        Assert.Contains("ActiveTable&(2) = True", macro)
+        Assert.Contains("*SendData'!" & vbCrLf & "    Put ""data""" & vbCrLf & "Return'!SendData", macro)
+        Assert.Empty(Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "$$Macro_IO_*"))
+        ' Opened again, the editor lists the stored IO macro; Cancel keeps it.
+        OnMainForm(
+            Sub(f)
+                Assert.Equal("SendData", SettingUIRun.Find(Of ListView)(f, "lstCutomCommand").Items(2).SubItems(3).Text)
+                FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnCancel"))
+            End Sub)
+        Assert.Equal(macro, File.ReadAllText(Path.Combine(folder, "Macro_IO.mcr")))
+    End Sub
+
+    <Fact>
+    Public Sub RefusesABadFunctionNameAndRemoteOperation()
+        Dim folder As String = UseSampleData()
+        OnMainForm(
+            Sub(f)
+                SettingUIRun.Find(Of ListView)(f, "lstCutomCommand").Items(0).Selected = True
+                Dim funcName = SettingUIRun.Find(Of FZ_CustomControl.SoftKeyboard2)(f, "txtFuncName")
+                For Each name As String In {"1Func", "FUNC_0001"}
+                    Using refused = SettingUIRun.OnDialog(Of FZ_CustomControl.MessageDialog)(Sub(m) m.Close())
+                        funcName.TextString = name
+                        Assert.True(refused.Shown)
+                    End Using
+                    Assert.Equal("FUNC_0000", funcName.TextString)
+                Next
+                FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnCancel"))
+            End Sub)
+        File.AppendAllText(Path.Combine(folder, "system.ini"), vbCrLf & "[SystemInfo]" & vbCrLf & "RemoteOperation=1" & vbCrLf)
+        FZPlatform.DataStore.Reload()
+        ' The desktop activates the window (Xvfb has no window manager to do it).
+        Using refused = SettingUIRun.OnDialog(Of FZ_CustomControl.MessageDialog)(Sub(m) m.Close())
+            OnMainForm(Sub(f) GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty}))
+            Assert.True(refused.Shown)
+        End Using
+    End Sub
+
+End Class
