@@ -1,0 +1,3 @@
+' Scene macro
+*MEASUREPROC
+Return
