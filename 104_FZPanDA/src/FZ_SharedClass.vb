@@ -58,6 +58,7 @@ Public Class FZ_SharedClass
 
 
     Public Const IDENT_FZ_PANDA = "FZ-PanDA"
+    Public Const IDENT_FZMAIN = "FZ-Main"
 
 
     Public Enum LayoutState

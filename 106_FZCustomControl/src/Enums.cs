@@ -12,7 +12,7 @@ namespace FZ_CustomControl
 		REAL_TYPE = 2, DECIMAL = 2, FZ_MONDATSUCTRL_TYPEDATA = 2,
 		STRING = 3, TEXT = 3, tString = 3, STRING_ = 3, PRC_TEXT_DATA = 3,
 		NOTYYPE = 0,
-		PATHDATA = 0, string8 = 3,
+		PATHDATA = 0, string8 = 3, T_NONE = 0,
 	}
 
 	/// <summary>
@@ -26,7 +26,7 @@ namespace FZ_CustomControl
 		CreateType = 0, Command = 0, ColorChange = 0, TwoStateButton = 0, Image = 0, HardWare = 0,
 		DropDown = 0, BUTTON_TOGGLE = 0,
 		BS_PUSH = 0,
-		FlatStyle = 0,
+		FlatStyle = 0, XP = 0,
 	}
 
 	/// <summary>
@@ -35,5 +35,6 @@ namespace FZ_CustomControl
 	public enum ARRAYSTYLE
 	{
 		TILE = 0, MULTIPLE = 0, UP_TO_DOWN = 0, ROW = 0, NUMROL1 = 0, LRUD = 0,
+		AS_UNIT = 0,
 	}
 }
