@@ -47,6 +47,39 @@ Public Class FZIoMacroTests
     End Sub
 
     <Fact>
+    Public Sub SavesToAFileAndLoadsItBackAfterClearAll()
+        Dim folder As String = UseSampleData()
+        OnMainForm(
+            Sub(f)
+                Dim list As ListView = SettingUIRun.Find(Of ListView)(f, "lstCutomCommand")
+                list.Items(1).Selected = True
+                SettingUIRun.Find(Of FZ_CustomControl.SoftKeyboard2)(f, "txtCmdName").TextString = "RECV"
+                Using explorer = SettingUIRun.OnDialog(Of FZ_CustomControl.FileExplorer)(
+                    Sub(x)
+                        x.SelectedFile = "io.mcr"
+                        FZPanDATests.Click(SettingUIRun.Find(Of Button)(x, "btnOK"))
+                    End Sub)
+                    FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnSave"))
+                End Using
+                Using confirm = SettingUIRun.OnDialog(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
+                    FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnClearAll"))
+                    Assert.True(confirm.Shown)
+                End Using
+                Assert.Equal("CMD0001", list.Items(1).SubItems(2).Text)
+                Using explorer = SettingUIRun.OnDialog(Of FZ_CustomControl.FileExplorer)(
+                    Sub(x)
+                        x.SelectedFile = "io.mcr"
+                        FZPanDATests.Click(SettingUIRun.Find(Of Button)(x, "btnOK"))
+                    End Sub)
+                    FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnLoad"))
+                End Using
+                Assert.Equal("RECV", list.Items(1).SubItems(2).Text)
+                FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnCancel"))
+            End Sub)
+        Assert.Contains("CMD$(1) = ""RECV""", File.ReadAllText(Path.Combine(folder, "io.mcr")))
+    End Sub
+
+    <Fact>
     Public Sub RefusesABadFunctionNameAndRemoteOperation()
         Dim folder As String = UseSampleData()
         OnMainForm(
