@@ -80,6 +80,24 @@ Public Class FZIoMacroTests
     End Sub
 
     <Fact>
+    Public Sub PasteCopiesAnEntryUnderNamesMadeUniqueAndClearResetsIt()
+        UseSampleData()
+        OnMainForm(
+            Sub(f)
+                Dim list As ListView = SettingUIRun.Find(Of ListView)(f, "lstCutomCommand")
+                list.Items(0).Selected = True
+                FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnCopy"))
+                list.SelectedItems.Clear()
+                list.Items(3).Selected = True
+                FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnPaste"))
+                Assert.Equal({"CMD0000_copy", "FUNC_0000_copy"}, {list.Items(3).SubItems(2).Text, list.Items(3).SubItems(3).Text})
+                FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnClear"))
+                Assert.Equal({"CMD0003", "FUNC_0003"}, {list.Items(3).SubItems(2).Text, list.Items(3).SubItems(3).Text})
+                FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnCancel"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RefusesABadFunctionNameAndRemoteOperation()
         Dim folder As String = UseSampleData()
         OnMainForm(
