@@ -17,6 +17,7 @@ Namespace FZ_FormBase
             CoreRA
             RAPath
             CurrentFolder
+            Execute
             Data_Folder
             FZData
             Macro
