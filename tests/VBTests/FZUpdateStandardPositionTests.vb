@@ -41,7 +41,7 @@ Public Class FZUpdateStandardPositionTests
                     Assert.Equal(12.5, FZPlatform.DataStore.ToDouble(FZPlatform.DataStore.GetUnitValue(50, "referencePosX")))
                     FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, button))
                 End Sub)
-            Assert.Equal(If(button = "btnOK", 12.5, 10.0), FZPlatform.DataStore.ToDouble(FZPlatform.DataStore.GetUnitValue(50, "referencePosX")))
+            Assert.Equal(If(button = "btnOK", 12.5, 10.0), FZPlatform.DataStore.ToDouble(FileValue(50, "referencePosX")))
         Next
     End Sub
 
