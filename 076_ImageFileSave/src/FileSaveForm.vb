@@ -477,7 +477,7 @@ Public Class FileSaveForm
                     Dim file_temp As String = filename.Split("\"c)(0)
                     ' Entries are appended to the caller's list and the list is never cleared
                     ' here.
-                    FileList.Add(FolderPath + "\" + file_temp)
+                    FileList.Add(System.IO.Path.Combine(FolderPath, file_temp))
                     ret = True
                 Next
             Next

@@ -9,7 +9,7 @@ namespace FZ_CustomControl
 	/// ファイル選択: a file name (FileName) typed in or picked in the FileExplorer (below RootFolder,
 	/// filtered by Filter; ModeOpen for a file that is there).
 	/// </summary>
-	public class FileDialog : TextButtonBox
+	public partial class FileDialog : TextButtonBox
 	{
 		private string textIdentFilter = "";
 
@@ -76,7 +76,7 @@ namespace FZ_CustomControl
 	/// <summary>
 	/// フォルダ選択: a folder (FolderName) typed in or picked in the FileExplorer below RootFolder.
 	/// </summary>
-	public class FolderBrowser : TextButtonBox
+	public partial class FolderBrowser : TextButtonBox
 	{
 		public string RootFolder = "";
 		public string[] ExSupportFolder;

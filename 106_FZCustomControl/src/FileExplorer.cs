@@ -10,7 +10,7 @@ namespace FZ_CustomControl
 	/// ファイルエクスプローラ: picks a folder below RootFolder and a file in it (filtered by Filter).
 	/// ModeOpen asks for a file that is there; otherwise a new name may be typed (save).
 	/// </summary>
-	public class FileExplorer : Form
+	public partial class FileExplorer : Form
 	{
 		private Label lblFolder;
 		private Button btnUp;
