@@ -24,7 +24,6 @@ Partial Public Class FZ_LineMaintenanceForm
     '元に戻す操作情報
     '操作情報数
 #Region "定数定義"
-    Public Const OPERAT_PST As String = "paste"
 #End Region
     '現在モード
 #Region "定数定義"

@@ -3,7 +3,6 @@ Partial Public Class FZ_LineMaintenanceForm
 
     'XML用
 
-    Public Const OPERAT_PST As String = "paste"     '操作内容：貼り付け
 
 
     'ID

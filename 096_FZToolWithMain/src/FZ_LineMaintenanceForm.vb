@@ -21,13 +21,7 @@ Partial Public Class FZ_LineMaintenanceForm
 
     Public Const DATAINFO_MAX As Integer = 128
 
-    Public sltCount As Integer
-    Public OperationInfos() As String
-    Public operatCounts As Integer
 
-    Public Const OPERAT_PST As String = "paste"
-    Public Const OPERAT_CLR As String = "clear"
-    Public Const CANCEL As String = "cancel"
 
     Public Const MODE_DELAY As Integer = 0
     Public Const MODE_IMMEDIATE As Integer = 1
@@ -43,9 +37,7 @@ Partial Public Class FZ_LineMaintenanceForm
 
     Public Const FZCONFIG_INI As String = "FZ-Configuration.ini"
 
-    Public Const ERR_MEM As Integer = -2
     Public Const ERR_STORAGE As Integer = -4
-    Public Const ERR_INI As Integer = -6
 
     ''' <summary>
     ''' Bound lazily: a DllImport entry point is resolved on its first call, so declaring this

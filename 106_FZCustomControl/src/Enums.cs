@@ -6,7 +6,7 @@ namespace FZ_CustomControl
 	/// </summary>
 	public enum DATATYPE
 	{
-		tInteger = 1,
+		tInteger = 1, INT32 = 1,
 		NODATA = 0, UNITMEMORY = 0, Output = 0, PointF = 0, FIGType = 0, T_UINT32 = 1, N_DATA = 2, DATATYPE_DOUBLE = 2, T_STRING = 3, DATATYPE_STRING = 3,
 		NONE_TYPE = 0, INT_TYPE = 1, FLOAT = 2, GenericDataType = 2, LineDataType = 2,
 		None = 0, NONE = 0, CNT_NONE = 0, DATA_NONE = 0, DATA_TYPE_NONE = 0, TYPE_NONE = 0,
@@ -29,7 +29,7 @@ namespace FZ_CustomControl
 	/// </summary>
 	public enum ButtonStyle
 	{
-		toggle = 0,
+		toggle = 0, TYPE1 = 0,
 		Button = 0, NoColor = 0, StandardButton = 0, Both = 0, Califia = 0, NomalButton = 0,
 		Normal = 0, NORMAL = 0, Push = 0, PUSH = 0, PushButton = 0, ButtonG = 0, Switching = 0,
 		Default = 0, Text = 0, ImageButton = 0, Gradient = 0, Flat = 0, StayPush = 0, AutoSize = 0,
@@ -46,6 +46,7 @@ namespace FZ_CustomControl
 	/// </summary>
 	public enum ARRAYSTYLE
 	{
+		AUTO_ADJUST = 0,
 		NORMAL = 0, Single = 0, UpLine = 0, UnderLine = 0, LEFT = 0, DEFAULT = 0, NUM = 0, AREA = 0,
 		MAXMIN_TYPE = 0, MINMAX_TYPE = 0, Process = 0, VERTICAL = 0, TBArray = 0, Setting = 0,
 		TILE = 0, MULTIPLE = 0, UP_TO_DOWN = 0, ROW = 0, NUMROL1 = 0, LRUD = 0,

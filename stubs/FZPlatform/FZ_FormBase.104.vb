@@ -28,6 +28,9 @@ Namespace FZ_FormBase
             PathMedPackage
             SCENE_DATA
             TABS_DATA
+            RamPath
+            UsbPath
+            CorePath
         End Enum
 
         Public Enum SystemInfoKind
@@ -58,6 +61,8 @@ Namespace FZ_FormBase
             offline_dual
             online_single
             online_dual
+            Offline = offline_single
+            Online = online_single
         End Enum
 
         Public Enum MemoryInfoKind
@@ -214,6 +219,13 @@ Namespace FZ_FormBase
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "Image"))
                 Case FzPathKind.SCENE_DATA, FzPathKind.TABS_DATA
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "Scene"))
+                Case FzPathKind.CorePath
+                    ' The core's settings folder: CoreRA in the data folder (its parent holds the lines' SettingData<n>).
+                    Return WithSeparator(System.IO.Directory.CreateDirectory(System.IO.Path.Combine(DataStore.DataFolder(), "CoreRA")).FullName)
+                Case FzPathKind.RamPath
+                    Return WithSeparator(DataStore.DataFolder())
+                Case FzPathKind.UsbPath
+                    Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "USBDisk"))
             End Select
             Return WithSeparator(DataStore.DataFolder())
         End Function

@@ -84,7 +84,7 @@ Namespace FZ_PanDAForm
         End Function
 
         Public Shared Function GetCoreRACount() As Integer
-            Return 1
+            Return Math.Max(1, DataStore.ToInt(DataStore.SystemIni().GetValue("SystemInfo", "CoreRACount", "1")))
         End Function
 
         ''' <summary>Only core RA 0 is there.</summary>

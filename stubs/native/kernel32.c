@@ -1,7 +1,8 @@
 /* Stand-in for kernel32.dll (Windows) as the operator program (104) calls it: the free space of a
-   folder's disk (statvfs), drive types, and the device calls of a USB eject, which find no device
+   folder's disk (statvfs; a drive letter X: through the setting FZ_DRIVE_X), drive types, and the device calls of a USB eject, which find no device
    here (CreateFile fails). */
 #include <stdint.h>
+#include <stdio.h>
 #include <stdlib.h>
 #include <string.h>
 #include <sys/statvfs.h>
@@ -19,6 +20,15 @@ int32_t GetDiskFreeSpaceEx(const uint16_t *directory, int64_t *freeAvailable, in
         }
     }
     path[n] = '\0';
+    /* A drive "X:/..." is the folder the setting FZ_DRIVE_X names (ending in '/'); no setting, no drive. */
+    if (n >= 2 && path[1] == ':') {
+        char name[] = "FZ_DRIVE_X";
+        const char *folder;
+        name[9] = path[0] >= 'a' && path[0] <= 'z' ? path[0] - 32 : path[0];
+        folder = getenv(name);
+        if (folder == NULL) return 0;
+        snprintf(path, sizeof(path), "%s%s", folder, path + (n > 2 && path[2] == '/' ? 3 : 2));
+    }
     if (n == 0 || statvfs(path, &st) != 0) return 0;
     if (freeAvailable) *freeAvailable = (int64_t)st.f_bavail * st.f_frsize;
     if (total) *total = (int64_t)st.f_blocks * st.f_frsize;
