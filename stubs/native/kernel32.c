@@ -27,7 +27,9 @@ int32_t GetDiskFreeSpaceEx(const uint16_t *directory, int64_t *freeAvailable, in
         name[9] = path[0] >= 'a' && path[0] <= 'z' ? path[0] - 32 : path[0];
         folder = getenv(name);
         if (folder == NULL) return 0;
-        snprintf(path, sizeof(path), "%s%s", folder, path + (n > 2 && path[2] == '/' ? 3 : 2));
+        char rest[4096];
+        strcpy(rest, path + (n > 2 && path[2] == '/' ? 3 : 2));
+        snprintf(path, sizeof(path), "%s%s", folder, rest);
     }
     if (n == 0 || statvfs(path, &st) != 0) return 0;
     if (freeAvailable) *freeAvailable = (int64_t)st.f_bavail * st.f_frsize;

@@ -1,0 +1,75 @@
+''' <summary>096 line maintenance as its Main runs it: setting data of line 0 copied onto line 1 (simulation mode, then Execute).</summary>
+Public Class FZToolWithMainTests
+
+    Private Shared Function Node(ByVal tree As TreeView, ByVal ParamArray tags As String()) As TreeNode
+        Dim nodes As TreeNodeCollection = tree.Nodes(0).Nodes
+        Dim found As TreeNode = Nothing
+        For Each tag As String In tags
+            found = nodes.Cast(Of TreeNode)().First(Function(n) CStr(n.Tag) = tag)
+            nodes = found.Nodes
+        Next
+        Return found
+    End Function
+
+    <Fact>
+    Public Sub PastesLineZeroSettingsOntoLineOneOnExecute()
+        Dim folder As String = UseSampleData()
+        File.AppendAllText(Path.Combine(folder, "system.ini"), vbCrLf & "[SystemInfo]" & vbCrLf & "OperatingMode=9" & vbCrLf & "CoreRACount=2" & vbCrLf)
+        FZPlatform.DataStore.Reload()
+        Directory.CreateDirectory(Path.Combine(folder, "SettingData"))
+        Directory.CreateDirectory(Path.Combine(folder, "SettingData1"))
+        File.WriteAllText(Path.Combine(folder, "SettingData", "MacroIO.ini"), "line0")
+        File.WriteAllText(Path.Combine(folder, "SettingData1", "MacroIO.ini"), "line1")
+        Environment.SetEnvironmentVariable("FZ_DRIVE_C", Path.GetTempPath())
+        Dim started As Boolean, pastedBeforeExecute As String = Nothing
+        Dim act As EventHandler = Nothing
+        act = Sub(sender, e)
+                  ' Simulation mode is expected: the warning of live mode ends the run.
+                  For Each warning In Application.OpenForms.OfType(Of FZ_ToolWithMain.MemoryCheckForm)()
+                      warning.DialogResult = DialogResult.Cancel
+                  Next
+                  If Not started OrElse Application.OpenForms.Count <> 1 Then Return
+                  RemoveHandler Application.Idle, act
+                  Dim f = DirectCast(Application.OpenForms(0), FZ_ToolWithMain.FZ_LineMaintenanceForm)
+                  Dim before As TreeView = SettingUIRun.Find(Of TreeView)(f, "tvBeforeEdit")
+                  before.SelectedNode = Node(before, "Line0", "MacroIO")
+                  FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnCopy"))
+                  Node(SettingUIRun.Find(Of TreeView)(f, "tvAfterEdit"), "Line1", "MacroIO").Checked = True
+                  FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnPaste"))
+                  pastedBeforeExecute = File.ReadAllText(Path.Combine(folder, "SettingData1", "MacroIO.ini"))
+                  Using ok = SettingUIRun.OnDialog(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
+                      FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnExcute"))
+                  End Using
+                  f.Close()
+              End Sub
+        AddHandler Application.Idle, act
+        Using startup = SettingUIRun.OnDialog(Of FZ_ToolWithMain.StartUpComfirmForm)(Sub(d)
+                                                                                           started = True
+                                                                                           d.DialogResult = DialogResult.OK
+                                                                                       End Sub)
+            Try
+                Assert.Equal(0, FZ_ToolWithMain.FZ_LineMaintenanceForm.Main({}))
+            Finally
+                RemoveHandler Application.Idle, act
+                Environment.SetEnvironmentVariable("FZ_DRIVE_C", Nothing)
+            End Try
+            Assert.True(startup.Shown)
+        End Using
+        Assert.Equal("line1", pastedBeforeExecute)
+        Assert.Equal("line0", File.ReadAllText(Path.Combine(folder, "SettingData1", "MacroIO.ini")))
+        Assert.False(Directory.Exists(Path.Combine(folder, "RAMDisk", "$$TEMP_LINE_MAINTENANCE$$")))
+    End Sub
+
+    <Fact>
+    Public Sub RefusesToStartOutsideOfflineMode()
+        UseSampleData()
+        Using refused = SettingUIRun.OnDialog(Of FZ_CustomControl.MessageDialog)(Sub(m) m.Close())
+            Using opened = SettingUIRun.OnDialog(Of FZ_ToolWithMain.FZ_LineMaintenanceForm)(Sub(f) f.Close())
+                Assert.Equal(0, FZ_ToolWithMain.FZ_LineMaintenanceForm.Main({}))
+                Assert.False(opened.Shown)
+            End Using
+            Assert.True(refused.Shown)
+        End Using
+    End Sub
+
+End Class
