@@ -6,6 +6,7 @@ namespace FZ_CustomControl
 	/// </summary>
 	public enum DATATYPE
 	{
+		tInteger = 1, INT32 = 1,
 		NODATA = 0, UNITMEMORY = 0, Output = 0, PointF = 0, FIGType = 0, T_UINT32 = 1, N_DATA = 2, DATATYPE_DOUBLE = 2, T_STRING = 3, DATATYPE_STRING = 3,
 		NONE_TYPE = 0, INT_TYPE = 1, FLOAT = 2, GenericDataType = 2, LineDataType = 2,
 		None = 0, NONE = 0, CNT_NONE = 0, DATA_NONE = 0, DATA_TYPE_NONE = 0, TYPE_NONE = 0,
@@ -16,15 +17,15 @@ namespace FZ_CustomControl
 		REAL_TYPE = 2, DECIMAL = 2, FZ_MONDATSUCTRL_TYPEDATA = 2,
 		N = 2, NUMBER = 2, TYPE_REAL = 2, LREAL = 2, VALUE = 2, MM = 2, ActualNumber = 2, REAL = 2, DOUBLE = 2,
 		STRING = 3, TEXT = 3, tString = 3, STRING_ = 3, PRC_TEXT_DATA = 3,
-		NOTYYPE = 0,
 		STR = 3, TYPE_STRING = 3, STRING_DT = 3,
 		NULL = 0, SYSTEM = 0,
+		Cls = 0, EXTERNAL = 0, TypeBYTE = 0, DATA_BOOL = 0, SETTING = 2, TypeBYTE_ARRAY = 2, DATA_REAL = 2, TYPE_DOUBLE = 2, string_type = 3,
+		Undefined = 0, UNDEFINED = 0, NONE_DATATYPE = 0, DT_NONE = 0, NOTYPE = 0, DATANONE = 0, DATATYPE_NONE = 0, NOCHECK = 0, X = 0, NOMAL = 0, LOCALREG = 0, IO_DATA_LOCAL = 0, LOCAL_DATA = 0, DATA_WORD_D = 1, t_Byte = 1, INTEGER_TYPE = 1, SHORT = 1, INT1 = 1, SIGN = 1, NUMERICVALUE = 2, DATA_TYPE_STRING = 3, StringType = 3, Str = 3, CHAR = 3,
+		NOTYYPE = 0,
 		DtNone = 0, EVENT = 0, LIST = 0, Static = 0, nothing = 0, Doubleword = 1, SINT8 = 1, DT_DIGITAL = 1,
 		ANALOG = 2, DT_STRING = 3, DT_INSTRUCTION = 0, DateTime = 0,
-		Cls = 0, EXTERNAL = 0, TypeBYTE = 0, DATA_BOOL = 0, SETTING = 2, TypeBYTE_ARRAY = 2, DATA_REAL = 2, TYPE_DOUBLE = 2, string_type = 3,
 		NUL = 0, COMMON = 0, DATAMEMORY = 0, Data = 0, IB_NONE = 0, TYPE_DEF = 0, CTRL_NO_TYPE = 0, DATA_TYPE_INTEGER = 1, IB_DOUBLE = 2, DT_REAL = 2, CTRL_REAL_TYPE = 2,
-		DATA_TYPE_STRING = 3, AsString = 3, Ascii = 3, DisplayOnlyString = 3,
-		Undefined = 0, UNDEFINED = 0, NONE_DATATYPE = 0, DT_NONE = 0, NOTYPE = 0, DATANONE = 0, DATATYPE_NONE = 0, NOCHECK = 0, X = 0, NOMAL = 0, LOCALREG = 0, IO_DATA_LOCAL = 0, LOCAL_DATA = 0, DATA_WORD_D = 1, t_Byte = 1, INTEGER_TYPE = 1, SHORT = 1, INT1 = 1, SIGN = 1, NUMERICVALUE = 2, StringType = 3, Str = 3, CHAR = 3,
+		AsString = 3, Ascii = 3, DisplayOnlyString = 3,
 		System_String = 3, IMAGE = 0, Figure = 0,
 		PATHDATA = 0, string8 = 3, T_NONE = 0,
 	}
@@ -34,6 +35,7 @@ namespace FZ_CustomControl
 	/// </summary>
 	public enum ButtonStyle
 	{
+		toggle = 0, TYPE1 = 0,
 		Button = 0, NoColor = 0, StandardButton = 0, Both = 0, Califia = 0, NomalButton = 0,
 		Normal = 0, NORMAL = 0, Push = 0, PUSH = 0, PushButton = 0, ButtonG = 0, Switching = 0,
 		Default = 0, Text = 0, ImageButton = 0, Gradient = 0, Flat = 0, StayPush = 0, AutoSize = 0,
@@ -54,6 +56,7 @@ namespace FZ_CustomControl
 	/// </summary>
 	public enum ARRAYSTYLE
 	{
+		AUTO_ADJUST = 0,
 		NORMAL = 0, Single = 0, UpLine = 0, UnderLine = 0, LEFT = 0, DEFAULT = 0, NUM = 0, AREA = 0,
 		MAXMIN_TYPE = 0, MINMAX_TYPE = 0, Process = 0, VERTICAL = 0, TBArray = 0, Setting = 0,
 		TILE = 0, MULTIPLE = 0, UP_TO_DOWN = 0, ROW = 0, NUMROL1 = 0, LRUD = 0,

@@ -42,6 +42,9 @@ Namespace FZ_FormBase
             FirstFolderPath
             DATA_FOLDER_PATH
             System
+            RamPath
+            UsbPath
+            CorePath
         End Enum
 
         Public Enum SystemInfoKind
@@ -110,6 +113,8 @@ Namespace FZ_FormBase
             Inspection
             CoreControl
             Runnning
+            Offline = offline_single
+            Online = online_single
         End Enum
 
         Public Enum MemoryInfoKind
@@ -285,6 +290,13 @@ Namespace FZ_FormBase
                     Return WithSeparator(DataStore.ProgramFolder())
                 Case FzPathKind.macroPath
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "PanDA"))
+                Case FzPathKind.CorePath
+                    ' The core's settings folder: CoreRA in the data folder (its parent holds the lines' SettingData<n>).
+                    Return WithSeparator(System.IO.Directory.CreateDirectory(System.IO.Path.Combine(DataStore.DataFolder(), "CoreRA")).FullName)
+                Case FzPathKind.RamPath
+                    Return WithSeparator(DataStore.DataFolder())
+                Case FzPathKind.UsbPath
+                    Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "USBDisk"))
             End Select
             Return WithSeparator(DataStore.DataFolder())
         End Function
