@@ -16,6 +16,9 @@ Public Class ParallelJudgeUITests
                                                        list.SelectedIndex = 2
                                                        Assert.Equal("1.2346", SettingUIRun.Find(Of LabelEx)(dlg, "lblCulcResult").Text)
                                                        SettingUIRun.Find(Of CalculationBox)(list, "calcBox").CalculateStr = "U0.X>0"
+                                                       Dim limits As LimitBox = SettingUIRun.Find(Of LimitBox)(list, "limitJudge")
+                                                       limits.LowValue = -1.5
+                                                       limits.UppValue = 20
                                                        SettingUIRun.Find(Of CheckBoxEx)(dlg, "chkShowComment").CheckState = CheckState.Checked
                                                        Dim polarity As ComboBoxEx = SettingUIRun.Find(Of ComboBoxEx)(dlg, "cmbPolarity")
                                                        Assert.False(polarity.Enabled)
@@ -25,6 +28,8 @@ Public Class ParallelJudgeUITests
                                                        FZPanDATests.Click(SettingUIRun.Find(Of Control)(dlg, "btnOK"))
                                                    End Sub)
         Assert.Equal("U0.X>0", FileValue(UNIT, "setupData2"))
+        Assert.Equal("-1.5", FileValue(UNIT, "lowerCalc2"))
+        Assert.Equal("20", FileValue(UNIT, "upperCalc2"))
         Assert.Equal("1", FileValue(UNIT, "commentView2"))
         Assert.Equal("0", FileValue(UNIT, "commentView0"))
         Assert.Equal("1", FileValue(UNIT, "outputPolaritySetting"))
