@@ -35,6 +35,7 @@ Namespace FZ_FormBase
 #Region "Unit data"
         Public Shared Function GetUnitData(ByVal unitNo As Integer, ByVal dataName As String, ByRef value As Double) As Integer
             Dim text As String = ""
+            If dataName = "delete" OrElse dataName = "deleteAll" Then DictionaryCommand(unitNo, dataName)
             If Not DataStore.TryGetUnitValue(unitNo, dataName, text) Then Return ERROR_END
             value = DataStore.ToDouble(text)
             Return NORMAL_END
@@ -57,6 +58,7 @@ Namespace FZ_FormBase
         Public Shared Function SetUnitData(ByVal unitNo As Integer, ByVal dataName As String, ByVal value As Double) As Integer
             If Not DataStore.UnitHasValue(unitNo, dataName) Then Return ERROR_END
             DataStore.SetUnitValue(unitNo, dataName, DataStore.FromDouble(value))
+            DictionaryCommand(unitNo, dataName)
             Return NORMAL_END
         End Function
 
@@ -67,6 +69,7 @@ Namespace FZ_FormBase
         Public Shared Function SetUnitData(ByVal unitNo As Integer, ByVal dataName As String, ByVal value As String) As Integer
             Dim result As Integer
             If MacroFileCommand(unitNo, dataName, value, result) Then Return result
+            If DictionaryFileCommand(unitNo, dataName, value, result) Then Return result
             If Not DataStore.UnitHasValue(unitNo, dataName) Then Return ERROR_END
             DataStore.SetUnitValue(unitNo, dataName, value)
             Return NORMAL_END

@@ -40,6 +40,37 @@ Public Class CharacterDictionaryUITests
     End Sub
 
     <Fact>
+    Public Sub EnableDeleteMoveSaveAndLoadChangeTheDictionary()
+        UseSampleData()
+        SettingUIRun.Run("CharacterDictionary_UI", UNIT, Sub(dlg)
+                                                             Dim codes As ListView = SettingUIRun.Find(Of ListView)(dlg, "listCode")
+                                                             Dim patterns As ListView = SettingUIRun.Find(Of ListView)(dlg, "listIndex")
+                                                             FZPanDATests.Click(SettingUIRun.Find(Of Control)(dlg, "btnDisable"))
+                                                             Assert.False(patterns.Items(0).Checked)
+                                                             FZPanDATests.Click(SettingUIRun.Find(Of Control)(dlg, "btnDelete"))
+                                                             Assert.Equal("2", codes.Items(0).SubItems(1).Text)
+                                                             Assert.Equal({False, True}, patterns.Items.Cast(Of ListViewItem)().Select(Function(i) i.Checked))
+                                                             SettingUIRun.Find(Of ComboBoxEx)(dlg, "cmbCode").SelectedIndex = 1
+                                                             Assert.Equal("1", codes.Items(0).SubItems(1).Text)
+                                                             Assert.Equal("2", codes.Items(1).SubItems(1).Text)
+                                                             SettingUIRun.Find(Of FileDialog)(dlg, "fldSaveFileName").FileName = "dic.cbd"
+                                                             Using message = SettingUIRun.OnDialog(Of MessageDialog)(Sub(m) m.Close())
+                                                                 FZPanDATests.Click(SettingUIRun.Find(Of Control)(dlg, "btnSave"))
+                                                             End Using
+                                                             FZPanDATests.Click(SettingUIRun.Find(Of Control)(dlg, "btnDeleteAll"))
+                                                             Assert.Equal(0, patterns.Items.Count)
+                                                             SettingUIRun.Find(Of FileDialog)(dlg, "fldLoadFileName").FileName = "dic.cbd"
+                                                             Using message = SettingUIRun.OnDialog(Of MessageDialog)(Sub(m) m.Close())
+                                                                 FZPanDATests.Click(SettingUIRun.Find(Of Control)(dlg, "btnLoad"))
+                                                             End Using
+                                                             Assert.Equal("1", codes.Items(0).SubItems(1).Text)
+                                                             FZPanDATests.Click(SettingUIRun.Find(Of Control)(dlg, "btnOK"))
+                                                         End Sub)
+        Assert.Equal("0102" & New String("0"c, 76), FileValue(UNIT, "patternNum"))
+        Assert.Equal("110", FileValue(UNIT, "patternEnable"))
+    End Sub
+
+    <Fact>
     Public Sub AllPatternOperationsNeedPatternsAndSingleOnesAValidPattern()
         UseSampleData()
         DataStore.SetUnitValue(UNIT, "valid", "0")
