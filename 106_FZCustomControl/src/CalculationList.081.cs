@@ -18,7 +18,9 @@ namespace FZ_CustomControl
 			lblJudge.Text = GetControlText("CalcListJudge", "Judge");
 			lblJudge.SetBounds(410, 36, 60, 20);
 			limitJudge.Name = "limitJudge";
-			limitJudge.SetBounds(470, 32, 176, 24);
+			limitJudge.SetBounds(470, 32, 226, 24);
+			foreach (Control box in limitJudge.Controls)
+				box.Width = 110;
 			limitJudge.MinValue = -999999999.9999;
 			limitJudge.MaxValue = 999999999.9999;
 			limitJudge.ValueChangedLow += delegate(object s, EventArgs ev) { RowChanged(); };
