@@ -647,7 +647,7 @@ namespace FZ_Flow
                 if (!this.CheckMoveUnitCount(FromNode.UnitNo))
                 {
                     this.OpenTextData("FZ-Flow");
-                    if (FZ_PanDASupport.FZ_SharedClass.ShowMsg(this.GetText("FlowWarnTitle"), this.GetText("MoveUnitConfirm1") + "\r\n" + this.GetText("MoveUnitConfirm2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.Yes_No, false) != DialogResult.OK)
+                    if (FZ_PanDASupport.FZ_SharedClass.ShowMsg(this.GetText("FlowWarnTitle"), this.GetText("MoveUnitConfirm1") + "\r\n" + this.GetText("MoveUnitConfirm2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.YES_NO, false) != DialogResult.Yes)
                     {
                         this.UnitFlow1.RefreshEnabled = true;
                         return;
@@ -671,7 +671,7 @@ namespace FZ_Flow
                     if (!this.CheckMoveUnitCount(FromNode.UnitNo))
                     {
                         this.OpenTextData("FZ-Flow");
-                        if (FZ_PanDASupport.FZ_SharedClass.ShowMsg(this.GetText("FlowWarnTitle"), this.GetText("MoveUnitConfirm1") + "\r\n" + this.GetText("MoveUnitConfirm2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.Yes_No, false) != DialogResult.OK)
+                        if (FZ_PanDASupport.FZ_SharedClass.ShowMsg(this.GetText("FlowWarnTitle"), this.GetText("MoveUnitConfirm1") + "\r\n" + this.GetText("MoveUnitConfirm2"), FZ_PanDASupport.ConfirmForm.BUTTON_TYPE.YES_NO, false) != DialogResult.Yes)
                         {
                             this.UnitFlow1.RefreshEnabled = true;
                             return;

@@ -568,7 +568,7 @@ namespace FZ_Flow
 				// 起動フォルダ以下にあるパスを相対パスにする
 				selectForm.ExSupportFolder = new string[] {"RAMDISK"};
 				selectForm.SelectedFile = defaultFileName;
-				checkRet = selectForm.ShowDialog();
+				checkRet = (FZ_PanDASupport.FileSaveForm.CONFIRM_RETURN)selectForm.ShowDialog();
 				
 				// 保存フォルダ名と保存ファイル名を取得する
 				SaveFileName = FZ_PanDASupport.FZ_SharedClass.SetTerminateBackslash(selectForm.SelectedFolder) + selectForm.SelectedFile;
@@ -605,7 +605,7 @@ namespace FZ_Flow
 				selectForm.SelectedFolder = FZ_PanDASupport.FZ_SharedClass.GetFolderPath(FZ_PanDASupport.FZ_SharedClass.FOLDERNAME.LAST_UNIT_SAVE);
 				// 起動フォルダ以下にあるパスを相対パスにする
 				selectForm.ExSupportFolder = new string[] {"RAMDISK"};
-				checkRet = selectForm.ShowDialog();
+				checkRet = (FZ_PanDASupport.FileSaveForm.CONFIRM_RETURN)selectForm.ShowDialog();
 				
 				// 保存フォルダ名と保存ファイル名を取得する
 				LoadFileName = FZ_PanDASupport.FZ_SharedClass.SetTerminateBackslash(selectForm.SelectedFolder) + selectForm.SelectedFile;

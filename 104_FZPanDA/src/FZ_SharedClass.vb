@@ -41,6 +41,8 @@ Public Class FZ_SharedClass
         [RAMDisk]
         [USBDisk]
         FLD_SCENEDATA = Root
+        WORK
+        LAST_UNIT_SAVE
     End Enum
 
 #End Region

@@ -20,6 +20,7 @@ Public Class FileSaveForm
         NO = 7
         ALLYES = 5
         CANCEL = 2
+        CANCELED = 2
     End Enum
 
     Private Const NAME_SYSFILE As String = "FZSysSet"               'システムファイル名

@@ -131,6 +131,7 @@ Namespace FZ_FormBase
         Public Enum UnitInfoKind
             CameraNo
             PicLayerNum
+            uni_Last_UnitNo
         End Enum
 
         ''' <summary>The edges of a window being moved or sized (bit flags, as the windows' mouse modes hold them); All moves the whole window.</summary>
@@ -514,6 +515,7 @@ Namespace FZ_FormBase
         End Function
 
         Public Shared Function GetUnitInfo(ByVal unitNo As Integer, ByVal kind As UnitInfoKind) As Integer
+            If kind = UnitInfoKind.uni_Last_UnitNo Then Return LastUnitNo(unitNo)
             Return DataStore.ToInt(DataStore.GetUnitValue(unitNo, kind.ToString()))
         End Function
 #End Region
