@@ -1,0 +1,142 @@
+using System;
+using System.Reflection;
+using System.Windows.Forms;
+using FZ_CustomControl;
+using Xunit;
+
+namespace CSTests
+{
+	/// <summary>054 FZ-Flow (the flow editor FZ_PanDA starts): its window on a copy of the sample scene; its dialogs are answered as the user does.</summary>
+	public class FZFlowTests
+	{
+		/// <summary>Opens the flow editor, runs user on it while every dialog it opens gets answered (Yes/OK; the rename dialog gets title), then closes it.</summary>
+		private static void Run(Action<FZ_Flow.FZ_FlowForm, UnitFlow> user, string title = "")
+		{
+			ItemUIRun.UseSampleData();
+			EventHandler answer = delegate(object sender, EventArgs e)
+			{
+				foreach (Form dialog in new System.Collections.ArrayList(Application.OpenForms))
+				{
+					if (!dialog.Modal)
+						continue;
+					if (dialog is FZ_Flow.UnitRenameForm)
+						((FZ_Flow.UnitRenameForm)dialog).Destination = title;
+					dialog.DialogResult = dialog is FZ_Flow.DeleteConfirmForm || dialog is MessageDialog ? DialogResult.Yes : DialogResult.OK;
+				}
+			};
+			Application.Idle += answer;
+			using (FZ_Flow.FZ_FlowForm form = new FZ_Flow.FZ_FlowForm())
+			{
+				try
+				{
+					form.Show();
+					Application.DoEvents();
+					user(form, ItemUIRun.Find<UnitFlow>(form, "UnitFlow1"));
+				}
+				finally
+				{
+					Application.Idle -= answer;
+					form.Close();
+				}
+			}
+		}
+
+		private static string Ident(int unitNo)
+		{
+			return ItemUIRun.FileValue(unitNo, "ItemIdent");
+		}
+
+		private static void Select(UnitFlow flow, int unitNo)
+		{
+			flow.UnitSelect(unitNo);
+		}
+
+		[Fact]
+		public void ShowsTheUnitsOfTheScene()
+		{
+			Run((form, flow) =>
+			{
+				Assert.Equal(FZ_FormBase.FZ_FormBase.GetUnitCount(), flow.UnitCount);
+				Assert.Equal("If", flow.GetUnitFlowItem(3).Title);
+			});
+		}
+
+		[Fact]
+		public void InsertsAnItemAndAFolderWhichDeleteRemovesWithItsUnits()
+		{
+			Run((form, flow) =>
+			{
+				int count = flow.UnitCount;
+				TreeView items = ItemUIRun.Find<TreeView>(form, "tvwItemList");
+				items.SelectedNode = items.Nodes[0].Nodes[0];
+				Select(flow, 2);
+				ItemUIRun.Click(form, "btnInsert");
+				Assert.Equal(items.SelectedNode.Text, Ident(2));
+				Assert.Equal("CircularScanEdgePosition", Ident(3));
+				ItemUIRun.Click(form, "btnNewFolder");
+				Assert.Equal("FolderStart", Ident(2));
+				Assert.Equal("FolderEnd", Ident(3));
+				Assert.Equal(count + 3, flow.UnitCount);
+				Select(flow, 2);
+				ItemUIRun.Click(form, "btnDelete");
+				Assert.Equal(count + 1, flow.UnitCount);
+				Assert.Equal(items.SelectedNode.Text, Ident(2));
+				Assert.Null(ItemUIRun.FileValue(count + 1, "ItemIdent"));
+			});
+		}
+
+		[Fact]
+		public void CopiesAUnitAndPastesItBeforeTheSelection()
+		{
+			Run((form, flow) =>
+			{
+				int count = flow.UnitCount;
+				Select(flow, 3);
+				ItemUIRun.Click(form, "btnCopy");
+				Select(flow, 1);
+				ItemUIRun.Click(form, "btnPaste");
+				Assert.Equal("If", Ident(1));
+				Assert.Equal("ScanEdgeWidth", Ident(2));
+				Assert.Equal("If", Ident(4));
+				Assert.Equal(count + 1, flow.UnitCount);
+			});
+		}
+
+		[Fact]
+		public void MovesAUnitAndAFolderWithItsUnits()
+		{
+			Run((form, flow) =>
+			{
+				Select(flow, 1);
+				ItemUIRun.Click(form, "btnMoveDown");
+				Assert.Equal("CircularScanEdgePosition", Ident(1));
+				Assert.Equal("ScanEdgeWidth", Ident(2));
+				Assert.Equal(2, flow.SelectUnitNo);
+				// a folder holding unit 2, moved up above unit 0
+				FZ_PanDAForm.FZ_PanDAForm.InsertUnit(3, "FolderEnd");
+				FZ_PanDAForm.FZ_PanDAForm.InsertUnit(2, "FolderStart");
+				flow.MakeUnitFlow();
+				Select(flow, 2);
+				ItemUIRun.Click(form, "btnMoveUp");
+				Select(flow, 1);
+				ItemUIRun.Click(form, "btnMoveUp");
+				Assert.Equal("FolderStart", Ident(0));
+				Assert.Equal("ScanEdgeWidth", Ident(1));
+				Assert.Equal("FolderEnd", Ident(2));
+				Assert.Equal("ScanEdgePosition", Ident(3));
+			});
+		}
+
+		[Fact]
+		public void RenamesAUnit()
+		{
+			Run((form, flow) =>
+			{
+				Select(flow, 3);
+				ItemUIRun.Click(form, "btnRename");
+				Assert.Equal("Check A", ItemUIRun.FileValue(3, "UnitTitle"));
+				Assert.Equal("Check A", flow.SelectItem.Title);
+			}, "Check A");
+		}
+	}
+}
