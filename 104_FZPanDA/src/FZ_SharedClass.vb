@@ -300,6 +300,9 @@ Public Class FZ_SharedClass
             Case FOLDERNAME.USBDisk
                 Return basePath & "USBDisk\"
 
+            Case FOLDERNAME.WORK, FOLDERNAME.LAST_UNIT_SAVE
+                Return basePath & "Work\"
+
             Case Else
                 Return ""
         End Select

@@ -9,7 +9,7 @@ namespace CSTests
 	/// <summary>054 FZ-Flow (the flow editor FZ_PanDA starts): its window on a copy of the sample scene; its dialogs are answered as the user does.</summary>
 	public class FZFlowTests
 	{
-		/// <summary>Opens the flow editor, runs user on it while every dialog it opens gets answered (Yes/OK; the rename dialog gets title), then closes it.</summary>
+		/// <summary>Opens the flow editor, runs user on it while every dialog it opens gets answered (Yes/OK; the rename dialog gets title, the file dialog to open title as the file), then closes it.</summary>
 		private static void Run(Action<FZ_Flow.FZ_FlowForm, UnitFlow> user, string title = "")
 		{
 			ItemUIRun.UseSampleData();
@@ -17,8 +17,10 @@ namespace CSTests
 			{
 				foreach (Form dialog in new System.Collections.ArrayList(Application.OpenForms))
 				{
-					if (!dialog.Modal)
+					if (!dialog.Modal || dialog is FZ_PanDA.SaveProgressForm)
 						continue;
+					if (dialog is FileExplorer && ((FileExplorer)dialog).ModeOpen)
+						((FileExplorer)dialog).SelectedFile = title;
 					if (dialog is FZ_Flow.UnitRenameForm)
 						((FZ_Flow.UnitRenameForm)dialog).Destination = title;
 					dialog.DialogResult = dialog is FZ_Flow.DeleteConfirmForm || dialog is MessageDialog ? DialogResult.Yes : DialogResult.OK;
@@ -125,6 +127,23 @@ namespace CSTests
 				Assert.Equal("FolderEnd", Ident(2));
 				Assert.Equal("ScanEdgePosition", Ident(3));
 			});
+		}
+
+		[Fact]
+		public void SavesAUnitToAFileAndLoadsItAtTheSelection()
+		{
+			Run((form, flow) =>
+			{
+				int count = flow.UnitCount;
+				Select(flow, 3);
+				ItemUIRun.Click(form, "btnSaveUnit");
+				Assert.True(System.IO.File.Exists(FZ_PanDA.FZ_SharedClass.GetFolderPath(FZ_PanDA.FZ_SharedClass.FOLDERNAME.WORK) + "S0_U3_If.unt"));
+				Select(flow, 0);
+				ItemUIRun.Click(form, "btnLoadUnit");
+				Assert.Equal(count + 1, flow.UnitCount);
+				Assert.Equal("If", Ident(0));
+				Assert.Equal("ScanEdgePosition", Ident(1));
+			}, "S0_U3_If.unt");
 		}
 
 		[Fact]
