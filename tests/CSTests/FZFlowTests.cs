@@ -147,6 +147,21 @@ namespace CSTests
 		}
 
 		[Fact]
+		public void DragsAUnitBeforeAnother()
+		{
+			Run((form, flow) =>
+			{
+				// what the list raises when unit 4 is dropped on unit 1
+				Delegate drop = (Delegate)typeof(UnitFlow).GetField("itemDragDrop", BindingFlags.Instance | BindingFlags.NonPublic).GetValue(flow);
+				drop.DynamicInvoke(flow.GetUnitFlowItem(4), flow.GetUnitFlowItem(1));
+				Assert.Equal("Select", Ident(1));
+				Assert.Equal("ScanEdgeWidth", Ident(2));
+				Assert.Equal("If", Ident(4));
+				Assert.Equal(1, flow.SelectUnitNo);
+			});
+		}
+
+		[Fact]
 		public void RenamesAUnit()
 		{
 			Run((form, flow) =>
