@@ -102,4 +102,42 @@ Public Class FineMatchingAnalysisAIUITests
         Assert.StartsWith("<USBDisk>\Parts\part", FileValue(UNIT, "learningData.imageFileList.property000"))
     End Sub
 
+    ''' <summary>Until the returned handler is removed from Application.Idle, each message box shown is answered OK.</summary>
+    Private Shared Function AnswerOk() As EventHandler
+        Dim idle As EventHandler = Sub(sender, e)
+                                       For Each m As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm").ToList()
+                                           m.DialogResult = DialogResult.OK
+                                       Next
+                                   End Sub
+        AddHandler Application.Idle, idle
+        Return idle
+    End Function
+
+    <Fact>
+    Public Sub BrokenLinkIsRepointedToTheChosenFolderAfterOk()
+        Dim folder As String = UseSampleData()
+        MakeImages(folder)
+        DataStore.SetUnitValue(UNIT, "settingOptimization.imageFileList.fileNameList", "<USBDisk>\Old\part1.bmp" & ControlChars.Tab & "<USBDisk>\Parts\part2.bmp")
+        DataStore.SetUnitValue(UNIT, "settingOptimization.imageFileList.imageTypeList", "0" & ControlChars.Tab & "0")
+        DataStore.SetUnitValue(UNIT, "settingOptimization.imageFileList.annotationEnableList", "0" & ControlChars.Tab & "0")
+        DataStore.Save()
+        SettingUIRun.Run("FineMatchingAnalysisAI_UI", UNIT, Sub(dlg)
+                                                              Dim until As DateTime = DateTime.Now.AddSeconds(1.5)
+                                                              While DateTime.Now < until
+                                                                  Application.DoEvents()
+                                                              End While
+                                                              Dim window As Control = OpenTool(dlg, 0, "tsmFixReferenceErrorWindow")
+                                                              Dim folders As ComboBox = SettingUIRun.Find(Of ComboBox)(window, "cmbFolderPath")
+                                                              Assert.Equal(2, folders.Items.Count)
+                                                              folders.SelectedIndex = 1
+                                                              SettingUIRun.Find(Of FZ_CustomControl.FolderBrowser)(window, "fldFolderPathUpdate").FolderName = "<USBDisk>\Parts"
+                                                              Dim ok As EventHandler = AnswerOk()
+                                                              SettingUIRun.Find(Of Button)(window, "btnExecute").PerformClick()
+                                                              RemoveHandler Application.Idle, ok
+                                                              Assert.Equal(1, folders.Items.Count)
+                                                              SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
+                                                          End Sub)
+        Assert.Equal("<USBDisk>\Parts\part1.bmp" & ControlChars.Tab & "<USBDisk>\Parts\part2.bmp", FileValue(UNIT, "settingOptimization.imageFileList.fileNameList"))
+    End Sub
+
 End Class
