@@ -140,4 +140,34 @@ Public Class FineMatchingAnalysisAIUITests
         Assert.Equal("<USBDisk>\Parts\part1.bmp" & ControlChars.Tab & "<USBDisk>\Parts\part2.bmp", FileValue(UNIT, "settingOptimization.imageFileList.fileNameList"))
     End Sub
 
+    ''' <summary>Two images of the folder Parts in the unit's list, typed as given.</summary>
+    Private Shared Sub ListParts(ByVal ParamArray types() As String)
+        Dim names() As String = Enumerable.Range(1, types.Length).Select(Function(i) "<USBDisk>\Parts\part" & i.ToString() & ".bmp").ToArray()
+        DataStore.SetUnitValue(UNIT, "settingOptimization.imageFileList.fileNameList", String.Join(ControlChars.Tab, names))
+        DataStore.SetUnitValue(UNIT, "settingOptimization.imageFileList.imageTypeList", String.Join(ControlChars.Tab, types))
+        DataStore.SetUnitValue(UNIT, "settingOptimization.imageFileList.annotationEnableList", String.Join(ControlChars.Tab, types.Select(Function(t) "0")))
+        DataStore.Save()
+    End Sub
+
+    <Fact>
+    Public Sub DefectMarkedOnAnNgImageIsKeptInItsFigureAfterOk()
+        MakeImages(UseSampleData())
+        ListParts("1")
+        SettingUIRun.Run("FineMatchingAnalysisAI_UI", UNIT, Sub(dlg)
+                                                              Dim grid As DataGridView = SettingUIRun.Find(Of DataGridView)(Page(dlg, 0), "dgvImageFileList")
+                                                              grid.Rows(0).Selected = True
+                                                              Using figure = SettingUIRun.OnDialog(Of FineMatchingAnalysisAI_UI.FigureSetDialog)(Sub(f)
+                                                                                                                          Dim menu As MenuStrip = SettingUIRun.Find(Of MenuStrip)(f, "menuMain")
+                                                                                                                          Dim window As Control = DirectCast(menu.Items("tsmSetFigureWindow").Tag, ProcItemDialog.ToolWindowForm).Content
+                                                                                                                          SettingUIRun.Find(Of FZ_CustomControl.FigureSetControl)(window, "figMain").SetFigureData(FZ_CustomControl.FigureSetControl.ToFigureData({1, 10, 20, 110, 120}))
+                                                                                                                          f.Close()
+                                                                                                                      End Sub)
+                                                                  grid.GetType().GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(grid.Columns("colDefectMarkingInputButton").Index, 0)})
+                                                                  Assert.True(figure.Shown)
+                                                              End Using
+                                                              SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
+                                                          End Sub)
+        Assert.EndsWith(",1,10,20,110,120", FileValue(UNIT, "Figure10000"))
+    End Sub
+
 End Class
