@@ -350,7 +350,7 @@ Public Class FZPanDAMenuTests
     End Function
 
     <Fact>
-    Public Sub ExToolListsTheAddInsOfToolMenuIniAndStartsOneFlowEditAndTheUserDialogToolAreAbsent()
+    Public Sub ExToolListsTheAddInsOfToolMenuIniAndStartsOneFlowEditStartsTheFlowEditorTheUserDialogToolIsAbsent()
         UseStartedSampleData()
         Dim toolMenu As String = Path.Combine(DataStore.ProgramFolder(), "ToolMenu.ini")
         File.WriteAllText(toolMenu, "[FZ-Simulator]" & vbLf & "1=Loop,Loop_UI.exe 6,MODELESS" & vbLf & "2=Select,Select_UI.exe 4" & vbLf)
@@ -362,7 +362,20 @@ Public Class FZPanDAMenuTests
                 Dim started As Integer() = Running("Loop_UI.exe")
                 Assert.Single(started)
                 Process.GetProcessById(started(0)).Kill()
+                ' Flow edit starts the flow editor and waits for its end.
+                Dim flowEditor As Integer() = {}
+                Dim ends As New Threading.Thread(Sub()
+                    For i As Integer = 1 To 300
+                        flowEditor = Running("FZ-Flow.exe")
+                        If flowEditor.Length > 0 Then Exit For
+                        Threading.Thread.Sleep(100)
+                    Next
+                    Process.GetProcessById(flowEditor(0)).Kill()
+                End Sub)
+                ends.Start()
                 ClickMenu(w, "FlowEditToolStripMenuItem")
+                ends.Join()
+                Assert.Single(flowEditor)
                 ClickMenu(w, "MenuCustomDialog.exe")
             End Sub)
         Finally
