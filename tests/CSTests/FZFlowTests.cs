@@ -162,6 +162,32 @@ namespace CSTests
 		}
 
 		[Fact]
+		public void PropertyStartsTheUnitsSettingProgram()
+		{
+			Run((form, flow) =>
+			{
+				// the unit's UI program, started by the platform's setup of unit 3, ends
+				string program = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "If_UI.exe");
+				string args = null;
+				System.Threading.Thread ui = new System.Threading.Thread(() =>
+				{
+					for (int i = 0; i < 300 && args == null; i++, System.Threading.Thread.Sleep(100))
+						foreach (System.Diagnostics.Process p in System.Diagnostics.Process.GetProcesses())
+						{
+							string cmdline = "/proc/" + p.Id + "/cmdline";
+							string text = System.IO.File.Exists(cmdline) ? System.IO.File.ReadAllText(cmdline).Replace('\0', ' ').Trim() : "";
+							if (text.Contains(program)) { args = text.Substring(text.IndexOf(program) + program.Length).Trim(); p.Kill(); break; }
+						}
+				});
+				ui.Start();
+				Select(flow, 3);
+				ItemUIRun.Click(form, "btnProperty");
+				ui.Join();
+				Assert.Equal("3 0", args);
+			});
+		}
+
+		[Fact]
 		public void RenamesAUnit()
 		{
 			Run((form, flow) =>
