@@ -55,6 +55,7 @@ Namespace FZ_FormBase
         End Function
 
         Public Shared Function SetUnitData(ByVal unitNo As Integer, ByVal dataName As String, ByVal value As Double) As Integer
+            If DeviceProcess(unitNo, dataName, value) Then Return NORMAL_END
             If Not DataStore.UnitHasValue(unitNo, dataName) Then Return ERROR_END
             DataStore.SetUnitValue(unitNo, dataName, DataStore.FromDouble(value))
             Return NORMAL_END

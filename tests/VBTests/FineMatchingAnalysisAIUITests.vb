@@ -102,11 +102,11 @@ Public Class FineMatchingAnalysisAIUITests
         Assert.StartsWith("<USBDisk>\Parts\part", FileValue(UNIT, "learningData.imageFileList.property000"))
     End Sub
 
-    ''' <summary>Until the returned handler is removed from Application.Idle, each message box shown is answered OK.</summary>
+    ''' <summary>Until the returned handler is removed from Application.Idle, each message box shown is answered Yes where it asks, else OK.</summary>
     Private Shared Function AnswerOk() As EventHandler
         Dim idle As EventHandler = Sub(sender, e)
                                        For Each m As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm").ToList()
-                                           m.DialogResult = DialogResult.OK
+                                           m.DialogResult = If(m.Controls.OfType(Of Button)().Any(Function(b) b.Text = "Yes"), DialogResult.Yes, DialogResult.OK)
                                        Next
                                    End Sub
         AddHandler Application.Idle, idle
@@ -158,9 +158,11 @@ Public Class FineMatchingAnalysisAIUITests
                                                               grid.Rows(0).Selected = True
                                                               Using figure = SettingUIRun.OnDialog(Of FineMatchingAnalysisAI_UI.FigureSetDialog)(Sub(f)
                                                                                                                           Dim menu As MenuStrip = SettingUIRun.Find(Of MenuStrip)(f, "menuMain")
-                                                                                                                          Dim window As Control = DirectCast(menu.Items("tsmSetFigureWindow").Tag, ProcItemDialog.ToolWindowForm).Content
+                                                                                                                          Dim tool As ProcItemDialog.ToolWindowForm = DirectCast(menu.Items("tsmSetFigureWindow").Tag, ProcItemDialog.ToolWindowForm)
+                                                                                                                          Dim window As Control = tool.Content
                                                                                                                           SettingUIRun.Find(Of FZ_CustomControl.FigureSetControl)(window, "figMain").SetFigureData(FZ_CustomControl.FigureSetControl.ToFigureData({1, 10, 20, 110, 120}))
                                                                                                                           f.Close()
+                                                                                                                          tool.Dispose() ' Windows ends a form with its owner; Mono leaves it open.
                                                                                                                       End Sub)
                                                                   grid.GetType().GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(grid.Columns("colDefectMarkingInputButton").Index, 0)})
                                                                   Assert.True(figure.Shown)
@@ -168,6 +170,30 @@ Public Class FineMatchingAnalysisAIUITests
                                                               SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
                                                           End Sub)
         Assert.EndsWith(",1,10,20,110,120", FileValue(UNIT, "Figure10000"))
+    End Sub
+
+    <Fact>
+    Public Sub LearningWritesTheModelOfTheChosenImagesAndSwitchesTheItemToItAfterOk()
+        Dim folder As String = UseSampleData()
+        MakeImages(folder)
+        ListParts("0", "0")
+        DataStore.SetUnitValue(UNIT, "learningData.imageFileList.number", "1")
+        DataStore.SetUnitValue(UNIT, "learningData.imageFileList.property000", "<USBDisk>\Parts\part2.bmp")
+        DataStore.Save()
+        SettingUIRun.Run("FineMatchingAnalysisAI_UI", UNIT, Sub(dlg)
+                                                              SettingUIRun.Find(Of TabControl)(dlg, "tabPages").SelectedIndex = 1
+                                                              Dim menu As MenuStrip = SettingUIRun.Find(Of MenuStrip)(Page(dlg, 1), "menuMain")
+                                                              Dim yes As EventHandler = AnswerOk()
+                                                              Using parameters = SettingUIRun.OnDialog(Of FineMatchingAnalysisAI_UI.ParameterSetDialog)(Sub(f) SettingUIRun.Find(Of Button)(f, "btnOk").PerformClick()),
+                                                                    save = SettingUIRun.OnDialog(Of FZ_CustomControl.FileExplorer)(Sub(f) SettingUIRun.Find(Of Button)(f, "btnOK").PerformClick())
+                                                                  menu.Items("tsmExecuteLearningWindow").PerformClick()
+                                                                  Assert.True(save.Shown)
+                                                              End Using
+                                                              RemoveHandler Application.Idle, yes
+                                                              SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
+                                                          End Sub)
+        Assert.Equal({"<USBDisk>\Parts\part2.bmp"}, File.ReadAllLines(Path.Combine(folder, "USBDisk", "TrainedModel.bin")))
+        Assert.EndsWith("TrainedModel.bin", FileValue(UNIT, "filterParam.learningDataFileName"))
     End Sub
 
 End Class
