@@ -196,4 +196,24 @@ Public Class FineMatchingAnalysisAIUITests
         Assert.EndsWith("TrainedModel.bin", FileValue(UNIT, "filterParam.learningDataFileName"))
     End Sub
 
+    <Fact>
+    Public Sub OptimizationShowsTheDevicesCandidatesAndKeepsThemAfterOk()
+        Dim folder As String = UseSampleData()
+        MakeImages(folder)
+        ListParts("0", "1")
+        Dim candidate As String = "1:0:2:0:0:1:35:20:" & String.Join(":", Enumerable.Repeat("0:1:90", 2000)) & ":5"
+        File.WriteAllLines(Path.Combine(folder, "Unit64.settingOptimization.process.txt"), {"settingOptimization.optimizationParameterList.number=1", "settingOptimization.optimizationParameterList.parameter0=" & candidate})
+        SettingUIRun.Run("FineMatchingAnalysisAI_UI", UNIT, Sub(dlg)
+                                                              SettingUIRun.Find(Of TabControl)(dlg, "tabPages").SelectedIndex = 2
+                                                              Dim menu As MenuStrip = SettingUIRun.Find(Of MenuStrip)(Page(dlg, 2), "menuMain")
+                                                              Dim ok As EventHandler = AnswerOk()
+                                                              menu.Items("tsmExecuteOptimizationWindow").PerformClick()
+                                                              RemoveHandler Application.Idle, ok
+                                                              Dim results As Control = DirectCast(menu.Items("tsmConfirmOptimizationResultWindow").Tag, ProcItemDialog.ToolWindowForm).Content
+                                                              Assert.Equal(1, SettingUIRun.Find(Of DataGridView)(results, "dgvOptimazeResultList").RowCount)
+                                                              SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
+                                                          End Sub)
+        Assert.Equal({"1", candidate}, {"settingOptimization.optimizationParameterList.number", "settingOptimization.optimizationParameterList.parameter0"}.Select(Function(n) FileValue(UNIT, n)).ToArray())
+    End Sub
+
 End Class
