@@ -216,4 +216,21 @@ Public Class FineMatchingAnalysisAIUITests
         Assert.Equal({"1", candidate}, {"settingOptimization.optimizationParameterList.number", "settingOptimization.optimizationParameterList.parameter0"}.Select(Function(n) FileValue(UNIT, n)).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub CandidateChosenInTheResultsSetsTheItemsParametersAfterOk()
+        MakeImages(UseSampleData())
+        ListParts("0", "1")
+        DataStore.SetUnitValue(UNIT, "settingOptimization.optimizationParameterList.number", "1")
+        DataStore.SetUnitValue(UNIT, "settingOptimization.optimizationParameterList.parameter0", "1:0:2:0:0:1:35:20:0:1:90:1:0:80:" & String.Join(":", Enumerable.Repeat("-1:0:0", 1998)) & ":5")
+        DataStore.Save()
+        SettingUIRun.Run("FineMatchingAnalysisAI_UI", UNIT, Sub(dlg)
+                                                              SettingUIRun.Find(Of TabControl)(dlg, "tabPages").SelectedIndex = 2
+                                                              Dim results As Control = OpenTool(dlg, 2, "tsmConfirmOptimizationResultWindow")
+                                                              Dim grid As DataGridView = SettingUIRun.Find(Of DataGridView)(results, "dgvOptimazeResultList")
+                                                              grid.GetType().GetMethod("OnCellEnter", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, 0)})
+                                                              SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
+                                                          End Sub)
+        Assert.Equal({"1", "35", "20"}, {"filterParam.sensitivityModeEnabled", "filterParam.difference", "measureParam.extractionArea.lower"}.Select(Function(n) FileValue(UNIT, n)).ToArray())
+    End Sub
+
 End Class
