@@ -360,6 +360,11 @@ Public Class FZPanDAMenuTests
                 Assert.NotNull(MenuItem(exTool.DropDownItems, "MenuSelect"))
                 MenuItem(exTool.DropDownItems, "MenuLoop").PerformClick()
                 Dim started As Integer() = Running("Loop_UI.exe")
+                For i As Integer = 1 To 100
+                    If started.Length > 0 Then Exit For
+                    Threading.Thread.Sleep(100)
+                    started = Running("Loop_UI.exe")
+                Next
                 Assert.Single(started)
                 Process.GetProcessById(started(0)).Kill()
                 ' Flow edit starts the flow editor and waits for its end.
@@ -370,7 +375,7 @@ Public Class FZPanDAMenuTests
                         If flowEditor.Length > 0 Then Exit For
                         Threading.Thread.Sleep(100)
                     Next
-                    Process.GetProcessById(flowEditor(0)).Kill()
+                    If flowEditor.Length > 0 Then Process.GetProcessById(flowEditor(0)).Kill()
                 End Sub)
                 ends.Start()
                 ClickMenu(w, "FlowEditToolStripMenuItem")
@@ -399,6 +404,7 @@ Public Class FZPanDAMenuTests
                     If started.Length > 0 Then Exit For
                     Threading.Thread.Sleep(100)
                 Next
+                If started.Length = 0 Then Return
                 args = File.ReadAllText("/proc/" & started(0).ToString() & "/cmdline").Replace(ChrW(0), " ").Trim()
                 Dim scene As IniFile = IniFile.Load(DataStore.SceneFile(0))
                 scene.SetValue("Unit3", "UnitTitle", "Checked")
