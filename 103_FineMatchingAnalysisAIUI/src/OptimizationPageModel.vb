@@ -348,7 +348,7 @@ Public Class OptimizationPageModel
     Public Sub SaveBatchMeasurementParameter()
         Dim num As Integer = Common.GetIntValue(UnitNo, "settingOptimization.BatchMeasureParameterList.number")
         For i As Integer = 0 To m_batchMeasurementParameterList.Count - 1
-            m_batchMeasurementParameterList(i).SaveOptimizationParameter(i)
+            m_batchMeasurementParameterList(i).SaveBatchMeasurementParameter(i)
         Next
     End Sub
     ''' <summary>

@@ -182,6 +182,6 @@ Public Class OptimizationParameter
 
         strData = strData & ":" & m_areaMrgn
 
-        FZ_FormBase.FZ_FormBase.SetUnitData(m_unitNo, "settingOptimization.batchMeasurementParameterList.parameter" & parameterIndexNo.ToString("0"), strData)
+        FZ_FormBase.FZ_FormBase.SetUnitData(m_unitNo, "SettingOptimization.BatchMeasureParameterList.parameter", strData)
     End Sub
 End Class

@@ -233,4 +233,25 @@ Public Class FineMatchingAnalysisAIUITests
         Assert.Equal({"1", "35", "20"}, {"filterParam.sensitivityModeEnabled", "filterParam.difference", "measureParam.extractionArea.lower"}.Select(Function(n) FileValue(UNIT, n)).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub FailedBatchReMeasureWritesBackTheEarlierBatchResult()
+        Dim folder As String = UseSampleData()
+        MakeImages(folder)
+        ListParts("0", "1")
+        Dim earlier As String = "1:0:2:0:0:1:35:20:" & String.Join(":", Enumerable.Repeat("0:1:90", 2000)) & ":5"
+        DataStore.SetUnitValue(UNIT, "SettingOptimization.BatchMeasureParameterList.number", "1")
+        DataStore.SetUnitValue(UNIT, "SettingOptimization.BatchMeasureParameterList.parameter", earlier)
+        DataStore.Save()
+        File.WriteAllLines(Path.Combine(folder, "Unit64.settingOptimization.process.txt"), {"settingOptimization.process.result=-5", "SettingOptimization.BatchMeasureParameterList.parameter="})
+        SettingUIRun.Run("FineMatchingAnalysisAI_UI", UNIT, Sub(dlg)
+                                                              SettingUIRun.Find(Of TabControl)(dlg, "tabPages").SelectedIndex = 2
+                                                              Dim window As Control = OpenTool(dlg, 2, "tsmParameterRegulationWindow")
+                                                              Dim ok As EventHandler = AnswerOk()
+                                                              SettingUIRun.Find(Of Button)(window, "btnExecuteBatchMeasurement").PerformClick()
+                                                              RemoveHandler Application.Idle, ok
+                                                              SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
+                                                          End Sub)
+        Assert.Equal(earlier, FileValue(UNIT, "SettingOptimization.BatchMeasureParameterList.parameter"))
+    End Sub
+
 End Class
