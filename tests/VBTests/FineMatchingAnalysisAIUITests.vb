@@ -254,4 +254,24 @@ Public Class FineMatchingAnalysisAIUITests
         Assert.Equal(earlier, FileValue(UNIT, "SettingOptimization.BatchMeasureParameterList.parameter"))
     End Sub
 
+    <Fact>
+    Public Sub MeasurementPreviewStepsToTheNextDefectOfTheDevice()
+        MakeImages(UseSampleData())
+        ListParts("0", "1")
+        DataStore.SetUnitValue(UNIT, "dispDefect.l", "3")
+        DataStore.Save()
+        SettingUIRun.Run("FineMatchingAnalysisAI_UI", UNIT, Sub(dlg)
+                                                              SettingUIRun.Find(Of TabControl)(dlg, "tabPages").SelectedIndex = 2
+                                                              Dim list As Control = SettingUIRun.Find(Of Control)(Page(dlg, 2), "tspImageFileListTopOK")
+                                                              Dim preview As ToolStripItem = SettingUIRun.Find(Of ToolStrip)(list, "tspImageFileListTop").Items("tsbImagePreview")
+                                                              preview.PerformClick()
+                                                              Dim window As Control = DirectCast(preview.Tag, ProcItemDialog.ToolWindowForm).Content
+                                                              ' measure image 0, cursor graphic 1, the NG grid's selected part2 (list index 1)
+                                                              Assert.Equal(110001, SettingUIRun.Find(Of ProcItemDialog.ZoomableSetupImageWIndow)(window, "imgFileImage").SetupImageWindow.subNo)
+                                                              SettingUIRun.Find(Of ToolStrip)(window, "tspMoveToDetect").Items("tsbMoveToDetectNext").PerformClick()
+                                                              SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
+                                                          End Sub)
+        Assert.Equal("1", FileValue(UNIT, "dispDefect.labelNo"))
+    End Sub
+
 End Class
