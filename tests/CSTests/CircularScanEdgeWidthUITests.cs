@@ -1,7 +1,7 @@
 using System.Windows.Forms;
 using FZ_CustomControl;
 using Xunit;
-using static CSTests.ProcItemUIRun;
+using static CSTests.ItemUIRun;
 
 namespace CSTests
 {
@@ -14,7 +14,7 @@ namespace CSTests
 		public void LineCountOnTheCircumferenceSetsThePitchAndIsKeptAfterOkNotAfterCancel()
 		{
 			UseSampleData();
-			Run("CircularScanEdgeWidth_UI", Unit, form =>
+			RunShown("CircularScanEdgeWidth_UI", Unit, form =>
 			{
 				Assert.Equal(0, Find<ComboBox>(form, "cmbKind").SelectedIndex);
 				Find<ValueSetControl>(form, "valScanLine").Value = 10;
@@ -26,7 +26,7 @@ namespace CSTests
 			});
 			Assert.Equal("10", FileValue(Unit, "scan_num"));
 			Assert.Equal("36", FileValue(Unit, "notch_angle"));
-			Run("CircularScanEdgeWidth_UI", Unit, form =>
+			RunShown("CircularScanEdgeWidth_UI", Unit, form =>
 			{
 				Find<ValueSetControl>(form, "valScanLine").Value = 20;
 				Click(form, "btnCancel");
@@ -38,7 +38,7 @@ namespace CSTests
 		public void DiameterTakesAnEvenLineCount()
 		{
 			UseSampleData();
-			Run("CircularScanEdgeWidth_UI", Unit, form =>
+			RunShown("CircularScanEdgeWidth_UI", Unit, form =>
 			{
 				Find<ComboBox>(form, "cmbKind").SelectedIndex = 1;
 				Assert.True(Find<RadioButton>(form, "rdoOutToIn").Enabled);
@@ -55,7 +55,7 @@ namespace CSTests
 		public void DifferentialEdgeLevelKeepsTheUpperAboveTheLower()
 		{
 			UseSampleData();
-			Run("CircularScanEdgeWidth_UI", Unit, form =>
+			RunShown("CircularScanEdgeWidth_UI", Unit, form =>
 			{
 				Find<RadioButton>(form, "rdoDiff").Checked = true;
 				Find<TabControl>(form, "tcNormal").SelectedIndex = 2;

@@ -1,7 +1,7 @@
 using System.Windows.Forms;
 using FZ_CustomControl;
 using Xunit;
-using static CSTests.ProcItemUIRun;
+using static CSTests.ItemUIRun;
 
 namespace CSTests
 {
@@ -14,7 +14,7 @@ namespace CSTests
 		public void StaticMaskOfAnAreaIsKeptAfterOkAndNotAfterCancel()
 		{
 			UseSampleData();
-			Run("ColorArea_UI", Unit, form =>
+			RunShown("ColorArea_UI", Unit, form =>
 			{
 				Find<CheckBox>(form, "chkMaskSet").CheckState = CheckState.Checked;
 				Find<RadioButton>(form, "rdImgMask").Checked = true;
@@ -27,7 +27,7 @@ namespace CSTests
 			Assert.Equal("0", FileValue(Unit, "maskType"));
 			Assert.Equal("0", FileValue(Unit, "staticMaskType"));
 			Assert.Equal("1", FileValue(Unit, "InvertMask"));
-			Run("ColorArea_UI", Unit, form =>
+			RunShown("ColorArea_UI", Unit, form =>
 			{
 				Assert.True(Find<RadioButton>(form, "rdAnyMask").Checked);
 				Assert.True(Find<GroupPanel>(form, "grpMaskSetting").Enabled);
@@ -41,7 +41,7 @@ namespace CSTests
 		public void ImageNumberOfTheReferenceUnitIsBoundToItsImages()
 		{
 			UseSampleData();
-			Run("ColorArea_UI", Unit, form =>
+			RunShown("ColorArea_UI", Unit, form =>
 			{
 				Find<CheckBox>(form, "chkMaskSet").CheckState = CheckState.Checked;
 				Find<RadioButton>(form, "rdImgMask").Checked = true;
@@ -63,7 +63,7 @@ namespace CSTests
 		public void FreeHandPaintingWritesThePointsDraggedOnTheImage()
 		{
 			UseSampleData();
-			Run("ColorArea_UI", Unit, form =>
+			RunShown("ColorArea_UI", Unit, form =>
 			{
 				Find<CheckBox>(form, "chkMaskSet").CheckState = CheckState.Checked;
 				Click(form, "btnFreeHandEdit");
@@ -85,7 +85,7 @@ namespace CSTests
 		public void BinaryExtractionDisablesTheExtractedImage()
 		{
 			UseSampleData();
-			Run("ColorArea_UI", Unit, form =>
+			RunShown("ColorArea_UI", Unit, form =>
 			{
 				Find<ComboBox>(form, "chkchoose").SelectedIndex = 1;
 				Assert.False(Find<CheckBox>(form, "chkExtractImg").Enabled);

@@ -1,6 +1,6 @@
 using FZ_CustomControl;
 using Xunit;
-using static CSTests.ProcItemUIRun;
+using static CSTests.ItemUIRun;
 
 namespace CSTests
 {
@@ -13,7 +13,7 @@ namespace CSTests
 		public void ModelAndMemoryErrorsOfTheUnitDisableTheMaskAndShow()
 		{
 			UseSampleData();
-			Run("ColorData_UI", Unit, form =>
+			RunShown("ColorData_UI", Unit, form =>
 			{
 				Assert.True(Find<GroupPanel>(form, "grpMaskSetting").Enabled);
 				Assert.False(Find<LabelEx>(form, "lblMemoryError").Visible);
@@ -21,7 +21,7 @@ namespace CSTests
 			FZ_FormBase.FZ_FormBase.SetUnitData(Unit, "CheckModelData", -1);
 			FZ_FormBase.FZ_FormBase.SetUnitData(Unit, "modelMemoryError", -1);
 			FZPlatform.DataStore.Save();
-			Run("ColorData_UI", Unit, form =>
+			RunShown("ColorData_UI", Unit, form =>
 			{
 				Assert.False(Find<GroupPanel>(form, "grpMaskSetting").Enabled);
 				Assert.True(Find<LabelEx>(form, "lblStaticErrorMes").Visible);

@@ -1,7 +1,7 @@
 using System.Windows.Forms;
 using FZ_CustomControl;
 using Xunit;
-using static CSTests.ProcItemUIRun;
+using static CSTests.ItemUIRun;
 
 namespace CSTests
 {
@@ -14,7 +14,7 @@ namespace CSTests
 		public void DefectSizeKeepsTheLowerUnderTheUpperAndIsKeptAfterOkNotAfterCancel()
 		{
 			UseSampleData();
-			Run("Defect_UI", Unit, form =>
+			RunShown("Defect_UI", Unit, form =>
 			{
 				ComboBox upper = Find<ComboBox>(form, "cmbUpper");
 				ComboBox lower = Find<ComboBox>(form, "cmbLower");
@@ -29,7 +29,7 @@ namespace CSTests
 			Assert.Equal("2", FileValue(Unit, "defectSizeUpper"));
 			Assert.Equal("2", FileValue(Unit, "defectSizeLower"));
 			Assert.Equal("2", FileValue(Unit, "defectColor"));
-			Run("Defect_UI", Unit, form =>
+			RunShown("Defect_UI", Unit, form =>
 			{
 				Find<ComboBox>(form, "cmbUpper").SelectedIndex = 6;
 				Click(form, "btnCancel");
@@ -44,7 +44,7 @@ namespace CSTests
 			FZ_FormBase.FZ_FormBase.SetUnitData(Unit, "defect", 1.5);
 			FZ_FormBase.FZ_FormBase.SetUnitData(Unit, "area", 20);
 			FZPlatform.DataStore.Save();
-			Run("Defect_UI", Unit, form =>
+			RunShown("Defect_UI", Unit, form =>
 			{
 				Click(form, "btnMeassure");
 				Assert.Equal("1.5000", Find<LabelEx>(form, "lblDefect").Text);
@@ -56,7 +56,7 @@ namespace CSTests
 		public void MaskOfAnotherUnitsImageIsBoundToItsImages()
 		{
 			UseSampleData();
-			Run("Defect_UI", Unit, form =>
+			RunShown("Defect_UI", Unit, form =>
 			{
 				Find<TabControl>(form, "tcNormal").SelectedIndex = 1;
 				Find<CheckBox>(form, "chkMaskSet").CheckState = CheckState.Checked;

@@ -21,6 +21,12 @@ namespace CSTests
 			FZPlatform.DataStore.Reload();
 		}
 
+		/// <summary>Runs program's Main as Run does; the window must have opened.</summary>
+		public static void RunShown(string program, int unitNo, Action<Form> user)
+		{
+			Assert.True(Run(program, unitNo, user));
+		}
+
 		/// <summary>Runs program's Main for "&lt;exe&gt; unitNo"; user acts on the window it opens (and ends it); a window still open is closed. False where none opened.</summary>
 		public static bool Run(string program, int unitNo, Action<Form> user)
 		{

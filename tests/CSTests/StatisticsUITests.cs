@@ -1,7 +1,7 @@
 using System.Windows.Forms;
 using FZ_CustomControl;
 using Xunit;
-using static CSTests.ProcItemUIRun;
+using static CSTests.ItemUIRun;
 
 namespace CSTests
 {
@@ -14,7 +14,7 @@ namespace CSTests
 		public void GraphRangeMovesByTheStepKeepsTheLowerBelowTheUpperAndIsKeptAfterOkNotAfterCancel()
 		{
 			UseSampleData();
-			Run("Statistics_UI", Unit, form =>
+			RunShown("Statistics_UI", Unit, form =>
 			{
 				LimitBox range = Find<LimitBox>(form, "limGraphArea");
 				Find<NumericBox>(form, "numButton").Value = 5;
@@ -29,7 +29,7 @@ namespace CSTests
 			});
 			Assert.Equal("104.9999", FileValue(Unit, "dispMin"));
 			Assert.Equal("105", FileValue(Unit, "dispMax"));
-			Run("Statistics_UI", Unit, form =>
+			RunShown("Statistics_UI", Unit, form =>
 			{
 				Click(form, "btnMoveUp");
 				Click(form, "btnCancel");
@@ -41,7 +41,7 @@ namespace CSTests
 		public void AutoRangeNeedsTwoData()
 		{
 			UseSampleData();
-			Run("Statistics_UI", Unit, form =>
+			RunShown("Statistics_UI", Unit, form =>
 			{
 				Click(form, "btnGlaphAuto");
 				Assert.True(Find<LabelEx>(form, "lblmsg").Visible);
@@ -52,7 +52,7 @@ namespace CSTests
 		public void CommentViewOfTheChosenExpressionIsKept()
 		{
 			UseSampleData();
-			Run("Statistics_UI", Unit, form =>
+			RunShown("Statistics_UI", Unit, form =>
 			{
 				ListView list = Find<ListView>(form, "listCalcucate");
 				list.Items[2].Selected = true;
