@@ -1,9 +1,8 @@
 Imports System.Reflection
-Imports System.Xml
 Imports FZPlatform
 Imports ProcItemDialog
 
-''' <summary>086 ProcItemDialog: the setting dialog of a unit's setup, and ReregisterModelWindow.</summary>
+''' <summary>086 ProcItemDialog: the setting dialog of a unit's setup, and ReregisterModelWindow on the Model tab of unit 64's setting pages.</summary>
 Public Class ProcItemDialogTests
 
     <Fact>
@@ -18,62 +17,50 @@ Public Class ProcItemDialogTests
         Assert.Equal("0", FileValue(3, "specifyCondition"))
     End Sub
 
-    ''' <summary>The window for unit 3, its parameter names taken from its XML node, shown on a form.</summary>
-    Private Function ShowWindow() As ReregisterModelWindow
-        Dim doc As New XmlDocument
-        doc.LoadXml("<window reRegist=""reRegist"" modelImageExist=""modelExist"" saveImageFlag=""saveImage"" delete=""deleteModel""/>")
-        Dim window As New ReregisterModelWindow
-        Dim host As New Form
-        host.Controls.Add(window)
-        host.Show()
-        window.LoadSetting(3, New VariableManager.XmlNodeInfo(doc.DocumentElement), New VariableManager.ParamDefinitionCollection)
-        Return window
-    End Function
+    Private Const UNIT As Integer = 64
 
-    <Fact>
-    Public Sub WindowShowsTheModelStateOfTheUnit()
-        UseSampleData()
-        Dim window As ReregisterModelWindow = ShowWindow()
-        Assert.False(window.Controls("btnRegist").Enabled)
-        Assert.False(window.Controls("btnDelete").Enabled)
-        DataStore.SetUnitValue(3, "modelExist", "1")
-        DataStore.SetUnitValue(3, "saveImage", "1")
-        window.ValueUpdatedProc()
-        Assert.True(window.Controls("btnRegist").Enabled)
-        Assert.True(window.Controls("btnDelete").Enabled)
-        Assert.True(DirectCast(window.Controls("chkSaveModelImage"), CheckBox).Checked)
-        window.FindForm().Close()
+    ''' <summary>The setup of unit 64 (FineMatchingAnalysisAI_UI.exe 64) with its Model tab shown: user acts on the tab's window and the dialog.</summary>
+    Private Shared Sub RunModelTab(ByVal user As Action(Of ReregisterModelWindow, Form))
+        SettingUIRun.Run("FineMatchingAnalysisAI_UI", UNIT, Sub(dlg)
+                                                              Dim tabs As TabControl = SettingUIRun.Find(Of TabControl)(dlg, "tabPages")
+                                                              tabs.SelectedTab = tabs.TabPages("tab3")
+                                                              user(DirectCast(tabs.SelectedTab.Controls(0), ReregisterModelWindow), dlg)
+                                                          End Sub)
     End Sub
 
     <Fact>
-    Public Sub SaveImageCheckWritesTheFlagButLoadingDoesNot()
+    Public Sub SaveImageFlagSetOnTheModelTabIsKeptAfterOkButLoadingWritesNothing()
         UseSampleData()
-        Dim window As ReregisterModelWindow = ShowWindow()
-        Dim check As CheckBox = DirectCast(window.Controls("chkSaveModelImage"), CheckBox)
-        DataStore.SetUnitValue(3, "saveImage", "5")
-        window.ValueUpdatedProc()
-        Assert.True(check.Checked)
-        Assert.Equal("5", DataStore.GetUnitValue(3, "saveImage"))
-        check.Checked = False
-        Assert.Equal("0", DataStore.GetUnitValue(3, "saveImage"))
-        window.FindForm().Close()
+        DataStore.SetUnitValue(UNIT, "model.saveImage", "5")
+        DataStore.Save()
+        RunModelTab(Sub(window, dlg)
+                        Dim check As CheckBox = DirectCast(window.Controls("chkSaveModelImage"), CheckBox)
+                        Assert.True(check.Checked)
+                        Assert.Equal("5", DataStore.GetUnitValue(UNIT, "model.saveImage"))
+                        check.Checked = False
+                        check.Checked = True
+                        SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
+                    End Sub)
+        Assert.Equal("1", FileValue(UNIT, "model.saveImage"))
     End Sub
 
     <Fact>
     Public Sub RegistAndDeleteWriteTheirCommandsToTheUnit()
         UseSampleData()
-        DataStore.SetUnitValue(3, "modelExist", "1")
-        DataStore.SetUnitValue(3, "reRegist", "0")
-        DataStore.SetUnitValue(3, "deleteModel", "1")
-        Dim window As ReregisterModelWindow = ShowWindow()
-        DirectCast(window.Controls("btnRegist"), Button).PerformClick()
-        Assert.Equal("1", DataStore.GetUnitValue(3, "reRegist"))
-        DataStore.SetUnitValue(3, "modelExist", "0")
-        DirectCast(window.Controls("btnDelete"), Button).PerformClick()
-        Assert.Equal("0", DataStore.GetUnitValue(3, "deleteModel"))
-        ' Delete reads the state again: no model is left to delete.
-        Assert.False(window.Controls("btnDelete").Enabled)
-        window.FindForm().Close()
+        RunModelTab(Sub(window, dlg)
+                        DirectCast(window.Controls("btnRegist"), Button).PerformClick()
+                        Assert.Equal("1", DataStore.GetUnitValue(UNIT, "model.reRegist"))
+                        ' The device deletes the model.
+                        DataStore.SetUnitValue(UNIT, "model.imageExist", "0")
+                        DirectCast(window.Controls("btnDelete"), Button).PerformClick()
+                        Assert.Equal("0", DataStore.GetUnitValue(UNIT, "model.delete"))
+                        ' Delete reads the state again: no model is left to delete or re-register.
+                        Assert.False(window.Controls("btnDelete").Enabled)
+                        Assert.False(window.Controls("btnRegist").Enabled)
+                        SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
+                    End Sub)
+        Assert.Equal("1", FileValue(UNIT, "model.reRegist"))
+        Assert.Equal("0", FileValue(UNIT, "model.delete"))
     End Sub
 
 End Class
