@@ -55,6 +55,17 @@ Public Class ParamDataGridView
         Next
     End Sub
 
+    ''' <summary>Shows the unit's values again (after the unit changed them) and redraws.</summary>
+    Public Overrides Sub Refresh()
+        If m_table IsNot Nothing Then m_table.Reload()
+        MyBase.Refresh()
+    End Sub
+
+    Protected Overrides Sub OnVisibleChanged(ByVal e As EventArgs)
+        If Visible AndAlso m_table IsNot Nothing Then m_table.Reload()
+        MyBase.OnVisibleChanged(e)
+    End Sub
+
     Private Sub Grid_CellEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
         If m_table Is Nothing OrElse e.RowIndex < 0 OrElse e.RowIndex >= m_table.Rows.Count Then Return
         RaiseEvent CellEnter(Me, DirectCast(m_table.Rows(e.RowIndex), VariableManager.ParamDataRow))

@@ -1,12 +1,26 @@
 ' Stand-in for the controller's platform: the test measurement a setting window runs on an image file
-' of its list (plain: the scene's units are run on the stored data, no image processing).
+' of its list (plain: the scene's units are run on the stored data, no image processing). What the
+' device measures of a unit on the image is what the data folder's file "Unit<unitNo>.<image file name>.txt"
+' holds (name=value lines, e.g. Unit64.part2.bmp.txt).
+Imports FZPlatform
+
 Namespace FZ_PanDAForm
 
     Partial Public Class FZ_PanDAForm
 
         ''' <summary>Measures once on imageFile; mode and units name how and which units the window shows.</summary>
         Public Shared Function TestMeasure(ByVal imageFile As String, ByVal mode As Integer, ByVal units() As Integer) As Integer
-            Return Measure(imageFile, MeasureWait.wReadImage)
+            Dim result As Integer = Measure(imageFile, MeasureWait.wReadImage)
+            If result <> ErrorCode.Success Then Return result
+            For unitNo As Integer = 0 To DataStore.UnitCount() - 1
+                Dim results As String = System.IO.Path.Combine(DataStore.DataFolder(), "Unit" & unitNo.ToString() & "." & System.IO.Path.GetFileName(LocalPath(imageFile)) & ".txt")
+                If Not System.IO.File.Exists(results) Then Continue For
+                For Each line As String In System.IO.File.ReadAllLines(results)
+                    Dim pair() As String = line.Split(New Char() {"="c}, 2)
+                    If pair.Length = 2 AndAlso DataStore.UnitHasValue(unitNo, pair(0)) Then DataStore.SetUnitValue(unitNo, pair(0), pair(1))
+                Next
+            Next
+            Return result
         End Function
 
     End Class
