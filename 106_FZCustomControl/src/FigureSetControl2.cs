@@ -25,8 +25,17 @@ namespace FZ_CustomControl
 		{
 			this.FigureChanged += delegate(object s, EventArgs e)
 			{
-				if (FigureChanging != null)
-					FigureChanging(this, new FigureChangingEventArgs());
+				if (FigureChanging == null)
+					return;
+				// A handler may name the figure here (DataIdentNum_Figure, which reloads it): the change is
+				// kept and written to the figure named unless a handler took it.
+				int[] data = null;
+				GetFigureData(ref data);
+				FigureChangingEventArgs args = new FigureChangingEventArgs();
+				FigureChanging(this, args);
+				SetFigureData(data);
+				if (!args.Handled && UnitNo >= 0 && DataIdentNum_Figure >= 0)
+					FZ_FormBase.FZ_FormBase.SetUnitFigure(UnitNo, DataIdentNum_Figure, data);
 			};
 			this.ModeChanged += delegate(object s, FigEditModeEventArgs e)
 			{
