@@ -33,6 +33,17 @@ Public Class ToolWindowForm
         End Get
     End Property
 
+    ''' <summary>Mono's modal loop disables the windows open when its dialog shows, even one that the dialog's Load shows (Windows leaves that one enabled): shown over a modal dialog, the window takes input again.</summary>
+    Protected Overrides Sub OnShown(ByVal e As EventArgs)
+        If Me.Owner IsNot Nothing AndAlso Me.Owner.Modal Then
+            Me.BeginInvoke(New MethodInvoker(Sub()
+                                                 Me.Enabled = False
+                                                 Me.Enabled = True
+                                             End Sub))
+        End If
+        MyBase.OnShown(e)
+    End Sub
+
     Protected Overrides Sub OnFormClosing(ByVal e As FormClosingEventArgs)
         If e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True

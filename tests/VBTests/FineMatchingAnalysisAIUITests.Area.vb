@@ -14,6 +14,7 @@ Partial Public Class FineMatchingAnalysisAIUITests
             Sub(f)
                 Dim tool As ProcItemDialog.ToolWindowForm = DirectCast(SettingUIRun.Find(Of MenuStrip)(f, "menuMain").Items("tsmSetFigureWindow").Tag, ProcItemDialog.ToolWindowForm)
                 Dim image As FZ_CustomControl.SetupImageWindow = SettingUIRun.Find(Of ProcItemDialog.ZoomableSetupImageWIndow)(f, "imgFileImage").SetupImageWindow
+                Assert.True(image.Height > 100) ' The dialog opens with room for its image.
                 Dim edit As Button = SettingUIRun.Find(Of Button)(tool.Content, "btnEdit")
                 edit.PerformClick()
                 For Each m As String In {"OnMouseDown", "OnMouseMove", "OnMouseUp"}
