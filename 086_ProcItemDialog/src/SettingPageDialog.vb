@@ -22,6 +22,9 @@ Public Class SettingPageDialog
         Dim ok As New Button With {.Name = "btnOK", .Text = Common.GetText("ProcItemDialog", "OK"), .DialogResult = DialogResult.OK, .Size = New System.Drawing.Size(90, 30)}
         buttons.Controls.Add(cancel)
         buttons.Controls.Add(ok)
+        ' Run as the setup's main window (not modal), the dialog ends itself on OK and Cancel.
+        AddHandler ok.Click, Sub(sender, e) Close()
+        AddHandler cancel.Click, Sub(sender, e) Close()
         Me.Controls.Add(m_tabs)
         Me.Controls.Add(buttons)
         Dim definition As VariableManager.XmlNodeInfo = ProcItemUiFactory.CreateProcItemUiInfo(unitNo)
@@ -67,7 +70,7 @@ Public Class SettingPageDialog
     End Sub
 
     Protected Overrides Sub OnFormClosing(ByVal e As FormClosingEventArgs)
-        If m_current IsNot Nothing Then m_current.LostFocusProc()
+        ' The page shown keeps its focus: its ClosingProc saves and finalizes its data.
         Dim args As New CancelEventArgs
         For Each page As ProcItemSettingPage In m_pages
             page.ClosingProc(args)

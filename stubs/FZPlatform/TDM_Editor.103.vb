@@ -12,6 +12,15 @@ Namespace TDM_Editor
             MyBase.OnDataError(False, e)
         End Sub
 
+        ''' <summary>A right click on a cell shows the menu that the grid's CellContextMenuStripNeeded gives (Mono's grid never asks).</summary>
+        Protected Overrides Sub OnCellMouseUp(ByVal e As DataGridViewCellMouseEventArgs)
+            MyBase.OnCellMouseUp(e)
+            If e.Button <> MouseButtons.Right OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            Dim args As New DataGridViewCellContextMenuStripNeededEventArgs(e.ColumnIndex, e.RowIndex)
+            OnCellContextMenuStripNeeded(args)
+            If args.ContextMenuStrip IsNot Nothing Then args.ContextMenuStrip.Show(Me, PointToClient(Cursor.Position))
+        End Sub
+
     End Class
 
     ''' <summary>A column of buttons that show as disabled where the grid's cell is read-only.</summary>

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports FZPlatform
 
 ''' <summary>103 FineMatchingAnalysisAI_UI (FineMatchingAnalysisAI_UI.exe 64): the pages of the fine matching AI item in their dialog.</summary>
-Public Class FineMatchingAnalysisAIUITests
+Partial Public Class FineMatchingAnalysisAIUITests
 
     Private Const UNIT As Integer = 64
 
