@@ -165,6 +165,17 @@ Public Class ImageFileSettingPageModel
                 ' are next read from unit data.
                 m_imageFileList(tmp_imageFile.ImageFileNo).Initialize()
                 m_imageFileList(tmp_imageFile.ImageFileNo).LoadComment()
+                ' After a dropped file the list place is not the stored place i, whose slots hold
+                ' the comment and figure.
+                If tmp_imageFile.ImageFileNo <> i Then
+                    Dim listNo As Integer = tmp_imageFile.ImageFileNo
+                    tmp_imageFile.ImageFileNo = i
+                    Dim comment As String = tmp_imageFile.Comment
+                    Dim figure() As Integer = tmp_imageFile.DefectMarkingFigureData
+                    tmp_imageFile.ImageFileNo = listNo
+                    tmp_imageFile.Comment = comment
+                    tmp_imageFile.DefectMarkingFigureData = figure
+                End If
             Next
         Else
             ' 画像ファイルリストを更新する

@@ -114,14 +114,17 @@ Partial Public Class FineMatchingAnalysisAIUITests
     End Sub
 
     <Fact>
-    Public Sub CommentOfAnImageMadeUnknownIsClearedAfterOk()
+    Public Sub CommentsFollowTheirImagesPastADroppedOneAndAnImageMadeUnknownLosesItsOnOk()
         MakeImages(UseSampleData())
-        ListParts("1", "1")
-        DataStore.SetUnitValue(UNIT, COMMENT & "0000", "dent")
-        DataStore.SetUnitValue(UNIT, COMMENT & "0001", "stain")
+        ListParts("3", "1", "1")
+        ' The first image is gone: an unknown one is dropped from the list.
+        DataStore.SetUnitValue(UNIT, "settingOptimization.imageFileList.fileNameList", "<USBDisk>\Gone\part9.bmp" & ControlChars.Tab & "<USBDisk>\Parts\part1.bmp" & ControlChars.Tab & "<USBDisk>\Parts\part2.bmp")
+        DataStore.SetUnitValue(UNIT, COMMENT & "0001", "dent")
+        DataStore.SetUnitValue(UNIT, COMMENT & "0002", "stain")
         DataStore.Save()
         SettingUIRun.Run("FineMatchingAnalysisAI_UI", UNIT, Sub(dlg)
                                                               Dim grid As DataGridView = SettingUIRun.Find(Of DataGridView)(Page(dlg, 0), "dgvImageFileList")
+                                                              Assert.Equal({"dent", "stain"}, {grid.Rows(0).Cells("colComment").Value, grid.Rows(1).Cells("colComment").Value})
                                                               grid.ClearSelection()
                                                               grid.Rows(1).Selected = True
                                                               MenuItem(grid, "cmsImageTypeUnknown").PerformClick()
