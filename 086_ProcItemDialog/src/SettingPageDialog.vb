@@ -26,6 +26,9 @@ Public Class SettingPageDialog
         Next
         buttons.Controls.Add(cancel)
         buttons.Controls.Add(ok)
+        ' Run as the setup's main window (not modal), the dialog ends itself on OK and Cancel.
+        AddHandler ok.Click, Sub(sender, e) Close()
+        AddHandler cancel.Click, Sub(sender, e) Close()
         Me.Controls.Add(m_tabs)
         Me.Controls.Add(buttons)
         Dim definition As VariableManager.XmlNodeInfo = ProcItemUiFactory.CreateProcItemUiInfo(unitNo)
@@ -79,7 +82,7 @@ Public Class SettingPageDialog
     End Sub
 
     Protected Overrides Sub OnFormClosing(ByVal e As FormClosingEventArgs)
-        If m_current IsNot Nothing Then m_current.LostFocusProc()
+        ' The page shown keeps its focus: its ClosingProc saves and finalizes its data.
         Dim args As New CancelEventArgs
         For Each page As ProcItemSettingPage In m_pages
             page.ClosingProc(args)
