@@ -26,9 +26,6 @@ Public Class SettingPageDialog
         Next
         buttons.Controls.Add(cancel)
         buttons.Controls.Add(ok)
-        ' Run as the setup's main window (not modal), the dialog ends itself on OK and Cancel.
-        AddHandler ok.Click, Sub(sender, e) Close()
-        AddHandler cancel.Click, Sub(sender, e) Close()
         Me.Controls.Add(m_tabs)
         Me.Controls.Add(buttons)
         Dim definition As VariableManager.XmlNodeInfo = ProcItemUiFactory.CreateProcItemUiInfo(unitNo)
