@@ -14,18 +14,6 @@ Partial Public Class FineMatchingAnalysisAIUITests
         End Using
     End Sub
 
-    ''' <summary>Until the returned handler is removed from Application.Idle, each message box shown is counted in shown(0) and answered OK.</summary>
-    Private Shared Function CountBoxes(ByVal shown() As Integer) As EventHandler
-        Dim idle As EventHandler = Sub(sender, e)
-                                       For Each m As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm").ToList()
-                                           shown(0) += 1
-                                           m.DialogResult = DialogResult.OK
-                                       Next
-                                   End Sub
-        AddHandler Application.Idle, idle
-        Return idle
-    End Function
-
     <Fact>
     Public Sub CommentWithAFixedPhraseIsKeptCutAt1000AfterOkNotAfterCancel()
         MakeImages(UseSampleData())
@@ -74,7 +62,7 @@ Partial Public Class FineMatchingAnalysisAIUITests
                                                               Dim boxes(0) As Integer
                                                               Using filter = SettingUIRun.OnDialog(Of FineMatchingAnalysisAI_UI.CommentSetDialog)(Sub(f)
                                                                                                                                                    SettingUIRun.Find(Of TextBox)(f, "txtValue").Text = "[]"
-                                                                                                                                                   Dim answer As EventHandler = CountBoxes(boxes)
+                                                                                                                                                   Dim answer As EventHandler = AnswerOk(boxes)
                                                                                                                                                    SettingUIRun.Find(Of Button)(f, "btnOk").PerformClick()
                                                                                                                                                    RemoveHandler Application.Idle, answer
                                                                                                                                                    Assert.Equal(1, boxes(0))
@@ -104,7 +92,7 @@ Partial Public Class FineMatchingAnalysisAIUITests
                                                               Assert.Equal(1, grid.RowCount)
                                                               grid.Rows(0).Selected = True
                                                               Dim boxes(0) As Integer
-                                                              Dim answer As EventHandler = CountBoxes(boxes)
+                                                              Dim answer As EventHandler = AnswerOk(boxes)
                                                               MenuItem(grid, "cmsImageTypeNG").PerformClick()
                                                               RemoveHandler Application.Idle, answer
                                                               Assert.Equal(1, boxes(0))

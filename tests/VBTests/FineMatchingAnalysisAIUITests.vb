@@ -102,10 +102,11 @@ Partial Public Class FineMatchingAnalysisAIUITests
         Assert.StartsWith("<USBDisk>\Parts\part", FileValue(UNIT, "learningData.imageFileList.property000"))
     End Sub
 
-    ''' <summary>Until the returned handler is removed from Application.Idle, each message box shown is answered Yes where it asks, else OK.</summary>
-    Private Shared Function AnswerOk() As EventHandler
+    ''' <summary>Until the returned handler is removed from Application.Idle, each message box shown is answered Yes where it asks, else OK (and counted in shown(0)).</summary>
+    Private Shared Function AnswerOk(Optional ByVal shown() As Integer = Nothing) As EventHandler
         Dim idle As EventHandler = Sub(sender, e)
                                        For Each m As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm").ToList()
+                                           If shown IsNot Nothing Then shown(0) += 1
                                            m.DialogResult = If(m.Controls.OfType(Of Button)().Any(Function(b) b.Text = "Yes"), DialogResult.Yes, DialogResult.OK)
                                        Next
                                    End Sub
