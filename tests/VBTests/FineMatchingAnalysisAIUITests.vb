@@ -114,8 +114,8 @@ Partial Public Class FineMatchingAnalysisAIUITests
         Return idle
     End Function
 
-    <Fact>
-    Public Sub BrokenLinkIsRepointedToTheChosenFolderAfterOk()
+    ''' <summary>Part1 listed in the folder Old, which does not exist, and part2 in Parts: user acts on the dialog and the open fix-reference window.</summary>
+    Private Shared Sub RunFixReference(ByVal user As Action(Of Form, Control))
         Dim folder As String = UseSampleData()
         MakeImages(folder)
         DataStore.SetUnitValue(UNIT, "settingOptimization.imageFileList.fileNameList", "<USBDisk>\Old\part1.bmp" & ControlChars.Tab & "<USBDisk>\Parts\part2.bmp")
@@ -127,18 +127,40 @@ Partial Public Class FineMatchingAnalysisAIUITests
                                                               While DateTime.Now < until
                                                                   Application.DoEvents()
                                                               End While
-                                                              Dim window As Control = OpenTool(dlg, 0, "tsmFixReferenceErrorWindow")
-                                                              Dim folders As ComboBox = SettingUIRun.Find(Of ComboBox)(window, "cmbFolderPath")
-                                                              Assert.Equal(2, folders.Items.Count)
-                                                              folders.SelectedIndex = 1
-                                                              SettingUIRun.Find(Of FZ_CustomControl.FolderBrowser)(window, "fldFolderPathUpdate").FolderName = "<USBDisk>\Parts"
-                                                              Dim ok As EventHandler = AnswerOk()
-                                                              SettingUIRun.Find(Of Button)(window, "btnExecute").PerformClick()
-                                                              RemoveHandler Application.Idle, ok
-                                                              Assert.Equal(1, folders.Items.Count)
-                                                              SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
+                                                              user(dlg, OpenTool(dlg, 0, "tsmFixReferenceErrorWindow"))
                                                           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BrokenLinkIsRepointedToTheChosenFolderAfterOk()
+        RunFixReference(Sub(dlg, window)
+                            Dim folders As ComboBox = SettingUIRun.Find(Of ComboBox)(window, "cmbFolderPath")
+                            Assert.Equal(2, folders.Items.Count)
+                            folders.SelectedIndex = 1
+                            SettingUIRun.Find(Of FZ_CustomControl.FolderBrowser)(window, "fldFolderPathUpdate").FolderName = "<USBDisk>\Parts"
+                            Dim ok As EventHandler = AnswerOk()
+                            SettingUIRun.Find(Of Button)(window, "btnExecute").PerformClick()
+                            RemoveHandler Application.Idle, ok
+                            Assert.Equal(1, folders.Items.Count)
+                            SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
+                        End Sub)
         Assert.Equal("<USBDisk>\Parts\part1.bmp" & ControlChars.Tab & "<USBDisk>\Parts\part2.bmp", FileValue(UNIT, "settingOptimization.imageFileList.fileNameList"))
+    End Sub
+
+    <Fact>
+    Public Sub DeletedBrokenLinkLeavesTheListAtOnce()
+        RunFixReference(Sub(dlg, window)
+                            SettingUIRun.Find(Of ComboBox)(window, "cmbFolderPath").SelectedIndex = 1
+                            SettingUIRun.Find(Of RadioButton)(window, "rdDelete").Checked = True
+                            Dim ok As EventHandler = AnswerOk()
+                            SettingUIRun.Find(Of Button)(window, "btnExecute").PerformClick()
+                            RemoveHandler Application.Idle, ok
+                            ' Saved to the unit before the dialog ends.
+                            Assert.Equal("<USBDisk>\Parts\part2.bmp", DataStore.GetUnitValue(UNIT, "settingOptimization.imageFileList.fileNameList"))
+                            Assert.Equal(1, SettingUIRun.Find(Of DataGridView)(Page(dlg, 0), "dgvImageFileList").Rows.Count)
+                            SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
+                        End Sub)
+        Assert.Equal("<USBDisk>\Parts\part2.bmp", FileValue(UNIT, "settingOptimization.imageFileList.fileNameList"))
     End Sub
 
     ''' <summary>Two images of the folder Parts in the unit's list, typed as given.</summary>
