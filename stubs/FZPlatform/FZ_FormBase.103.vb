@@ -17,13 +17,7 @@ Namespace FZ_FormBase
             For Each name As String In {".progress", ".progress.imageLogging", ".progress.learning", ".progress.dataSaving", ".result", ".cancel"}
                 If DataStore.UnitHasValue(unitNo, process & name) Then DataStore.SetUnitValue(unitNo, process & name, If(name = ".result", "1", If(name = ".cancel", "0", "100")))
             Next
-            Dim results As String = System.IO.Path.Combine(DataStore.DataFolder(), "Unit" & unitNo.ToString() & "." & process & ".txt")
-            If System.IO.File.Exists(results) Then
-                For Each line As String In System.IO.File.ReadAllLines(results)
-                    Dim pair() As String = line.Split(New Char() {"="c}, 2)
-                    If pair.Length = 2 AndAlso DataStore.UnitHasValue(unitNo, pair(0)) Then DataStore.SetUnitValue(unitNo, pair(0), pair(1))
-                Next
-            End If
+            SetDeviceResults(unitNo, process)
             If process = "learningData.create" Then
                 Dim images As New System.Collections.Generic.List(Of String)
                 For i As Integer = 0 To DataStore.ToInt(DataStore.GetUnitValue(unitNo, "learningData.imageFileList.number")) - 1
@@ -37,6 +31,16 @@ Namespace FZ_FormBase
             End If
             Return True
         End Function
+
+        ''' <summary>Sets the unit's values that the data folder's file "Unit&lt;unitNo&gt;.&lt;name&gt;.txt" holds (name=value lines), where the unit holds the name.</summary>
+        Friend Shared Sub SetDeviceResults(ByVal unitNo As Integer, ByVal name As String)
+            Dim results As String = System.IO.Path.Combine(DataStore.DataFolder(), "Unit" & unitNo.ToString() & "." & name & ".txt")
+            If Not System.IO.File.Exists(results) Then Return
+            For Each line As String In System.IO.File.ReadAllLines(results)
+                Dim pair() As String = line.Split(New Char() {"="c}, 2)
+                If pair.Length = 2 AndAlso DataStore.UnitHasValue(unitNo, pair(0)) Then DataStore.SetUnitValue(unitNo, pair(0), pair(1))
+            Next
+        End Sub
 
     End Class
 

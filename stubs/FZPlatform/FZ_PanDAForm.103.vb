@@ -13,12 +13,7 @@ Namespace FZ_PanDAForm
             Dim result As Integer = Measure(imageFile, MeasureWait.wReadImage)
             If result <> ErrorCode.Success Then Return result
             For unitNo As Integer = 0 To DataStore.UnitCount() - 1
-                Dim results As String = System.IO.Path.Combine(DataStore.DataFolder(), "Unit" & unitNo.ToString() & "." & System.IO.Path.GetFileName(LocalPath(imageFile)) & ".txt")
-                If Not System.IO.File.Exists(results) Then Continue For
-                For Each line As String In System.IO.File.ReadAllLines(results)
-                    Dim pair() As String = line.Split(New Char() {"="c}, 2)
-                    If pair.Length = 2 AndAlso DataStore.UnitHasValue(unitNo, pair(0)) Then DataStore.SetUnitValue(unitNo, pair(0), pair(1))
-                Next
+                FZ_FormBase.FZ_FormBase.SetDeviceResults(unitNo, System.IO.Path.GetFileName(LocalPath(imageFile)))
             Next
             Return result
         End Function
