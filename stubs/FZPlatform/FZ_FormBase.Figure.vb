@@ -1,5 +1,5 @@
 ' Stand-in for the controller's platform: the figures of a unit (FZ_FormBase.GetUnitFigure/
-' SetUnitFigure), kept in the unit's section as "Figure<n>=<kind>;<data,data,...>".
+' SetUnitFigure), kept in the unit's section as "Figure<n>=<word count>;<words>" (GetUnitFigure hands the count back as the kind).
 Imports FZPlatform
 
 Namespace FZ_FormBase
