@@ -60,6 +60,7 @@ Namespace FZ_FormBase
             If Not DataStore.UnitHasValue(unitNo, dataName) Then Return ERROR_END
             DataStore.SetUnitValue(unitNo, dataName, DataStore.FromDouble(value))
             DictionaryCommand(unitNo, dataName)
+            WhiteBalanceReport(unitNo, dataName, value)
             Return NORMAL_END
         End Function
 

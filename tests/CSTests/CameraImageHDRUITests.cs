@@ -32,7 +32,7 @@ namespace CSTests
 		}
 
 		[Fact]
-		public void WhiteBalanceTabShowsTheCamerasValuesAndLimitsAndCancelKeepsNone()
+		public void WhiteBalanceTabShowsTheCamerasValuesAndLimitsKeepsTheValueSetAndCancelKeepsNone()
 		{
 			ItemUIRun.UseSampleData();
 			ItemUIRun.Run("CameraImageHDR_UI", Unit, form =>
@@ -42,6 +42,10 @@ namespace CSTests
 				Assert.Equal(7.999, red.MaxValue);
 				Assert.Equal(1.0, red.Value);
 				ItemUIRun.Type(red, "2.5");
+				// The tab's timer shows what the camera reports twice a second: the value set.
+				for (System.Diagnostics.Stopwatch wait = System.Diagnostics.Stopwatch.StartNew(); wait.ElapsedMilliseconds < 700; System.Threading.Thread.Sleep(20))
+					Application.DoEvents();
+				Assert.Equal(2.5, red.Value);
 				Assert.Equal("2.5", FZPlatform.DataStore.GetUnitValue(Unit, "whiteBalanceR"));
 				ItemUIRun.Click(form, "btnCancel");
 			});
