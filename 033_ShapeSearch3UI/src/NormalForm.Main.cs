@@ -36,6 +36,16 @@ namespace ShapeSearch3_UI
 			figsetModel.ImageWindow = imgMain;
 			ColorSetCreateImage.ImageWindow = imgMain;
 			ColorSetCreateImage.Enabled = false;
+			// The mid sizes are capped by the outer ones from the start, as the outer sizes' handlers cap them.
+			valCrossMidLenX.MaxValue = get_UnitDataN("crossOutLenX");
+			valCrossMidLenY.MaxValue = get_UnitDataN("crossOutLenY");
+			valCrossMidWidX.MaxValue = get_UnitDataN("crossOutWidX");
+			valCrossMidWidY.MaxValue = get_UnitDataN("crossOutWidY");
+			valCircleMidRadius.MaxValue = get_UnitDataN("circleOutRadius");
+			valRectangleMidLenX.MaxValue = get_UnitDataN("rectangleOutLenX");
+			valRectangleMidLenY.MaxValue = get_UnitDataN("rectangleOutLenY");
+			valDiamondMidLenX.MaxValue = get_UnitDataN("diamondOutLenX");
+			valDiamondMidLenY.MaxValue = get_UnitDataN("diamondOutLenY");
 			chkEqualXY_CheckStateChanged(null, null);
 			chkMidEmpty_CheckStateChanged(null, null);
 			chkShowInputImage_CheckStateChanged(null, null);

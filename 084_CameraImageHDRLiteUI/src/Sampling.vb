@@ -1,40 +1,41 @@
-''' <summary>
-''' サンプリング座標設定: the real coordinates of a sampled point (positionX, positionY), entered
-''' after a sampling; OK hands them to the caller, Cancel drops them.
-''' </summary>
-Public Class Sampling
-    Inherits FZ_FormBase.FZ_FormBase
+''' <summary>The actual position of a sampled calibration point (positionX, positionY).</summary>
+Partial Public Class Sampling
 
-    Public positionX As Double
-    Public positionY As Double
+    Public Property positionX As Double
+        Get
+            Return stdActual.PositionX
+        End Get
+        Set(ByVal value As Double)
+            stdActual.PositionX = value
+        End Set
+    End Property
 
-    Private WithEvents stdActual As New FZ_CustomControl.StandardSet With {.Name = "stdActual", .Location = New Point(12, 12), .DecimalDigits = 4, .MinX = -99999.9999, .MaxX = 99999.9999, .MinY = -99999.9999, .MaxY = 99999.9999}
-    Private WithEvents btnOK As New Button With {.Name = "btnOK", .Location = New Point(12, 48), .Size = New Size(80, 28), .DialogResult = DialogResult.OK}
-    Private WithEvents btnCancel As New Button With {.Name = "btnCancel", .Location = New Point(104, 48), .Size = New Size(80, 28), .DialogResult = DialogResult.Cancel}
-
-    Public Sub New()
-        Me.Name = "Sampling"
-        Me.FormBorderStyle = FormBorderStyle.FixedSingle
-        Me.ClientSize = New Size(200, 88)
-        Me.Controls.AddRange(New Control() {stdActual, btnOK, btnCancel})
-        Me.AcceptButton = btnOK
-        Me.CancelButton = btnCancel
-    End Sub
+    Public Property positionY As Double
+        Get
+            Return stdActual.PositionY
+        End Get
+        Set(ByVal value As Double)
+            stdActual.PositionY = value
+        End Set
+    End Property
 
     Private Sub Sampling_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        Dim form As NormalForm = TryCast(Owner, NormalForm)
-        If form IsNot Nothing Then
-            Me.Text = form.GetText("Actual")
-            btnOK.Text = form.GetText("OK")
-            btnCancel.Text = form.GetText("Cancel")
-        End If
-        stdActual.PositionX = positionX
-        stdActual.PositionY = positionY
+        Dim owner As ProcItemForm.ProcItemForm = TryCast(Me.Owner, ProcItemForm.ProcItemForm)
+        If owner Is Nothing Then Return
+        Me.Text = owner.GetText("Sampling")
+        grpActual.TitleText = owner.GetText("Actual")
+        btnOK.Text = owner.GetText("OK")
+        btnCancel.Text = owner.GetText("Cancel")
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnOK.Click
-        positionX = stdActual.PositionX
-        positionY = stdActual.PositionY
+        DialogResult = Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCancel.Click
+        DialogResult = Windows.Forms.DialogResult.Cancel
+        Me.Close()
     End Sub
 
 End Class

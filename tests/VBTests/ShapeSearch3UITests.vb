@@ -10,6 +10,13 @@ Public Class ShapeSearch3UITests
         Return SettingUIRun.Find(Of ValueSetControl)(dlg, name)
     End Function
 
+    ''' <summary>Types text into a value box and presses Enter.</summary>
+    Private Shared Sub Type(ByVal dlg As Form, ByVal name As String, ByVal text As String)
+        Dim box As TextBox = SettingUIRun.Find(Of TextBox)(Value(dlg, name), "textValue")
+        box.Text = text
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
     Private Shared Sub Click(ByVal dlg As Control, ByVal name As String)
         Dim ctl As Control = dlg.Controls.Find(name, True)(0)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {EventArgs.Empty})
@@ -20,6 +27,8 @@ Public Class ShapeSearch3UITests
         UseSampleData()
         SettingUIRun.Run("ShapeSearch3_UI", UNIT, Sub(dlg)
                                                       Assert.False(SettingUIRun.Find(Of LabelEx)(dlg, "lblModelRegWarnMsg").Visible)
+                                                      Type(dlg, "valCircleMidRadius", "80")
+                                                      Assert.Equal(25, Value(dlg, "valCircleMidRadius").Value)
                                                       Value(dlg, "valCrossOutLenX").Value = 40
                                                       Assert.Equal(40, Value(dlg, "valCrossMidLenX").Value)
                                                       Assert.Equal(40, Value(dlg, "valCrossMidLenX").MaxValue)
@@ -28,6 +37,7 @@ Public Class ShapeSearch3UITests
                                                   End Sub)
         Assert.Equal("40", FileValue(UNIT, "crossOutLenX"))
         Assert.Equal("40", FileValue(UNIT, "crossMidLenX"))
+        Assert.Equal("25", FileValue(UNIT, "circleMidRadius"))
         SettingUIRun.Run("ShapeSearch3_UI", UNIT, Sub(dlg)
                                                       Value(dlg, "valCrossOutLenX").Value = 80
                                                       Click(dlg, "btnCancel")
