@@ -23,6 +23,22 @@ namespace CSTests
 		}
 
 		[Fact]
+		public void MeasurementTabCoversNoControlWithAnother()
+		{
+			ItemUIRun.UseSampleData();
+			ItemUIRun.Run("EcCircleSearch_UI", Unit, form =>
+			{
+				TabControl tabs = ItemUIRun.Find<TabControl>(form, "tcNormal");
+				tabs.SelectedIndex = 4;
+				// The two measurement-condition groups take turns (single or multi search).
+				foreach (Control one in tabs.SelectedTab.Controls)
+					foreach (Control other in tabs.SelectedTab.Controls)
+						if (one != other && !(one.Name.StartsWith("grpMeasureCondition") && other.Name.StartsWith("grpMeasureCondition")))
+							Assert.False(one.Bounds.IntersectsWith(other.Bounds), one.Name + " covers " + other.Name);
+			});
+		}
+
+		[Fact]
 		public void RadiusOutOfRangeIsRefusedAndTheSettingIsKeptAfterOkOnly()
 		{
 			ItemUIRun.UseSampleData();
