@@ -8,17 +8,15 @@ Public Class FZUpdateStandardPositionTests
         End Using
     End Sub
 
+    ''' <summary>The sample units (as shipped, holding the data the tool writes) with positions and a registration of their own.</summary>
     Private Shared Sub UseUnitsWithReferences()
         UseSampleData()
-        Dim file As String = FZPlatform.DataStore.SceneFile(0)
-        Dim ini As FZPlatform.IniFile = FZPlatform.IniFile.Load(file)
-        For Each unit As String In {"Unit50", "Unit57"}
-            ini.SetValue(unit, "referencePosX", "10")
-            ini.SetValue(unit, "referencePosY", "20")
-            ini.SetValue(unit, "regist", "5")
+        For Each unit As Integer In {50, 57}
+            FZ_FormBase.FZ_FormBase.SetUnitData(unit, "referencePosX", 10.0)
+            FZ_FormBase.FZ_FormBase.SetUnitData(unit, "referencePosY", 20.0)
+            FZ_FormBase.FZ_FormBase.SetUnitData(unit, "regist", 5.0)
         Next
-        ini.Save(file)
-        FZPlatform.DataStore.Reload()
+        FZPlatform.DataStore.Save()
     End Sub
 
     Private Shared Sub SelectRow(ByVal f As Form, ByVal row As Integer)
