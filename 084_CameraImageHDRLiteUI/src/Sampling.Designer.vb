@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Sampling
-    Inherits System.Windows.Forms.Form
+    Inherits FZ_FormBase.FZ_FormBase
 
     Friend WithEvents grpActual As FZ_CustomControl.GroupPanel
     Friend WithEvents stdActual As FZ_CustomControl.StandardSet
