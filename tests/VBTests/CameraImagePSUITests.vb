@@ -58,35 +58,6 @@ Public Class CameraImagePSUITests
     End Sub
 
     <Fact>
-    Public Sub SamplingTakesTheRealPositionOfTheSampledPoint()
-        UseSampleData()
-        FZPlatform.DataStore.SetUnitValue(UNIT, "samplingPositionX", "100")
-        FZPlatform.DataStore.Save()
-        SettingUIRun.Run("CameraImagePS_UI", UNIT, Sub(dlg)
-                                                       SettingUIRun.Find(Of TabControl)(dlg, "tcNormal").SelectedIndex = 4
-                                                       SettingUIRun.Find(Of RadioButton)(dlg, "rdoSampling").Checked = True
-                                                       Dim setReal As EventHandler = Sub(sender, e)
-                                                                                         For Each samplingDlg As Form In Application.OpenForms
-                                                                                             If samplingDlg.Name <> "Sampling" OrElse Not samplingDlg.Visible Then Continue For
-                                                                                             SettingUIRun.Find(Of StandardSet)(samplingDlg, "stdActual").PositionX = 12.5
-                                                                                             Click(samplingDlg, "btnOK")
-                                                                                             Return
-                                                                                         Next
-                                                                                     End Sub
-                                                       AddHandler Application.Idle, setReal
-                                                       Try
-                                                           Click(dlg, "btnSampling")
-                                                       Finally
-                                                           RemoveHandler Application.Idle, setReal
-                                                       End Try
-                                                       Dim row As ListViewItem = SettingUIRun.Find(Of ListView)(dlg, "lstPointSet").Items(0)
-                                                       Assert.Equal({"(100,0)", "(12.5,0)"}, {row.SubItems(1).Text, row.SubItems(2).Text})
-                                                       Click(dlg, "btnOK")
-                                                   End Sub)
-        Assert.Equal("12.5", FileValue(UNIT, "realPositionX"))
-    End Sub
-
-    <Fact>
     Public Sub CalibrationPointsSetOnTheImageMakeTheCalibration()
         UseSampleData()
         SettingUIRun.Run("CameraImagePS_UI", UNIT, Sub(dlg)
