@@ -31,7 +31,7 @@ Partial Class OutputDataListView
         For Each name As String In [Enum].GetNames(GetType(OutputData.DataTypes))
             Dim key As Integer = CInt([Enum].Parse(GetType(OutputData.DataTypes), name))
             Dim text As String = FZ_FormBase.FZ_FormBase.GetText(handle, "DataType" & name)
-            If text.Length > 0 AndAlso Not Me.m_dicDataTypeMessageMap.ContainsKey(key) Then Me.m_dicDataTypeMessageMap.Add(key, text)
+            If text <> "#ERROR" AndAlso Not Me.m_dicDataTypeMessageMap.ContainsKey(key) Then Me.m_dicDataTypeMessageMap.Add(key, text)
         Next
     End Sub
 

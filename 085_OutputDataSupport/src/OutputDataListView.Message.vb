@@ -29,7 +29,7 @@ Partial Public Class OutputDataListView
         For Each name As String In [Enum].GetNames(GetType(OutputData.DataTypes))
             Dim key As Integer = CInt([Enum].Parse(GetType(OutputData.DataTypes), name))
             Dim text As String = m_frmProcItem.GetText("DataType" & name)
-            If text.Length > 0 AndAlso Not m_dicDataTypeMessageMap.ContainsKey(key) Then m_dicDataTypeMessageMap.Add(key, text)
+            If text <> "#ERROR" AndAlso Not m_dicDataTypeMessageMap.ContainsKey(key) Then m_dicDataTypeMessageMap.Add(key, text)
         Next
     End Sub
 

@@ -1,6 +1,7 @@
 ' Stand-in for the controller's platform: the text tables. Each table is a plain "key=value"
 ' file named <ident>.txt in the program folder (bin/); "{crlf}" and the like stay as written,
-' for the callers to replace. A key that the table lacks gives "".
+' for the callers to replace. The file is found whatever the case of ident (the controller's file
+' names ignore case). A key that the table lacks gives "#ERROR", as on the controller.
 Imports System.Collections.Generic
 
 Namespace FZPlatform
@@ -15,8 +16,8 @@ Namespace FZPlatform
             Dim index As Integer = m_idents.FindIndex(Function(s) String.Equals(s, ident, StringComparison.OrdinalIgnoreCase))
             If index < 0 Then
                 Dim table As New Dictionary(Of String, String)(StringComparer.Ordinal)
-                Dim file As String = Path.Combine(DataStore.ProgramFolder(), ident & ".txt")
-                If System.IO.File.Exists(file) Then
+                Dim file As String = Array.Find(Directory.GetFiles(DataStore.ProgramFolder(), "*.txt"), Function(f) String.Equals(Path.GetFileName(f), ident & ".txt", StringComparison.OrdinalIgnoreCase))
+                If file IsNot Nothing Then
                     For Each line As String In System.IO.File.ReadAllLines(file, System.Text.Encoding.UTF8)
                         Dim pos As Integer = line.IndexOf("="c)
                         If pos > 0 AndAlso Not line.StartsWith(";") Then table(line.Substring(0, pos).Trim()) = line.Substring(pos + 1)
@@ -34,7 +35,7 @@ Namespace FZPlatform
             If key Is Nothing OrElse index < 0 OrElse index >= m_tables.Count Then Return ""
             Dim text As String = Nothing
             If m_tables(index).TryGetValue(key, text) Then Return text
-            Return ""
+            Return "#ERROR"
         End Function
 
     End Module

@@ -14,6 +14,7 @@ Public Class DifferenceExtractUITests
                                                            Dim code As ComboBoxEx = SettingUIRun.Find(Of ComboBoxEx)(dlg, "cmbSelectDICode")
                                                            Assert.False(code.Enabled)
                                                            mode.SelectedIndex = 1
+                                                           Assert.Equal("DI mode", mode.Text)
                                                            Assert.True(code.Enabled)
                                                            code.SelectedIndex = 5
                                                            ' A change of the boundary inspection asks for the model to be registered again.

@@ -389,6 +389,23 @@ Public Class FZPanDAMenuTests
     End Sub
 
     <Fact>
+    Public Sub ExToolEntriesAreTitledFromTheProgramsTextTableWhateverItsCaseOrByTheProgramName()
+        UseStartedSampleData()
+        Dim toolMenu As String = Path.Combine(DataStore.ProgramFolder(), "ToolMenu.ini")
+        File.WriteAllText(toolMenu, "[FZ-Simulator]" & vbLf & "1=Save,ImageFileSave.exe" & vbLf & "2=Select,Select_UI.exe 4" & vbLf)
+        Try
+            RunMain(Sub(w)
+                Dim exTool As ToolStripMenuItem = MenuItem(w.MainMenuStrip.Items, "ExToolToolStripMenuItem")
+                ' IMAGEFILESAVE's Title is in ImageFileSave.txt; SELECT_UI has no table, so "4Title" is missing.
+                Assert.Equal("Save image file", MenuItem(exTool.DropDownItems, "MenuSave").Text)
+                Assert.Equal("SELECT_UI", MenuItem(exTool.DropDownItems, "MenuSelect").Text)
+            End Sub)
+        Finally
+            File.Delete(toolMenu)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub FlowWindowDoubleClickRunsTheUnitsUIAndShowsTheUnitAsTheUISavedIt()
         UseStartedSampleData()
         Dim args As String = Nothing

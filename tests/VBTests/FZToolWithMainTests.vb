@@ -21,7 +21,7 @@ Public Class FZToolWithMainTests
         File.WriteAllText(Path.Combine(folder, "SettingData", "MacroIO.ini"), "line0")
         File.WriteAllText(Path.Combine(folder, "SettingData1", "MacroIO.ini"), "line1")
         Environment.SetEnvironmentVariable("FZ_DRIVE_C", Path.GetTempPath())
-        Dim started As Boolean, pastedBeforeExecute As String = Nothing
+        Dim started As Boolean, pastedBeforeExecute As String = Nothing, copied As String = Nothing
         Dim act As EventHandler = Nothing
         act = Sub(sender, e)
                   ' Simulation mode is expected: the warning of live mode ends the run.
@@ -34,6 +34,7 @@ Public Class FZToolWithMainTests
                   Dim before As TreeView = SettingUIRun.Find(Of TreeView)(f, "tvBeforeEdit")
                   before.SelectedNode = Node(before, "Line0", "MacroIO")
                   FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnCopy"))
+                  copied = before.SelectedNode.Text
                   Node(SettingUIRun.Find(Of TreeView)(f, "tvAfterEdit"), "Line1", "MacroIO").Checked = True
                   FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnPaste"))
                   pastedBeforeExecute = File.ReadAllText(Path.Combine(folder, "SettingData1", "MacroIO.ini"))
@@ -55,6 +56,7 @@ Public Class FZToolWithMainTests
             End Try
             Assert.True(startup.Shown)
         End Using
+        Assert.Equal("Macro I/O (copied)", copied)
         Assert.Equal("line1", pastedBeforeExecute)
         Assert.Equal("line0", File.ReadAllText(Path.Combine(folder, "SettingData1", "MacroIO.ini")))
         Assert.False(Directory.Exists(Path.Combine(folder, "RAMDisk", "$$TEMP_LINE_MAINTENANCE$$")))
