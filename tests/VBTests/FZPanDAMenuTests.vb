@@ -353,11 +353,13 @@ Public Class FZPanDAMenuTests
     Public Sub ExToolListsTheAddInsOfToolMenuIniAndStartsOneFlowEditStartsTheFlowEditorTheUserDialogToolIsAbsent()
         UseStartedSampleData()
         Dim toolMenu As String = Path.Combine(DataStore.ProgramFolder(), "ToolMenu.ini")
-        File.WriteAllText(toolMenu, "[FZ-Simulator]" & vbLf & "1=Loop,Loop_UI.exe 6,MODELESS" & vbLf & "2=Select,Select_UI.exe 4" & vbLf)
+        File.WriteAllText(toolMenu, "[FZ-Simulator]" & vbLf & "1=Loop,Loop_UI.exe 6,MODELESS" & vbLf & "2=Select,Select_UI.exe 4" & vbLf & "3=Save,ImageFileSave.exe" & vbLf)
         Try
             RunMain(Sub(w)
                 Dim exTool As ToolStripMenuItem = MenuItem(w.MainMenuStrip.Items, "ExToolToolStripMenuItem")
-                Assert.NotNull(MenuItem(exTool.DropDownItems, "MenuSelect"))
+                ' An entry is titled by Title of the program's table (IMAGEFILESAVE: ImageFileSave.txt), else by its name.
+                Assert.Equal("Save image file", MenuItem(exTool.DropDownItems, "MenuSave").Text)
+                Assert.Equal("SELECT_UI", MenuItem(exTool.DropDownItems, "MenuSelect").Text)
                 MenuItem(exTool.DropDownItems, "MenuLoop").PerformClick()
                 Dim started As Integer() = Running("Loop_UI.exe")
                 For i As Integer = 1 To 100
@@ -382,23 +384,6 @@ Public Class FZPanDAMenuTests
                 ends.Join()
                 Assert.Single(flowEditor)
                 ClickMenu(w, "MenuCustomDialog.exe")
-            End Sub)
-        Finally
-            File.Delete(toolMenu)
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub ExToolEntriesAreTitledFromTheProgramsTextTableWhateverItsCaseOrByTheProgramName()
-        UseStartedSampleData()
-        Dim toolMenu As String = Path.Combine(DataStore.ProgramFolder(), "ToolMenu.ini")
-        File.WriteAllText(toolMenu, "[FZ-Simulator]" & vbLf & "1=Save,ImageFileSave.exe" & vbLf & "2=Select,Select_UI.exe 4" & vbLf)
-        Try
-            RunMain(Sub(w)
-                Dim exTool As ToolStripMenuItem = MenuItem(w.MainMenuStrip.Items, "ExToolToolStripMenuItem")
-                ' IMAGEFILESAVE's Title is in ImageFileSave.txt; SELECT_UI has no table, so "4Title" is missing.
-                Assert.Equal("Save image file", MenuItem(exTool.DropDownItems, "MenuSave").Text)
-                Assert.Equal("SELECT_UI", MenuItem(exTool.DropDownItems, "MenuSelect").Text)
             End Sub)
         Finally
             File.Delete(toolMenu)
