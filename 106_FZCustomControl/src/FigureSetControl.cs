@@ -174,8 +174,8 @@ namespace FZ_CustomControl
 				return;
 			int kind = 0;
 			int[] data = new int[0];
-			if (FZ_FormBase.FZ_FormBase.GetUnitFigure(UnitNo, figureNo, ref kind, ref data) == FZ_FormBase.FZ_FormBase.NORMAL_END)
-				SetFigureData(data);
+			// A figure number the unit doesn't hold is no figure.
+			SetFigureData(FZ_FormBase.FZ_FormBase.GetUnitFigure(UnitNo, figureNo, ref kind, ref data) == FZ_FormBase.FZ_FormBase.NORMAL_END ? data : null);
 		}
 
 		protected override void OnChangeDataIdent()

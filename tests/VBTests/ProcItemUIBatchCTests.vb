@@ -189,6 +189,10 @@ Public Class ProcItemUIBatchCTests
                                                   Click(dlg, "btnMask")
                                                   Assert.Equal(2, fig.DataIdentNum_Figure)
                                                   Assert.Equal(8, fig.FigureMax)
+                                                  Drag(Find(Of Control)(dlg, "imgMain"), 30, 30, 50, 50)
+                                                  ShowTab(dlg, "tcNormal", 2)
+                                                  Assert.Equal(0, fig.FigCount)
+                                                  Drag(Find(Of Control)(dlg, "imgMain"), 10, 10, 90, 70)
                                                   Click(dlg, "chkRotation")
                                                   Assert.True(Find(Of Control)(dlg, "limTurnAlngle").Enabled)
                                                   Click(dlg, "chkSizechange")
@@ -200,8 +204,10 @@ Public Class ProcItemUIBatchCTests
                                               End Sub)
         Assert.Equal({"1", "3"}, Values(36, "rotation", "chgsize"))
         Dim kind As Integer, data As Integer() = Nothing
-        FZ_FormBase.FZ_FormBase.GetUnitFigure(36, 0, kind, data)
-        Assert.Equal(1, data(0) >> 16)
+        For Each figNo As Integer In {0, 1, 2}
+            FZ_FormBase.FZ_FormBase.GetUnitFigure(36, figNo, kind, data)
+            Assert.Equal(1, data(0) >> 16)
+        Next
     End Sub
 
 End Class
