@@ -23,7 +23,7 @@ namespace FZ_CustomControl
 		private string selectedFolder = "";
 		private string filter = "";
 		private int filterIndex = 0;
-		private bool modeOpen = true;
+		private bool modeOpen = false;
 
 		/// <summary>Set by FolderBrowser: OK picks the folder shown, no file.</summary>
 		internal bool FolderMode;

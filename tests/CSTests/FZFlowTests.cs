@@ -9,7 +9,7 @@ namespace CSTests
 	/// <summary>054 FZ-Flow (the flow editor FZ_PanDA starts): its window on a copy of the sample scene; its dialogs are answered as the user does.</summary>
 	public class FZFlowTests
 	{
-		/// <summary>Opens the flow editor, runs user on it while every dialog it opens gets answered (Yes/OK; the rename dialog gets title, the file dialog to open title as the file), then closes it.</summary>
+		/// <summary>Opens the flow editor, runs user on it while every dialog it opens gets answered (Yes/OK; the rename dialog gets title, the file dialog to open title as the file, by its own OK), then closes it.</summary>
 		private static void Run(Action<FZ_Flow.FZ_FlowForm, UnitFlow> user, string title = "")
 		{
 			ItemUIRun.UseSampleData();
@@ -19,8 +19,16 @@ namespace CSTests
 				{
 					if (!dialog.Modal || dialog is FZ_PanDA.SaveProgressForm)
 						continue;
-					if (dialog is FileExplorer && ((FileExplorer)dialog).ModeOpen)
-						((FileExplorer)dialog).SelectedFile = title;
+					if (dialog is FileExplorer)
+					{
+						// its own OK; a name it refuses cancels it
+						if (((FileExplorer)dialog).ModeOpen)
+							((FileExplorer)dialog).SelectedFile = title;
+						ItemUIRun.Click(dialog, "btnOK");
+						if (dialog.DialogResult == DialogResult.None)
+							ItemUIRun.Click(dialog, "btnCancel");
+						continue;
+					}
 					if (dialog is FZ_Flow.UnitRenameForm)
 						((FZ_Flow.UnitRenameForm)dialog).Destination = title;
 					dialog.DialogResult = dialog is FZ_Flow.DeleteConfirmForm || dialog is MessageDialog ? DialogResult.Yes : DialogResult.OK;
