@@ -48,7 +48,7 @@ Public Class DataGrid_setting
                 Return False
             End If
             ' "," and ";" part the cells and rows of the setting, "\" the panels of the layout.
-            rows.Add(String.Join(",", CStr(row.Cells(0).Value).Replace(",", " ").Replace(";", " ").Replace("\", " "), unitNo.ToString(), CStr(row.Cells(2).Value)))
+            rows.Add(String.Join(",", CStr(row.Cells(0).Value & "").Replace(",", " ").Replace(";", " ").Replace("\", " "), unitNo.ToString(), CStr(row.Cells(2).Value)))
         Next
         SettingData = String.Join(";", rows)
         Return True

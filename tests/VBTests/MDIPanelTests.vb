@@ -100,7 +100,7 @@ Public Class MDIPanelTests
     End Sub
 
     <Fact>
-    Public Sub DataGridListsTheValuesOfItsRowsAndItsSettingRefusesAUnitThatIsNoNumber()
+    Public Sub DataGridListsTheValuesOfItsRowsAndItsSettingRefusesAUnitThatIsNoNumberAndKeepsAnEmptyTitle()
         FZ_PanDA_T.UseStartedSampleData()
         FZ_PanDA_T.RunMain(Sub(w)
                                FZ_PanDA_T.EditLayout0(w)
@@ -113,12 +113,15 @@ Public Class MDIPanelTests
                                                                                      OK(f)
                                                                                      refused = err() AndAlso f.Visible
                                                                                      rows.Rows(0).Cells(1).Value = "3"
+                                                                                     rows.Rows.Add(Nothing, "4", "UnitTitle")
                                                                                      OK(f)
                                                                                  End Sub)
                                Assert.True(refused)
                                Dim shown As DataGridView = SettingUIRun.Find(Of DataGridView)(grid, "dgvData")
                                Assert.Equal("Item", shown.Rows(0).Cells(0).Value)
                                Assert.Equal("If", shown.Rows(0).Cells(1).Value)
+                               Assert.Equal("", shown.Rows(1).Cells(0).Value)
+                               Assert.Equal("Select", shown.Rows(1).Cells(1).Value)
                                FZ_PanDA_T.EndEditing(w)
                            End Sub)
     End Sub
