@@ -23,15 +23,17 @@ namespace FZ_CustomControl
 			boxY = new NumericBox();
 			boxX.Name = "boxX";
 			boxY.Name = "boxY";
-			boxX.Dock = DockStyle.Left;
-			boxY.Dock = DockStyle.Right;
+			// on the bottom line, below the labels that the item's window puts over the top of the control
+			this.Size = new Size(170, 22);
+			boxX.Anchor = AnchorStyles.Left | AnchorStyles.Bottom;
+			boxY.Anchor = AnchorStyles.Right | AnchorStyles.Bottom;
+			boxY.Left = 90;
 			boxX.MinValue = boxY.MinValue = -99999;
 			boxX.MaxValue = boxY.MaxValue = 99999;
 			boxX.ValueChanged += Changed;
 			boxY.ValueChanged += Changed;
 			this.Controls.Add(boxX);
 			this.Controls.Add(boxY);
-			this.Size = new Size(170, 22);
 		}
 
 		public string DataIdentPosX { get { return boxX.DataIdent; } set { boxX.DataIdent = value; } }

@@ -1,3 +1,6 @@
+Imports System.Drawing
+Imports System.Reflection
+
 ''' <summary>010 the reference position tool as its Main runs it, on the units its text table's procGroup names (ShapeSearch3 unit 50, SensitiveSearch unit 57, ...).</summary>
 Public Class FZUpdateStandardPositionTests
 
@@ -28,6 +31,24 @@ Public Class FZUpdateStandardPositionTests
         list.Items(row).Selected = True
     End Sub
 
+    ''' <summary>Clicks the X field of the position at the corners and the middle of what is shown of it, each reaching the field (the control on top there), and types text and Enter.</summary>
+    Private Shared Sub TypeX(ByVal f As Form, ByVal text As String)
+        Dim box As Control = SettingUIRun.Find(Of Control)(f, "boxX")
+        Dim field As TextBox = SettingUIRun.Find(Of TextBox)(box, "textValue")
+        Dim shown As Rectangle = Rectangle.Intersect(field.Bounds, box.ClientRectangle)
+        For Each p As Point In {New Point(shown.Left + 1, shown.Top + 1), New Point(shown.Right - 2, shown.Top + 1), New Point(shown.Left + 1, shown.Bottom - 2), New Point(shown.Right - 2, shown.Bottom - 2), New Point(shown.Left + shown.Width \ 2, shown.Top + shown.Height \ 2)}
+            Dim hit As Control = Nothing
+            Dim child As Control = f
+            Do While child IsNot Nothing
+                hit = child
+                child = hit.GetChildAtPoint(hit.PointToClient(box.PointToScreen(p)), GetChildAtPointSkip.Invisible)
+            Loop
+            Assert.Same(field, hit)
+        Next
+        field.Text = text
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(field, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
     <Fact>
     Public Sub AnEditedPositionIsKeptByOkAndPutBackByCancel()
         UseUnitsWithReferences()
@@ -36,7 +57,7 @@ Public Class FZUpdateStandardPositionTests
                     Dim list As ListView = SettingUIRun.Find(Of ListView)(f, "lstStdPos")
                     Assert.Equal({"36", "50", "52", "57"}, list.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
                     SelectRow(f, 1)
-                    SettingUIRun.Find(Of FZ_CustomControl.StandardSet)(f, "stStdPosSet").PositionX = 12.5
+                    TypeX(f, "12.5")
                     Assert.Equal("12.5000", list.Items(1).SubItems(2).Text)
                     Assert.Equal(12.5, FZPlatform.DataStore.ToDouble(FZPlatform.DataStore.GetUnitValue(50, "referencePosX")))
                     FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, button))
