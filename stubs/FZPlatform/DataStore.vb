@@ -54,7 +54,8 @@ Namespace FZPlatform
         Public Sub Save()
             If m_system IsNot Nothing Then m_system.Save(Path.Combine(DataFolder(), SYSTEM_FILE))
             For Each kv As KeyValuePair(Of Integer, IniFile) In m_scenes
-                kv.Value.Save(SceneFile(kv.Key))
+                ' A scene not in use that has no file gets none (nor does a scene number that was only read, e.g. -1).
+                If kv.Value.SectionNames.Count > 0 OrElse File.Exists(SceneFile(kv.Key)) Then kv.Value.Save(SceneFile(kv.Key))
             Next
         End Sub
 

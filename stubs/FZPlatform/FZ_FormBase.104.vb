@@ -450,11 +450,14 @@ Namespace FZ_FormBase
             End Try
         End Function
 
-        ''' <summary>Starts a program without waiting.</summary>
+        ''' <summary>Starts a program without waiting; once it ends, the data are read again as it left them.</summary>
         Public Shared Function Execute2(ByVal file As String, ByVal arguments As String) As Integer
             Try
                 Dim p As Process = StartProgram(file, arguments)
                 If p Is Nothing Then Return ERROR_END
+                If Application.OpenForms.Count > 0 Then p.SynchronizingObject = Application.OpenForms(0)
+                AddHandler p.Exited, Sub(sender, e) DataStore.Reload()
+                p.EnableRaisingEvents = True
             Catch ex As Exception
                 Return ERROR_END
             End Try

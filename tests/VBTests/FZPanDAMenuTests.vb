@@ -302,6 +302,8 @@ Public Class FZPanDAMenuTests
         End Sub)
         Assert.False(IniFile.Load(DataStore.SceneFile(0)).HasSection("Unit3"))
         Assert.Equal("", IniFile.Load(Path.Combine(DataStore.DataFolder(), "system.ini")).GetValue("OperationLog", "enabled"))
+        ' The initialized scenes are written; no file is made for a scene not in use.
+        Assert.Equal({"scene0.ini"}, Directory.GetFiles(DataStore.DataFolder(), "scene*.ini").Select(Function(f) Path.GetFileName(f)).ToArray())
     End Sub
 
     <Fact>

@@ -34,6 +34,8 @@ Public Class FZUserDataTests
             Application.Run(New FZ_UserData.FZ_UserDataForm())
             Assert.True(waiter.Shown)
         End Using
+        ' The tool, closed, has left its writes in the data files.
+        FZPlatform.DataStore.Reload()
         Assert.Equal("0.0000,", Stored("UserData003"))
         Assert.Equal("12.5000,gap, left", Stored("UserData007"))
         Assert.Null(Stored("UserData004"))
