@@ -368,21 +368,43 @@ Public Class FZPanDAMenuTests
                     started = Running("Loop_UI.exe")
                 Next
                 Assert.Single(started)
+                ' The tool, not waited for, writes the data and ends: FZ_PanDA reads them again as it left them.
+                Dim systemFile As String = Path.Combine(DataStore.DataFolder(), "system.ini")
+                Dim written As IniFile = IniFile.Load(systemFile)
+                written.SetValue("PanDA", "UserData005", "1,tool")
+                written.Save(systemFile)
                 Process.GetProcessById(started(0)).Kill()
-                ' Flow edit starts the flow editor and waits for its end.
+                For i As Integer = 1 To 100
+                    Application.DoEvents()
+                    If DataStore.SystemIni().GetValue("PanDA", "UserData005", "") <> "" Then Exit For
+                    Threading.Thread.Sleep(50)
+                Next
+                Assert.Equal("1,tool", DataStore.SystemIni().GetValue("PanDA", "UserData005", ""))
+                ' Flow edit, clicked with the mouse in the Function menu, starts the flow editor and waits for its end;
+                ' meanwhile the menu holds no mouse capture (the pointer grab that kept the clicks from the editor).
+                Dim flowEdit As ToolStripMenuItem = MenuItem(w.MainMenuStrip.Items, "FlowEditToolStripMenuItem")
+                CType(flowEdit.OwnerItem, ToolStripMenuItem).ShowDropDown()
+                Dim dropDown As ToolStrip = flowEdit.Owner
                 Dim flowEditor As Integer() = {}
+                Dim captured As Boolean = True
                 Dim ends As New Threading.Thread(Sub()
                     For i As Integer = 1 To 300
                         flowEditor = Running("FZ-Flow.exe")
                         If flowEditor.Length > 0 Then Exit For
                         Threading.Thread.Sleep(100)
                     Next
+                    Threading.Thread.Sleep(1000)
+                    captured = dropDown.Capture
                     If flowEditor.Length > 0 Then Process.GetProcessById(flowEditor(0)).Kill()
                 End Sub)
                 ends.Start()
-                ClickMenu(w, "FlowEditToolStripMenuItem")
+                Dim at As Integer = (flowEdit.Bounds.Top + flowEdit.Bounds.Height \ 2) << 16 Or (flowEdit.Bounds.Left + 10)
+                For Each msg As Integer In {&H200, &H201, &H202}
+                    GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dropDown, New Object() {Message.Create(dropDown.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), New IntPtr(at))})
+                Next
                 ends.Join()
                 Assert.Single(flowEditor)
+                Assert.False(captured)
                 ClickMenu(w, "MenuCustomDialog.exe")
             End Sub)
         Finally
