@@ -21,6 +21,8 @@ namespace FZ_CustomControl
 		public ImageButton()
 		{
 			this.SetStyle(ControlStyles.ResizeRedraw | ControlStyles.SupportsTransparentBackColor | ControlStyles.OptimizedDoubleBuffer, true);
+			// A click leaves the focus where it is (the forms ask which list has it).
+			this.SetStyle(ControlStyles.Selectable, false);
 		}
 
 		[Browsable(true)]

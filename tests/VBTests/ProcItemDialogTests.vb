@@ -128,4 +128,16 @@ Public Module SettingUIRun
         Return DirectCast(dlg.Controls.Find(name, True)(0), T)
     End Function
 
+    ''' <summary>Sends the control a left-button mouse message (WM_LBUTTONDOWN &amp;H201, WM_LBUTTONUP &amp;H202) at its middle, as the user's press or release reaches it.</summary>
+    Public Sub MouseMessage(ByVal ctl As Control, ByVal msg As Integer)
+        Dim m As Message = Message.Create(ctl.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), New IntPtr((ctl.Height \ 2) << 16 Or (ctl.Width \ 2)))
+        GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {m})
+    End Sub
+
+    ''' <summary>Clicks the control with the mouse: its press, then its release.</summary>
+    Public Sub MouseClick(ByVal ctl As Control)
+        MouseMessage(ctl, &H201)
+        MouseMessage(ctl, &H202)
+    End Sub
+
 End Module

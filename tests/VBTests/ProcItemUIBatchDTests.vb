@@ -205,7 +205,7 @@ Public Class ProcItemUIBatchDTests
                                                                                                             d.CalculateStr = "U33.Y+5"
                                                                                                             Find(Of Button)(d, "btnOK").PerformClick()
                                                                                                         End Sub)
-                                                          Click(dlg, "btnEdit")
+                                                          SettingUIRun.MouseClick(Find(Of Control)(dlg, "btnEdit"))
                                                           Assert.True(calc.Shown)
                                                       End Using
                                                       Assert.Equal("U33.Y+5", rows.Items(1).SubItems(1).Text)
