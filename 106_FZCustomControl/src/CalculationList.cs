@@ -87,7 +87,7 @@ namespace FZ_CustomControl
 		public bool CommentEnabled
 		{
 			get { return commentEnabled; }
-			set { commentEnabled = value; txtComment.Visible = value; listCalcucate.Columns[2].Width = value ? 200 : 0; }
+			set { commentEnabled = value; txtComment.Visible = value; listCalcucate.Columns[2].Width = value ? 200 : 0; ShowRow(); }
 		}
 
 		public int MaxLengthCalculate

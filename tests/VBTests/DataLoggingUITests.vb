@@ -17,6 +17,10 @@ Public Class DataLoggingUITests
         DataStore.Save()
         SettingUIRun.Run("DataLogging_UI", UNIT, Sub(dlg)
                                                      Dim list As CalculationList = Find(Of CalculationList)(dlg, "calclist")
+                                                     ' A comment typed on row 0, the row picked when the window opens.
+                                                     Dim comment As TextBox = Find(Of TextBox)(Find(Of Control)(list, "txtComment"), "textValue")
+                                                     comment.Text = "first"
+                                                     GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(comment, {New KeyEventArgs(Keys.Enter)})
                                                      list.SelectedIndex = 2
                                                      Assert.Equal("1.5000", Find(Of Control)(dlg, "lblCulcResult").Text)
                                                      Find(Of CalculationBox)(list, "calcBox").CalculateStr = "U0.X"
@@ -27,7 +31,7 @@ Public Class DataLoggingUITests
                                                      FZPanDATests.Click(Find(Of Control)(list, "btnPaste"))
                                                      FZPanDATests.Click(Find(Of Control)(dlg, "btnOK"))
                                                  End Sub)
-        Assert.Equal({"U0.X", "1", "U0.X", "1"}, {"setupData2", "commentView2", "setupData3", "commentView3"}.Select(Function(n) FileValue(UNIT, n)).ToArray())
+        Assert.Equal({"first", "U0.X", "1", "U0.X", "1"}, {"comment0", "setupData2", "commentView2", "setupData3", "commentView3"}.Select(Function(n) FileValue(UNIT, n)).ToArray())
     End Sub
 
     <Fact>
