@@ -85,9 +85,9 @@ namespace FZ_CustomControl
 				int count = FZPlatform.DataStore.UnitCount(SceneNo);
 				for (int no = Math.Max(0, MinUnitNo); no < count && (MaxUnitNo < 0 || no <= MaxUnitNo); no++)
 				{
-					if (!string.IsNullOrEmpty(FilterItemName) && !string.Equals(FZ_FormBase.FZ_FormBase.GetUnitItemIdent(no, SceneNo), FilterItemName, StringComparison.OrdinalIgnoreCase))
+					if (!string.IsNullOrEmpty(FilterItemName) && !string.Equals(FZ_FormBase.FZ_FormBase.GetUnitItemIdent(SceneNo, no), FilterItemName, StringComparison.OrdinalIgnoreCase))
 						continue;
-					this.Items.Add(no.ToString() + "." + FZ_FormBase.FZ_FormBase.GetUnitTitle(no, SceneNo));
+					this.Items.Add(no.ToString() + "." + FZ_FormBase.FZ_FormBase.GetUnitTitle(SceneNo, no));
 					unitNos.Add(no);
 				}
 				this.EndUpdate();

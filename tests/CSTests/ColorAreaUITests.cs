@@ -48,6 +48,7 @@ namespace CSTests
 				ValueSetControl number = Find<ValueSetControl>(form, "vscStaticImageNum");
 				// Unit 60 holds 4 images: 0..3 may be chosen.
 				Find<UnitComboBox>(form, "ucbStaticMaskUnit").ItemNo = 60;
+				Assert.Equal("60.Camera Image PS", Find<UnitComboBox>(form, "ucbStaticMaskUnit").Text);
 				Assert.True(number.Enabled);
 				Assert.Equal(3, number.MaxValue);
 				number.Value = 3;

@@ -64,6 +64,8 @@ Public Class ProcItemUIBatchCTests
         UseSampleData()
         Store(33, "referencePosX", "12.5", "referencePosY", "7", "beforeScrollRefPosX", "3.25", "crossX", "101.5", "crossY", "20", "angle", "45.125", "crossCount", "2")
         SettingUIRun.Run("EcCross_UI", 33, Sub(dlg)
+                                                ' The reference unit is picked from the scene's Detection Point units (after the "nothing" item).
+                                                Assert.Equal({"22.Detection Point"}, Find(Of UnitComboBox)(dlg, "ucbRefUnit").Items.Cast(Of String)().Skip(1).ToArray())
                                                 Click(dlg, "btnEdge")
                                                 Assert.True(Find(Of Control)(dlg, "grpEdgeExist").Visible)
                                                 Assert.Equal(1, Find(Of SetupImageWindow)(dlg, "imgMain").subNo)
