@@ -81,6 +81,12 @@ namespace FZ_CustomControl
 
 		private void timerRepeat_Tick(object sender, EventArgs e)
 		{
+			// The repeat lasts while the button is held: a dialog the step opens takes the release.
+			if ((Control.MouseButtons & MouseButtons.Left) == 0)
+			{
+				timerRepeat.Stop();
+				return;
+			}
 			timerRepeat.Interval = interval;
 			Step(repeatStep);
 		}

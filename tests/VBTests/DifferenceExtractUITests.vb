@@ -31,4 +31,34 @@ Public Class DifferenceExtractUITests
         Assert.Equal("30", FileValue(UNIT, "colorB"))
     End Sub
 
+    <Fact>
+    Public Sub OneClickOnTheBoundaryLevelsPlusStepsItOnceWithOneCaution()
+        UseSampleData()
+        SettingUIRun.Run("DifferenceExtract_UI", UNIT, Sub(dlg)
+                                                           ProcItemUIBatchCTests.ShowTab(dlg, "tcNormal", 1)
+                                                           Dim level As ValueSetControl = SettingUIRun.Find(Of ValueSetControl)(dlg, "valLevel")
+                                                           Assert.Equal(5.0, level.Value)
+                                                           ' The step's caution opens while "+" is pressed and takes its release; the user clicks its OK.
+                                                           Dim cautions As New List(Of Form)
+                                                           Using answer As New Timer With {.Interval = 20}
+                                                               AddHandler answer.Tick, Sub(sender, e)
+                                                                                           For Each m As MessageDialog In Application.OpenForms.OfType(Of MessageDialog)().ToArray()
+                                                                                               If m.Visible AndAlso Not cautions.Contains(m) Then
+                                                                                                   cautions.Add(m)
+                                                                                                   SettingUIRun.MouseClick(SettingUIRun.Find(Of Control)(m, "btnOK"))
+                                                                                               End If
+                                                                                           Next
+                                                                                       End Sub
+                                                               answer.Start()
+                                                               SettingUIRun.MouseMessage(SettingUIRun.Find(Of Control)(level, "btnUp"), &H201)
+                                                               Dim wait As Stopwatch = Stopwatch.StartNew()
+                                                               While wait.ElapsedMilliseconds < 1000
+                                                                   Application.DoEvents()
+                                                               End While
+                                                           End Using
+                                                           Assert.Equal(6.0, level.Value)
+                                                           Assert.Equal(1, cautions.Count)
+                                                       End Sub)
+    End Sub
+
 End Class
