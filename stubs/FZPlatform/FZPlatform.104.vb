@@ -207,8 +207,13 @@ Namespace FZPlatform
             Register(handle, Kind.Text)
         End Sub
 
+        ''' <summary>Takes the pane's control and puts it where the pane is stored ([ImageWindow] Window&lt;n&gt;), as the controller places the window it is handed.</summary>
         Public Sub SetImageWindow(ByVal windowNo As Integer, ByVal handle As IntPtr)
             Register(handle, Kind.Image).WindowNo = windowNo
+            Dim x, y, w, h, unitNo, subNo, orgX, orgY, upd, vis As Integer
+            Dim mag As Double
+            Dim ctl As Control = Control.FromHandle(handle)
+            If ctl IsNot Nothing AndAlso FZ_PanDAForm.FZ_PanDAForm.GetImageWindow(windowNo, x, y, w, h, unitNo, subNo, mag, orgX, orgY, upd, vis) = 0 AndAlso w > 0 AndAlso h > 0 Then ctl.Bounds = New Rectangle(x, y, w, h)
         End Sub
 
         Public Sub RefreshAll()

@@ -251,4 +251,19 @@ Public Class FZPanDALayoutTests
         Assert.Equal(right.ToString(), fields(4))
     End Sub
 
+    <Fact>
+    Public Sub ImagePaneSavedWithTheDataComesBackAsItWasAtTheNextStart()
+        T.UseStartedSampleData()
+        Dim pane As Func(Of MainWindow, Drawing.Rectangle) = Function(w) T.Panel(Of ImageContainerWindow)(w).Controls.OfType(Of ImageWindow)().Single(Function(p) p.Visible).Bounds
+        Dim saved As Drawing.Rectangle
+        T.RunMain(Sub(w)
+                      saved = pane(w)
+                      Dim ok = T.OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
+                      T.ClickMenu(w, "SaveDataToolStripMenuItem")
+                      Assert.True(ok())
+                  End Sub)
+        DataStore.Reload()
+        T.RunMain(Sub(w) Assert.Equal(saved, pane(w)))
+    End Sub
+
 End Class
