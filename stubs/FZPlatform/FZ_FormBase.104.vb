@@ -288,7 +288,7 @@ Namespace FZ_FormBase
                 Case FzPathKind.SCENE_DATA, FzPathKind.TABS_DATA
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "Scene"))
                 Case FzPathKind.fzPath
-                    Return WithSeparator(DataStore.ProgramFolder())
+                    Return WithSeparator(DataStore.DataFolder())
                 Case FzPathKind.macroPath
                     Return WithSeparator(System.IO.Path.Combine(DataStore.DataFolder(), "PanDA"))
                 Case FzPathKind.CorePath

@@ -148,6 +148,30 @@ Partial Public Class FineMatchingAnalysisAIUITests
     End Sub
 
     <Fact>
+    Public Sub FolderBrowserOfTheFixReferenceWindowReachesTheImagesOfTheUsbDisk()
+        RunFixReference(Sub(dlg, window)
+                            Dim folders As ComboBox = SettingUIRun.Find(Of ComboBox)(window, "cmbFolderPath")
+                            folders.SelectedIndex = 1
+                            Using pick = SettingUIRun.OnDialog(Of FZ_CustomControl.FileExplorer)(Sub(fe)
+                                                                                                      Dim list As ListBox = SettingUIRun.Find(Of ListBox)(fe, "lstEntries")
+                                                                                                      For Each folder As String In {"[USBDisk]", "[Parts]"}
+                                                                                                          list.SelectedItem = folder
+                                                                                                          GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, New Object() {EventArgs.Empty})
+                                                                                                      Next
+                                                                                                      SettingUIRun.Find(Of Button)(fe, "btnOK").PerformClick()
+                                                                                                  End Sub)
+                                FZPanDATests.Click(SettingUIRun.Find(Of Control)(SettingUIRun.Find(Of Control)(window, "fldFolderPathUpdate"), "btnSelect"))
+                                Assert.True(pick.Shown)
+                            End Using
+                            Dim ok As EventHandler = AnswerOk()
+                            SettingUIRun.Find(Of Button)(window, "btnExecute").PerformClick()
+                            RemoveHandler Application.Idle, ok
+                            ' The link found its image: no folder in error is left.
+                            Assert.Equal(1, folders.Items.Count)
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DeletedBrokenLinkLeavesTheListAtOnce()
         RunFixReference(Sub(dlg, window)
                             SettingUIRun.Find(Of ComboBox)(window, "cmbFolderPath").SelectedIndex = 1
