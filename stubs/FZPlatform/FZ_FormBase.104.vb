@@ -403,9 +403,9 @@ Namespace FZ_FormBase
             Return NORMAL_END
         End Function
 
-        ''' <summary>The drive letters of the controller: its system drive only (no data or USB drive on this machine; an empty list would mean a CE controller).</summary>
+        ''' <summary>The drive letters of the controller: its system drive C and, while the folder USBDisk of the data folder is there, the USB disk E (an empty list would mean a CE controller).</summary>
         Public Shared Function GetDriveList(ByRef drives As String()) As Integer
-            drives = New String() {"C"}
+            drives = If(System.IO.Directory.Exists(GetFzPath(FzPathKind.USB)), New String() {"C", "E"}, New String() {"C"})
             Return NORMAL_END
         End Function
 

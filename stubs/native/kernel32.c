@@ -20,12 +20,17 @@ int32_t GetDiskFreeSpaceEx(const uint16_t *directory, int64_t *freeAvailable, in
         }
     }
     path[n] = '\0';
-    /* A drive "X:/..." is the folder the setting FZ_DRIVE_X names (ending in '/'); no setting, no drive. */
+    /* A drive "X:/..." is the folder the setting FZ_DRIVE_X names (ending in '/'); without it drive E: is
+       the USB disk, the folder USBDisk of the data folder (FZ_DATA_DIR); no setting, no drive. */
     if (n >= 2 && path[1] == ':') {
-        char name[] = "FZ_DRIVE_X";
+        char name[] = "FZ_DRIVE_X", usb[4096];
         const char *folder;
         name[9] = path[0] >= 'a' && path[0] <= 'z' ? path[0] - 32 : path[0];
         folder = getenv(name);
+        if (folder == NULL && name[9] == 'E' && getenv("FZ_DATA_DIR") != NULL) {
+            snprintf(usb, sizeof(usb), "%s/USBDisk/", getenv("FZ_DATA_DIR"));
+            folder = usb;
+        }
         if (folder == NULL) return 0;
         char rest[4096];
         strcpy(rest, path + (n > 2 && path[2] == '/' ? 3 : 2));

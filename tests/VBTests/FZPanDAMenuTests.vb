@@ -313,10 +313,14 @@ Public Class FZPanDAMenuTests
         Dim folder As String = Path.Combine(DataStore.DataFolder(), "USBDisk")
         Directory.CreateDirectory(folder)
         File.Copy(Path.Combine(DataStore.ProgramFolder(), "If_UI.exe"), Path.Combine(folder, "VerupXP.exe"))
+        Dim rows As String() = Nothing
         RunMain(Sub(w)
             Dim info = OnShown(Of InformationForm)(Sub(f)
                 Assert.NotEqual("", SettingUIRun.Find(Of Control)(f, "lblVersionLocal").Text.Trim())
-                Dim drives = OnShown(Of DriveInfoForm)(Sub(d) Press(d, "btnClose"))
+                Dim drives = OnShown(Of DriveInfoForm)(Sub(d)
+                    rows = SettingUIRun.Find(Of Control)(d, "pnlDriveCapacity").Controls.OfType(Of Label)().Select(Function(l) l.Text).ToArray()
+                    Press(d, "btnClose")
+                End Sub)
                 Press(f, "btnDriveInfo")
                 Assert.True(drives())
                 Dim confirm = OnShown(Of VersionUpConfirmForm)(Sub(v) Press(v, "btnOK"))
@@ -335,6 +339,8 @@ Public Class FZPanDAMenuTests
             ClickMenu(w, "SystemInfoToolStripMenuItem")
             Assert.True(info())
         End Sub)
+        ' The USB disk (the data folder's USBDisk) is drive E:, with the free space and size of its file system.
+        Assert.Matches("^E:\\ +\d[^/]* / \d", rows.Single())
     End Sub
 
     ''' <summary>The processes running a program of this bin/ (under Mono its command line names the exe).</summary>
