@@ -87,6 +87,7 @@ namespace FZ_CustomControl
 		{
 			base.OnCreateControl();
 			RefreshText();
+			ControlBase.RefreshTextAfterLoad(this, textIdent, RefreshText);
 			RefreshData();
 		}
 	}

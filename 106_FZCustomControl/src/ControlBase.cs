@@ -199,6 +199,7 @@ namespace FZ_CustomControl
 			// The designer's setting of StopChangeEvent ends with its initialization.
 			stopChangeEvent = false;
 			RefreshText();
+			RefreshTextAfterLoad(this, textIdent, RefreshText);
 			RefreshData();
 		}
 
@@ -208,7 +209,7 @@ namespace FZ_CustomControl
 
 		/// <summary>
 		/// The text of key in the table of the form that holds ctl: a processing item's form reads its
-		/// item's table, any other the table opened last.
+		/// item's table, a window of FZ_PanDAForm the table it opened, any other the table opened last.
 		/// </summary>
 		public static string GetFormText(Control ctl, string key)
 		{
@@ -218,7 +219,21 @@ namespace FZ_CustomControl
 			ProcItemForm.ProcItemForm itemForm = form as ProcItemForm.ProcItemForm;
 			if (itemForm != null)
 				return itemForm.GetText(key);
+			FZ_PanDAForm.FZ_PanDAForm panDAForm = form as FZ_PanDAForm.FZ_PanDAForm;
+			if (panDAForm != null)
+				return panDAForm.GetText(key);
 			return FZ_FormBase.FZ_FormBase.GetText(key);
+		}
+
+		/// <summary>
+		/// Calls refresh again after the Load of ctl's window of FZ_PanDAForm where that window has no table
+		/// open yet: it opens its own in its Load, which runs after its controls are created.
+		/// </summary>
+		internal static void RefreshTextAfterLoad(Control ctl, string key, Action refresh)
+		{
+			Form form = ctl.FindForm();
+			if (form is FZ_PanDAForm.FZ_PanDAForm && !string.IsNullOrEmpty(key) && GetFormText(ctl, key) == "")
+				form.Load += delegate { refresh(); };
 		}
 
 		/// <summary>The text of key in this library's own table (FZ_CustomControl.txt).</summary>

@@ -53,6 +53,7 @@ namespace FZ_CustomControl
 		{
 			base.OnCreateControl();
 			RefreshText();
+			ControlBase.RefreshTextAfterLoad(this, textIdent, RefreshText);
 		}
 
 		/// <summary>

@@ -75,6 +75,7 @@ namespace FZ_CustomControl
 		{
 			base.OnCreateControl();
 			RefreshText();
+			ControlBase.RefreshTextAfterLoad(this, textIdent, RefreshText);
 			RefreshData();
 		}
 	}

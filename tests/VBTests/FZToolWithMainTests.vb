@@ -21,7 +21,7 @@ Public Class FZToolWithMainTests
         File.WriteAllText(Path.Combine(folder, "SettingData", "MacroIO.ini"), "line0")
         File.WriteAllText(Path.Combine(folder, "SettingData1", "MacroIO.ini"), "line1")
         Environment.SetEnvironmentVariable("FZ_DRIVE_C", Path.GetTempPath())
-        Dim started As Boolean, pastedBeforeExecute As String = Nothing, copied As String = Nothing
+        Dim started As Boolean, pastedBeforeExecute As String = Nothing, copied As String = Nothing, copyCaption As String = Nothing
         Dim act As EventHandler = Nothing
         act = Sub(sender, e)
                   ' Simulation mode is expected: the warning of live mode ends the run.
@@ -31,6 +31,7 @@ Public Class FZToolWithMainTests
                   If Not started OrElse Application.OpenForms.Count <> 1 Then Return
                   RemoveHandler Application.Idle, act
                   Dim f = DirectCast(Application.OpenForms(0), FZ_ToolWithMain.FZ_LineMaintenanceForm)
+                  copyCaption = SettingUIRun.Find(Of Control)(f, "btnCopy").Text
                   Dim before As TreeView = SettingUIRun.Find(Of TreeView)(f, "tvBeforeEdit")
                   before.SelectedNode = Node(before, "Line0", "MacroIO")
                   FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnCopy"))
@@ -56,6 +57,8 @@ Public Class FZToolWithMainTests
             End Try
             Assert.True(startup.Shown)
         End Using
+        ' The designer's TextIdent reads the table the window opened.
+        Assert.Equal("Copy", copyCaption)
         Assert.Equal("Macro I/O (copied)", copied)
         Assert.Equal("line1", pastedBeforeExecute)
         Assert.Equal("line0", File.ReadAllText(Path.Combine(folder, "SettingData1", "MacroIO.ini")))
