@@ -35,6 +35,22 @@ namespace CSTests
 		}
 
 		[Fact]
+		public void OkWithoutAChangeKeepsTheStoredCodeTypeAndDisplayColour()
+		{
+			ItemUIRun.UseSampleData();
+			FZPlatform.DataStore.SetUnitValue(Unit, "codeType", "4");
+			FZPlatform.DataStore.SetUnitValue(Unit, "dispColor", "1");
+			FZPlatform.DataStore.Save();
+			ItemUIRun.Run("BarcodeCC_UI", Unit, form =>
+			{
+				Assert.Equal(4, ItemUIRun.Find<ComboBoxEx>(form, "cmbCodeType").SelectedIndex);
+				Assert.Equal(1, ItemUIRun.Find<ComboBoxEx>(form, "cmbDispColor").SelectedIndex);
+				ItemUIRun.Click(form, "btnOK");
+			});
+			Assert.Equal(new[] { "4", "1" }, new[] { ItemUIRun.FileValue(Unit, "codeType"), ItemUIRun.FileValue(Unit, "dispColor") });
+		}
+
+		[Fact]
 		public void DetectShowsTheReadCodeAndAnErrorOfTheMeasurement()
 		{
 			ItemUIRun.UseSampleData();
