@@ -26,6 +26,7 @@ Namespace ProcItemForm
                 Dim ctl As Control = bound(i)
                 If changed(i) OrElse TypeOf ctl Is ComboBox AndAlso DirectCast(ctl, ComboBox).SelectedIndex = -1 Then ctl.GetType().GetProperty("UnitNo", GetType(Integer)).SetValue(ctl, unitNo, Nothing)
             Next
+            If Not Me.Modal AndAlso Me.Owner Is Nothing Then RefreshTargetData()
         End Sub
 
         ''' <summary>The unit's value named ident as the data holds it (Nothing where it holds none).</summary>

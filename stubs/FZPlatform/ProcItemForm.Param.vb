@@ -1,6 +1,8 @@
 ' Stand-in for the controller's platform: the parameter list of the host program, as a setting
 ' window of a processing item reaches it (the listed name of a parameter, the jump to it), and the
-' refresh the host asks of the window after the unit's data changed.
+' refresh the host asks of the window after the unit's data changed: once the window has loaded,
+' the host has it reload the unit's data (UpdateTargetData); what the window then sets in its data
+' controls is not written into the unit.
 Namespace ProcItemForm
 
     Partial Public Class ProcItemForm
@@ -12,6 +14,16 @@ Namespace ProcItemForm
         Public Overridable Function UpdateTargetData() As Integer
             Return FZ_FormBase.FZ_FormBase.NORMAL_END
         End Function
+
+        ''' <summary>True while the host has a window reload the unit's data: its data controls write nothing.</summary>
+        Public Shared Property UpdatingTargetData As Boolean
+
+        ''' <summary>The host has the window reload the unit's data.</summary>
+        Private Sub RefreshTargetData()
+            UpdatingTargetData = True
+            UpdateTargetData()
+            UpdatingTargetData = False
+        End Sub
 
         ''' <summary>The name the parameter list gives the unit's parameter ident: "&lt;unit title&gt;.&lt;ident&gt;".</summary>
         Public Function GetListedParameterName(ByVal ident As String) As String

@@ -67,7 +67,8 @@ Public Class AlignmentCalibrationPLCUITests
                                                                  Find(Of ListView)(dlg, "listPosXY").Items(2).Checked = True
                                                                  FZPanDATests.Click(Find(Of Control)(dlg, "btnOK"))
                                                              End Sub)
-        Assert.Equal("0", FileValue(UNIT, "exeFlag2"))
+        ' OK leaves the unit as it was, its reference (current scene, stage 59) too.
+        Assert.Equal({"0", "-1", "59"}, {FileValue(UNIT, "exeFlag2"), FileValue(UNIT, "sceneNo"), FileValue(UNIT, "unitNo")})
     End Sub
 
     <Fact>

@@ -212,6 +212,12 @@ Public Class ProcItemUIBatchDTests
                                                       Click(dlg, "btnOK")
                                                   End Sub)
         Assert.Equal({"1", "34", "U33.Y+5"}, Values(38, "targetUnitCheck_0", "targetUnitNo_0", "setupData00_1"))
+        ' Opened again, the window lists the stored slot.
+        SettingUIRun.Run("SetUnitFigure_UI", 38, Sub(dlg)
+                                                      Dim slot As ListViewItem = Find(Of ListView)(dlg, "listSetTargetData").Items(0)
+                                                      Assert.Equal({"True", "34.Ec Corner"}, {slot.Checked.ToString(), slot.SubItems(1).Text})
+                                                      Click(dlg, "btnCancel")
+                                                  End Sub)
     End Sub
 
     <Fact>
