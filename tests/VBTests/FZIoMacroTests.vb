@@ -115,9 +115,8 @@ Public Class FZIoMacroTests
             End Sub)
         File.AppendAllText(Path.Combine(folder, "system.ini"), vbCrLf & "[SystemInfo]" & vbCrLf & "RemoteOperation=1" & vbCrLf)
         FZPlatform.DataStore.Reload()
-        ' The desktop activates the window (Xvfb has no window manager to do it).
         Using refused = SettingUIRun.OnDialog(Of FZ_CustomControl.MessageDialog)(Sub(m) m.Close())
-            OnMainForm(Sub(f) GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty}))
+            OnMainForm(Sub(f) If Not refused.Shown Then f.Close())
             Assert.True(refused.Shown)
         End Using
     End Sub

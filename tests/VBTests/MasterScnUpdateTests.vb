@@ -25,8 +25,6 @@ Public Class MasterScnUpdateTests
         AddHandler Application.Idle, answer
         Using waiter = SettingUIRun.OnDialog(Of MasterScnUpdate.MasterScnUpdate)(
             Sub(f)
-                ' The window checks the IO macro when it is first activated (by the window manager, which Xvfb lacks).
-                GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
                 CType(SettingUIRun.Find(Of Control)(f, "dlgLoadingFolder"), FZ_CustomControl.FolderBrowser).FolderName = source
                 For Each turn As String() In turns
                     Array.ForEach(turn, AddressOf results.Enqueue)
