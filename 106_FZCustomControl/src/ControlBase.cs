@@ -338,10 +338,10 @@ namespace FZ_CustomControl
 			return number;
 		}
 
-		/// <summary>Writes value to the unit; nothing while the host has the window reload the unit's data (what the window then sets is no user's change).</summary>
+		/// <summary>Writes value to the unit; nothing while the window's data controls are held (what the window then sets is no user's change).</summary>
 		internal int Write(string value)
 		{
-			if (!IsBound || ProcItemForm.ProcItemForm.UpdatingTargetData)
+			if (!IsBound || ProcItemForm.ProcItemForm.DataControlsHeld)
 				return FZ_FormBase.FZ_FormBase.NORMAL_END;
 			int result;
 			if (IsNumber)
@@ -359,7 +359,7 @@ namespace FZ_CustomControl
 
 		internal int Write(double value)
 		{
-			if (!IsBound || ProcItemForm.ProcItemForm.UpdatingTargetData)
+			if (!IsBound || ProcItemForm.ProcItemForm.DataControlsHeld)
 				return FZ_FormBase.FZ_FormBase.NORMAL_END;
 			int result;
 			if (IsString)

@@ -111,7 +111,11 @@ Namespace FZPlatform
             Return TryGetUnitValue(unitNo, name, value, sceneNo)
         End Function
 
+        ''' <summary>While not Nothing, gathers the names of the unit values written (a setting window's Load).</summary>
+        Public WrittenNames As HashSet(Of String)
+
         Public Sub SetUnitValue(ByVal unitNo As Integer, ByVal name As String, ByVal value As String, Optional ByVal sceneNo As Integer = -1)
+            WrittenNames?.Add(name)
             SceneIni(If(sceneNo < 0, CurrentSceneNo(), sceneNo)).SetValue(UnitSection(unitNo), name, value)
         End Sub
 

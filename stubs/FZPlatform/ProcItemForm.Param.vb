@@ -15,14 +15,11 @@ Namespace ProcItemForm
             Return FZ_FormBase.FZ_FormBase.NORMAL_END
         End Function
 
-        ''' <summary>True while the host has a window reload the unit's data: its data controls write nothing.</summary>
-        Public Shared Property UpdatingTargetData As Boolean
-
         ''' <summary>The host has the window reload the unit's data.</summary>
         Private Sub RefreshTargetData()
-            UpdatingTargetData = True
+            DataControlsHeld = True
             UpdateTargetData()
-            UpdatingTargetData = False
+            DataControlsHeld = False
         End Sub
 
         ''' <summary>The name the parameter list gives the unit's parameter ident: "&lt;unit title&gt;.&lt;ident&gt;".</summary>
