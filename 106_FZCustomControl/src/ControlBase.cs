@@ -353,9 +353,10 @@ namespace FZ_CustomControl
 			return number;
 		}
 
+		/// <summary>Writes value to the unit; nothing while the window's data controls are held (what the window then sets is no user's change).</summary>
 		internal int Write(string value)
 		{
-			if (!IsBound)
+			if (!IsBound || ProcItemForm.ProcItemForm.DataControlsHeld)
 				return FZ_FormBase.FZ_FormBase.NORMAL_END;
 			int result;
 			if (IsNumber)
@@ -373,7 +374,7 @@ namespace FZ_CustomControl
 
 		internal int Write(double value)
 		{
-			if (!IsBound)
+			if (!IsBound || ProcItemForm.ProcItemForm.DataControlsHeld)
 				return FZ_FormBase.FZ_FormBase.NORMAL_END;
 			int result;
 			if (IsString)
