@@ -70,4 +70,22 @@ Public Class FieldbusDataUITests
                                                   End Sub)
     End Sub
 
+    <Fact>
+    Public Sub EtherNetIpLastRowIsKeptAfterOk()
+        UseSampleData()
+        FZPlatform.DataStore.SystemIni().SetValue("IoModule", "ioIdent3", "EtherNetIP")
+        ' 256 bytes, the largest size the system settings offer: 64 expressions.
+        FZPlatform.DataStore.SystemIni().SetValue("EtherNetIP", "outputDataSize", "256")
+        FZPlatform.DataStore.Save()
+        SettingUIRun.Run("FieldbusData_UI", UNIT, Sub(dlg)
+                                                      Dim list As CalculationList = SettingUIRun.Find(Of CalculationList)(dlg, "calclistEIP")
+                                                      list.SelectedIndex = 63
+                                                      SettingUIRun.Find(Of CalculationBox)(list, "calcBox").CalculateStr = "U0.N"
+                                                      FZPanDATests.Click(SettingUIRun.Find(Of CheckBox)(dlg, "chkViewCmtEIP"))
+                                                      FZPanDATests.Click(SettingUIRun.Find(Of Control)(dlg, "btnOK"))
+                                                  End Sub)
+        Assert.Equal("U0.N", FileValue(UNIT, "setupDataEIP63"))
+        Assert.Equal("1", FileValue(UNIT, "commentViewEIP63"))
+    End Sub
+
 End Class
