@@ -139,11 +139,14 @@ Public Class ProcItemUIBatchDTests
                                                              Find(Of UnitComboBox)(dlg, "ucbMeasurementUnitNoSimple").ItemNo = 33
                                                              Assert.Equal("33.Ec Cross", list.Items(1).SubItems(1).Text)
                                                              list.Items(0).Checked = False
-                                                             Find(Of NumericBox)(dlg, "valDataNumSimple").Value = 3
-                                                             Assert.Equal(3, list.Items.Count)
+                                                             Find(Of NumericBox)(dlg, "valDataNumSimple").Value = 11
+                                                             Assert.Equal(11, list.Items.Count)
+                                                             list.Items(10).Focused = True
+                                                             list.Items(10).Selected = True
+                                                             Find(Of UnitComboBox)(dlg, "ucbMeasurementUnitNoSimple").ItemNo = 34
                                                              Click(dlg, "btnOK")
                                                          End Sub)
-        Assert.Equal({"33", "U33.X", "U33.Y", "U33.JG", "0", "1", "3"}, Values(37, "measurementUnitNo0001", "expPositionX0001", "expPositionY0001", "expJudge0001", "enableFlag0000", "enableFlag0001", "dataNum"))
+        Assert.Equal({"33", "U33.X", "U33.Y", "U33.JG", "0", "1", "11", "34"}, Values(37, "measurementUnitNo0001", "expPositionX0001", "expPositionY0001", "expJudge0001", "enableFlag0000", "enableFlag0001", "dataNum", "measurementUnitNo0010"))
     End Sub
 
     <Fact>
