@@ -55,10 +55,13 @@ Public Class NormalDataUITests
                                                     Assert.False(Find(Of Control)(dlg, "grppnlEternet").Enabled)
                                                     Find(Of TabControl)(dlg, "tcNormal").SelectedIndex = 0
                                                     Find(Of ValueSetControl)(dlg, "valDataNum").Value = 12
-                                                    Assert.Equal(12, Find(Of CalculationList)(dlg, "calclist").CalculateCount)
+                                                    Dim list As CalculationList = Find(Of CalculationList)(dlg, "calclist")
+                                                    Assert.Equal(12, list.CalculateCount)
+                                                    list.SelectedIndex = 11
+                                                    Find(Of CalculationBox)(list, "calcBox").CalculateStr = "U0.X"
                                                     FZPanDATests.Click(Find(Of Control)(dlg, "btnOK"))
                                                 End Sub)
-        Assert.Equal("12", FileValue(UNIT, "dataNum"))
+        Assert.Equal({"12", "U0.X"}, {FileValue(UNIT, "dataNum"), FileValue(UNIT, "setupData11")})
     End Sub
 
 End Class
