@@ -28,9 +28,10 @@ Public Class FZToolWithMainTests
                   For Each warning In Application.OpenForms.OfType(Of FZ_ToolWithMain.MemoryCheckForm)()
                       warning.DialogResult = DialogResult.Cancel
                   Next
-                  If Not started OrElse Application.OpenForms.Count <> 1 Then Return
+                  ' The main window, once the start dialog has closed (a window another test left open doesn't count).
+                  Dim f = Application.OpenForms.OfType(Of FZ_ToolWithMain.FZ_LineMaintenanceForm)().FirstOrDefault()
+                  If Not started OrElse f Is Nothing OrElse Not f.Visible OrElse Application.OpenForms.OfType(Of FZ_ToolWithMain.StartUpComfirmForm)().Any() Then Return
                   RemoveHandler Application.Idle, act
-                  Dim f = DirectCast(Application.OpenForms(0), FZ_ToolWithMain.FZ_LineMaintenanceForm)
                   copyCaption = SettingUIRun.Find(Of Control)(f, "btnCopy").Text
                   Dim before As TreeView = SettingUIRun.Find(Of TreeView)(f, "tvBeforeEdit")
                   before.SelectedNode = Node(before, "Line0", "MacroIO")
