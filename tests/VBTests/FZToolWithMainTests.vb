@@ -22,16 +22,19 @@ Public Class FZToolWithMainTests
         File.WriteAllText(Path.Combine(folder, "SettingData1", "MacroIO.ini"), "line1")
         Environment.SetEnvironmentVariable("FZ_DRIVE_C", Path.GetTempPath())
         Dim started As Boolean, pastedBeforeExecute As String = Nothing, copied As String = Nothing, copyCaption As String = Nothing
+        Dim leftOpen As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
         Dim act As EventHandler = Nothing
         act = Sub(sender, e)
                   ' Simulation mode is expected: the warning of live mode ends the run.
                   For Each warning In Application.OpenForms.OfType(Of FZ_ToolWithMain.MemoryCheckForm)()
                       warning.DialogResult = DialogResult.Cancel
                   Next
-                  ' The main window, once the start dialog has closed (a window another test left open doesn't count).
-                  Dim f = Application.OpenForms.OfType(Of FZ_ToolWithMain.FZ_LineMaintenanceForm)().FirstOrDefault()
-                  If Not started OrElse f Is Nothing OrElse Not f.Visible OrElse Application.OpenForms.OfType(Of FZ_ToolWithMain.StartUpComfirmForm)().Any() Then Return
+                  ' The main window alone, once its start has chosen the backup place (a window another test left open
+                  ' doesn't count; the start dialog may close before the start goes on).
+                  Dim open As Form() = Application.OpenForms.Cast(Of Form)().Except(leftOpen).ToArray()
+                  If Not started OrElse open.Length <> 1 OrElse DirectCast(open(0), FZ_ToolWithMain.FZ_LineMaintenanceForm).backupFolder = "" Then Return
                   RemoveHandler Application.Idle, act
+                  Dim f = DirectCast(open(0), FZ_ToolWithMain.FZ_LineMaintenanceForm)
                   copyCaption = SettingUIRun.Find(Of Control)(f, "btnCopy").Text
                   Dim before As TreeView = SettingUIRun.Find(Of TreeView)(f, "tvBeforeEdit")
                   before.SelectedNode = Node(before, "Line0", "MacroIO")
