@@ -18,9 +18,7 @@ Public Class DataLoggingUITests
         SettingUIRun.Run("DataLogging_UI", UNIT, Sub(dlg)
                                                      Dim list As CalculationList = Find(Of CalculationList)(dlg, "calclist")
                                                      ' A comment typed on row 0, the row picked when the window opens.
-                                                     Dim comment As TextBox = Find(Of TextBox)(Find(Of Control)(list, "txtComment"), "textValue")
-                                                     comment.Text = "first"
-                                                     GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(comment, {New KeyEventArgs(Keys.Enter)})
+                                                     SettingUIRun.TypeEnter(Find(Of TextBox)(Find(Of Control)(list, "txtComment"), "textValue"), "first")
                                                      list.SelectedIndex = 2
                                                      Assert.Equal("1.5000", Find(Of Control)(dlg, "lblCulcResult").Text)
                                                      Find(Of CalculationBox)(list, "calcBox").CalculateStr = "U0.X"

@@ -406,9 +406,8 @@ Public Class FZPanDAMenuTests
                     If flowEditor.Length > 0 Then Process.GetProcessById(flowEditor(0)).Kill()
                 End Sub)
                 ends.Start()
-                Dim at As Integer = (flowEdit.Bounds.Top + flowEdit.Bounds.Height \ 2) << 16 Or (flowEdit.Bounds.Left + 10)
                 For Each msg As Integer In {&H200, &H201, &H202}
-                    GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dropDown, New Object() {Message.Create(dropDown.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), New IntPtr(at))})
+                    SettingUIRun.MouseMessage(dropDown, msg, New Drawing.Point(flowEdit.Bounds.Left + 10, flowEdit.Bounds.Top + flowEdit.Bounds.Height \ 2))
                 Next
                 ends.Join()
                 Assert.Single(flowEditor)

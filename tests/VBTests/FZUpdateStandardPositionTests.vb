@@ -1,5 +1,4 @@
 Imports System.Drawing
-Imports System.Reflection
 
 ''' <summary>010 the reference position tool as its Main runs it, on the units its text table's procGroup names (ShapeSearch3 unit 50, SensitiveSearch unit 57, ...).</summary>
 Public Class FZUpdateStandardPositionTests
@@ -43,8 +42,7 @@ Public Class FZUpdateStandardPositionTests
             Loop
             Assert.Same(field, hit)
         Next
-        field.Text = text
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(field, {New KeyEventArgs(Keys.Enter)})
+        SettingUIRun.TypeEnter(field, text)
     End Sub
 
     <Fact>

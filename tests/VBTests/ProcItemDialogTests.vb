@@ -128,9 +128,16 @@ Public Module SettingUIRun
         Return DirectCast(dlg.Controls.Find(name, True)(0), T)
     End Function
 
-    ''' <summary>Sends the control a left-button mouse message (WM_LBUTTONDOWN &amp;H201, WM_LBUTTONUP &amp;H202) at its middle, as the user's press or release reaches it.</summary>
-    Public Sub MouseMessage(ByVal ctl As Control, ByVal msg As Integer)
-        Dim m As Message = Message.Create(ctl.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), New IntPtr((ctl.Height \ 2) << 16 Or (ctl.Width \ 2)))
+    ''' <summary>Types text into the box and presses Enter.</summary>
+    Public Sub TypeEnter(ByVal box As TextBox, ByVal text As String)
+        box.Text = text
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    ''' <summary>Sends the control a mouse message (WM_MOUSEMOVE &amp;H200, WM_LBUTTONDOWN &amp;H201, WM_LBUTTONUP &amp;H202) at a point of it (its middle where none is given), as the user's move, press or release reaches it.</summary>
+    Public Sub MouseMessage(ByVal ctl As Control, ByVal msg As Integer, Optional ByVal at As Drawing.Point? = Nothing)
+        Dim p As Drawing.Point = If(at, New Drawing.Point(ctl.Width \ 2, ctl.Height \ 2))
+        Dim m As Message = Message.Create(ctl.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), New IntPtr(p.Y << 16 Or p.X))
         GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {m})
     End Sub
 

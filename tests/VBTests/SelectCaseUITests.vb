@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports FZPlatform
 Imports FZ_CustomControl
 
@@ -9,9 +8,7 @@ Public Class SelectCaseUITests
 
     ''' <summary>Types text into the value box and presses Enter.</summary>
     Private Shared Sub TypeValue(ByVal dlg As Form, ByVal text As String)
-        Dim box As TextBox = SettingUIRun.Find(Of TextBox)(SettingUIRun.Find(Of ValueSetControl)(dlg, "valValue"), "textValue")
-        box.Text = text
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+        SettingUIRun.TypeEnter(SettingUIRun.Find(Of TextBox)(SettingUIRun.Find(Of ValueSetControl)(dlg, "valValue"), "textValue"), text)
     End Sub
 
     <Fact>

@@ -12,9 +12,7 @@ Public Class ShapeSearch3UITests
 
     ''' <summary>Types text into a value box and presses Enter.</summary>
     Private Shared Sub Type(ByVal dlg As Form, ByVal name As String, ByVal text As String)
-        Dim box As TextBox = SettingUIRun.Find(Of TextBox)(Value(dlg, name), "textValue")
-        box.Text = text
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+        SettingUIRun.TypeEnter(SettingUIRun.Find(Of TextBox)(Value(dlg, name), "textValue"), text)
     End Sub
 
     Private Shared Sub Click(ByVal dlg As Control, ByVal name As String)
