@@ -42,45 +42,61 @@ static char *trim(char *s)
     return s;
 }
 
-/* Reads [section] key of an INI file as the platform stand-in does (names ignore case, the last
-   one wins). key NULL asks only whether the section is there. Returns 1 if found, -1 if the file
-   can't be opened, else 0. */
-static int ini_value(const char *path, const char *section, const char *key, char *value, size_t size)
+/* Reads [section] keys[0..n-1] of an INI file in one read, as the platform stand-in does (names
+   ignore case, the last one wins); a key not there leaves its value as it is. section NULL counts
+   the sections [Unit0], [Unit1], ... there without a gap instead. Returns 1 if the section is there
+   (or that count), -1 if the file can't be opened, else 0. */
+static int ini_values(const char *path, const char *section, int n, const char **keys, char **values, size_t size)
 {
-    char line[LINE_SIZE], current[LINE_SIZE] = "";
-    int found = 0;
+    char line[LINE_SIZE], current[LINE_SIZE] = "", *units = NULL;
+    int found = 0, i, count = 0, room = 0;
     FILE *f = fopen(path, "r");
     if (f == NULL) return -1;
     while (fgets(line, sizeof(line), f) != NULL) {
         char *s = trim(strncmp(line, "\xEF\xBB\xBF", 3) == 0 ? line + 3 : line);
         size_t len = strlen(s);
-        char *eq;
+        char *eq, *end;
+        long unit;
         if (len == 0 || s[0] == ';') continue;
         if (s[0] == '[' && s[len - 1] == ']') {
             s[len - 1] = '\0';
             snprintf(current, sizeof(current), "%s", trim(s + 1));
-            if (key == NULL && strcasecmp(current, section) == 0) found = 1;
+            if (section != NULL && strcasecmp(current, section) == 0) found = 1;
+            unit = strncasecmp(current, "Unit", 4) == 0 && current[4] >= '0' && current[4] <= '9' && (current[4] != '0' || current[5] == '\0') ? strtol(current + 4, &end, 10) : -1;
+            if (section == NULL && unit >= 0 && unit < 1000000 && *end == '\0') {
+                if (unit >= room) {
+                    char *grown = realloc(units, (size_t)unit + 1024);
+                    if (grown == NULL) break;
+                    memset(grown + room, 0, (size_t)unit + 1024 - room);
+                    units = grown;
+                    room = (int)unit + 1024;
+                }
+                units[unit] = 1;
+            }
             continue;
         }
         eq = strchr(s, '=');
-        if (key == NULL || eq == NULL || eq == s || strcasecmp(current, section) != 0) continue;
+        if (section == NULL || eq == NULL || eq == s || strcasecmp(current, section) != 0) continue;
         *eq = '\0';
-        if (strcasecmp(trim(s), key) == 0) {
-            snprintf(value, size, "%s", eq + 1);
-            found = 1;
+        for (i = 0; i < n; i++) {
+            if (strcasecmp(trim(s), keys[i]) == 0) snprintf(values[i], size, "%s", eq + 1);
         }
     }
     fclose(f);
-    return found;
+    if (section != NULL) return found;
+    while (count < room && units[count]) count++;
+    free(units);
+    return count;
 }
 
 /* scene<N>.ini of sceneNo; -1 is the current scene */
 static void scene_file(int sceneNo, char *path, size_t size)
 {
-    char name[64], value[LINE_SIZE] = "0";
+    char name[64], value[LINE_SIZE] = "0", *values[] = { value };
+    const char *keys[] = { "CurrentScene" };
     if (sceneNo < 0) {
         data_file("system.ini", path, size);
-        ini_value(path, "Scene", "CurrentScene", value, sizeof(value));
+        ini_values(path, "Scene", 1, keys, values, sizeof(value));
         sceneNo = atoi(value);
     }
     snprintf(name, sizeof(name), "scene%d.ini", sceneNo);
@@ -120,18 +136,12 @@ static size_t put_utf16(const char *text, unsigned char *out)
    for one unit's record. Nonzero if the scene's file can't be read. */
 int GetUnitTitleAndItemIdentEx0(int sceneNo, int *totalUnitCount, int *unitCount, void **data)
 {
-    char path[LINE_SIZE], section[32];
-    int count = 0;
+    char path[LINE_SIZE];
+    int count;
     *data = NULL;
     scene_file(sceneNo, path, sizeof(path));
-    for (;;) {
-        int found;
-        snprintf(section, sizeof(section), "Unit%d", count);
-        found = ini_value(path, section, NULL, NULL, 0);
-        if (found < 0) return -1;
-        if (found == 0) break;
-        count++;
-    }
+    count = ini_values(path, NULL, 0, NULL, NULL, 0);
+    if (count < 0) return -1;
     *data = calloc(1, RECORD_SIZE);
     if (*data == NULL) return -1;
     *totalUnitCount = count;
@@ -144,6 +154,8 @@ int GetUnitTitleAndItemIdentEx0(int sceneNo, int *totalUnitCount, int *unitCount
 int GetUnitTitleAndItemIdentEx1(int sceneNo, int unitNo, int *unitCount, void *data)
 {
     char path[LINE_SIZE], section[32], title[LINE_SIZE] = "", ident[LINE_SIZE] = "", disable[LINE_SIZE] = "0";
+    char *values[] = { title, ident, disable };
+    const char *keys[] = { "UnitTitle", "ItemIdent", "Disable" };
     unsigned char *rec = data;
     int32_t value;
     int found;
@@ -151,12 +163,7 @@ int GetUnitTitleAndItemIdentEx1(int sceneNo, int unitNo, int *unitCount, void *d
     if (rec == NULL) return -1;
     scene_file(sceneNo, path, sizeof(path));
     snprintf(section, sizeof(section), "Unit%d", unitNo);
-    found = unitNo >= 0 && ini_value(path, section, NULL, NULL, 0) == 1;
-    if (found) {
-        ini_value(path, section, "UnitTitle", title, sizeof(title));
-        ini_value(path, section, "ItemIdent", ident, sizeof(ident));
-        ini_value(path, section, "Disable", disable, sizeof(disable));
-    }
+    found = unitNo >= 0 && ini_values(path, section, 3, keys, values, LINE_SIZE) == 1;
     value = (int32_t)strtol(trim(disable), NULL, 10);
     memcpy(rec, &value, 4);
     rec += 4;
