@@ -64,6 +64,16 @@ namespace FZ_CustomControl
 
 		protected override void OnClick(EventArgs e)
 		{
+			// The box that has the focus first takes what was typed, as leaving it would; the focus then goes back to it.
+			Form form = this.FindForm();
+			Control box = form;
+			while (box is ContainerControl && ((ContainerControl)box).ActiveControl != null)
+				box = ((ContainerControl)box).ActiveControl;
+			if (box != null && box != form && box != this)
+			{
+				form.ActiveControl = this;
+				box.Focus();
+			}
 			base.OnClick(e);
 			if (dropDownMenu != null && SharedClass.verifyMouseButtons(e, MouseButtons.Left))
 				dropDownMenu.Show(this, new Point(0, this.Height));

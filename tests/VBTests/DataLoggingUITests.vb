@@ -66,13 +66,16 @@ Public Class DataLoggingUITests
         UseSampleData()
         SettingUIRun.Run("DataLogging_UI", UNIT, Sub(dlg)
                                                      Find(Of TabControl)(dlg, "tcNormal").SelectedIndex = 1
-                                                     Find(Of SoftKeyboard)(dlg, "txtOutPutData").TextString = ""
+                                                     ' The name is deleted in the box, and OK is clicked without Enter.
+                                                     Dim typed As TextBox = Find(Of TextBox)(Find(Of Control)(dlg, "txtOutPutData"), "textValue")
+                                                     typed.Focus()
+                                                     typed.Text = ""
                                                      Dim warned As Boolean = False
                                                      Using message = SettingUIRun.OnDialog(Of MessageDialog)(Sub(m)
                                                                                                                  warned = m.Controls.Find("lblMessage", True)(0).Text = "Enter the file name."
                                                                                                                  m.Close()
                                                                                                              End Sub)
-                                                         FZPanDATests.Click(Find(Of Control)(dlg, "btnOK"))
+                                                         SettingUIRun.MouseClick(Find(Of Control)(dlg, "btnOK"))
                                                      End Using
                                                      Assert.True(warned)
                                                      Assert.True(dlg.Visible)
