@@ -55,15 +55,16 @@ static int ini_values(const char *path, const char *section, int n, const char *
     while (fgets(line, sizeof(line), f) != NULL) {
         char *s = trim(strncmp(line, "\xEF\xBB\xBF", 3) == 0 ? line + 3 : line);
         size_t len = strlen(s);
-        char *eq, *end;
+        char *eq, name[32];
         long unit;
         if (len == 0 || s[0] == ';') continue;
         if (s[0] == '[' && s[len - 1] == ']') {
             s[len - 1] = '\0';
             snprintf(current, sizeof(current), "%s", trim(s + 1));
             if (section != NULL && strcasecmp(current, section) == 0) found = 1;
-            unit = strncasecmp(current, "Unit", 4) == 0 && current[4] >= '0' && current[4] <= '9' && (current[4] != '0' || current[5] == '\0') ? strtol(current + 4, &end, 10) : -1;
-            if (section == NULL && unit >= 0 && unit < 1000000 && *end == '\0') {
+            unit = section == NULL && strncasecmp(current, "Unit", 4) == 0 ? strtol(current + 4, NULL, 10) : -1;
+            snprintf(name, sizeof(name), "Unit%ld", unit);
+            if (unit >= 0 && unit < 1000000 && strcasecmp(current, name) == 0) {
                 if (unit >= room) {
                     char *grown = realloc(units, (size_t)unit + 1024);
                     if (grown == NULL) break;
