@@ -126,22 +126,23 @@ namespace CircularScanEdgeWidth_UI
 			intcnt = 0;
 			for (intcnt = 0; intcnt <= listIndex.Items.Count - 1; intcnt++)
 			{
+				int intArea = System.Convert.ToInt32(listIndex.Items[intcnt].Text);
 				// 逆転色反映（On/Off）
-				if (limReverse.LowValue <= intcnt && limReverse.UppValue >= intcnt)
+				if (limReverse.LowValue <= intArea && limReverse.UppValue >= intArea)
 				{
 					if (listIndex.Items[intcnt].Checked == true)
 					{
 						listIndex.Items[intcnt].Checked = false;
 						listIndex.Items[intcnt].SubItems[1].Text = "OFF";
 						//有効・無効を反映（実行はMakeCommonData）
-						SetUnitData("SetAreaEnabled", (int) (intcnt * 65536 + 0));
+						SetUnitData("SetAreaEnabled", (int) (intArea * 65536 + 0));
 					}
 					else
 					{
 						listIndex.Items[intcnt].Checked = true;
 						listIndex.Items[intcnt].SubItems[1].Text = "ON";
 						//有効・無効を反映（実行はMakeCommonData）
-						SetUnitData("SetAreaEnabled", (int) (intcnt * 65536 + 1));
+						SetUnitData("SetAreaEnabled", (int) (intArea * 65536 + 1));
 					}
 				}
 			}

@@ -1,3 +1,4 @@
+using System.Reflection;
 using System.Windows.Forms;
 using FZ_CustomControl;
 using Xunit;
@@ -68,6 +69,29 @@ namespace CSTests
 			Assert.Equal("1", FileValue(Unit, "measureType"));
 			Assert.Equal("60", FileValue(Unit, "edgeLevel"));
 			Assert.Equal("61", FileValue(Unit, "edgeLevelUpper"));
+		}
+
+		[Fact]
+		public void ReverseTurnsTheLinesOfItsRangeAfterTheListIsSorted()
+		{
+			UseSampleData();
+			RunShown("CircularScanEdgeWidth_UI", Unit, form =>
+			{
+				Find<TabControl>(form, "tcNormal").SelectedIndex = 2;
+				ListView list = Find<ListView>(form, "listIndex");
+				// The "No" header clicked twice sorts the lines from the last to the first.
+				Control header = (Control)typeof(ListView).GetField("header_control", BindingFlags.Instance | BindingFlags.NonPublic).GetValue(list);
+				for (int click = 0; click < 2; click++)
+					foreach (int message in new int[] { 0x201, 0x202 })
+						typeof(Control).GetMethod("WndProc", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(header, new object[] { Message.Create(header.Handle, message, (System.IntPtr)(message == 0x201 ? 1 : 0), (System.IntPtr)(5 << 16 | 10)) });
+				Assert.Equal("7", list.Items[0].Text);
+				LimitBox range = Find<LimitBox>(form, "limReverse");
+				Type(range.Controls["boxLow"], "7");
+				Type(range.Controls["boxUpp"], "7");
+				Click(form, "btnReverse");
+				foreach (ListViewItem line in list.Items)
+					Assert.Equal(line.Text == "7" ? "OFF" : "ON", line.SubItems[1].Text);
+			});
 		}
 	}
 }
