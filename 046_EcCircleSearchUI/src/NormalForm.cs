@@ -9,6 +9,8 @@ namespace EcCircleSearch_UI
 {
 	public partial class NormalForm : ProcItemForm .ProcItemForm
 	{
+		private Point figsetModelLocation;
+
 		internal virtual FZ_CustomControl.RadioButtonEx rdoCircleType2 {
 			get { return _rdoCircleType2; }
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
@@ -297,6 +299,7 @@ namespace EcCircleSearch_UI
 		private void NormalForm_Load(object sender, EventArgs e)
 		{
 			this.InitControl();
+			this.figsetModelLocation = this.figsetSetting.Location;
 
 			this.DataLoad();
 
@@ -377,9 +380,11 @@ namespace EcCircleSearch_UI
 				case 0:		// モデル登録
 					set_UnitDataN("remodel", 0);
 					// The figure-setting control is shared between tab 0 and tab 1. It is
-					// re-parented and DeleteDisable is reset here because tab 1 changes its
-					// parent, location and delete-button state.
+					// re-parented and its location, identifier and DeleteDisable are reset here
+					// because tab 1 changes its parent, location, identifier and delete-button state.
 					this.grpModelRegist.Controls.Add(this.figsetSetting);
+					this.figsetSetting.Location = this.figsetModelLocation;
+					this.figsetSetting.DataIdentNum_Figure = 0;
 					this.figsetSetting.DeleteDisable = false;
 					// Only modes 1 and 0 redraw; any other registration mode leaves the image as
 					// it is.

@@ -1,3 +1,5 @@
+using System.Drawing;
+using System.Reflection;
 using System.Windows.Forms;
 using FZ_CustomControl;
 using Xunit;
@@ -78,6 +80,34 @@ namespace CSTests
 				ItemUIRun.Click(form, "btnOK");
 			});
 			Assert.Equal("1", ItemUIRun.FileValue(Unit, "refType"));
+		}
+
+		[Fact]
+		public void ModelFigureDrawnAfterTheAreaTabIsTheModelsInItsPlace()
+		{
+			ItemUIRun.UseSampleData();
+			ItemUIRun.Run("EcCircleSearch_UI", Unit, form =>
+			{
+				TabControl tabs = ItemUIRun.Find<TabControl>(form, "tcNormal");
+				FigureSetControl figure = ItemUIRun.Find<FigureSetControl>(form, "figsetSetting");
+				Point place = figure.Location;
+				tabs.SelectedIndex = 1;
+				tabs.SelectedIndex = 0;
+				Assert.Equal(place, figure.Location);
+				// Edit, a drag on the image from (20, 30) to (120, 90), End.
+				ItemUIRun.Click(figure, "btnEdit");
+				SetupImageWindow image = ItemUIRun.Find<SetupImageWindow>(form, "imgMain");
+				foreach (int message in new int[] { 0x201, 0x200, 0x202 })
+				{
+					Point at = message == 0x201 ? new Point(20, 30) : new Point(120, 90);
+					typeof(Control).GetMethod("WndProc", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(image, new object[] { Message.Create(image.Handle, message, (System.IntPtr)(message == 0x202 ? 0 : 1), (System.IntPtr)(at.Y << 16 | at.X)) });
+				}
+				ItemUIRun.Click(figure, "btnEdit");
+				Assert.Equal(1, figure.FigCount);
+				ItemUIRun.Click(form, "btnOK");
+			});
+			Assert.NotNull(ItemUIRun.FileValue(Unit, "Figure0"));
+			Assert.Null(ItemUIRun.FileValue(Unit, "Figure1"));
 		}
 	}
 }
