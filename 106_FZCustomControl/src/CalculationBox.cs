@@ -13,10 +13,10 @@ namespace FZ_CustomControl
 	{
 
 		/// <summary>
-		/// Static, so setting MaxLength on any one box changes the limit for every CalculationBox
-		/// in the process.
+		/// Per instance, so setting MaxLength on one box changes the limit for that CalculationBox
+		/// only.
 		/// </summary>
-		private static int max_length = 256;
+		private int max_length = 256;
 		private System.EventHandler ae;
 		private System.Drawing.Color defaultColor;
 
