@@ -21,8 +21,8 @@ Public Class MeasureSettingForm
     Protected Overrides Sub InitializeSetting()
         ' Section and key names must match those used in SaveSetting and SetControls.
         AddSystemData("Measure", "stepError", 1)
-        AddSystemData("Measure", "sceneGroupSave", CInt(1))
-        AddSystemData("Measure", "sceneWaitTime", CInt(10))
+        AddSystemData("Measure", "sceneGroupSave", 1)
+        AddSystemData("Measure", "sceneWaitTime", 10)
     End Sub
     'オーバーライド
     Protected Overrides Sub LoadSetting()
@@ -41,17 +41,17 @@ Public Class MeasureSettingForm
         Dim intStepError As Integer = 0
         ' Error off is saved as 0, so only the ON button yields 1.
         If rbtErrorON.Checked = True Then
-            intStepError = CInt(1)
+            intStepError = 1
         Else
-            intStepError = CInt(0)
+            intStepError = 0
         End If
         SetSystemData("Measure", "stepError", intStepError)
 
         Dim isceneGroupSave As Integer = 0
         If chkSceneGroupSave.Checked = True Then
-            isceneGroupSave = CInt(1)
+            isceneGroupSave = 1
         Else
-            isceneGroupSave = CInt(0)
+            isceneGroupSave = 0
         End If
         SetSystemData("Measure", "sceneGroupSave", isceneGroupSave)
 
@@ -113,9 +113,9 @@ Public Class MeasureSettingForm
         ' Values other than 0 or 1 change nothing, so the designer default (error on) stays
         ' checked.
         Select Case intStepError
-            Case CInt(1)
+            Case 1
                 rbtErrorON.Checked = True
-            Case CInt(0)
+            Case 0
                 rbtErrorOFF.Checked = True
         End Select
 
@@ -123,9 +123,9 @@ Public Class MeasureSettingForm
         isceneGroupSave = SharedClass.GetSystemDataInt("Measure", "sceneGroupSave", 0)
         ' Values other than 0 or 1 leave the box unchecked, as set in the designer.
         Select Case isceneGroupSave
-            Case CInt(1)
+            Case 1
                 chkSceneGroupSave.Checked = True
-            Case CInt(0)
+            Case 0
                 chkSceneGroupSave.Checked = False
         End Select
 
