@@ -487,7 +487,7 @@ Public Class StartupForm
 
         ' 128 layouts, 0 to 127. All three combos get the same list, so each index equals the
         ' stored layout number. An empty title becomes the default text followed by the number.
-        For i = 0 To 127
+        For i = 0 To LAYOUT_NO_MAX
             GetSystemData("PanDA", "Layout" + i.ToString() + "_Title", layout)
             If layout = "" Then
                 layout = layoutTemp & i
