@@ -189,12 +189,12 @@ Public Class EthernetSetting2
 
     Private Function GetLocalIPAddress(ByVal port As Integer) As String
         Dim localAddress As String = ""
-        Dim whatever As String
-        whatever = Dns.GetHostName()
-        Dim me1 As IPHostEntry = Dns.GetHostEntry(whatever)
+        Dim hostName As String
+        hostName = Dns.GetHostName()
+        Dim me1 As IPHostEntry = Dns.GetHostEntry(hostName)
 
         ' port is a position in this host's IPv4 address list, and an index past its end throws.
-        Dim ips() As IPAddress = Array.FindAll(Dns.GetHostEntry(whatever).AddressList, Function(a) a.AddressFamily = AddressFamily.InterNetwork)
+        Dim ips() As IPAddress = Array.FindAll(Dns.GetHostEntry(hostName).AddressList, Function(a) a.AddressFamily = AddressFamily.InterNetwork)
 
         localAddress = ips(port).ToString()
         Return localAddress
