@@ -14,15 +14,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = CheckBoxEx1_CheckStateChanged;
 				if (_CheckBoxEx1 != null)
 				{
-					_CheckBoxEx1.CheckStateChanged -= value2;
+					_CheckBoxEx1.CheckStateChanged -= CheckBoxEx1_CheckStateChanged;
 				}
 				_CheckBoxEx1 = value;
 				if (_CheckBoxEx1 != null)
 				{
-					_CheckBoxEx1.CheckStateChanged += value2;
+					_CheckBoxEx1.CheckStateChanged += CheckBoxEx1_CheckStateChanged;
 				}
 			}
 		}
@@ -75,15 +74,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = rdArea_CheckedChanged;
 				if (_rdArea7 != null)
 				{
-					_rdArea7.CheckedChanged -= value2;
+					_rdArea7.CheckedChanged -= rdArea_CheckedChanged;
 				}
 				_rdArea7 = value;
 				if (_rdArea7 != null)
 				{
-					_rdArea7.CheckedChanged += value2;
+					_rdArea7.CheckedChanged += rdArea_CheckedChanged;
 				}
 			}
 		}
@@ -97,15 +95,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = rdArea_CheckedChanged;
 				if (_rdArea6 != null)
 				{
-					_rdArea6.CheckedChanged -= value2;
+					_rdArea6.CheckedChanged -= rdArea_CheckedChanged;
 				}
 				_rdArea6 = value;
 				if (_rdArea6 != null)
 				{
-					_rdArea6.CheckedChanged += value2;
+					_rdArea6.CheckedChanged += rdArea_CheckedChanged;
 				}
 			}
 		}
@@ -119,15 +116,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = rdArea_CheckedChanged;
 				if (_rdArea5 != null)
 				{
-					_rdArea5.CheckedChanged -= value2;
+					_rdArea5.CheckedChanged -= rdArea_CheckedChanged;
 				}
 				_rdArea5 = value;
 				if (_rdArea5 != null)
 				{
-					_rdArea5.CheckedChanged += value2;
+					_rdArea5.CheckedChanged += rdArea_CheckedChanged;
 				}
 			}
 		}
@@ -141,15 +137,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = rdArea_CheckedChanged;
 				if (_rdArea4 != null)
 				{
-					_rdArea4.CheckedChanged -= value2;
+					_rdArea4.CheckedChanged -= rdArea_CheckedChanged;
 				}
 				_rdArea4 = value;
 				if (_rdArea4 != null)
 				{
-					_rdArea4.CheckedChanged += value2;
+					_rdArea4.CheckedChanged += rdArea_CheckedChanged;
 				}
 			}
 		}
@@ -163,15 +158,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = rdArea_CheckedChanged;
 				if (_rdArea3 != null)
 				{
-					_rdArea3.CheckedChanged -= value2;
+					_rdArea3.CheckedChanged -= rdArea_CheckedChanged;
 				}
 				_rdArea3 = value;
 				if (_rdArea3 != null)
 				{
-					_rdArea3.CheckedChanged += value2;
+					_rdArea3.CheckedChanged += rdArea_CheckedChanged;
 				}
 			}
 		}
@@ -185,15 +179,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = rdArea_CheckedChanged;
 				if (_rdArea2 != null)
 				{
-					_rdArea2.CheckedChanged -= value2;
+					_rdArea2.CheckedChanged -= rdArea_CheckedChanged;
 				}
 				_rdArea2 = value;
 				if (_rdArea2 != null)
 				{
-					_rdArea2.CheckedChanged += value2;
+					_rdArea2.CheckedChanged += rdArea_CheckedChanged;
 				}
 			}
 		}
@@ -207,15 +200,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = rdArea_CheckedChanged;
 				if (_rdArea1 != null)
 				{
-					_rdArea1.CheckedChanged -= value2;
+					_rdArea1.CheckedChanged -= rdArea_CheckedChanged;
 				}
 				_rdArea1 = value;
 				if (_rdArea1 != null)
 				{
-					_rdArea1.CheckedChanged += value2;
+					_rdArea1.CheckedChanged += rdArea_CheckedChanged;
 				}
 			}
 		}
@@ -229,15 +221,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = rdArea_CheckedChanged;
 				if (_rdArea0 != null)
 				{
-					_rdArea0.CheckedChanged -= value2;
+					_rdArea0.CheckedChanged -= rdArea_CheckedChanged;
 				}
 				_rdArea0 = value;
 				if (_rdArea0 != null)
 				{
-					_rdArea0.CheckedChanged += value2;
+					_rdArea0.CheckedChanged += rdArea_CheckedChanged;
 				}
 			}
 		}
@@ -264,15 +255,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = cmbImageKind_SelectedIndexChanged;
 				if (_cmbImageKind != null)
 				{
-					_cmbImageKind.SelectedIndexChanged -= value2;
+					_cmbImageKind.SelectedIndexChanged -= cmbImageKind_SelectedIndexChanged;
 				}
 				_cmbImageKind = value;
 				if (_cmbImageKind != null)
 				{
-					_cmbImageKind.SelectedIndexChanged += value2;
+					_cmbImageKind.SelectedIndexChanged += cmbImageKind_SelectedIndexChanged;
 				}
 			}
 		}
@@ -325,15 +315,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = btnClear_Click;
 				if (_btnClear != null)
 				{
-					_btnClear.Click -= value2;
+					_btnClear.Click -= btnClear_Click;
 				}
 				_btnClear = value;
 				if (_btnClear != null)
 				{
-					_btnClear.Click += value2;
+					_btnClear.Click += btnClear_Click;
 				}
 			}
 		}
@@ -360,15 +349,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = chkOrNot_CheckStateChanged;
 				if (_chkOrNot != null)
 				{
-					_chkOrNot.CheckStateChanged -= value2;
+					_chkOrNot.CheckStateChanged -= chkOrNot_CheckStateChanged;
 				}
 				_chkOrNot = value;
 				if (_chkOrNot != null)
 				{
-					_chkOrNot.CheckStateChanged += value2;
+					_chkOrNot.CheckStateChanged += chkOrNot_CheckStateChanged;
 				}
 			}
 		}
@@ -382,15 +370,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = cmbBackground_SelectedIndexChanged;
 				if (_cmbBackground != null)
 				{
-					_cmbBackground.SelectedIndexChanged -= value2;
+					_cmbBackground.SelectedIndexChanged -= cmbBackground_SelectedIndexChanged;
 				}
 				_cmbBackground = value;
 				if (_cmbBackground != null)
 				{
-					_cmbBackground.SelectedIndexChanged += value2;
+					_cmbBackground.SelectedIndexChanged += cmbBackground_SelectedIndexChanged;
 				}
 			}
 		}
@@ -417,15 +404,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = RadioButtonEx4_CheckedChanged;
 				if (_RadioButtonEx2 != null)
 				{
-					_RadioButtonEx2.CheckedChanged -= value2;
+					_RadioButtonEx2.CheckedChanged -= RadioButtonEx4_CheckedChanged;
 				}
 				_RadioButtonEx2 = value;
 				if (_RadioButtonEx2 != null)
 				{
-					_RadioButtonEx2.CheckedChanged += value2;
+					_RadioButtonEx2.CheckedChanged += RadioButtonEx4_CheckedChanged;
 				}
 			}
 		}
@@ -439,15 +425,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = RadioButtonEx4_CheckedChanged;
 				if (_RadioButtonEx4 != null)
 				{
-					_RadioButtonEx4.CheckedChanged -= value2;
+					_RadioButtonEx4.CheckedChanged -= RadioButtonEx4_CheckedChanged;
 				}
 				_RadioButtonEx4 = value;
 				if (_RadioButtonEx4 != null)
 				{
-					_RadioButtonEx4.CheckedChanged += value2;
+					_RadioButtonEx4.CheckedChanged += RadioButtonEx4_CheckedChanged;
 				}
 			}
 		}
@@ -474,15 +459,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = RadioButtonEx3_CheckedChanged;
 				if (_RadioButtonEx1 != null)
 				{
-					_RadioButtonEx1.CheckedChanged -= value2;
+					_RadioButtonEx1.CheckedChanged -= RadioButtonEx3_CheckedChanged;
 				}
 				_RadioButtonEx1 = value;
 				if (_RadioButtonEx1 != null)
 				{
-					_RadioButtonEx1.CheckedChanged += value2;
+					_RadioButtonEx1.CheckedChanged += RadioButtonEx3_CheckedChanged;
 				}
 			}
 		}
@@ -496,15 +480,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = RadioButtonEx3_CheckedChanged;
 				if (_RadioButtonEx3 != null)
 				{
-					_RadioButtonEx3.CheckedChanged -= value2;
+					_RadioButtonEx3.CheckedChanged -= RadioButtonEx3_CheckedChanged;
 				}
 				_RadioButtonEx3 = value;
 				if (_RadioButtonEx3 != null)
 				{
-					_RadioButtonEx3.CheckedChanged += value2;
+					_RadioButtonEx3.CheckedChanged += RadioButtonEx3_CheckedChanged;
 				}
 			}
 		}
@@ -557,15 +540,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = LimitBox1_ValueChanged;
 				if (_LimitBox1 != null)
 				{
-					_LimitBox1.ValueChanged -= value2;
+					_LimitBox1.ValueChanged -= LimitBox1_ValueChanged;
 				}
 				_LimitBox1 = value;
 				if (_LimitBox1 != null)
 				{
-					_LimitBox1.ValueChanged += value2;
+					_LimitBox1.ValueChanged += LimitBox1_ValueChanged;
 				}
 			}
 		}
@@ -592,15 +574,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = btnEndLine_Click;
 				if (_btnEndLine != null)
 				{
-					_btnEndLine.Click -= value2;
+					_btnEndLine.Click -= btnEndLine_Click;
 				}
 				_btnEndLine = value;
 				if (_btnEndLine != null)
 				{
-					_btnEndLine.Click += value2;
+					_btnEndLine.Click += btnEndLine_Click;
 				}
 			}
 		}
@@ -614,15 +595,14 @@ namespace EmbrocationTrack_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = cmbInspectionKind_SelectedIndexChanged;
 				if (_cmbInspectionKind != null)
 				{
-					_cmbInspectionKind.SelectedIndexChanged -= value2;
+					_cmbInspectionKind.SelectedIndexChanged -= cmbInspectionKind_SelectedIndexChanged;
 				}
 				_cmbInspectionKind = value;
 				if (_cmbInspectionKind != null)
 				{
-					_cmbInspectionKind.SelectedIndexChanged += value2;
+					_cmbInspectionKind.SelectedIndexChanged += cmbInspectionKind_SelectedIndexChanged;
 				}
 			}
 		}
