@@ -28,7 +28,7 @@ Partial Public Class NormalForm
 		' A missing "." or one in first place leaves a at or below 0, which is stored as unitNo
 		' -1.
 		If (a > 0) Then
-			UnitDataN("unitNo") = CDbl(Val(CStr(str.Substring(start1, a - start1))))
+			UnitDataN("unitNo") = Val(str.Substring(start1, a - start1))
 		Else
 			UnitDataN("unitNo") = -1
 		End If
