@@ -89,7 +89,7 @@ Partial Public Class FZ_LineMaintenanceForm
     Private Sub ModeChanged()
         ' Mode 1 pastes at once after confirmation (see FilePaste), so nothing is pending to undo,
         ' execute or return.
-        If mode = 1 Then
+        If mode = MODE_IMMEDIATE Then
             btnUndo.Enabled = False
             btnReturn.Enabled = False
             btnExcute.Enabled = False
@@ -437,7 +437,7 @@ Partial Public Class FZ_LineMaintenanceForm
     Private Function FilePaste() As Integer
         Dim isOperated As Boolean
         Try
-            If mode = 1 Then
+            If mode = MODE_IMMEDIATE Then
                 Dim strCopy As String = ""
                 For Each strConfirm As String In copyDataIdent.Split(".")
                     If strConfirm <> ROOT Then

@@ -25,7 +25,7 @@ Partial Public Class FZ_LineMaintenanceForm
     Public Const OPERAT_PST As String = "paste", OPERAT_CLR As String = "clear", CANCEL As String = "cancel"
 
     ' モードフラグ　0：シミュレーション（スタート画面でメモリ十分確認時のデフォルトモード）　1：実環境（スタート画面でメモリ十分確認後で変更するモード）
-    Public mode As Integer = 0
+    Public mode As Integer = MODE_DELAY
 
     ' 設定データ変更コンポーネント識別コード
 
@@ -116,7 +116,7 @@ Partial Public Class FZ_LineMaintenanceForm
                 ' The message uses nameIdentForErr, and driverNameForErr for -4, as they stand
                 ' after FilePaste returns.
                 FZ_CustomControl.MessageDialog.Show(GetText("MsgSaveError") + nameIdentForErr + GetText("SaveError2") + vbCrLf + GetText("ERR_MEMORY1") + vbCrLf + GetText("ERR_INI"), GetText("MsgboxTitleError"), MessageBoxButtons.OK)
-            Case -4
+            Case ERR_STORAGE
                 FZ_CustomControl.MessageDialog.Show(GetText("MsgSaveError") + nameIdentForErr + GetText("SaveError2") + vbCrLf + vbCrLf + GetText("ERR_STORAGE1") + driverNameForErr + GetText("ERR_STORAGE2"), GetText("MsgboxTitleError"), MessageBoxButtons.OK)
         End Select
     End Sub
@@ -154,7 +154,7 @@ Partial Public Class FZ_LineMaintenanceForm
             If excuteflag <> 0 Then
                 If (excuteflag = ERR_INI) Then
                     FZ_CustomControl.MessageDialog.Show(GetText("MsgSaveError") + nameIdentForErr + GetText("SaveError2") + vbCrLf + GetText("ERR_MEMORY1") + vbCrLf + GetText("ERR_INI"), GetText("MsgboxTitleError"), MessageBoxButtons.OK)
-                ElseIf (excuteflag = -4) Then
+                ElseIf (excuteflag = ERR_STORAGE) Then
                     FZ_CustomControl.MessageDialog.Show(GetText("MsgSaveError") + nameIdentForErr + GetText("SaveError2") + vbCrLf + vbCrLf + GetText("ERR_STORAGE1") + driverNameForErr + GetText("ERR_STORAGE2"), GetText("MsgboxTitleError"), MessageBoxButtons.OK)
                 Else
                     FZ_CustomControl.MessageDialog.Show(GetText("ReflectError1") + vbCrLf + GetText("ReflectError2"), GetText("MsgboxTitleError"), MessageBoxButtons.OK)
@@ -200,7 +200,7 @@ Partial Public Class FZ_LineMaintenanceForm
     ''' state while mode still holds the old one.
     ''' </summary>
     Private Sub chkDoMode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkDoMode.Click
-        If (mode = 0) Then
+        If (mode = MODE_DELAY) Then
             If (FZ_CustomControl.MessageDialog.Show(GetText("ChangeModeAffirm1") + vbCrLf + GetText("ChangeModeAffirm2"), GetText("MsgboxTitleAffirm"), MessageBoxButtons.OKCancel) = DialogResult.OK) Then
                 ' シミュレーションモードで、選択した設定データを実環境に反映させてから実環境に移すモード
                 Dim ret As Integer = ExcuteDateOperation()
@@ -227,9 +227,9 @@ Partial Public Class FZ_LineMaintenanceForm
         ' Whenever this point is reached, mode follows the check box, including after a cancelled
         ' confirmation.
         If (chkDoMode.Checked = True) Then
-            mode = 1
+            mode = MODE_IMMEDIATE
         Else
-            mode = 0
+            mode = MODE_DELAY
         End If
 
         ModeChanged()
@@ -239,7 +239,7 @@ Partial Public Class FZ_LineMaintenanceForm
         Dim confirmText As String = ""
         ' In live mode a reset is offered only when changedFlag is set; otherwise the form closes
         ' without confirmation.
-        If (mode = 1) Then
+        If (mode = MODE_IMMEDIATE) Then
             If (changedFlag) Then
                 confirmText = GetText("CloseAffirm1") + vbCrLf + GetText("CloseAffirm2") + vbCrLf + GetText("CloseAffirm3")
                 Dim dlgTitle As String = GetText("MsgboxTitleAffirm")
@@ -249,7 +249,7 @@ Partial Public Class FZ_LineMaintenanceForm
                     Exit Sub
                 End If
             End If
-        ElseIf (mode = 0) Then
+        ElseIf (mode = MODE_DELAY) Then
             ' A nonzero operatCounts is warned about first; a reset is asked for only afterwards,
             ' and Cancel on either dialog keeps the form open.
             If (operatCounts <> 0) Then
@@ -321,7 +321,7 @@ Partial Public Class FZ_LineMaintenanceForm
 
         ' Check the Memory Size
         If (MemorySizeCheck() = &H0) Then
-            mode = 0
+            mode = MODE_DELAY
             chkDoMode.Checked = False
             ModeChanged()
 
@@ -329,7 +329,7 @@ Partial Public Class FZ_LineMaintenanceForm
 
             ' A result of -2 closes the form; any other nonzero result goes on to the memory
             ' warning and live mode.
-            If (MemorySizeCheck() = -2) Then
+            If (MemorySizeCheck() = ERR_MEM) Then
                 FZ_CustomControl.MessageDialog.Show(GetText("ERR_MEM"), GetText("MsgboxTitleError"), MessageBoxButtons.OK)
                 Me.Close()
                 Exit Sub
@@ -345,7 +345,7 @@ Partial Public Class FZ_LineMaintenanceForm
                 End If
 
                 ' Process the Press Mode
-                mode = 1
+                mode = MODE_IMMEDIATE
                 chkDoMode.Checked = True
                 ' Live mode chosen at startup is locked, so the check box cannot switch back to
                 ' simulation.

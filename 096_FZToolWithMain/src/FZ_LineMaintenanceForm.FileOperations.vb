@@ -56,7 +56,7 @@ Partial Public Class FZ_LineMaintenanceForm
         pathChkMem = ScgPathCheck(drvMem, destPath)
 
         'いずれかが「USBメモリが装着されていない」場合
-        If pathChk = -4 Or pathChkMem = -4 Then
+        If pathChk = ERR_STORAGE Or pathChkMem = ERR_STORAGE Then
             ' The -6 stays as the result even when every copy below succeeds. Only a copy failure
             ' (-1) replaces it.
             scgCnt = -6
@@ -189,7 +189,7 @@ Partial Public Class FZ_LineMaintenanceForm
         Else
             ' [USBメモリが装着されていない]選択時
             If folder <> "" Then
-                Return -4             '[USBメモリが装着されていない]以外、かつMEMディレクトリが存在しない場合
+                Return ERR_STORAGE             '[USBメモリが装着されていない]以外、かつMEMディレクトリが存在しない場合
             End If
             Return 0                 '[USBメモリが装着されていない]選択時
         End If
@@ -311,7 +311,7 @@ Partial Public Class FZ_LineMaintenanceForm
     ''' <remarks></remarks>
     Private Function FileDelete() As Integer
         Try
-            If mode = 1 Then
+            If mode = MODE_IMMEDIATE Then
                 Dim messageText As String
                 messageText = ""
                 For LoopNum As Integer = 0 To sltCount - 1
@@ -859,7 +859,7 @@ Partial Public Class FZ_LineMaintenanceForm
         ramdiskSize = GetRamdiskSize()
         ' -2 from the RAM disk size is passed on unchanged, apart from the -1 used for no space.
         If ramdiskSize = -2L Then
-            Return -2
+            Return ERR_MEM
         End If
 
         systemFileSize = GetSystemFileSize()
