@@ -101,7 +101,7 @@ Partial Public Class NormalForm
                 ' Stage machine types run from 0 to 7. Any other value shows no data or setting
                 ' panel for the stage.
                 Select Case valMachineType
-                    Case 0 'Mxy
+                    Case STAGE_XY 'Mxy
                         'データ表示部切替
                         Me.grpDataXY.Visible = True
                         'データ設定部切替
@@ -113,7 +113,7 @@ Partial Public Class NormalForm
                         valMovementX1.Value = Me.UnitDataN("moveX")
                         valMovementY1.Value = Me.UnitDataN("moveY")
 
-                    Case 1 'Mxyt
+                    Case STAGE_XYTH 'Mxyt
                         'θ設定タイプ取得
                         Dim iThetaType As Integer = CType(Me.UnitDataN("thetaType"), Integer)
                         'データ設定部切替
@@ -172,7 +172,7 @@ Partial Public Class NormalForm
                         End Select
 
                     ' Same as machine type 1 except for the stage caption key "lblTHXYStage".
-                    Case 2 'Mthxy
+                    Case STAGE_THXY 'Mthxy
                         'θ設定タイプ取得
                         Dim iThetaType As Integer = CType(Me.UnitDataN("thetaType"), Integer)
                         'データ設定部切替
@@ -220,7 +220,7 @@ Partial Public Class NormalForm
 
                     ' Three axes only: the R-axis kind, distance, angle and position read above
                     ' are not shown for this type.
-                    Case 3 'U3V3W3
+                    Case STAGE_UVW 'U3V3W3
                         lblRotUVW.Text = sRotPolarVal
                         lblAxisKindU1.Text = cAxisKindU
                         lblAxisKindV1.Text = cAxisKindV
@@ -259,7 +259,7 @@ Partial Public Class NormalForm
 
                     ' Four axes, including R. These labels use the "2" suffix, separate from the
                     ' three-axis labels of type 3.
-                    Case 4 'U2V2W2R2
+                    Case STAGE_UVWR 'U2V2W2R2
                         lblRotUVWR.Text = sRotPolarVal
 
                         lblAxisKindU2.Text = cAxisKindU
@@ -300,7 +300,7 @@ Partial Public Class NormalForm
                         valMovementV2.Value = Me.UnitDataN("moveV")
                         valMovementW2.Value = Me.UnitDataN("moveW")
 
-                    Case 5 'MxT,Mxt
+                    Case STAGE_XT 'MxT,Mxt
                         'θ設定タイプ取得
                         Dim iThetaType As Integer = CType(Me.UnitDataN("thetaType"), Integer)
                         '可動軸
@@ -347,7 +347,7 @@ Partial Public Class NormalForm
                                 ' types and by machine types 5 and 6. Any other value sets neither
                                 ' pair and leaves lblAngle at the X label.
                                 Select Case iMoveAxis
-                                    Case 0
+                                    Case MOVEAXIS_X
                                         lblMoveAxis8.Text = Me.GetText("lblMoveAxisX")
                                         lblCurrentAxisY8.Visible = False
                                         valCurrentAxisY8.Visible = False
@@ -360,7 +360,7 @@ Partial Public Class NormalForm
                                         valMovementY8.Visible = False
                                         valMovementX8.Value = Me.UnitDataN("moveX")
                                         Me.lblAngle.Text = Me.GetText("lblAngleX")
-                                    Case 1
+                                    Case MOVEAXIS_Y
                                         lblMoveAxis8.Text = Me.GetText("lblMoveAxisY")
 
                                         lblCurrentAxisX8.Visible = False
@@ -417,7 +417,7 @@ Partial Public Class NormalForm
                                 ' in its own data panel, but it uses the same "8" input fields in
                                 ' grpXTSetting as rotation.
                                 Select Case iMoveAxis
-                                    Case 0
+                                    Case MOVEAXIS_X
                                         lblMoveAxis7.Text = Me.GetText("lblMoveAxisX")
                                         lblCurrentAxisX8.Visible = True
                                         valCurrentAxisX8.Visible = True
@@ -430,7 +430,7 @@ Partial Public Class NormalForm
                                         valMovementY8.Visible = False
                                         valMovementX8.Value = Me.UnitDataN("moveX")
                                         Me.lblAngle.Text = Me.GetText("lblAngleX")
-                                    Case 1
+                                    Case MOVEAXIS_Y
                                         lblMoveAxis7.Text = Me.GetText("lblMoveAxisY")
                                         lblCurrentAxisX8.Visible = False
                                         valCurrentAxisX8.Visible = False
@@ -469,7 +469,7 @@ Partial Public Class NormalForm
                     ' Same as machine type 5 except for the stage caption key "lblTXStage". Here
                     ' the coordinate label is filled before the moving axis, and the result is the
                     ' same in either order.
-                    Case 6 'MxTR,Mxtr
+                    Case STAGE_TX 'MxTR,Mxtr
                         'θ設定タイプ取得
                         Dim iThetaType As Integer = CType(Me.UnitDataN("thetaType"), Integer)
                         '可動軸
@@ -516,7 +516,7 @@ Partial Public Class NormalForm
                                 End If
 
                                 Select Case iMoveAxis
-                                    Case 0
+                                    Case MOVEAXIS_X
                                         lblMoveAxis8.Text = Me.GetText("lblMoveAxisX")
                                         lblCurrentAxisX8.Visible = True
                                         valCurrentAxisX8.Visible = True
@@ -529,7 +529,7 @@ Partial Public Class NormalForm
                                         valMovementY8.Visible = False
                                         valMovementX8.Value = Me.UnitDataN("moveX")
                                         Me.lblAngle.Text = Me.GetText("lblAngleX")
-                                    Case 1
+                                    Case MOVEAXIS_Y
                                         lblMoveAxis8.Text = Me.GetText("lblMoveAxisY")
 
                                         lblCurrentAxisX8.Visible = False
@@ -574,7 +574,7 @@ Partial Public Class NormalForm
                                 End If
 
                                 Select Case iMoveAxis
-                                    Case 0
+                                    Case MOVEAXIS_X
                                         lblMoveAxis7.Text = Me.GetText("lblMoveAxisX")
                                         lblCurrentAxisX8.Visible = True
                                         valCurrentAxisX8.Visible = True
@@ -587,7 +587,7 @@ Partial Public Class NormalForm
                                         valMovementY8.Visible = False
                                         valMovementX8.Value = Me.UnitDataN("moveX")
                                         Me.lblAngle.Text = Me.GetText("lblAngleX")
-                                    Case 1
+                                    Case MOVEAXIS_Y
                                         lblMoveAxis7.Text = Me.GetText("lblMoveAxisY")
                                         lblCurrentAxisX8.Visible = False
                                         valCurrentAxisX8.Visible = False
@@ -618,7 +618,7 @@ Partial Public Class NormalForm
 
                     ' Single-axis type without theta. It uses its own "9" fields in
                     ' grpXorYSetting, so it sets no theta ident or limits.
-                    Case 7 'Mx,My
+                    Case STAGE_XORY 'Mx,My
                         '可動軸
                         iMoveAxis = CType(Me.UnitDataN("moveAxis"), Integer)
                         Dim ixRefer As Integer
@@ -658,7 +658,7 @@ Partial Public Class NormalForm
                         ' As in types 5 and 6, only the moving axis's current and move fields are
                         ' shown. Any other value shows neither pair.
                         Select Case iMoveAxis
-                            Case 0
+                            Case MOVEAXIS_X
                                 lblMoveAxis9.Text = Me.GetText("lblMoveAxisX")
 
                                 lblCurrentAxisX9.Visible = True
@@ -672,7 +672,7 @@ Partial Public Class NormalForm
                                 valMovementY9.Visible = False
                                 valMovementX9.Value = Me.UnitDataN("moveX")
                                 Me.lblAngle.Text = Me.GetText("lblAngleX")
-                            Case 1
+                            Case MOVEAXIS_Y
                                 lblMoveAxis9.Text = Me.GetText("lblMoveAxisY")
 
                                 lblCurrentAxisX9.Visible = False
@@ -705,7 +705,7 @@ Partial Public Class NormalForm
                 rdoLeftSystem.DataIdent = "coordinate"
                 rdoRightSystem.DataIdent = "coordinate"
                 Select Case iMachineType
-                    Case 0 'XYZ
+                    Case ROBOT_XYZ 'XYZ
                         'データ表示部切替
                         Me.grpDataXYZ.Location = grpDataXY.Location
                         Me.grpDataXYZ.Visible = True
@@ -718,7 +718,7 @@ Partial Public Class NormalForm
                         valCurrentAxisY1.Value = Me.UnitDataN("currentPosY")
                         valMovementX1.Value = Me.UnitDataN("moveX")
                         valMovementY1.Value = Me.UnitDataN("moveY")
-                    Case 1 'Mxyzr
+                    Case ROBOT_XYZR 'Mxyzr
                         lblRotXYZR.Text = sRotPolarVal
                         ' Mode 0 shows grpParam2 and the XYT setting group. Mode 1 shows the
                         ' pick-and-place parameters in grpParam2's place, a warning and no setting
@@ -789,7 +789,7 @@ Partial Public Class NormalForm
                             grpPickPlaceParamXYZR.Visible = False
                             grpParam2.Visible = False
                         End If
-                    Case 2 'XYZWPR
+                    Case ROBOT_XYZWPR 'XYZWPR
                         ' XYZWPR always shows the positive caption and does not use
                         ' rotationPolarValue.
                         lblXYZWPRRot.Text = Me.GetText("lblPositive")
