@@ -120,12 +120,12 @@ Partial Public Class NormalForm
                 ' Type 0 shows grpDataXY where it already sits. Every other branch moves its
                 ' own group onto grpDataXY's location, so all groups share one place on screen
                 ' and differ only in visibility.
-                Case 0
+                Case STAGE_XY
                     ' ｽﾃｰｼﾞｸﾞﾙｰﾌﾟ再表示
                     '------------------------------------
                     grpDataXY.Visible = True
                     '------------------------------------
-                Case 1
+                Case STAGE_XYT
                     ' Types 1 and 2 fill the same XYT and XYL controls, and only the stage
                     ' title text differs. A thetaType other than 0 or 1 shows no group at all.
                     Select Case CInt(Me.UnitDataN("thetaType"))
@@ -159,7 +159,7 @@ Partial Public Class NormalForm
 
                     End Select
 
-                Case 2
+                Case STAGE_TXY
                     Select Case CInt(Me.UnitDataN("thetaType"))
                         Case 0
                             ' T,X,Y,L
@@ -188,7 +188,7 @@ Partial Public Class NormalForm
                 ' Types 5 and 6 fill the same XT and XL controls and differ only in the title
                 ' text, lblXTStage against lblTXStage. thetaType, moveAxis and coordinate are
                 ' read only inside these branches and type 7.
-                Case 5
+                Case STAGE_XT
                     Dim moveAxis As Integer
                     Dim coordinate As Integer
                     thetaType = CInt(Me.UnitDataN("thetaType"))
@@ -264,7 +264,7 @@ Partial Public Class NormalForm
                         Case Else
 
                     End Select
-                Case 6
+                Case STAGE_TX
                     Dim moveAxis As Integer
                     Dim coordinate As Integer
                     thetaType = CInt(Me.UnitDataN("thetaType"))
@@ -337,7 +337,7 @@ Partial Public Class NormalForm
                     End Select
                 ' Type 7 has no thetaType choice and no rotation direction. It shows only the
                 ' single moving axis and the coordinate system.
-                Case 7
+                Case STAGE_XORY
                     ' 移動軸
                     Dim moveAxis As Integer
                     moveAxis = CInt(Me.UnitDataN("moveAxis"))
@@ -375,7 +375,7 @@ Partial Public Class NormalForm
 
                 ' Type 3 shows the U, V and W axes in controls with suffix 1. Type 4 below
                 ' fills the same fields, plus the R axis, in controls with suffix 2.
-                Case 3
+                Case STAGE_UVW
                     '各軸ﾛｰﾗｰ中心座標(μm)
                     lblRotUVW.Text = rotPolarVal                    ' 回転方向  +CW-CCW(+:DD)
 
@@ -414,7 +414,7 @@ Partial Public Class NormalForm
                         lblSliderYesOrNoUvw.Text = GetText("lblSliderYes")
                     End If
 
-                Case 4
+                Case STAGE_UVWR
                     '各軸ﾛｰﾗｰ中心座標(μm)
                     lblRotUVWR.Text = rotPolarVal                        ' 回転方向  +CW-CCW(+:DD)
 
@@ -483,13 +483,13 @@ Partial Public Class NormalForm
             robotCtrlSetting = CInt(Me.UnitDataN("robotControlType"))
 
             Select Case robotType
-                Case 0
+                Case ROBOT_XYZ
                     '------------------------------------
                     grpDataXYZ.Location = grpDataXY.Location
                     grpDataXYZ.Visible = True
                     '------------------------------------
 
-                Case 1
+                Case ROBOT_XYZR
 
                     lblRotXYZR.Text = rotPolarVal       ' 回転方向  +CW-CCW(+:DD)
 
@@ -572,7 +572,7 @@ Partial Public Class NormalForm
                 ' Types 0 and 7 share the XY limit and formula controls. Only the current
                 ' position goes to separate controls: suffix 2 for type 0 and suffix 9 for
                 ' type 7.
-                Case 0, 7
+                Case STAGE_XY, STAGE_XORY
                     'X,Y　または　Y(X)
                     lmtXYMoveX.UppValue = Me.UnitDataN("refUpperMoveX")        'movex up
                     lmtXYMoveX.LowValue = Me.UnitDataN("refLowerMoveX")        'movex low
@@ -593,7 +593,7 @@ Partial Public Class NormalForm
                     calOffsetStdY2.CalculateStr = Me.UnitDataS("expOffsetStdY")    'オフセット(基準)
                     calOffsetMeasX2.CalculateStr = Me.UnitDataS("expOffsetMeasX")   'オフセット(計測)
                     calOffsetMeasY2.CalculateStr = Me.UnitDataS("expOffsetMeasY")   'オフセット(計測)
-                Case 1, 2, 5, 6
+                Case STAGE_XYT, STAGE_TXY, STAGE_XT, STAGE_TX
                     '　X,Y,T      X,Y,L  または　X,L,X,L  /  X,L,Y,L    T,X,Y,L    T,X,L  /  T,Y,L
                     Select Case CInt(Me.UnitDataN("thetaType"))
                         ' The limit controls follow thetaType. A value other than 0 or 1
@@ -644,7 +644,7 @@ Partial Public Class NormalForm
                 ' U, V and W current positions take the place of X and Y. Type 3 uses controls
                 ' with suffix 2 and type 4 uses suffix 1, the reverse of the label suffixes in
                 ' stageDataRefresh.
-                Case 3
+                Case STAGE_UVW
                     'U,V,W
                     lmtUVWMoveU.UppValue = Me.UnitDataN("refUpperMoveU")
                     lmtUVWMoveU.LowValue = Me.UnitDataN("refLowerMoveU")
@@ -665,7 +665,7 @@ Partial Public Class NormalForm
                     calOffsetStdY.CalculateStr = Me.UnitDataS("expOffsetStdY")    'オフセット(基準)
                     calOffsetMeasX.CalculateStr = Me.UnitDataS("expOffsetMeasX")   'オフセット(計測)
                     calOffsetMeasY.CalculateStr = Me.UnitDataS("expOffsetMeasY")   'オフセット(計測)
-                Case 4
+                Case STAGE_UVWR
 
                     'U,V,W,R
                     lmtUVWRMoveU.UppValue = Me.UnitDataN("refUpperMoveU")
@@ -694,7 +694,7 @@ Partial Public Class NormalForm
         ElseIf unitIdent = ROBOTDATA_NAME Then       'ロボットの場合
             Select Case robotType
                 ' Robot type 0 writes into the same XY controls as stage type 0.
-                Case 0
+                Case ROBOT_XYZ
                     'X,Y
                     lmtXYMoveX.UppValue = Me.UnitDataN("refUpperMoveX")        'movex up
                     lmtXYMoveX.LowValue = Me.UnitDataN("refLowerMoveX")        'movex low
@@ -713,7 +713,7 @@ Partial Public Class NormalForm
                     calOffsetMeasY2.CalculateStr = Me.UnitDataS("expOffsetMeasY")   'オフセット(計測)
                 ' Robot type 1 writes into the XYT controls, the same ones a stage with
                 ' thetaType 0 uses.
-                Case 1
+                Case ROBOT_XYZR
 
                     'X,Y,T
                     lmtXYTMoveX.UppValue = Me.UnitDataN("refUpperMoveX")        'movex up
