@@ -135,14 +135,14 @@ namespace CircularScanEdgeWidth_UI
 						listIndex.Items[intcnt].Checked = false;
 						listIndex.Items[intcnt].SubItems[1].Text = "OFF";
 						//有効・無効を反映（実行はMakeCommonData）
-						SetUnitData("SetAreaEnabled", (int) (intArea * 65536 + 0));
+						SetUnitData("SetAreaEnabled", (intArea * 65536 + 0));
 					}
 					else
 					{
 						listIndex.Items[intcnt].Checked = true;
 						listIndex.Items[intcnt].SubItems[1].Text = "ON";
 						//有効・無効を反映（実行はMakeCommonData）
-						SetUnitData("SetAreaEnabled", (int) (intArea * 65536 + 1));
+						SetUnitData("SetAreaEnabled", (intArea * 65536 + 1));
 					}
 				}
 			}
@@ -168,7 +168,7 @@ namespace CircularScanEdgeWidth_UI
 				System.Drawing.Point pos = imgMain.GetLawPoint(e.X, e.Y); //PictureBoxのクリック位置を画素座標位置に変換
 				
 				//画素座標位置を格納、コードで引数取得
-				SetUnitData("tmpPointData", (int) (pos.X * 65536 + pos.Y));
+				SetUnitData("tmpPointData", (pos.X * 65536 + pos.Y));
 				//領域番号をクリック位置の中心として取得する
 				
 				tmpAreaNo = (int) System.Math.Round(get_UnitDataN("Position2AreaNo"));
@@ -212,7 +212,7 @@ namespace CircularScanEdgeWidth_UI
 			wk1 = MenuItemTitle.Text;
 			Index = int.Parse((wk1.Split(':'))[1]);
 			//有効・無効を反映（実行はMakeCommonData）(有効無効データ取込み用)
-			SetUnitData("SetAreaEnabled", (int) (Index * 65536 + 0));
+			SetUnitData("SetAreaEnabled", (Index * 65536 + 0));
 			imgMain.Refresh();
 		}
 		
@@ -232,7 +232,7 @@ namespace CircularScanEdgeWidth_UI
 			wk1 = MenuItemTitle.Text;
 			Index = int.Parse((wk1.Split(':'))[1]);
 			//有効・無効を反映（実行はMakeCommonData）(有効無効データ取込み用)
-			SetUnitData("SetAreaEnabled", (int) (Index * 65536 + 1));
+			SetUnitData("SetAreaEnabled", (Index * 65536 + 1));
 			imgMain.Refresh();
 		}
 		
@@ -488,12 +488,12 @@ namespace CircularScanEdgeWidth_UI
 				{
 					listIndex.Items[intNum].SubItems[1].Text = "ON";
 					//有効・無効を反映（実行はMakeCommonData）(有効無効データ取込み用)
-					SetUnitData("SetAreaEnabled", (int) (intIndex * 65536 + 1)); //カラー設定リストの逆転指定判定用1値同じデータとしてリストに送りたい
+					SetUnitData("SetAreaEnabled", (intIndex * 65536 + 1)); //カラー設定リストの逆転指定判定用1値同じデータとしてリストに送りたい
 				}
 				else
 				{
 					listIndex.Items[intNum].SubItems[1].Text = "OFF";
-					SetUnitData("SetAreaEnabled", (int) (intIndex * 65536 + 0));
+					SetUnitData("SetAreaEnabled", (intIndex * 65536 + 0));
 				}
 				if (IsImgUpdataFlag)
 				{

@@ -27,16 +27,15 @@ namespace CircularScanEdgeWidth_UI
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler Value_default = this.MenuItemOn_Click;
                 if (_MenuItemOn != null)
                 {
-                    _MenuItemOn.Click -= Value_default;
+                    _MenuItemOn.Click -= this.MenuItemOn_Click;
                 }
 
                 _MenuItemOn = value;
                 if (_MenuItemOn != null)
                 {
-                    _MenuItemOn.Click += Value_default;
+                    _MenuItemOn.Click += this.MenuItemOn_Click;
                 }
             }
         }
@@ -76,16 +75,15 @@ namespace CircularScanEdgeWidth_UI
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler Value_default = this.rdoDirection_CheckedChanged;
                 if (_rdoOutToIn != null)
                 {
-                    _rdoOutToIn.CheckedChanged -= Value_default;
+                    _rdoOutToIn.CheckedChanged -= this.rdoDirection_CheckedChanged;
                 }
 
                 _rdoOutToIn = value;
                 if (_rdoOutToIn != null)
                 {
-                    _rdoOutToIn.CheckedChanged += Value_default;
+                    _rdoOutToIn.CheckedChanged += this.rdoDirection_CheckedChanged;
                 }
             }
         }
@@ -99,16 +97,15 @@ namespace CircularScanEdgeWidth_UI
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler Value_default = this.rdoDirection_CheckedChanged;
                 if (_rdoInToOut != null)
                 {
-                    _rdoInToOut.CheckedChanged -= Value_default;
+                    _rdoInToOut.CheckedChanged -= this.rdoDirection_CheckedChanged;
                 }
 
                 _rdoInToOut = value;
                 if (_rdoInToOut != null)
                 {
-                    _rdoInToOut.CheckedChanged += Value_default;
+                    _rdoInToOut.CheckedChanged += this.rdoDirection_CheckedChanged;
                 }
             }
         }
@@ -174,16 +171,15 @@ namespace CircularScanEdgeWidth_UI
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler Value_default = this.btnReverse_Click;
                 if (_btnReverse != null)
                 {
-                    _btnReverse.Click -= Value_default;
+                    _btnReverse.Click -= this.btnReverse_Click;
                 }
 
                 _btnReverse = value;
                 if (_btnReverse != null)
                 {
-                    _btnReverse.Click += Value_default;
+                    _btnReverse.Click += this.btnReverse_Click;
                 }
             }
         }
@@ -199,19 +195,17 @@ namespace CircularScanEdgeWidth_UI
             {
                 // Both the column-click and item-check handlers move with the list control;
                 // setting it to null unhooks both.
-                ColumnClickEventHandler Value_default = this.listIndex_ColumnClick;
-                ItemCheckEventHandler Value_default1 = this.listIndex_ItemCheck;
                 if (_listIndex != null)
                 {
-                    _listIndex.ColumnClick -= Value_default;
-                    _listIndex.ItemCheck -= Value_default1;
+                    _listIndex.ColumnClick -= this.listIndex_ColumnClick;
+                    _listIndex.ItemCheck -= this.listIndex_ItemCheck;
                 }
 
                 _listIndex = value;
                 if (_listIndex != null)
                 {
-                    _listIndex.ColumnClick += Value_default;
-                    _listIndex.ItemCheck += Value_default1;
+                    _listIndex.ColumnClick += this.listIndex_ColumnClick;
+                    _listIndex.ItemCheck += this.listIndex_ItemCheck;
                 }
             }
         }
@@ -316,16 +310,15 @@ namespace CircularScanEdgeWidth_UI
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler Value_default = this.chkMeasureArea_CheckStateChanged;
                 if (_chkMeasureArea != null)
                 {
-                    _chkMeasureArea.CheckStateChanged -= Value_default;
+                    _chkMeasureArea.CheckStateChanged -= this.chkMeasureArea_CheckStateChanged;
                 }
 
                 _chkMeasureArea = value;
                 if (_chkMeasureArea != null)
                 {
-                    _chkMeasureArea.CheckStateChanged += Value_default;
+                    _chkMeasureArea.CheckStateChanged += this.chkMeasureArea_CheckStateChanged;
                 }
             }
         }
@@ -339,16 +332,15 @@ namespace CircularScanEdgeWidth_UI
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler<FigEditModeEventArgs> Value_default = this.figsetMeasureArea_ModeChanged;
                 if (_figsetMeasureArea != null)
                 {
-                    _figsetMeasureArea.ModeChanged -= Value_default;
+                    _figsetMeasureArea.ModeChanged -= this.figsetMeasureArea_ModeChanged;
                 }
 
                 _figsetMeasureArea = value;
                 if (_figsetMeasureArea != null)
                 {
-                    _figsetMeasureArea.ModeChanged += Value_default;
+                    _figsetMeasureArea.ModeChanged += this.figsetMeasureArea_ModeChanged;
                 }
             }
         }
@@ -388,16 +380,15 @@ namespace CircularScanEdgeWidth_UI
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler Value_default = this.chkTransImage_CheckStateChanged;
                 if (_chkTransImage != null)
                 {
-                    _chkTransImage.CheckStateChanged -= Value_default;
+                    _chkTransImage.CheckStateChanged -= this.chkTransImage_CheckStateChanged;
                 }
 
                 _chkTransImage = value;
                 if (_chkTransImage != null)
                 {
-                    _chkTransImage.CheckStateChanged += Value_default;
+                    _chkTransImage.CheckStateChanged += this.chkTransImage_CheckStateChanged;
                 }
             }
         }
@@ -424,16 +415,15 @@ namespace CircularScanEdgeWidth_UI
             [MethodImpl(MethodImplOptions.Synchronized)]
             set
             {
-                EventHandler Value_default = this.cmbKind_SelectedIndexChanged;
                 if (_cmbKind != null)
                 {
-                    _cmbKind.SelectedIndexChanged -= Value_default;
+                    _cmbKind.SelectedIndexChanged -= this.cmbKind_SelectedIndexChanged;
                 }
 
                 _cmbKind = value;
                 if (_cmbKind != null)
                 {
-                    _cmbKind.SelectedIndexChanged += Value_default;
+                    _cmbKind.SelectedIndexChanged += this.cmbKind_SelectedIndexChanged;
                 }
             }
         }
@@ -566,19 +556,17 @@ namespace CircularScanEdgeWidth_UI
             {
                 // The lower and upper edge-level events are rewired together, so both limits
                 // always report to this form.
-                EventHandler Value_default = this.LimitSlider2_ValueChangedLow;
-                EventHandler Value_default1 = this.LimitSlider2_ValueChangedUpp;
                 if (_limEdgeLevel != null)
                 {
-                    _limEdgeLevel.ValueChangedLow -= Value_default;
-                    _limEdgeLevel.ValueChangedUpp -= Value_default1;
+                    _limEdgeLevel.ValueChangedLow -= this.LimitSlider2_ValueChangedLow;
+                    _limEdgeLevel.ValueChangedUpp -= this.LimitSlider2_ValueChangedUpp;
                 }
 
                 _limEdgeLevel = value;
                 if (_limEdgeLevel != null)
                 {
-                    _limEdgeLevel.ValueChangedLow += Value_default;
-                    _limEdgeLevel.ValueChangedUpp += Value_default1;
+                    _limEdgeLevel.ValueChangedLow += this.LimitSlider2_ValueChangedLow;
+                    _limEdgeLevel.ValueChangedUpp += this.LimitSlider2_ValueChangedUpp;
                 }
             }
         }
@@ -650,8 +638,8 @@ namespace CircularScanEdgeWidth_UI
             listIndex.Columns[3].Text = GetText("DIVMIEAS2");
             ContextAreaEnabled.MenuItems[1].Text = GetText("DISABLED");
             ContextAreaEnabled.MenuItems[2].Text = GetText("ENABLED");
-            cmbKind.Items.Add((object)GetText("CIRCUMFERENCE"));
-            cmbKind.Items.Add((object)GetText("DIAMETER"));
+            cmbKind.Items.Add(GetText("CIRCUMFERENCE"));
+            cmbKind.Items.Add(GetText("DIAMETER"));
             cmbKind.DropDownStyle = ComboBoxStyle.DropDownList;
             btnOK.Text = GetText("OK");
             btnCancel.Text = GetText("Cancel");
@@ -730,7 +718,7 @@ namespace CircularScanEdgeWidth_UI
                 valScanLine.PushChange = 1.0d;
                 valScanLine.MinValue = 3.0d;
                 valScanWidth.PushChange = 1.0d;
-                valScanWidth.MaxValue = (Double)179.999d;
+                valScanWidth.MaxValue = 179.999d;
             }
             else
             {
