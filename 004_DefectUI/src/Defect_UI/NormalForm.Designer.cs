@@ -479,8 +479,8 @@ namespace Defect_UI
             if (sts == -12)
             {
                 string msg1, msg2;
-                msg1 = (string)this.GetText("MessageMemoryNG4");
-                msg2 = (string)this.GetText("MsgboxTitle");
+                msg1 = this.GetText("MessageMemoryNG4");
+                msg2 = this.GetText("MsgboxTitle");
                 FZ_CustomControl.MessageDialog.Show(msg1, msg2, System.Windows.Forms.MessageBoxButtons.OK);
                 return;
             }
@@ -517,7 +517,7 @@ namespace Defect_UI
             else if (this.tcNormal.SelectedIndex == 1)
             {
                 this.figsetSetting.ImageWindow = this.imgMain; // 画像表示オブジェクトの指定
-                measMode = (double)this.get_UnitDataN("checkMeasurementType");
+                measMode = this.get_UnitDataN("checkMeasurementType");
                 if ((int)Math.Round(this.get_UnitDataN("isMask")) == 0 | measMode == 0)
                 {
                     this.imgMain.subNo = ImageCtrlSelectNO.SUBNO_COMMON;
