@@ -301,9 +301,9 @@ public partial class NormalForm : ProcItemForm.ProcItemForm
 		}
 		else if (get_UnitDataN("modelRegistorResult") == -7.0)
 		{
-			string text = GetText("MessageModelErrorMemory1") + "\r\n" + GetText("MessageModelErrorMemory2") + "\r\n" + GetText("MessageModelErrorMemory3") + "\r\n" + GetText("MessageModelErrorMemory4");
-			string text2 = GetText("MsgboxTitle");
-			MessageDialog.Show(text, text2);
+			string message = GetText("MessageModelErrorMemory1") + "\r\n" + GetText("MessageModelErrorMemory2") + "\r\n" + GetText("MessageModelErrorMemory3") + "\r\n" + GetText("MessageModelErrorMemory4");
+			string title = GetText("MsgboxTitle");
+			MessageDialog.Show(message, title);
 		}
 		else
 		{
@@ -479,19 +479,19 @@ public partial class NormalForm : ProcItemForm.ProcItemForm
 		ColorSetCreateImage.Enabled = true;
 		grpInputType.Visible = false;
 		grpColorSet.Visible = true;
-		double value = default(double);
-		double value2 = default(double);
-		GetUnitData("frontViewValue", ref value2);
+		double backLevel = default(double);
+		double frontLevel = default(double);
+		GetUnitData("frontViewValue", ref frontLevel);
 		// Front and back view levels are drawn as grey frames, each level used for R, G and B.
 		// Example: 127.6 rounds to 128, giving grey (128,128,128).
-		colorFront.FrameColor = Color.FromArgb((int)Math.Round(value2), (int)Math.Round(value2), (int)Math.Round(value2));
-		GetUnitData("backViewValue", ref value);
-		colorBack.FrameColor = Color.FromArgb((int)Math.Round(value), (int)Math.Round(value), (int)Math.Round(value));
+		colorFront.FrameColor = Color.FromArgb((int)Math.Round(frontLevel), (int)Math.Round(frontLevel), (int)Math.Round(frontLevel));
+		GetUnitData("backViewValue", ref backLevel);
+		colorBack.FrameColor = Color.FromArgb((int)Math.Round(backLevel), (int)Math.Round(backLevel), (int)Math.Round(backLevel));
 		btnModelDisp.Enabled = false;
 		btnReRegist.Enabled = false;
 		btnModelDel.Enabled = false;
-		numBackViewValue.Value = value;
-		numFrontViewValue.Value = value2;
+		numBackViewValue.Value = backLevel;
+		numFrontViewValue.Value = frontLevel;
 		_ismodelcolorSettingmode = true;
 		// The input type in force when colour picking began is kept for later use.
 		_preinputType = (int)Math.Round(get_UnitDataN("inputType"));
@@ -511,13 +511,13 @@ public partial class NormalForm : ProcItemForm.ProcItemForm
 
 	private void ColorSetCreateImage_ColorExtracted(object sender, EventArgs e)
 	{
-		double value = default(double);
-		int[] value2 = new int[1];
-		ColorSetCreateImage.GetFigureColor(ref value2);
-		double value3 = default(double);
+		double backLevel = default(double);
+		int[] figureColor = new int[1];
+		ColorSetCreateImage.GetFigureColor(ref figureColor);
+		double frontLevel = default(double);
 		// The picked colour goes to the unit first; SetPixelValue 0 assigns it to the front view,
 		// 1 to the back view, and the refreshed levels are read back afterwards.
-		SetUnitFigure(3, ref value2);
+		SetUnitFigure(3, ref figureColor);
 		if (rdoFrontViewSet.Checked)
 		{
 			SetUnitData("SetPixelValue", 0.0);
@@ -527,14 +527,14 @@ public partial class NormalForm : ProcItemForm.ProcItemForm
 			SetUnitData("SetPixelValue", 1.0);
 		}
 		imgMain.Refresh();
-		GetUnitData("frontViewValue", ref value3);
-		numFrontViewValue.Value = value3;
-		numFrontViewValue2.Value = value3;
-		colorFront.FrameColor = Color.FromArgb((int)Math.Round(value3), (int)Math.Round(value3), (int)Math.Round(value3));
-		GetUnitData("backViewValue", ref value);
-		numBackViewValue.Value = value;
-		numBackViewValue2.Value = value;
-		colorBack.FrameColor = Color.FromArgb((int)Math.Round(value), (int)Math.Round(value), (int)Math.Round(value));
+		GetUnitData("frontViewValue", ref frontLevel);
+		numFrontViewValue.Value = frontLevel;
+		numFrontViewValue2.Value = frontLevel;
+		colorFront.FrameColor = Color.FromArgb((int)Math.Round(frontLevel), (int)Math.Round(frontLevel), (int)Math.Round(frontLevel));
+		GetUnitData("backViewValue", ref backLevel);
+		numBackViewValue.Value = backLevel;
+		numBackViewValue2.Value = backLevel;
+		colorBack.FrameColor = Color.FromArgb((int)Math.Round(backLevel), (int)Math.Round(backLevel), (int)Math.Round(backLevel));
 	}
 
 	private void chkComplexBackGround_CheckStateChanged(object sender, EventArgs e)
@@ -546,15 +546,15 @@ public partial class NormalForm : ProcItemForm.ProcItemForm
 			// appears only when the size-change option is also set to 1.
 			if ((int)Math.Round(get_UnitDataN("complexBackGround")) == 1 && Environment.OSVersion.Platform == PlatformID.WinCE)
 			{
-				string text = GetText("ComplexBackGroundMessage1") + "\r\n" + GetText("ComplexBackGroundMessage2") + "\r\n" + GetText("ComplexBackGroundMessage3") + "\r\n" + GetText("ComplexBackGroundMessage4") + "\r\n" + GetText("ComplexBackGroundMessage5") + "\r\n ";
-				string text2 = GetText("MsgboxTitleWarning");
-				MessageDialog.Show(text, text2);
+				string message = GetText("ComplexBackGroundMessage1") + "\r\n" + GetText("ComplexBackGroundMessage2") + "\r\n" + GetText("ComplexBackGroundMessage3") + "\r\n" + GetText("ComplexBackGroundMessage4") + "\r\n" + GetText("ComplexBackGroundMessage5") + "\r\n ";
+				string title = GetText("MsgboxTitleWarning");
+				MessageDialog.Show(message, title);
 			}
 			else if ((int)Math.Round(get_UnitDataN("complexBackGround")) == 1 && (int)Math.Round(get_UnitDataN("changeSize")) == 1 && (Environment.OSVersion.Platform != PlatformID.WinCE))
 			{
-				string text3 = GetText("ComplexBackGroundMessage0") + "\r\n" + GetText("ComplexBackGroundMessage2") + "\r\n" + GetText("ComplexBackGroundMessage3") + "\r\n" + GetText("ComplexBackGroundMessage4") + "\r\n" + GetText("ComplexBackGroundMessage5") + "\r\n ";
-				string text4 = GetText("MsgboxTitleWarning");
-				MessageDialog.Show(text3, text4);
+				string message = GetText("ComplexBackGroundMessage0") + "\r\n" + GetText("ComplexBackGroundMessage2") + "\r\n" + GetText("ComplexBackGroundMessage3") + "\r\n" + GetText("ComplexBackGroundMessage4") + "\r\n" + GetText("ComplexBackGroundMessage5") + "\r\n ";
+				string title = GetText("MsgboxTitleWarning");
+				MessageDialog.Show(message, title);
 			}
 		}
 	}
