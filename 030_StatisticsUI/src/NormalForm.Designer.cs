@@ -28,8 +28,8 @@ namespace Statistics_UI
 		
 		private void btnGlaphAuto_Click(object sender, EventArgs e)
 		{
-			int num = checked((int)Math.Round(base.get_UnitDataN("dataCount")));
-			if (num < 2)
+			int dataCount = checked((int)Math.Round(base.get_UnitDataN("dataCount")));
+			if (dataCount < 2)
 			{
 				this.lblmsg.Visible = true;
 			}
@@ -59,9 +59,9 @@ namespace Statistics_UI
 		
 		private void btnMoveUp_Click(object sender, EventArgs e)
 		{
-			double num = base.get_UnitDataN(this.numButton.DataIdent);
-			this.limGraphArea.UppValue += num;
-			this.limGraphArea.LowValue += num;
+			double step = base.get_UnitDataN(this.numButton.DataIdent);
+			this.limGraphArea.UppValue += step;
+			this.limGraphArea.LowValue += step;
 			TrackBar trackBar = this.trkAreaMax;
 			this.TrackBarValueSet(ref trackBar, this.limGraphArea.UppValue, this.limGraphArea.MinValue, this.limGraphArea.MaxValue);
 			this.trkAreaMax = trackBar;
@@ -86,9 +86,9 @@ namespace Statistics_UI
 		
 		private void btnMoveDown_Click(object sender, EventArgs e)
 		{
-			double num = base.get_UnitDataN(this.numButton.DataIdent);
-			this.limGraphArea.UppValue -= num;
-			this.limGraphArea.LowValue -= num;
+			double step = base.get_UnitDataN(this.numButton.DataIdent);
+			this.limGraphArea.UppValue -= step;
+			this.limGraphArea.LowValue -= step;
 			TrackBar trackBar = this.trkAreaMax;
 			this.TrackBarValueSet(ref trackBar, this.limGraphArea.UppValue, this.limGraphArea.MinValue, this.limGraphArea.MaxValue);
 			this.trkAreaMax = trackBar;
@@ -113,17 +113,17 @@ namespace Statistics_UI
 		
 		private void btnSizeUp_Click(object sender, EventArgs e)
 		{
-			double num = this.limGraphArea.UppValue - this.numButton.Value;
-			double num2 = this.limGraphArea.LowValue + this.numButton.Value;
-			if (num > num2)
+			double newUpper = this.limGraphArea.UppValue - this.numButton.Value;
+			double newLower = this.limGraphArea.LowValue + this.numButton.Value;
+			if (newUpper > newLower)
 			{
-				this.limGraphArea.UppValue = num;
-				this.limGraphArea.LowValue = num2;
+				this.limGraphArea.UppValue = newUpper;
+				this.limGraphArea.LowValue = newLower;
 			}
-			else if (num == num2)
+			else if (newUpper == newLower)
 			{
-				this.limGraphArea.UppValue = num;
-				this.limGraphArea.LowValue = num - 1.0;
+				this.limGraphArea.UppValue = newUpper;
+				this.limGraphArea.LowValue = newUpper - 1.0;
 			}
 			TrackBar trackBar = this.trkAreaMax;
 			this.TrackBarValueSet(ref trackBar, this.limGraphArea.UppValue, this.limGraphArea.MinValue, this.limGraphArea.MaxValue);
@@ -401,10 +401,10 @@ namespace Statistics_UI
 		
 		private double TrackBarValueGet(ref TrackBar pTrkBar, ref FZ_CustomControl.LimitBox pNumBox)
 		{
-			double num = 0.0;
+			double range = 0.0;
 			double result = 0.0;
-			num = pNumBox.MaxValue - pNumBox.MinValue;
-			result = pNumBox.MinValue + num * ((double)pTrkBar.Value / 100.0);
+			range = pNumBox.MaxValue - pNumBox.MinValue;
+			result = pNumBox.MinValue + range * ((double)pTrkBar.Value / 100.0);
 			if (result < pNumBox.MinValue)
 			{
 				result = pNumBox.MinValue;
@@ -550,8 +550,8 @@ namespace Statistics_UI
 		
 		private void btnDataAuto_Click(object sender, EventArgs e)
 		{
-			int num = checked((int)Math.Round(base.get_UnitDataN("dataCount")));
-			if (num < 2)
+			int dataCount = checked((int)Math.Round(base.get_UnitDataN("dataCount")));
+			if (dataCount < 2)
 			{
 				this.lblmsg.Visible = true;
 			}
@@ -598,8 +598,8 @@ namespace Statistics_UI
 			}
 			this.isIndexChanged = true;
 			this.currentIndex = this.calclistSet.SelectedIndex;
-			double num = base.get_UnitDataN("resultNowData" + this.currentIndex.ToString());
-			this.lblCulcResult.Text = num.ToString("F4");
+			double result = base.get_UnitDataN("resultNowData" + this.currentIndex.ToString());
+			this.lblCulcResult.Text = result.ToString("F4");
 			if (base.get_UnitDataN("commentView" + this.currentIndex.ToString()) == 1.0)
 			{
 				this.chkViewCmt.Checked = true;
@@ -637,8 +637,8 @@ namespace Statistics_UI
 		
 		private void calclistSet_ValueChanged(object sender, EventArgs e)
 		{
-			double num = base.get_UnitDataN("resultNowData" + this.currentIndex.ToString());
-			this.lblCulcResult.Text = num.ToString("F4");
+			double result = base.get_UnitDataN("resultNowData" + this.currentIndex.ToString());
+			this.lblCulcResult.Text = result.ToString("F4");
 		}
 	}
 }
