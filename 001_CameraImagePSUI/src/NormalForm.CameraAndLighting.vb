@@ -90,9 +90,9 @@ Partial Public Class NormalForm
 				lblOutImageShape3.Text = If(ckbEnableShape3.Checked, strOutImageOnText, strOutImageOffText)
 				lblOutImageTexture.Text = If(ckbEnableTexture.Checked, strOutImageOnText, strOutImageOffText)
 
-				value = CDbl(UnitDataN("inputPattern"))
+				value = UnitDataN("inputPattern")
 				' The list index depends on both the output image and the input pattern.
-				index2 = clsTypeOutImageManager.GetIndexFromValue(CDbl(UnitDataN("outputImage")), value)
+				index2 = clsTypeOutImageManager.GetIndexFromValue(UnitDataN("outputImage"), value)
 				cmbOutImage.SelectedIndex = index2
 				cmbOutImage_SelectedIndexChanged(Nothing, EventArgs.Empty)
 
@@ -447,7 +447,7 @@ Partial Public Class NormalForm
 		Dim offsetValue As Double
 
 		' The label follows the stored channelOffset, not the slider position.
-		offsetValue = CDbl(UnitDataN("channelOffset"))
+		offsetValue = UnitDataN("channelOffset")
 		Dim offsetSel As Integer = clsTypeOffsetManager.GetIndexFromValue(offsetValue)
 
 		lblChannelOffsetValue.Text = clsTypeOffsetManager.GetImageNameFromIndex(offsetSel)
@@ -669,7 +669,7 @@ Partial Public Class NormalForm
 			limitSliderFlag = .StopChangeEvent
 			.StopChangeEvent = True
 
-			.MinValue = CInt(startYMin)
+			.MinValue = startYMin
 			' With no end maximum the range collapses to the single value MinValue.
 			If (endYMax > 0) Then
 				.MaxValue = endYMax
