@@ -456,7 +456,7 @@ namespace ColorArea_UI
                     
                     // Mouse coordinates are in control pixels; GetLawPoint converts them before
                     // they are stored as paintX and paintY.
-                    var _p = imgMain.GetLawPoint((int)Math.Round(X), (int)Math.Round(Y));
+                    var imagePoint = imgMain.GetLawPoint((int)Math.Round(X), (int)Math.Round(Y));
                     // 描写領域制限用の図形描写
                     this.set_UnitDataN("paintSize", this.ValSetFreeHandEdit.Value);
                     // With the OR option the stroke paints the value 255, otherwise 0. The brush
@@ -470,8 +470,8 @@ namespace ColorArea_UI
                     {
                         this.set_UnitDataN("paintVal", 0);
                     }
-                    this.set_UnitDataN("paintX", _p.X);
-                    this.set_UnitDataN("paintY", _p.Y);
+                    this.set_UnitDataN("paintX", imagePoint.X);
+                    this.set_UnitDataN("paintY", imagePoint.Y);
                     andelmask = this.get_UnitDataN("EditStaticMask");
                     imgMain.Refresh();
                 }
