@@ -119,7 +119,7 @@ Public Class FZ_UpdateStandardPosition
         Next
         ' Pages of 100 rows, the same size as MAXITEMSDISPLAY, and at least one page. For example,
         ' 250 units give Floor(249 / 100) + 1 = 3 pages, while 0 or 100 units give 1.
-        numCurrentPage.MaxValue = Math.Floor(Math.Max(procItemsNum - 1, 0) / 100) + 1
+        numCurrentPage.MaxValue = Math.Floor(Math.Max(procItemsNum - 1, 0) / MAXITEMSDISPLAY) + 1
         numCurrentPage.MinValue = 1
         lblProcessRatio.Text = "1/" & numCurrentPage.MaxValue.ToString()
         If procItemsNum > 0 Then
