@@ -471,7 +471,7 @@ Partial Public Class NormalForm
 		setGainFlg = False
 		lightMode = CInt(UnitDataN("lightMode" + iCameraNo.ToString))
 
-		If lightMode = 1 Then
+		If lightMode = INTERNAL_LIGHT Then
 			''照明PS
 
 			gainStr = UnitDataS("internalLightPSInfo" + iCameraNo.ToString)

@@ -212,9 +212,9 @@ Partial Public Class NormalForm
             '[New_Logic_#Std_61]
             If bInit = False Then
                 lightMode = GetUnitDataN("lightMode" & iCameraNo.ToString)
-                If lightMode = 0 Then
+                If lightMode = OUTSIDE_LIGHT Then
                     Call InternalLightSelectSetting_Release()
-                ElseIf lightMode = 1 Then
+                ElseIf lightMode = INTERNAL_LIGHT Then
                     Call InternalLightSelectSetting()
                 End If
             End If
@@ -279,7 +279,7 @@ Partial Public Class NormalForm
 
             ' The flag is reset first so a value from the previously selected camera never carries
             ' over. ChangeTabDispay reads it to hide the IMAGE_SET_INS tab.
-            iCameraColor = 0
+            iCameraColor = IMAGE_MONOCHRO
             Dim whiteBalance As String = GetUnitDataS("_whiteBalance")
             If whiteBalance <> "" Then
                 ' Only the first "/" group is checked. Exactly three comma values count as colour.
@@ -287,9 +287,9 @@ Partial Public Class NormalForm
                 Dim allColorGains As String() = whiteBalance.Split("/".ToCharArray)
                 Dim colorGains As String() = allColorGains(0).Split(",".ToCharArray)
                 If UBound(colorGains) = 2 Then
-                    iCameraColor = 1
+                    iCameraColor = IMAGE_RGBCOLOR
                 ElseIf colorGains(3) <> "0.000" Then
-                    iCameraColor = 1
+                    iCameraColor = IMAGE_RGBCOLOR
                 End If
             End If
 
@@ -331,7 +331,7 @@ Partial Public Class NormalForm
         tcNormal.TabPages(IMAGE_SET_INS).Tag = ""
         tcNormal.TabPages(IMAGE_SET_CAM).Tag = ""
         '#40
-        If iCameraColor = 0 Then
+        If iCameraColor = IMAGE_MONOCHRO Then
             tcNormal.TabPages(IMAGE_SET_INS).Tag = "NODISP"
         End If
         tsbNormal.TabControl = tcNormal

@@ -213,7 +213,7 @@ Partial Public Class NormalForm
             ' left unchanged.
             lightMode = CInt(UnitDataN("lightMode" & iCameraNo.ToString))
 
-            If (lightMode = 1) Then
+            If (lightMode = INTERNAL_LIGHT) Then
                 Dim internalLightposition As String
                 Dim loadStr() As String
                 'タイプ変更警告
