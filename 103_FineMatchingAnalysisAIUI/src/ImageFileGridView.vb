@@ -15,12 +15,12 @@ Public Class ImageFileGridView : Inherits TDM_Editor.SafeDataGridView
     ''' </summary>
     <Flags()> _
     Public Enum UpdateType
-        DataTableSet = CInt(1) << 0                             ' データテーブルセット処理
-        DataTableFilter = CInt(1) << 1                          ' データテーブルフィルタ処理
-        DataTableSort = CInt(1) << 2                            ' データテーブルソート処理
+        DataTableSet = 1 << 0                             ' データテーブルセット処理
+        DataTableFilter = 1 << 1                          ' データテーブルフィルタ処理
+        DataTableSort = 1 << 2                            ' データテーブルソート処理
         DataTableAll = DataTableSet Or DataTableFilter Or DataTableSort
-        DataView = CInt(1) << 4                                 ' データビュー処理
-        Control = CInt(1) << 8                                  ' コントロール処理
+        DataView = 1 << 4                                 ' データビュー処理
+        Control = 1 << 8                                  ' コントロール処理
         All = &HFFFFFFFF
     End Enum
 

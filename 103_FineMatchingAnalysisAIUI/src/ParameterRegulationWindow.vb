@@ -546,7 +546,7 @@ Public Class ParameterRegulationWindow
                 allImageCounts = (m_model.ImageFileCount(ImageFile.ImageTypeValue.OK) + m_model.ImageFileCount(ImageFile.ImageTypeValue.NG))
                 flagCounts = m_model.BatchMeasurementParameter(e.RowIndex).JudgeResultFlag.
                                             FindAll(Function(i) CInt(i) <> 0).Count
-                e.Value = CInt(allImageCounts - flagCounts)
+                e.Value = allImageCounts - flagCounts
 
             ' Flag 1 is counted as missed, 2 as over-detected, 3 as false detection.
             Case colMissCount.Index

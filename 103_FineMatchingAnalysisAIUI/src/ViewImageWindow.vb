@@ -454,8 +454,8 @@ Public Class ViewImageWindow
         imgFileImage.ImageMove(New Size(distX, distY))
 
         ''エリアが全体表示されるようにズーム率を調整
-        wd = CInt(imgFileImage.SetupImageWindow.Width)
-        ht = CInt(imgFileImage.SetupImageWindow.Height)
+        wd = imgFileImage.SetupImageWindow.Width
+        ht = imgFileImage.SetupImageWindow.Height
 
         ' Matches the MoveLength of 20 given to imgFileImage in the designer, but it is a separate
         ' local value.
