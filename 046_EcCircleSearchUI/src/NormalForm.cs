@@ -63,16 +63,15 @@ namespace EcCircleSearch_UI
 				// Detach from the old control before replacing it and attach to the new one.
 				// Without the removal, reassigning the property would leave the old control still
 				// calling this handler.
-				System.EventHandler eventHandler = this.ValCirclewidth1_ValueChanged;
 				if (_ValCirclewidth1 != null)
 				{
-					_ValCirclewidth1.ValueChanged -= eventHandler;
+					_ValCirclewidth1.ValueChanged -= this.ValCirclewidth1_ValueChanged;
 				}
 
 				_ValCirclewidth1 = value;
 				if (_ValCirclewidth1 != null)
 				{
-					_ValCirclewidth1.ValueChanged += eventHandler;
+					_ValCirclewidth1.ValueChanged += this.ValCirclewidth1_ValueChanged;
 				}
 			}
 		}
@@ -85,16 +84,15 @@ namespace EcCircleSearch_UI
 			get { return _ValCirclewidth2; }
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set {
-				System.EventHandler eventHandler = this.ValCirclewidth2_ValueChanged;
 				if (_ValCirclewidth2 != null)
 				{
-					_ValCirclewidth2.ValueChanged -= eventHandler;
+					_ValCirclewidth2.ValueChanged -= this.ValCirclewidth2_ValueChanged;
 				}
 
 				_ValCirclewidth2 = value;
 				if (_ValCirclewidth2 != null)
 				{
-					_ValCirclewidth2.ValueChanged += eventHandler;
+					_ValCirclewidth2.ValueChanged += this.ValCirclewidth2_ValueChanged;
 				}
 			}
 		}
@@ -102,16 +100,15 @@ namespace EcCircleSearch_UI
 			get { return _chkAdvancedSetting1; }
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set {
-				System.EventHandler eventHandler = this.chkAdvancedSetting1_CheckStateChanged;
 				if (_chkAdvancedSetting1 != null)
 				{
-					_chkAdvancedSetting1.CheckStateChanged -= eventHandler;
+					_chkAdvancedSetting1.CheckStateChanged -= this.chkAdvancedSetting1_CheckStateChanged;
 				}
 
 				_chkAdvancedSetting1 = value;
 				if (_chkAdvancedSetting1 != null)
 				{
-					_chkAdvancedSetting1.CheckStateChanged += eventHandler;
+					_chkAdvancedSetting1.CheckStateChanged += this.chkAdvancedSetting1_CheckStateChanged;
 				}
 			}
 		}
@@ -124,16 +121,15 @@ namespace EcCircleSearch_UI
 			get { return _ValRadius1; }
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set {
-				System.EventHandler eventHandler = this.ValRadius1_ValueChanged;
 				if (_ValRadius1 != null)
 				{
-					_ValRadius1.ValueChanged -= eventHandler;
+					_ValRadius1.ValueChanged -= this.ValRadius1_ValueChanged;
 				}
 
 				_ValRadius1 = value;
 				if (_ValRadius1 != null)
 				{
-					_ValRadius1.ValueChanged += eventHandler;
+					_ValRadius1.ValueChanged += this.ValRadius1_ValueChanged;
 				}
 			}
 		}
@@ -146,16 +142,15 @@ namespace EcCircleSearch_UI
 			get { return _ValRadius2; }
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set {
-				System.EventHandler eventHandler = this.ValRadius2_ValueChanged;
 				if (_ValRadius2 != null)
 				{
-					_ValRadius2.ValueChanged -= eventHandler;
+					_ValRadius2.ValueChanged -= this.ValRadius2_ValueChanged;
 				}
 
 				_ValRadius2 = value;
 				if (_ValRadius2 != null)
 				{
-					_ValRadius2.ValueChanged += eventHandler;
+					_ValRadius2.ValueChanged += this.ValRadius2_ValueChanged;
 				}
 			}
 		}
@@ -173,16 +168,15 @@ namespace EcCircleSearch_UI
 			get { return _chkSingleOutAreaRemove; }
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set {
-				System.EventHandler eventHandler = this.chkSingleOutAreaRemove_CheckStateChanged;
 				if (_chkSingleOutAreaRemove != null)
 				{
-					_chkSingleOutAreaRemove.CheckStateChanged -= eventHandler;
+					_chkSingleOutAreaRemove.CheckStateChanged -= this.chkSingleOutAreaRemove_CheckStateChanged;
 				}
 
 				_chkSingleOutAreaRemove = value;
 				if (_chkSingleOutAreaRemove != null)
 				{
-					_chkSingleOutAreaRemove.CheckStateChanged += eventHandler;
+					_chkSingleOutAreaRemove.CheckStateChanged += this.chkSingleOutAreaRemove_CheckStateChanged;
 				}
 			}
 		}
@@ -190,16 +184,15 @@ namespace EcCircleSearch_UI
 			get { return _chkMultiOutAreaRemove; }
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set {
-				System.EventHandler eventHandler = this.chkMultiOutAreaRemove_CheckStateChanged;
 				if (_chkMultiOutAreaRemove != null)
 				{
-					_chkMultiOutAreaRemove.CheckStateChanged -= eventHandler;
+					_chkMultiOutAreaRemove.CheckStateChanged -= this.chkMultiOutAreaRemove_CheckStateChanged;
 				}
 
 				_chkMultiOutAreaRemove = value;
 				if (_chkMultiOutAreaRemove != null)
 				{
-					_chkMultiOutAreaRemove.CheckStateChanged += eventHandler;
+					_chkMultiOutAreaRemove.CheckStateChanged += this.chkMultiOutAreaRemove_CheckStateChanged;
 				}
 			}
 		}
@@ -214,16 +207,15 @@ namespace EcCircleSearch_UI
 			set {
 				// Both reference-type radio buttons share this handler, so it runs for the button
 				// being checked and for the one being cleared.
-				System.EventHandler eventHandler = this.rdoRefDirectType_CheckedChanged;
 				if (_rdoRefUnitType != null)
 				{
-					_rdoRefUnitType.CheckedChanged -= eventHandler;
+					_rdoRefUnitType.CheckedChanged -= this.rdoRefDirectType_CheckedChanged;
 				}
 
 				_rdoRefUnitType = value;
 				if (_rdoRefUnitType != null)
 				{
-					_rdoRefUnitType.CheckedChanged += eventHandler;
+					_rdoRefUnitType.CheckedChanged += this.rdoRefDirectType_CheckedChanged;
 				}
 			}
 		}
@@ -231,16 +223,15 @@ namespace EcCircleSearch_UI
 			get { return _rdoRefDirectType; }
 			[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set {
-				System.EventHandler eventHandler = this.rdoRefDirectType_CheckedChanged;
 				if (_rdoRefDirectType != null)
 				{
-					_rdoRefDirectType.CheckedChanged -= eventHandler;
+					_rdoRefDirectType.CheckedChanged -= this.rdoRefDirectType_CheckedChanged;
 				}
 
 				_rdoRefDirectType = value;
 				if (_rdoRefDirectType != null)
 				{
-					_rdoRefDirectType.CheckedChanged += eventHandler;
+					_rdoRefDirectType.CheckedChanged += this.rdoRefDirectType_CheckedChanged;
 				}
 			}
 		}
