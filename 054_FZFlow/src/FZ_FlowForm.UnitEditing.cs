@@ -90,8 +90,8 @@ namespace FZ_Flow
 
                     if (m_Silent | (nRet == (int)DialogResult.Yes) | !this.ChkFolderSelected(m_CopyItemArray[i]))
                     {
-                        var loopTo = this.DeleteUnitFolder(m_CopyItemArray[i]);
-                        if (loopTo < 1)
+                        var deletedCount = this.DeleteUnitFolder(m_CopyItemArray[i]);
+                        if (deletedCount < 1)
                         {
                             // エラーメッセージ
                             this.OpenTextData("FZ-Flow");
