@@ -72,13 +72,13 @@ Partial Public Class NormalForm
             .Columns.Add("", 40, HorizontalAlignment.Right)
             ' Types 5, 6 and 7 show one distance column: X is dropped for moveAxis 1, Y for
             ' moveAxis 0. Type 7 also drops Theta. Each row must add the same number of sub-items.
-            If Not ((machineType = 5 Or machineType = 6 Or machineType = 7) And moveAxis = 1) Then
+            If Not ((machineType = STAGE_XTH Or machineType = STAGE_THX Or machineType = STAGE_XORY) And moveAxis = MOVEAXIS_Y) Then
                 .Columns.Add(GetText("lstItem3"), 120, HorizontalAlignment.Right)
             End If
-            If Not ((machineType = 5 Or machineType = 6 Or machineType = 7) And moveAxis = 0) Then
+            If Not ((machineType = STAGE_XTH Or machineType = STAGE_THX Or machineType = STAGE_XORY) And moveAxis = MOVEAXIS_X) Then
                 .Columns.Add(GetText("lstItem4"), 120, HorizontalAlignment.Right)
             End If
-            If machineType <> 7 Then
+            If machineType <> STAGE_XORY Then
                 .Columns.Add(GetText("lstItem5"), 120, HorizontalAlignment.Right) '==angle名の変更.Theta 2011.12.27
             End If
             .FullRowSelect = True
@@ -108,17 +108,17 @@ Partial Public Class NormalForm
             lst.SubItems.Add("")
 
             If mNum <> 0 Then
-                If Not ((machineType = 5 Or machineType = 6 Or machineType = 7) And moveAxis = 1) Then
+                If Not ((machineType = STAGE_XTH Or machineType = STAGE_THX Or machineType = STAGE_XORY) And moveAxis = MOVEAXIS_Y) Then
                     val = UnitDataN(dataIden & "DistanceX" & dataNo).ToString("0.0000")
                     lst.SubItems.Add(val)
                 End If
 
-                If Not ((machineType = 5 Or machineType = 6 Or machineType = 7) And moveAxis = 0) Then
+                If Not ((machineType = STAGE_XTH Or machineType = STAGE_THX Or machineType = STAGE_XORY) And moveAxis = MOVEAXIS_X) Then
                     val = UnitDataN(dataIden & "DistanceY" & dataNo).ToString("0.0000")
                     lst.SubItems.Add(val)
                 End If
 
-                If machineType <> 7 Then
+                If machineType <> STAGE_XORY Then
                     ' Only rotation rows carry a Theta value; parallel rows show a fixed zero.
                     If CInt(UnitDataN("paraDataNum")) < mNum Then
                         val = UnitDataN(dataIden & "Theta" & dataNo).ToString("0.0000")
@@ -132,9 +132,9 @@ Partial Public Class NormalForm
                 lst.SubItems.Add("0.0000")
                 ' The standard row fills zeros to match the columns: 2 for types 5 and 6, 3 for
                 ' other types except 7, and only the one above for type 7.
-                If machineType = 5 Or machineType = 6 Then
+                If machineType = STAGE_XTH Or machineType = STAGE_THX Then
                     lst.SubItems.Add("0.0000")
-                ElseIf machineType <> 7 Then
+                ElseIf machineType <> STAGE_XORY Then
                     lst.SubItems.Add("0.0000")
                     lst.SubItems.Add("0.0000")
                 End If
@@ -163,10 +163,10 @@ Partial Public Class NormalForm
         valTheta.DataIdent = ""
         valTheta.Value = 0
 
-        If machineType = 5 Or machineType = 6 Or machineType = 7 Then
-            If moveAxis = 0 Then
+        If machineType = STAGE_XTH Or machineType = STAGE_THX Or machineType = STAGE_XORY Then
+            If moveAxis = MOVEAXIS_X Then
                 valDistanceY.Enabled = False
-            ElseIf moveAxis = 1 Then
+            ElseIf moveAxis = MOVEAXIS_Y Then
                 valDistanceX.Enabled = False
             End If
         End If
@@ -229,9 +229,9 @@ Partial Public Class NormalForm
         moveAxis = UnitDataN("moveAxis")
 
         '２つの方向に動作するタイプ(標準位置は除く)の場合
-        If machineType = 5 Or machineType = 6 Or machineType = 7 Then
+        If machineType = STAGE_XTH Or machineType = STAGE_THX Or machineType = STAGE_XORY Then
 
-            If moveAxis = 0 Then
+            If moveAxis = MOVEAXIS_X Then
 
                 '一覧のアイテムを更新
                 val = UnitDataN(dataIden & "DistanceX" & dataNo).ToString("0.0000")
@@ -240,7 +240,7 @@ Partial Public Class NormalForm
                 ' Theta.
                 lstDistanceData.Items(listIndex).SubItems(3).Text = val
                 lstSamplingData.Items(listIndex).SubItems(3).Text = val
-            ElseIf moveAxis = 1 Then
+            ElseIf moveAxis = MOVEAXIS_Y Then
 
                 '一覧のアイテムを更新
                 val = UnitDataN(dataIden & "DistanceY" & dataNo).ToString("0.0000")
@@ -250,7 +250,7 @@ Partial Public Class NormalForm
             End If
             ' Type 7 has no Theta column in the distance list, so only the sampling list is set,
             ' to zero.
-            If machineType = 7 Then
+            If machineType = STAGE_XORY Then
                 lstSamplingData.Items(listIndex).SubItems(5).Text = "0.0000"
             Else
                 '一覧のアイテムを更新
@@ -307,7 +307,7 @@ Partial Public Class NormalForm
             machineType = -1
         End If
 
-        If machineType = 0 Or machineType = 7 Then
+        If machineType = 0 Or machineType = STAGE_XORY Then
             rotation = 0
         Else
             rotation = 1
@@ -448,7 +448,7 @@ Partial Public Class NormalForm
             lst.SubItems.Add("")
 
             If mNum <> 0 Then
-                If (machineType = 5 Or machineType = 6 Or machineType = 7) And moveAxis = 1 Then
+                If (machineType = STAGE_XTH Or machineType = STAGE_THX Or machineType = STAGE_XORY) And moveAxis = MOVEAXIS_Y Then
                     lst.SubItems.Add("0.0000")
                 Else
                     'データを取得
@@ -456,7 +456,7 @@ Partial Public Class NormalForm
                     'リストに追加
                     lst.SubItems.Add(val)
                 End If
-                If (machineType = 5 Or machineType = 6 Or machineType = 7) And moveAxis = 0 Then
+                If (machineType = STAGE_XTH Or machineType = STAGE_THX Or machineType = STAGE_XORY) And moveAxis = MOVEAXIS_X Then
                     lst.SubItems.Add("0.0000")
                 Else
                     'データを取得
@@ -596,9 +596,9 @@ Partial Public Class NormalForm
         If listIndex <> 0 Then
 
             '２つの方向に動作するタイプ(標準位置は除く)の場合
-            If machineType = 5 Or machineType = 6 Or machineType = 7 Then
+            If machineType = STAGE_XTH Or machineType = STAGE_THX Or machineType = STAGE_XORY Then
                 '指定された変数の値を取得
-                If (CInt(UnitDataN("moveAxis")) = 0) Then
+                If (CInt(UnitDataN("moveAxis")) = MOVEAXIS_X) Then
                     valDistanceX.Enabled = True
                     valDistanceX.DataIdent = dataIden & "DistanceX" & dataNo
                     valDistanceX.Value = UnitDataN(dataIden & "DistanceX" & dataNo)

@@ -88,15 +88,15 @@ Partial Public Class NormalForm
         ' lstItem3 when moveAxis is 1 and lstItem4 when moveAxis is 0, and type 7 also drops
         ' lstItem5. Example: type 6 with moveAxis 0 gives lstItem1, lstItem2, blank, lstItem3,
         ' lstItem5, which is 5 columns. Across all inputs the list has 4 to 6 columns.
-        If Not ((machineType = 5 Or machineType = 6 Or machineType = 7) And moveAxis = 1) Then
+        If Not ((machineType = STAGE_XTH Or machineType = STAGE_THX Or machineType = STAGE_XORY) And moveAxis = MOVEAXIS_Y) Then
             distData.Columns.Add(Me.GetText("lstItem3"), 120 , HorizontalAlignment.Right )
         End If
 
-        If Not ((machineType = 5 Or machineType = 6 Or machineType = 7) And moveAxis = 0) Then
+        If Not ((machineType = STAGE_XTH Or machineType = STAGE_THX Or machineType = STAGE_XORY) And moveAxis = MOVEAXIS_X) Then
             distData.Columns.Add(Me.GetText("lstItem4"), 120 , HorizontalAlignment.Right )
         End If
 
-        If (Not machineType = 7) Then
+        If (Not machineType = STAGE_XORY) Then
             distData.Columns.Add(Me.GetText("lstItem5"), 120 , HorizontalAlignment.Right )
         End If
 

@@ -259,11 +259,11 @@ Partial Public Class NormalForm
 		Dim machinetType As Integer = CInt(UnitDataN("machineType"))
 		Dim moveAxis As Integer = CInt(UnitDataN("moveAxis"))
 		' For machineType 5 or 6 the moveAxis setting drops one axis: 0 clears Y, 1 clears X.
-		If (((machinetType = 6) Or (machinetType = 5)) And (moveAxis = 0)) Then
+		If (((machinetType = STAGE_THX) Or (machinetType = STAGE_XTH)) And (moveAxis = MOVEAXIS_X)) Then
 			camerMoveAxisY = 0
 		End If
 
-		If (((machinetType = 6) Or (machinetType = 5)) And (moveAxis = 1)) Then
+		If (((machinetType = STAGE_THX) Or (machinetType = STAGE_XTH)) And (moveAxis = MOVEAXIS_Y)) Then
 			camerMoveAxisX = 0
 		End If
 

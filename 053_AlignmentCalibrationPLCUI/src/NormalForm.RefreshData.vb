@@ -207,9 +207,9 @@ Partial Public Class NormalForm
                         lblStageXT.Text = GetText("lblXTHStage")
                         lblRotXT.Text = rotationDirection
                         ' X or Y
-                        If moveAxis = 0 Then
+                        If moveAxis = MOVEAXIS_X Then
                             lblMoveAxis8.Text = GetText("lblMoveAxisX")
-                        ElseIf moveAxis = 1 Then
+                        ElseIf moveAxis = MOVEAXIS_Y Then
                             lblMoveAxis8.Text = GetText("lblMoveAxisY")
                         End If
                         'Xth座標
@@ -227,9 +227,9 @@ Partial Public Class NormalForm
                         lblStageXL.Text = GetText("lblXTHStage")
                         lblRotXL.Text = rotationDirection
                         ' X or Y
-                        If moveAxis = 0 Then
+                        If moveAxis = MOVEAXIS_X Then
                             lblMoveAxis7.Text = GetText("lblMoveAxisX")
-                        ElseIf moveAxis = 1 Then
+                        ElseIf moveAxis = MOVEAXIS_Y Then
                             lblMoveAxis7.Text = GetText("lblMoveAxisY")
                         End If
                         '座標左右
@@ -257,10 +257,10 @@ Partial Public Class NormalForm
                         lblStageXT.Text = GetText("lblTHXStage")
                         lblRotXT.Text = rotationDirection
                         ' X or Y
-                        If moveAxis = 0 Then
+                        If moveAxis = MOVEAXIS_X Then
                             lblMoveAxis8.Text = GetText("lblMoveAxisX")
 
-                        ElseIf moveAxis = 1 Then
+                        ElseIf moveAxis = MOVEAXIS_Y Then
                             lblMoveAxis8.Text = GetText("lblMoveAxisY")
                         End If
                         'Xth座標
@@ -279,9 +279,9 @@ Partial Public Class NormalForm
                         lblStageXL.Text = GetText("lblTHXStage")
                         lblRotXL.Text = rotationDirection
                         ' X or Y
-                        If moveAxis = 0 Then
+                        If moveAxis = MOVEAXIS_X Then
                             lblMoveAxis7.Text = GetText("lblMoveAxisX")
-                        ElseIf moveAxis = 1 Then
+                        ElseIf moveAxis = MOVEAXIS_Y Then
                             lblMoveAxis7.Text = GetText("lblMoveAxisY")
                         End If
                         '座標左右
@@ -301,9 +301,9 @@ Partial Public Class NormalForm
                 Case 7 'X又はY
                     Dim moveAxis As Integer = CInt(UnitDataN("moveAxis"))
                     ' X or Y
-                    If moveAxis = 0 Then
+                    If moveAxis = MOVEAXIS_X Then
                         lblMoveAxisXorY.Text = GetText("lblMoveAxisX")
-                    ElseIf moveAxis = 1 Then
+                    ElseIf moveAxis = MOVEAXIS_Y Then
                         lblMoveAxisXorY.Text = GetText("lblMoveAxisY")
                     End If
                     '座標左右
@@ -559,13 +559,13 @@ Partial Public Class NormalForm
 		' The same number is tested for stage and robot units, so robot type 0 (XYZ) also disables
 		' the rotation count, like stage types 0 (XY) and 7 (X or Y). Units of any other kind get
 		' -1, which keeps it enabled with a cap of 100.
-		If machineType = 0 Or machineType = 7 Then
+		If machineType = 0 Or machineType = STAGE_XORY Then
 			valRotNum.Enabled = False
 		Else
 			valRotNum.Enabled = True
 		End If
 
-		If machineType = 5 Or machineType = 6 Or machineType = 7 Then
+		If machineType = STAGE_XTH Or machineType = STAGE_THX Or machineType = STAGE_XORY Then
             ' Value is lowered to 50 before MaxValue is set, so the stored count is not left above
             ' the new cap. Switching to another type raises the cap to 100 but does not restore
             ' the old count.
@@ -574,7 +574,7 @@ Partial Public Class NormalForm
             End If
             valParaNum.MaxValue = 50
         Else
-            valParaNum.MaxValue = 100
+            valParaNum.MaxValue = PARALLEL_MAX
         End If
         RefreshDistanceList()
         RefreshPosXYList()
