@@ -702,12 +702,12 @@ Partial Public Class SettingForm
         '1: --------------------------------------------------------------------
         'Get a position of the start new line which dont include the data
         '(exclude the first line)
-        Dim startNewLine As Integer = Math.Floor(binaryOffset / 16)
-        Dim endNewLine As Integer = Math.Floor((binaryOffset + binaryLength - 1) / 16)
+        Dim startNewLine As Integer = Math.Floor(binaryOffset / COUNT_COLUMN_ALL)
+        Dim endNewLine As Integer = Math.Floor((binaryOffset + binaryLength - 1) / COUNT_COLUMN_ALL)
         Dim tempTotalHeaderReturnCode As Integer = 0
         If binaryOffset > 0 Then
             tempTotalHeaderReturnCode = binaryOffset - startNewLine
-            tempTotalHeaderReturnCode = tempTotalHeaderReturnCode + Math.Floor(binaryOffset / 8) - startNewLine
+            tempTotalHeaderReturnCode = tempTotalHeaderReturnCode + Math.Floor(binaryOffset / COUNT_COLUMN_HALF) - startNewLine
 
             If startNewLine > 0 Then
                 tempTotalHeaderReturnCode = tempTotalHeaderReturnCode + startNewLine * Len(Microsoft.VisualBasic.Constants.vbNewLine)
@@ -719,8 +719,8 @@ Partial Public Class SettingForm
         Dim selectionLength As Integer = 0
         Dim tempDataExtraLine As Integer = 0
 
-        Dim startNewLine2 As Integer = Math.Floor(binaryOffset / 8)
-        Dim endNewLine2 As Integer = Math.Floor((binaryOffset + binaryLength - 1) / 8)
+        Dim startNewLine2 As Integer = Math.Floor(binaryOffset / COUNT_COLUMN_HALF)
+        Dim endNewLine2 As Integer = Math.Floor((binaryOffset + binaryLength - 1) / COUNT_COLUMN_HALF)
 
         Dim tempExtraLine2 As Integer = endNewLine2 - startNewLine2
 
