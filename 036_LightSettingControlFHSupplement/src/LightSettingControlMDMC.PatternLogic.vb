@@ -104,7 +104,7 @@ Partial Public Class LightSettingControlMDMC
             btnAdjustState.BorderColor = Nothing
             btnAdjustState.ImageEnabledOFF = Nothing
             sldBrightnessValue.MinValue = 0
-            sldBrightnessValue.MaxValue = 127
+            sldBrightnessValue.MaxValue = MAXINTENSITY
         End If
         sldBrightnessValueRed.Measurement = 0
         sldBrightnessValueGreen.Measurement = 0
@@ -185,7 +185,7 @@ Partial Public Class LightSettingControlMDMC
         picImage.Visible = True
         picImageMark.Visible = True
         picImageMark.Image = imglstMark.Images(0)
-        sldPatternSelectBrightness.Measurement = 64
+        sldPatternSelectBrightness.Measurement = INITIALINTENSITY
         selectedIndexAtSlider = -1
         lstLightSetting.Items.Clear()
         DisableGrpControlRGB()

@@ -469,7 +469,7 @@ Partial Public Class LightSettingControlMDMC
             btnAdjustState.ImageEnabledOFF = Nothing
             ' Back to an absolute level, 0 to MAXINTENSITY.
             sldBrightnessValue.MinValue = 0
-            sldBrightnessValue.MaxValue = 127
+            sldBrightnessValue.MaxValue = MAXINTENSITY
 
             Dim maxValue As Double = -1
             If sldBrightnessValueRed.Measurement >= sldBrightnessValueGreen.Measurement Then
