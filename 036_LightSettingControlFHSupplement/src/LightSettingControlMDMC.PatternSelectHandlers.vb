@@ -47,10 +47,10 @@ Partial Public Class LightSettingControlMDMC
                 ' These values are kept for the next visit to pattern mode. The reset loops there
                 ' light the button whose index equals the stored value, so -1 for direction
                 ' matches no button.
-                modeStatusForCamera(intCameraNo).selectedMode = 0
-                modeStatusForCamera(intCameraNo).selectedColor = 0
-                modeStatusForCamera(intCameraNo).selectedDirection = -1
-                modeStatusForCamera(intCameraNo).selectedPart = 8
+                modeStatusForCamera(intCameraNo).selectedMode = PatternSelectMode.None
+                modeStatusForCamera(intCameraNo).selectedColor = ColorOfMDMC.OFF
+                modeStatusForCamera(intCameraNo).selectedDirection = DirectionOfMDMC.None
+                modeStatusForCamera(intCameraNo).selectedPart = PartOfMDMC.None
                 ' Removes the icon given to this button on entry to pattern mode.
                 btnPatternSelect.ImageEnabledOFF = Nothing
                 btnPatternSelect.Text = strTextPatternSelect
@@ -131,7 +131,7 @@ Partial Public Class LightSettingControlMDMC
                 ' selectedMode is reset to 0 first. CheckLightingPattern may change it, and the
                 ' branch below follows whatever value it leaves.
                 modeStatusForCamera(intCameraNo).isPatternSelect = True
-                modeStatusForCamera(intCameraNo).selectedMode = 0
+                modeStatusForCamera(intCameraNo).selectedMode = PatternSelectMode.None
 
                 ' Check color code in excel to select right mode
                 Call CheckLightingPattern()
@@ -139,7 +139,7 @@ Partial Public Class LightSettingControlMDMC
                 ' Modes are 0 = manual/custom, 1 = convex, 2 = stain, as set by the application
                 ' radio handlers. Any other value leaves the pattern panels as they were, with the
                 ' manual controls already hidden.
-                If modeStatusForCamera(intCameraNo).selectedMode = 0 Then
+                If modeStatusForCamera(intCameraNo).selectedMode = PatternSelectMode.None Then
                     '---------------------
                     ' Mode MANUALMODE = 0
                     '---------------------
@@ -180,7 +180,7 @@ Partial Public Class LightSettingControlMDMC
                     isValueChange = False
                     UpdatePatternDiagramAll()
 
-                ElseIf modeStatusForCamera(intCameraNo).selectedMode = 1 Then
+                ElseIf modeStatusForCamera(intCameraNo).selectedMode = PatternSelectMode.Defect Then
                     '-------------------
                     ' Mode CONVEXMODE = 1
                     '-------------------
@@ -243,7 +243,7 @@ Partial Public Class LightSettingControlMDMC
                     isValueChange = False
                     UpdateLightingPattern()
 
-                ElseIf modeStatusForCamera(intCameraNo).selectedMode = 2 Then
+                ElseIf modeStatusForCamera(intCameraNo).selectedMode = PatternSelectMode.Dirt Then
                     '-----------------
                     ' Mode STAINMODE = 2
                     '-----------------
@@ -325,7 +325,7 @@ Partial Public Class LightSettingControlMDMC
             If rdoPatternSelectApplicationConvex.Checked Then
 
                 ' Set Mode to CONVEXMODE
-                modeStatusForCamera(intCameraNo).selectedMode = 1
+                modeStatusForCamera(intCameraNo).selectedMode = PatternSelectMode.Defect
                 ' Show and Enable the group control 
                 grpPatternSelect.Enabled = True
                 grpPatternSelect.Visible = True
@@ -362,8 +362,8 @@ Partial Public Class LightSettingControlMDMC
                 ' Convex defaults: the first part, colour 7 and the first direction. The Coaxial
                 ' and DirectionAll buttons get the matching on images below.
                 modeStatusForCamera(intCameraNo).selectedPart = 0
-                modeStatusForCamera(intCameraNo).selectedColor = 7
-                modeStatusForCamera(intCameraNo).selectedDirection = 0
+                modeStatusForCamera(intCameraNo).selectedColor = ColorOfMDMC.White
+                modeStatusForCamera(intCameraNo).selectedDirection = DirectionOfMDMC.All
 
                 btnPatternSelectAngleCoaxial.ImageEnabledOFF = imglstAngleOn.Images(0)
                 btnPatternSelectDirectionAll.ImageEnabledOFF = imglstDirectionOn.Images(0)
@@ -391,7 +391,7 @@ Partial Public Class LightSettingControlMDMC
             If rdoPatternSelectApplicationStain.Checked Then
 
                 ' Set Mode to STAINMODE
-                modeStatusForCamera(intCameraNo).selectedMode = 2
+                modeStatusForCamera(intCameraNo).selectedMode = PatternSelectMode.Dirt
 
                 ' Show and Enable the group control 
                 grpPatternSelect.Enabled = True
@@ -422,8 +422,8 @@ Partial Public Class LightSettingControlMDMC
 
                 '  Set all direction and part button off
                 modeStatusForCamera(intCameraNo).selectedPart = 0
-                modeStatusForCamera(intCameraNo).selectedColor = 7
-                modeStatusForCamera(intCameraNo).selectedDirection = 0
+                modeStatusForCamera(intCameraNo).selectedColor = ColorOfMDMC.White
+                modeStatusForCamera(intCameraNo).selectedDirection = DirectionOfMDMC.All
 
                 btnPatternSelectPartAll.ImageEnabledOFF = imglstSurfaceOn.Images(0)
                 btnPatternSelectPartDome.ImageEnabledOFF = imglstSurfaceOff.Images(1)
@@ -471,7 +471,7 @@ Partial Public Class LightSettingControlMDMC
                 Next
                 ' Mode 0 is the value CheckLightingPattern starts from on the next entry to
                 ' pattern mode.
-                modeStatusForCamera(intCameraNo).selectedMode = 0
+                modeStatusForCamera(intCameraNo).selectedMode = PatternSelectMode.None
 
                 ' Reset the current light target value backup
                 For index As Integer = 0 To 38
