@@ -327,20 +327,20 @@ Partial Public Class NormalForm
 
         ' Step kind 0 means nothing has been measured yet. If calibrationKind is non-zero the
         ' standard step is skipped and parallel position 1 comes next.
-        If calibStepKind = 0 Then
+        If calibStepKind = STEP_KIND.STEP_STANDARD Then
             If calibKind = 0 Then
                 lblScheduleDisplay.Text = GetText("displaySchedule") & GetText("nextStdPosition")
             Else
                 lblScheduleDisplay.Text = GetText("displaySchedule") & GetText("nextParaPosition") _
                      & "1"
             End If
-        ElseIf calibStepKind = 1 Then
+        ElseIf calibStepKind = STEP_KIND.STEP_PARALELL Then
             lblScheduleDisplay.Text = GetText("displaySchedule") & GetText("nextParaPosition") _
                 & calibStepNum.ToString()
-        ElseIf calibStepKind = 2 Then
+        ElseIf calibStepKind = STEP_KIND.STEP_ROTATION Then
             lblScheduleDisplay.Text = GetText("displaySchedule") & GetText("nextRotPosition") _
                 & calibStepNum.ToString()
-        ElseIf calibStepKind = 3 Or calibStepKind = -1 Then
+        ElseIf calibStepKind = STEP_KIND.STEP_FINISH Or calibStepKind = STEP_KIND.STEP_ERROR Then
             lblScheduleDisplay.Text = GetText("displaySchedule") & GetText("nextCalculationEnd")
         End If
         ' Only calibrationType 1 shows the schedule and counter clear button. The sampling group
