@@ -25,13 +25,12 @@ namespace DateVerification_UI {
                 // A new delegate is built on each call. Removal below still finds the earlier
                 // subscription because delegates compare equal when their target and method match.
                 // Here both are this form and rbYear2_CheckedChanged.
-                EventHandler obj = this.rbYear2_CheckedChanged;
                 // The handler must be detached from the outgoing control before the field is
                 // overwritten. Otherwise that control would keep raising CheckedChanged into this
                 // form after it is replaced, and the form would stay reachable from it. If the
                 // field is null, as on the first assignment, there is nothing to detach.
                 if (_rbYear2 != null) {
-                    ((RadioButton)_rbYear2).CheckedChanged -= obj;
+                    _rbYear2.CheckedChanged -= this.rbYear2_CheckedChanged;
                 }
 
                 // The new control is stored only after the old one is unhooked. Setting the same
@@ -41,7 +40,7 @@ namespace DateVerification_UI {
                 // Assigning null leaves the form with no button and no subscription. Later reads
                 // of rbYear2 return null until another control is set.
                 if (_rbYear2 != null) {
-                    ((RadioButton)_rbYear2).CheckedChanged += obj;
+                    _rbYear2.CheckedChanged += this.rbYear2_CheckedChanged;
                 }
             }
         }
