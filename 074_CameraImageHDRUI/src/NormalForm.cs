@@ -11,7 +11,7 @@ namespace CameraImageHDR_UI
 	{
 		private void NormalForm_Load(object sender, EventArgs e)
 		{
-			int num;
+			int cameraIndex;
 			try
 			{
 				iCameraNo = (int)Math.Round(get_UnitDataN("cameraNo"));
@@ -51,12 +51,12 @@ namespace CameraImageHDR_UI
 				// the white-balance tab is shown, so this order must be kept.
 				DataLoad();
 				setRadCombineEnable();
-				double num2 = get_UnitDataN("SetupSampling");
-				num2 = get_UnitDataN("SetupBrightAdjustArea");
-				int num3 = maxCameraCount - 1;
-				for (num = 0; num <= num3; num++)
+				double setupValue = get_UnitDataN("SetupSampling");
+				setupValue = get_UnitDataN("SetupBrightAdjustArea");
+				int lastCameraIndex = maxCameraCount - 1;
+				for (cameraIndex = 0; cameraIndex <= lastCameraIndex; cameraIndex++)
 				{
-					bSetMagnification[num] = false;
+					bSetMagnification[cameraIndex] = false;
 				}
 				ChangeTabDispay();
 				ChangeThroughDisp(false);
@@ -70,16 +70,14 @@ namespace CameraImageHDR_UI
 				// Only OutOfMemoryException is handled here, and it ends the application; any
 				// other exception from loading propagates to the caller.
 				ProjectData.SetProjectError(ex);
-				OutOfMemoryException ex2 = ex;
 				try
 				{
-					FZ_CustomControl.SharedClass.ExceptionOutOfMemory(ex2, true);
+					FZ_CustomControl.SharedClass.ExceptionOutOfMemory(ex, true);
 					Application.Exit();
 				}
-				catch (Exception ex3)
+				catch (Exception exitException)
 				{
-					ProjectData.SetProjectError(ex3);
-					Exception ex4 = ex3;
+					ProjectData.SetProjectError(exitException);
 					ProjectData.ClearProjectError();
 				}
 				ProjectData.ClearProjectError();
@@ -97,7 +95,7 @@ namespace CameraImageHDR_UI
 			// Settings are saved before DialogResult is set and the shared image is refreshed, so
 			// the refresh sees the confirmed values.
 			DataSave();
-			double num = get_UnitDataN("InitialSampling");
+			double initialSampling = get_UnitDataN("InitialSampling");
 			lbcLineBright.VisibleChanged(false);
 			DialogResult = DialogResult.OK;
 			FZ_FormBase.FZ_FormBase.ImageUpdate();
@@ -113,7 +111,7 @@ namespace CameraImageHDR_UI
 			}
 			// Cancel takes the same steps as OK except that nothing is saved and no image refresh
 			// is requested.
-			double num = get_UnitDataN("InitialSampling");
+			double initialSampling = get_UnitDataN("InitialSampling");
 			lbcLineBright.VisibleChanged(false);
 			DialogResult = DialogResult.Cancel;
 			set_UnitDataN("setupDisp", 0.0);
@@ -281,20 +279,20 @@ namespace CameraImageHDR_UI
 				lblCameraNo.Text = GetText("CameraNo");
 				GroupPanel9.TitleText = GetText("WhitebalanceSet");
 				ComboBoxEx cameraNoCombo = cmbCameraNo;
-				List<clsCameraNo> value = new List<clsCameraNo>();
-				int num = UseCameraNoMax - 1;
-				for (int num2 = 0; num2 <= num; num2++)
+				List<clsCameraNo> cameraList = new List<clsCameraNo>();
+				int lastCameraNo = UseCameraNoMax - 1;
+				for (int cameraNo = 0; cameraNo <= lastCameraNo; cameraNo++)
 				{
 					// Combo entries are camera 0 to UseCameraNoMax - 1, plus overCameraNo when it
 					// is above zero; for example, with UseCameraNoMax 4 and stored camera 6 the
 					// list is 0, 1, 2, 3, 6.
-					value.Add(new clsCameraNo(num2, GetText("Camera") + Conversions.ToString(num2)));
+					cameraList.Add(new clsCameraNo(cameraNo, GetText("Camera") + Conversions.ToString(cameraNo)));
 				}
 				if (overCameraNo > 0)
 				{
-					value.Add(new clsCameraNo(overCameraNo, GetText("Camera") + Conversions.ToString(overCameraNo)));
+					cameraList.Add(new clsCameraNo(overCameraNo, GetText("Camera") + Conversions.ToString(overCameraNo)));
 				}
-				cameraNoCombo.DataSource = value;
+				cameraNoCombo.DataSource = cameraList;
 				cameraNoCombo.ValueMember = "No";
 				cameraNoCombo.DisplayMember = "Name";
 				cameraNoCombo.SelectedValue = iCameraNo;
@@ -425,10 +423,10 @@ namespace CameraImageHDR_UI
 				cmbOriginPoint.DropDownStyle = ComboBoxStyle.DropDownList;
 				cmbUnitSelect.DropDownStyle = ComboBoxStyle.DropDownList;
 				ctlCameraModelSelect0.InitControl(this, -2147483648);
-				string text = "";
-				GetUnitData("cameraModelList", ref text);
+				string cameraModelList = "";
+				GetUnitData("cameraModelList", ref cameraModelList);
 				// With no camera model list stored, the model-selection warning is hidden.
-				if (Operators.CompareString(text, "", false) == 0)
+				if (Operators.CompareString(cameraModelList, "", false) == 0)
 				{
 					lblCameraModelSelectWarnMsg.Visible = false;
 				}
@@ -436,82 +434,81 @@ namespace CameraImageHDR_UI
 			catch (Exception ex)
 			{
 				ProjectData.SetProjectError(ex);
-				Exception ex2 = ex;
 				ProjectData.ClearProjectError();
 			}
 		}
 
 		private void setWhiteBalanceLimit()
 		{
-			string text = "";
-			FZ_FormBase.FZ_FormBase.GetUnitData(unitNo, "_whiteBalance", ref text);
-			if (Operators.CompareString(text, "", false) != 0)
+			string whiteBalance = "";
+			FZ_FormBase.FZ_FormBase.GetUnitData(unitNo, "_whiteBalance", ref whiteBalance);
+			if (Operators.CompareString(whiteBalance, "", false) != 0)
 			{
 				// The current white-balance values are applied only when the Inspect system info
 				// is between 0 and 383; otherwise only the limits and step change.
-				bool flag = FZ_FormBase.FZ_FormBase.GetSystemInfo(FZ_FormBase.FZ_FormBase.SystemInfoKind.Inspect) >= 0 & FZ_FormBase.FZ_FormBase.GetSystemInfo(FZ_FormBase.FZ_FormBase.SystemInfoKind.Inspect) <= 383;
+				bool applyCurrentValues = FZ_FormBase.FZ_FormBase.GetSystemInfo(FZ_FormBase.FZ_FormBase.SystemInfoKind.Inspect) >= 0 & FZ_FormBase.FZ_FormBase.GetSystemInfo(FZ_FormBase.FZ_FormBase.SystemInfoKind.Inspect) <= 383;
 				// Format is three "/"-separated groups for red, green and blue, each
 				// "value,min,max[,step]"; for example "1.000,0.001,7.999,0.001/..." gives min
 				// 0.001, max 7.999, step 0.001. A step is read only when a group has exactly four
 				// fields.
-				string[] array = text.Split("/".ToCharArray());
-				string[] array2 = array[0].Split(",".ToCharArray());
-				sldRed.MinValue = double.Parse(array2[1], ci);
-				sldRed.MaxValue = double.Parse(array2[2], ci);
-				if (flag)
+				string[] colorGroups = whiteBalance.Split("/".ToCharArray());
+				string[] colorValues = colorGroups[0].Split(",".ToCharArray());
+				sldRed.MinValue = double.Parse(colorValues[1], ci);
+				sldRed.MaxValue = double.Parse(colorValues[2], ci);
+				if (applyCurrentValues)
 				{
-					sldRed.Measurement = double.Parse(array2[0], ci);
+					sldRed.Measurement = double.Parse(colorValues[0], ci);
 				}
-				if (Information.UBound(array2, 1) == 3)
+				if (Information.UBound(colorValues, 1) == 3)
 				{
-					sldRed.SmallChange = double.Parse(array2[3], ci);
+					sldRed.SmallChange = double.Parse(colorValues[3], ci);
 				}
-				array2 = array[1].Split(",".ToCharArray());
-				sldGreen.MinValue = double.Parse(array2[1], ci);
-				sldGreen.MaxValue = double.Parse(array2[2], ci);
-				if (flag)
+				colorValues = colorGroups[1].Split(",".ToCharArray());
+				sldGreen.MinValue = double.Parse(colorValues[1], ci);
+				sldGreen.MaxValue = double.Parse(colorValues[2], ci);
+				if (applyCurrentValues)
 				{
-					sldGreen.Measurement = double.Parse(array2[0], ci);
+					sldGreen.Measurement = double.Parse(colorValues[0], ci);
 				}
-				if (Information.UBound(array2, 1) == 3)
+				if (Information.UBound(colorValues, 1) == 3)
 				{
-					sldGreen.SmallChange = double.Parse(array2[3], ci);
+					sldGreen.SmallChange = double.Parse(colorValues[3], ci);
 				}
-				array2 = array[2].Split(",".ToCharArray());
-				sldBlue.MinValue = double.Parse(array2[1], ci);
-				sldBlue.MaxValue = double.Parse(array2[2], ci);
-				if (flag)
+				colorValues = colorGroups[2].Split(",".ToCharArray());
+				sldBlue.MinValue = double.Parse(colorValues[1], ci);
+				sldBlue.MaxValue = double.Parse(colorValues[2], ci);
+				if (applyCurrentValues)
 				{
-					sldBlue.Measurement = double.Parse(array2[0], ci);
+					sldBlue.Measurement = double.Parse(colorValues[0], ci);
 				}
-				if (Information.UBound(array2, 1) == 3)
+				if (Information.UBound(colorValues, 1) == 3)
 				{
-					sldBlue.SmallChange = double.Parse(array2[3], ci);
+					sldBlue.SmallChange = double.Parse(colorValues[3], ci);
 				}
 			}
 		}
 
 		private void ChangeLensSldForCamera()
 		{
-			string text = get_UnitDataS("_lens");
-			if (Operators.CompareString(text, "", false) != 0)
+			string lens = get_UnitDataS("_lens");
+			if (Operators.CompareString(lens, "", false) != 0)
 			{
 				// Same layout as the white-balance string: zoom/focus/iris groups of
 				// "value,min,max,step", and here all four fields are required.
-				string[] array = text.Split("/".ToCharArray());
-				string[] array2;
-				string[] array3 = array[0].Split(",".ToCharArray());
-				array2 = array[1].Split(",".ToCharArray());
-				string[] array4 = array[2].Split(",".ToCharArray());
-				sldZoom.MinValue = Conversions.ToDouble(array3[1]);
-				sldZoom.MaxValue = Conversions.ToDouble(array3[2]);
-				sldZoom.SmallChange = Conversions.ToDouble(array3[3]);
-				sldFocus.MinValue = Conversions.ToDouble(array2[1]);
-				sldFocus.MaxValue = Conversions.ToDouble(array2[2]);
-				sldFocus.SmallChange = Conversions.ToDouble(array2[3]);
-				sldAilis.MinValue = Conversions.ToDouble(array4[1]);
-				sldAilis.MaxValue = Conversions.ToDouble(array4[2]);
-				sldAilis.SmallChange = Conversions.ToDouble(array4[3]);
+				string[] lensGroups = lens.Split("/".ToCharArray());
+				string[] focusValues;
+				string[] zoomValues = lensGroups[0].Split(",".ToCharArray());
+				focusValues = lensGroups[1].Split(",".ToCharArray());
+				string[] irisValues = lensGroups[2].Split(",".ToCharArray());
+				sldZoom.MinValue = Conversions.ToDouble(zoomValues[1]);
+				sldZoom.MaxValue = Conversions.ToDouble(zoomValues[2]);
+				sldZoom.SmallChange = Conversions.ToDouble(zoomValues[3]);
+				sldFocus.MinValue = Conversions.ToDouble(focusValues[1]);
+				sldFocus.MaxValue = Conversions.ToDouble(focusValues[2]);
+				sldFocus.SmallChange = Conversions.ToDouble(focusValues[3]);
+				sldAilis.MinValue = Conversions.ToDouble(irisValues[1]);
+				sldAilis.MaxValue = Conversions.ToDouble(irisValues[2]);
+				sldAilis.SmallChange = Conversions.ToDouble(irisValues[3]);
 			}
 		}
 
@@ -523,12 +520,12 @@ namespace CameraImageHDR_UI
 		private void InitLenz()
 		{
 			existCameraImage = false;
-			int num = 0;
-			double num3 = 0.0;
+			int firstUnitNo = 0;
+			double cameraNo = 0.0;
 			checked
 			{
-				int num2 = unitNo - 1;
-				for (int i = num; i <= num2; i++)
+				int lastUnitNo = unitNo - 1;
+				for (int i = firstUnitNo; i <= lastUnitNo; i++)
 				{
 					if (Operators.CompareString(FZ_FormBase.FZ_FormBase.GetUnitItemIdent(i), "CameraImage", false) == 0)
 					{
@@ -537,8 +534,8 @@ namespace CameraImageHDR_UI
 					}
 					if (Operators.CompareString(FZ_FormBase.FZ_FormBase.GetUnitItemIdent(i), "CameraImageHDR", false) == 0)
 					{
-						FZ_FormBase.FZ_FormBase.GetUnitData(i, "cameraNo", ref num3);
-						if (num3 == get_UnitDataN("cameraNo"))
+						FZ_FormBase.FZ_FormBase.GetUnitData(i, "cameraNo", ref cameraNo);
+						if (cameraNo == get_UnitDataN("cameraNo"))
 						{
 							existCameraImage = true;
 							break;
@@ -558,12 +555,12 @@ namespace CameraImageHDR_UI
 			{
 				try
 				{
-					int[] array = new int[]
+					int[] figure = new int[]
 					{
 						4
 					};
 
-                    SetUnitFigure(0, ref array);
+                    SetUnitFigure(0, ref figure);
 					switch (iMachineKind)
 					{
 						case 1:
@@ -592,17 +589,17 @@ namespace CameraImageHDR_UI
                     lbcLineBright.DataLoad(iCameraNo);
 					iLenzkind = (int)Math.Round(get_UnitDataN("checkLenz"));
 					iCameraColor = 0;
-					string text = get_UnitDataS("_whiteBalance");
-					if (Operators.CompareString(text, "", false) != 0)
+					string whiteBalance = get_UnitDataS("_whiteBalance");
+					if (Operators.CompareString(whiteBalance, "", false) != 0)
 					{
-						string[] array2 = text.Split("/".ToCharArray())[0].Split(",".ToCharArray());
+						string[] redValues = whiteBalance.Split("/".ToCharArray())[0].Split(",".ToCharArray());
 						// A red group with only three fields counts as a colour camera; with four
 						// fields the camera is colour unless the step is exactly the text "0.000".
-						if (Information.UBound(array2, 1) == 2)
+						if (Information.UBound(redValues, 1) == 2)
 						{
 							iCameraColor = 1;
 						}
-						else if (Operators.CompareString(array2[3], "0.000", false) != 0)
+						else if (Operators.CompareString(redValues[3], "0.000", false) != 0)
 						{
 							iCameraColor = 1;
 						}
@@ -636,7 +633,6 @@ namespace CameraImageHDR_UI
 				catch (Exception ex)
 				{
 					ProjectData.SetProjectError(ex);
-					Exception ex2 = ex;
 					ProjectData.ClearProjectError();
 				}
 			}
@@ -699,7 +695,6 @@ namespace CameraImageHDR_UI
 			catch (Exception ex)
 			{
 				ProjectData.SetProjectError(ex);
-				Exception ex2 = ex;
 				ctlCameraModelSelect0.InitControl(this, -2147483648);
 				ProjectData.ClearProjectError();
 			}
@@ -716,7 +711,7 @@ namespace CameraImageHDR_UI
 
 		private void ChangeTabDispay()
 		{
-			int num = (int)Math.Round(get_UnitDataN("cameraNo"));
+			int cameraNo = (int)Math.Round(get_UnitDataN("cameraNo"));
 			// Tags are reset to "" first, so only the conditions below decide which pages
 			// tsbNormal2 hides as "NODISP".
 			tcNormal2.TabPages[0].Tag = "";
