@@ -25,16 +25,15 @@ namespace BarcodeCC_UI
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler handler = chkReplaceGS_CheckStateChanged;
 				if (_chkReplaceGS is object)
 				{
-					_chkReplaceGS.CheckStateChanged -= handler;
+					_chkReplaceGS.CheckStateChanged -= chkReplaceGS_CheckStateChanged;
 				}
 
 				_chkReplaceGS = value;
 				if (_chkReplaceGS is object)
 				{
-					_chkReplaceGS.CheckStateChanged += handler;
+					_chkReplaceGS.CheckStateChanged += chkReplaceGS_CheckStateChanged;
 				}
 			}
 		}
