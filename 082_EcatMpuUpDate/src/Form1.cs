@@ -193,7 +193,7 @@ namespace EcatMpuUpDate
 		/// </summary>
 		public int API_MPU_GetModelCode()
 		{
-			int code = (int)EcatDeviceInfo.ModelInfo.GetModelCode();
+			int code = EcatDeviceInfo.ModelInfo.GetModelCode();
 			return(code);
 		}
 
