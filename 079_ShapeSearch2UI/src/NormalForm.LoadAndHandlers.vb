@@ -59,32 +59,32 @@ Partial Public Class NormalForm
         ' On tab 0, the two flags choose among subNo 0 to 3: the model-image view adds 1 and the
         ' detail view adds 2.
         Select Case Me.tcNormal.SelectedIndex
-            Case 0
+            Case TAB_MODEL
                 If (Not viewModelImage) Then
                     If (modelDetailView = False) Then
-                        imgMain.subNo = 0
+                        imgMain.subNo = SUBNO_NORMAL
                     Else
-                        imgMain.subNo = 2
+                        imgMain.subNo = SUBNO_EDGENORMAL
                     End If
                 Else
                     If (modelDetailView = False) Then
-                        imgMain.subNo = 1
+                        imgMain.subNo = SUBNO_MODEL
                     Else
-                        imgMain.subNo = 3
+                        imgMain.subNo = SUBNO_EDGEMODEL
                     End If
                 End If
-            Case 1
-                imgMain.subNo = 0
-            Case 2
-                imgMain.subNo = 6
-            Case 3
-                imgMain.subNo = 7
-            Case 4
-                imgMain.subNo = 4
-            Case 5
-                imgMain.subNo = 0
+            Case TAB_REGION
+                imgMain.subNo = SUBNO_NORMAL
+            Case TAB_DETECTPOINT
+                imgMain.subNo = SUBNO_DETPOINT
+            Case TAB_REFPOINT
+                imgMain.subNo = SUBNO_REFPOINT
+            Case TAB_MEAS
+                imgMain.subNo = SUBNO_MEASRESULT
+            Case TAB_OUTPUT
+                imgMain.subNo = SUBNO_NORMAL
             Case Else
-                imgMain.subNo = 0
+                imgMain.subNo = SUBNO_NORMAL
 
         End Select
         imgMain.Refresh()
@@ -103,10 +103,10 @@ Partial Public Class NormalForm
         imgMain.unitNo = unitNo
 
         ' These indexes match the GetUnitFigure indexes, 0 and 1, used by the registration checks.
-        figsetModel.DataIdentNum_Figure = 0
+        figsetModel.DataIdentNum_Figure = FIGNO_MODEL
         figsetModel.FigureMax = 8
 
-        figsetRegion.DataIdentNum_Figure = 1
+        figsetRegion.DataIdentNum_Figure = FIGNO_REGION
 
         ' The unit flags are read as Double, and 0 means off. chkMulti and chkRotate later enable
         ' the same groups of controls.
@@ -206,7 +206,7 @@ Partial Public Class NormalForm
         '-- 図形編集モードのときは図形の上書き保存ボタンを表示
         Dim selectTab As Integer = tcNormal.SelectedIndex
         ' Edit-mode changes are handled only on the model tab.
-        If selectTab <> 0 Then
+        If selectTab <> TAB_MODEL Then
             Return
         End If
         If e.Mode = FZ_CustomControl.FigEditMode.Edit Then
@@ -277,7 +277,7 @@ Partial Public Class NormalForm
         Dim figs(0) As Integer
 
         Dim figcount As Integer
-        GetUnitFigure(0, figcount, figs)
+        GetUnitFigure(FIGNO_MODEL, figcount, figs)
 
         If UnitDataN("checkModelData") = 0 Then
             okflag = False
@@ -307,7 +307,7 @@ Partial Public Class NormalForm
 
             ' Result -7 gets its own memory message; every other failure code shares one generic
             ' message.
-            If (errorVal = -7) Then
+            If (errorVal = ERROR_MEMORY) Then
 
                 Dim caption As String = GetText("MessageModelErrorMemory1") & vbCrLf & _
                                         GetText("MessageModelErrorMemory2") & vbCrLf & _
@@ -342,7 +342,7 @@ Partial Public Class NormalForm
         Dim figs(0) As Integer
 
         Dim figscount As Integer
-        GetUnitFigure(1, figscount, figs)
+        GetUnitFigure(FIGNO_REGION, figscount, figs)
         Dim prevFigArray(0) As Integer
         figsetRegion.GetFigureData(prevFigArray)
 
