@@ -77,7 +77,7 @@ Partial Public Class NormalForm
         End If
 
         Select Case iTabMode
-            Case 0
+            Case MODELREG_TAB
                 ' The figure editor is shared by tabs 0 to 2 and is moved into whichever
                 ' container the tab uses. Tabs 3 to 5 leave it wherever it was last placed and
                 ' only change imgMain.subNo.
@@ -85,17 +85,17 @@ Partial Public Class NormalForm
                 figsetSetting.Location = New Point(13, 194)  'マスク図領域登録コントロールの位置決め
                 figsetSetting.DeleteDisable = False         '図形の削除可能
                 Select Case iRegistMode     '0:領域登録/1:Edge登録
-                    Case 1
+                    Case EDGE_MODE
                         EdgeDisp()
-                    Case 0
+                    Case MODELREG_MODE
                         ModelDisp()
                 End Select
-            Case 1
+            Case ERRMODELREG_TAB
                 grpDeMask.Controls.Add(figsetSetting)                       '顔例対象外用図領域登録コントロール追加
                 figsetSetting.Location = New Point(13, 15)  '顔例対象外図領域登録コントロールの位置決め
                 figsetSetting.DeleteDisable = False         '図形の削除可能
                 DemodelDisp()
-            Case 2
+            Case AREASET_TAB
                 ' Tab 2 limits the editor to a single undeletable figure under data ident 1.
                 ' FigureChanged resets FigureMax and DataIdentNum to the model values when tab
                 ' 0 is active again.
@@ -103,19 +103,19 @@ Partial Public Class NormalForm
                 figsetSetting.Location = New Point(13, 15)  '計測領域登録コントロールの位置決め
                 figsetSetting.DeleteDisable = True          '図形の削除禁止
                 figsetSetting.FigureMax = 1
-                figsetSetting.DataIdentNum_Figure = 1
+                figsetSetting.DataIdentNum_Figure = FIGURE_NO_REGION
                 figsetSetting.Enabled = True
                 figsetSetting.OrNotEnabled = False
                 figsetSetting.NotOnlyFigureEnabled = False
-                imgMain.subNo = 0
-            Case 3
+                imgMain.subNo = STD_SUB_NO
+            Case DETECTPOINT_TAB
                 imgMain.subNo = 6
-            Case 4
-                imgMain.subNo = 8
-            Case 5
-                imgMain.subNo = 7
+            Case REFPOS_TAB
+                imgMain.subNo = REF_SUB_NO
+            Case MEASURE_TAB
+                imgMain.subNo = MEASURE_SUB_NO
             Case Else
-                imgMain.subNo = 0
+                imgMain.subNo = STD_SUB_NO
         End Select
         imgMain.Refresh()
     End Sub
@@ -233,8 +233,8 @@ Partial Public Class NormalForm
         lblMeasSearchY.Text = ""
 
         'グローバル変数の初期化
-        iSerchFigNo = 0
-        iSmallSerchFigNo = 3
+        iSerchFigNo = FIGURE_NO_MODEL
+        iSmallSerchFigNo = FIGURE_NO_DEMMODEL
 
         ' The edge level is a whole number from 0 to 255.
         With sldEdgeLevel
@@ -276,7 +276,7 @@ Partial Public Class NormalForm
         grpSizeChange.Location = New Point(13, 5)
 
         figsetSetting.FigureMax = 1
-        figsetSetting.DataIdentNum_Figure = 0
+        figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL
         figsetSetting.OrNotEnabled = False
         figsetSetting.NotOnlyFigureEnabled = False
 
@@ -383,7 +383,7 @@ Partial Public Class NormalForm
         Dim figid(0) As Integer
 
         Dim iFigNum As Integer
-        GetUnitFigure(0, iFigNum, figid)
+        GetUnitFigure(FIGURE_NO_MODEL, iFigNum, figid)
         ' Only the upper 16 bits of the first figure ID are tested. When they are zero, the
         ' editor starts in edit mode; otherwise the mask button is offered.
         If (figid(0) And &HFFFF0000) = 0 Then
@@ -395,7 +395,7 @@ Partial Public Class NormalForm
         End If
 
         ' Figure number 3 matches iSmallSerchFigNo, and number 0 above matches iSerchFigNo.
-        GetUnitFigure(3, iFigNum, figid)
+        GetUnitFigure(FIGURE_NO_DEMMODEL, iFigNum, figid)
         If (figid(0) And &HFFFF0000) <> 0 Then
             btnSmallMask.Visible = True
             btnSmallMask.Enabled = True
@@ -466,12 +466,12 @@ Partial Public Class NormalForm
 
         bFirstFig = True
 
-        If iTabMode = 2 Then
-            CheckFigureRegister(figsetSetting, 1, bFirstFig)
-            CheckFigureRegisterMessage(figsetSetting, 1, bFirstFig)
+        If iTabMode = AREASET_TAB Then
+            CheckFigureRegister(figsetSetting, FIGURE_NO_REGION, bFirstFig)
+            CheckFigureRegisterMessage(figsetSetting, FIGURE_NO_REGION, bFirstFig)
 
             '顔例対象外登録がタブにあるとき
-        ElseIf iTabMode = 1 Then
+        ElseIf iTabMode = ERRMODELREG_TAB Then
             CheckFigureRegister(figsetSetting, iSmallSerchFigNo, bFirstFig)
             CheckFigureRegisterMessage(figsetSetting, iSmallSerchFigNo, bFirstFig)
             SetModelDispEnabled()
@@ -479,7 +479,7 @@ Partial Public Class NormalForm
             imgMain.Refresh()
 
             'モデル画面上でラインが動いているとき
-        ElseIf iTabMode = 0 Then
+        ElseIf iTabMode = MODELREG_TAB Then
 
             ' Any figure change on the model tab clears autoReference in the step's data
             ' before the positions are reloaded.
@@ -511,9 +511,9 @@ Partial Public Class NormalForm
 
             ' Restores the model-area editor settings from InitControl, because tab 2 changes
             ' DataIdentNum to 1.
-            iSerchFigNo = 0
+            iSerchFigNo = FIGURE_NO_MODEL
             figsetSetting.FigureMax = 1
-            figsetSetting.DataIdentNum_Figure = 0
+            figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL
             figsetSetting.OrNotEnabled = False
             figsetSetting.NotOnlyFigureEnabled = False
 

@@ -12,7 +12,7 @@ Partial Public Class NormalForm
         Dim lCheck As Boolean = True
         Select Case tcNormal.SelectedIndex
             ' Tab 1 works on the small-search figures: 3 for the model and 4 for its mask.
-            Case 1
+            Case ERRMODELREG_TAB
                 Dim lFigDataN(0) As Integer
                 Dim lFigKindN As Integer
                 ' Mode 1 is register mode. The mask and edit buttons are hidden while a figure is
@@ -26,7 +26,7 @@ Partial Public Class NormalForm
 
                     '登録モードから図形登録モードへの遷移
                     CheckFigureRegister(figsetSetting, iSmallSerchFigNo, lCheck)
-                    GetUnitFigure(3, lFigKindN, lFigDataN)
+                    GetUnitFigure(FIGURE_NO_DEMMODEL, lFigKindN, lFigDataN)
                     btnSmallMask.Visible = True
                     ' The mask can only be edited when the upper 16 bits of the first word of
                     ' figure 3 are nonzero. Otherwise the button is shown but disabled.
@@ -39,19 +39,19 @@ Partial Public Class NormalForm
                     btnSmallEdit.Visible = True
 
                     If lCheck = True Then
-                        iSmallSerchFigNo = 3 '小物探し図形登録
+                        iSmallSerchFigNo = FIGURE_NO_DEMMODEL '小物探し図形登録
                         figsetSetting.FigureMax = 1
-                        figsetSetting.DataIdentNum_Figure = 3
+                        figsetSetting.DataIdentNum_Figure = FIGURE_NO_DEMMODEL
                         figsetSetting.OrNotEnabled = False
                         figsetSetting.NotOnlyFigureEnabled = False
                     End If
-                    imgMain.subNo = 0
+                    imgMain.subNo = STD_SUB_NO
                     btnDetMaskMOdelDisp.Visible = True
                     SetModelDispEnabled()
                     imgMain.Refresh()
                 End If
             ' Tab 0 works on the search figures: 0 for the model and 2 for its mask.
-            Case 0
+            Case MODELREG_TAB
 
                 '図形登録
                 Dim lFigDataN(0) As Integer
@@ -61,7 +61,7 @@ Partial Public Class NormalForm
                     btnEdit.Visible = False
                 Else
                     CheckFigureRegister(figsetSetting, iSerchFigNo, lCheck)
-                    GetUnitFigure(0, lFigKindN, lFigDataN)
+                    GetUnitFigure(FIGURE_NO_MODEL, lFigKindN, lFigDataN)
                     btnMask.Visible = True
                     If (lFigDataN(0) And &HFFFF0000) <> 0 Then
                         btnMask.Enabled = True
@@ -71,14 +71,14 @@ Partial Public Class NormalForm
                     btnEdit.Visible = True
 
                     If lCheck = True Then
-                        iSerchFigNo = 0 '探し図形登録
+                        iSerchFigNo = FIGURE_NO_MODEL '探し図形登録
                         figsetSetting.FigureMax = 1
-                        figsetSetting.DataIdentNum_Figure = 0
+                        figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL
                         figsetSetting.OrNotEnabled = False
                         figsetSetting.NotOnlyFigureEnabled = False
                     End If
                     ' subNo 0 returns the image window to the plain model view after editing.
-                    imgMain.subNo = 0
+                    imgMain.subNo = STD_SUB_NO
                     btnModelDisp.Visible = True
                     btnEdge.Visible = True
                     ' Cleared when leaving register mode. btnEdit_Click sets it when editing
@@ -103,12 +103,12 @@ Partial Public Class NormalForm
             btnMask.Enabled = False
 
             btnModelDisp.Text = GetText("ModelDispEnd")
-            imgMain.subNo = 3
-            iSerchFigNo = 2
+            imgMain.subNo = DISP_MASK_SUB_NO
+            iSerchFigNo = FIGURE_NO_MODEL2
             ' Mask figures allow up to 8 shapes with OR and NOT. Model figures allow one shape
             ' with neither.
             figsetSetting.FigureMax = 8
-            figsetSetting.DataIdentNum_Figure = 2
+            figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL2
             figsetSetting.OrNotEnabled = True
             figsetSetting.NotOnlyFigureEnabled = True
         Else
@@ -120,17 +120,17 @@ Partial Public Class NormalForm
                 btnMask.Visible = True
                 Dim lFigData(0) As Integer
                 Dim lFigKindN As Integer
-                GetUnitFigure(0, lFigKindN, lFigData)
+                GetUnitFigure(FIGURE_NO_MODEL, lFigKindN, lFigData)
                 If (lFigData(0) And &HFFFF0000) <> 0 Then
                     btnMask.Enabled = True
                 End If
             End If
 
             btnModelDisp.Text = GetText("ModelDisp")
-            imgMain.subNo = 0
-            iSerchFigNo = 0
+            imgMain.subNo = STD_SUB_NO
+            iSerchFigNo = FIGURE_NO_MODEL
             figsetSetting.FigureMax = 1
-            figsetSetting.DataIdentNum_Figure = 0
+            figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL
             figsetSetting.OrNotEnabled = False
             figsetSetting.NotOnlyFigureEnabled = False
         End If
@@ -171,38 +171,38 @@ Partial Public Class NormalForm
     End Sub
 
     Private Sub btnMask_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMask.Click
-        iSerchFigNo = 2
+        iSerchFigNo = FIGURE_NO_MODEL2
         figsetSetting.FigureMax = 8
-        figsetSetting.DataIdentNum_Figure = 2
+        figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL2
         figsetSetting.OrNotEnabled = True
         figsetSetting.NotOnlyFigureEnabled = True
         figsetSetting.SwitchEditMode()
         btnModelDisp.Visible = False
         btnEdge.Visible = False
         ' subNo 2 shows the search mask while it is being edited.
-        imgMain.subNo = 2
+        imgMain.subNo = MASK_SUB_NO
         imgMain.Refresh()
     End Sub
 
     Private Sub btnSmallMask_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSmallMask.Click
-        iSmallSerchFigNo = 4
+        iSmallSerchFigNo = FIGURE_NO_DEMMODEL2
         figsetSetting.FigureMax = 8
-        figsetSetting.DataIdentNum_Figure = 4
+        figsetSetting.DataIdentNum_Figure = FIGURE_NO_DEMMODEL2
         figsetSetting.OrNotEnabled = True
         figsetSetting.NotOnlyFigureEnabled = True
         figsetSetting.SwitchEditMode()
         btnDetMaskMOdelDisp.Visible = False
         ' subNo 4 shows the small-search mask while it is being edited.
-        imgMain.subNo = 4
+        imgMain.subNo = SMASK_SUB_NO
         imgMain.Refresh()
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         bModelRegBtnClick = True
 
-        iSerchFigNo = 0
+        iSerchFigNo = FIGURE_NO_MODEL
         figsetSetting.FigureMax = 1
-        figsetSetting.DataIdentNum_Figure = 0
+        figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL
         figsetSetting.OrNotEnabled = False
         figsetSetting.NotOnlyFigureEnabled = False
         figsetSetting.SwitchEditMode()
@@ -210,9 +210,9 @@ Partial Public Class NormalForm
     End Sub
 
     Private Sub btnSmallEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSmallEdit.Click
-        iSmallSerchFigNo = 3
+        iSmallSerchFigNo = FIGURE_NO_DEMMODEL
         figsetSetting.FigureMax = 1
-        figsetSetting.DataIdentNum_Figure = 3
+        figsetSetting.DataIdentNum_Figure = FIGURE_NO_DEMMODEL
         figsetSetting.OrNotEnabled = False
         figsetSetting.NotOnlyFigureEnabled = False
         figsetSetting.SwitchEditMode()
@@ -277,10 +277,10 @@ Partial Public Class NormalForm
             pFigure.SetFigureData(lFigDataN)
             ' Figures 0 and 3 are models and share one message. Figure 1 has its own message, and
             ' all other numbers get the mask message.
-            If (piFigNo = 0) Or (piFigNo = 3) Then
+            If (piFigNo = FIGURE_NO_MODEL) Or (piFigNo = FIGURE_NO_DEMMODEL) Then
                 FZ_CustomControl.MessageDialog.Show(GetText("Message2"), GetText("MsgboxTitle"), MessageBoxButtons.OK)
 
-            ElseIf piFigNo = 1 Then
+            ElseIf piFigNo = FIGURE_NO_REGION Then
                 FZ_CustomControl.MessageDialog.Show(GetText("Message4"), GetText("MsgboxTitle"), MessageBoxButtons.OK)
             Else
                 FZ_CustomControl.MessageDialog.Show(GetText("Message3"), GetText("MsgboxTitle"), MessageBoxButtons.OK)
@@ -306,7 +306,7 @@ Partial Public Class NormalForm
 
         ' Leaving the edge view: ModelDisp restores the model group and figure settings, and the
         ' button caption goes back to offering edge extraction.
-        If iRegistMode = 1 Then
+        If iRegistMode = EDGE_MODE Then
             iMode = iRegistMode
             ModelDisp()
             btnEdge.Text = GetText("Edgeextraction")
@@ -327,10 +327,10 @@ Partial Public Class NormalForm
         ' 3.
         If btnDetMaskMOdelDisp.Text = GetText("ModelDispEnd") Then
 
-            imgMain.subNo = 5
-            iSmallSerchFigNo = 4
+            imgMain.subNo = DISP_NOSMASK_SUB_NO
+            iSmallSerchFigNo = FIGURE_NO_DEMMODEL2
             figsetSetting.FigureMax = 8
-            figsetSetting.DataIdentNum_Figure = 4
+            figsetSetting.DataIdentNum_Figure = FIGURE_NO_DEMMODEL2
             figsetSetting.OrNotEnabled = True
             figsetSetting.NotOnlyFigureEnabled = True
 
@@ -339,16 +339,16 @@ Partial Public Class NormalForm
         Else
 
 
-            imgMain.subNo = 0
-            iSmallSerchFigNo = 3
+            imgMain.subNo = STD_SUB_NO
+            iSmallSerchFigNo = FIGURE_NO_DEMMODEL
             figsetSetting.FigureMax = 1
-            figsetSetting.DataIdentNum_Figure = 3
+            figsetSetting.DataIdentNum_Figure = FIGURE_NO_DEMMODEL
             figsetSetting.OrNotEnabled = False
             figsetSetting.NotOnlyFigureEnabled = False
             figsetSetting.Enabled = True
             btnSmallEdit.Enabled = True
         End If
-        GetUnitFigure(3, lFigKindN, lFigData)
+        GetUnitFigure(FIGURE_NO_DEMMODEL, lFigKindN, lFigData)
         ' With a nonzero upper half, the small-mask button is made visible only if the small-edit
         ' button is visible. It is enabled only if small-edit is also enabled. With a zero upper
         ' half it is always disabled.
@@ -371,9 +371,9 @@ Partial Public Class NormalForm
 
         btnModelDisp.Visible = False
 
-        imgMain.subNo = 1
+        imgMain.subNo = EDGE_SUB_NO
         ' Read by btnEdge_Click to decide the next toggle direction.
-        iRegistMode = 1
+        iRegistMode = EDGE_MODE
 
     End Sub
 
@@ -384,19 +384,19 @@ Partial Public Class NormalForm
         ' or figure 0 is re-applied for editing. Returning from the edge view therefore keeps
         ' whichever mode was active before.
         If btnModelDisp.Text = GetText("ModelDispEnd") Then
-            imgMain.subNo = 3
-            iSerchFigNo = 2
+            imgMain.subNo = DISP_MASK_SUB_NO
+            iSerchFigNo = FIGURE_NO_MODEL2
             figsetSetting.FigureMax = 8
-            figsetSetting.DataIdentNum_Figure = 2
+            figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL2
             figsetSetting.OrNotEnabled = True
             figsetSetting.NotOnlyFigureEnabled = True
 
             figsetSetting.Enabled = False
         Else
-            imgMain.subNo = 0
-            iSerchFigNo = 0
+            imgMain.subNo = STD_SUB_NO
+            iSerchFigNo = FIGURE_NO_MODEL
             figsetSetting.FigureMax = 1
-            figsetSetting.DataIdentNum_Figure = 0
+            figsetSetting.DataIdentNum_Figure = FIGURE_NO_MODEL
             figsetSetting.OrNotEnabled = False
             figsetSetting.NotOnlyFigureEnabled = False
             figsetSetting.Enabled = True
@@ -408,7 +408,7 @@ Partial Public Class NormalForm
 
         btnModelDisp.Visible = True
 
-        iRegistMode = 0
+        iRegistMode = MODELREG_MODE
 
     End Sub
 
@@ -465,10 +465,10 @@ Partial Public Class NormalForm
             btnSmallMask.Enabled = False
 
             btnDetMaskMOdelDisp.Text = GetText("ModelDispEnd")
-            imgMain.subNo = 5
-            iSmallSerchFigNo = 4
+            imgMain.subNo = DISP_NOSMASK_SUB_NO
+            iSmallSerchFigNo = FIGURE_NO_DEMMODEL2
             figsetSetting.FigureMax = 8
-            figsetSetting.DataIdentNum_Figure = 4
+            figsetSetting.DataIdentNum_Figure = FIGURE_NO_DEMMODEL2
             figsetSetting.OrNotEnabled = True
             figsetSetting.NotOnlyFigureEnabled = True
         Else
@@ -478,17 +478,17 @@ Partial Public Class NormalForm
                 btnSmallMask.Visible = True
                 Dim lFigData(0) As Integer
                 Dim lFigKindN As Integer
-                GetUnitFigure(3, lFigKindN, lFigData)
+                GetUnitFigure(FIGURE_NO_DEMMODEL, lFigKindN, lFigData)
                 If (lFigData(0) And &HFFFF0000) <> 0 Then
                     btnSmallMask.Enabled = True
                 End If
             End If
 
             btnDetMaskMOdelDisp.Text = GetText("ModelDisp")
-            imgMain.subNo = 0
-            iSmallSerchFigNo = 3
+            imgMain.subNo = STD_SUB_NO
+            iSmallSerchFigNo = FIGURE_NO_DEMMODEL
             figsetSetting.FigureMax = 1
-            figsetSetting.DataIdentNum_Figure = 3
+            figsetSetting.DataIdentNum_Figure = FIGURE_NO_DEMMODEL
             figsetSetting.OrNotEnabled = False
             figsetSetting.NotOnlyFigureEnabled = False
         End If
