@@ -121,10 +121,10 @@ Partial Public Class NormalForm
     Private Sub figSetArea_FigureChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles figSetArea.FigureCanceled, figSetArea.FigureChanged
 
         'NG図形が設定された場合
-        If figSetArea.DataIdentNum_Figure = 0 Then
+        If figSetArea.DataIdentNum_Figure = FIGURE_MODEL Then
 
             '規定外の図形種別が設定された場合に初期値を設定し、通知
-            CheckFigureRegister(0, figSetArea, GetText("FailedRegisterModel"))
+            CheckFigureRegister(FIGURE_MODEL, figSetArea, GetText("FailedRegisterModel"))
 
         End If
     End Sub
@@ -138,13 +138,13 @@ Partial Public Class NormalForm
         figSetArea.Visible = False
         ' Restores the panels btnAreaSet_Click swapped for the current tab; tab 4 also resets
         ' operateSamplingNo to 0.
-        If tc = 2 Then
+        If tc = FNO_SCREENX Then
             grppnlFigureSetC.Visible = False
             grppnlImageSetC.Visible = True
-        ElseIf tc = 3 Then
+        ElseIf tc = FNO_WHITEBALANCEX Then
             grppnlFigureSetI.Visible = False
             grppnlImageSetI.Visible = True
-        ElseIf tc = 4 Then
+        ElseIf tc = FNO_CALIBX Then
             GroupPanel6.Visible = True
             grpCalib.Visible = True
             grpPointSet.Visible = True
@@ -237,7 +237,7 @@ Partial Public Class NormalForm
 
         Dim tc As Integer = Me.tcNormal2.SelectedIndex
 
-        If tc = 2 Then
+        If tc = FNO_SCREENX Then
             ' Controls.Add moves the single figSetArea control into the current tab's panel, out
             ' of its previous parent.
             grppnlFigureSetC.Controls.Add(figSetArea)
@@ -245,7 +245,7 @@ Partial Public Class NormalForm
             grppnlImageSetC.Visible = False
             Me.tsbNormal2.Enabled = False
             Me.grpLenSet3.Enabled = False
-        ElseIf tc = 3 Then
+        ElseIf tc = FNO_WHITEBALANCEX Then
             grppnlFigureSetI.Controls.Add(figSetArea)
             grppnlFigureSetI.Visible = True
             grppnlImageSetI.Visible = False
@@ -256,7 +256,7 @@ Partial Public Class NormalForm
         figSetArea.DeleteDisable = False
         figSetArea.Visible = True
         ' The figure kind is set before SwitchEditMode starts editing.
-        figSetArea.DataIdentNum_Figure = 2
+        figSetArea.DataIdentNum_Figure = FIGURE_FOCUSWHITE
         figSetArea.SwitchEditMode()
     End Sub
 
@@ -264,9 +264,9 @@ Partial Public Class NormalForm
 
         Dim tc As Integer = Me.tcNormal2.SelectedIndex
 
-        If tc = 2 Then
+        If tc = FNO_SCREENX Then
             grpLenSet3.Visible = False
-        ElseIf tc = 3 Then
+        ElseIf tc = FNO_WHITEBALANCEX Then
             UpdateWhiteBalanceState()  'ホワイトバランスの状態チェック
 
             sldDensity.Visible = False
@@ -578,7 +578,7 @@ Partial Public Class NormalForm
 
             ' Clicks add points only on tab 4 in point mode and only while fewer than three rows
             ' exist.
-            If .Items.Count >= 3 Or tcNormal2.SelectedIndex <> 4 Or rdoPoint.Checked = False Then Exit Sub
+            If .Items.Count >= MAX_POINT Or tcNormal2.SelectedIndex <> FNO_CALIBX Or rdoPoint.Checked = False Then Exit Sub
 
             ' The handler is detached while the dialog is open and attached again after it closes.
             RemoveHandler imgMain.MouseDown, AddressOf imgMain_MouseDown
@@ -638,7 +638,7 @@ Partial Public Class NormalForm
 
         With lstPointSet
 
-            If .Items.Count <= 0 Or tcNormal2.SelectedIndex <> 4 Or _
+            If .Items.Count <= 0 Or tcNormal2.SelectedIndex <> FNO_CALIBX Or _
                 (rdoPoint.Checked = False And rdoSampling.Checked = False) Then Exit Sub
 
             Try
@@ -726,7 +726,7 @@ Partial Public Class NormalForm
     ''' 
     Private Sub imgMain_DisplayUpdate(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgMain.DisplayUpdate
 
-        If tcNormal2.SelectedIndex <> 4 Or rdoPoint.Checked = False Then Exit Sub
+        If tcNormal2.SelectedIndex <> FNO_CALIBX Or rdoPoint.Checked = False Then Exit Sub
         DrawCalibCursor()
 
     End Sub

@@ -35,7 +35,7 @@ Partial Public Class NormalForm
 
         'デジタルカメラ設定モード
         ctrlCameraSettingDigital = New CameraImageSupport.CameraSettingControlDigitalFH
-        tcNormal2.TabPages(0).Controls.Add(ctrlCameraSettingDigital)
+        tcNormal2.TabPages(FNO_CAMERA).Controls.Add(ctrlCameraSettingDigital)
         ' Placed 5 pixels below grpSelectSet. This must follow InitializeComponent, which creates
         ' grpSelectSet and tcNormal2.
         ctrlCameraSettingDigital.Location = New Point(grpSelectSet.Left, grpSelectSet.Bottom + 5)
@@ -69,7 +69,7 @@ Partial Public Class NormalForm
         UnitDataN("operateSamplingNo") = -1
 
         'CAD図形　図形描画データ数を１に設定
-        figSetArea.DataIdentNum_Figure = 0
+        figSetArea.DataIdentNum_Figure = FIGURE_MODEL
 
         figSetArea.DeleteDisable = True
         figSetArea.SwitchEditMode()
@@ -171,7 +171,7 @@ Partial Public Class NormalForm
         UnitDataN("operateSamplingNo") = -1
 
         'CAD図形　図形描画データ数を２に設定
-        figSetArea.DataIdentNum_Figure = 1
+        figSetArea.DataIdentNum_Figure = FIGURE_REGION
         figSetArea.DeleteDisable = True
         figSetArea.SwitchEditMode()
 
@@ -185,7 +185,7 @@ Partial Public Class NormalForm
 
         Dim lngFigData(6) As Integer
         Dim iArea As Integer
-        Call GetUnitFigure(0, iArea, lngFigData)
+        Call GetUnitFigure(FIGURE_MODEL, iArea, lngFigData)
 
         If lngFigData(0) > 65536 Then
             ' Disabling at 9 rows caps the list at 9 points taken through this button.

@@ -154,7 +154,7 @@ Partial Public Class NormalForm
         btnCancel.Location = New Point(287, 659)
 
         '再追加
-        If (tabIndex = 3) Then
+        If (tabIndex = FNO_WHITEBALANCEX) Then
             ' figSetArea is re-added only for tab index 3, so it is not carried to other pages.
             tcNormal2.TabPages.Item(tabIndex).Controls.Add(figSetArea)
         End If
