@@ -400,7 +400,7 @@ Partial Public Class MainWindow
             ' A position counts as visible if the window's top is above the screen bottom less 10
             ' pixels and below the top less the caption height, and its left edge lies between -w
             ' and the right edge. For a screen 0..1920 wide and w=300, x from -300 to 1919 passes.
-            If (y < scr.Bounds.Bottom - HTLEFT And y > scr.Bounds.Top - SystemInformation.CaptionHeight And x < scr.Bounds.Right And x >= scr.Bounds.Left - w) Then
+            If (y < scr.Bounds.Bottom - 10 And y > scr.Bounds.Top - SystemInformation.CaptionHeight And x < scr.Bounds.Right And x >= scr.Bounds.Left - w) Then
                 view = True
             End If
         Next

@@ -62,7 +62,7 @@ Partial Public Class MainWindow
             ' The saved position is kept only if the top edge lies within a screen vertically and
             ' part of the width overlaps it. For example, with a screen from 0 to 1920 and
             ' winWidth 800, pos_x from -800 to 1919 passes.
-            If pos_y < b.Bottom - HTLEFT And pos_y > b.Top - SystemInformation.CaptionHeight And pos_x < b.Right And pos_x >= b.Left - winWidth Then
+            If pos_y < b.Bottom - 10 And pos_y > b.Top - SystemInformation.CaptionHeight And pos_x < b.Right And pos_x >= b.Left - winWidth Then
                 validated = True
             End If
         Next
@@ -437,12 +437,12 @@ Partial Public Class MainWindow
         items.Insert(8, MenuLayoutSettingToolStripMenuItem) '  Layout setting
         items.Insert(9, ToolStripSeparator3)
         If viewAddMDISecondMenu Then
-            items.Insert(HTLEFT, MenuAddMDIWindowToolStripMenuItem) ' 追加メニュー
+            items.Insert(10, MenuAddMDIWindowToolStripMenuItem) ' 追加メニュー
         Else
-            items.Insert(HTLEFT, tsmiAddMDIWindow) ' 追加メニュー
+            items.Insert(10, tsmiAddMDIWindow) ' 追加メニュー
         End If
-        items.Insert(HTRIGHT, MenuMDIWindowListToolStripMenuItem) ' MDIウィンドウ
-        items.Insert(HTTOP, ToolStripSeparator4)
+        items.Insert(11, MenuMDIWindowListToolStripMenuItem) ' MDIウィンドウ
+        items.Insert(12, ToolStripSeparator4)
 
         items = Nothing
     End Sub
