@@ -56,7 +56,7 @@ Public Class LayoutCreateForm
 
             Dim layoutTitle As String = Me.GetText("Layout")
             Dim strTitle As String = ""
-            For ii As Integer = 0 To 127
+            For ii As Integer = 0 To LAYOUT_NO_MAX
                 Dim ls As LayoutSetting = New LayoutSetting(ii)
                 ' A missing state reads as -2; any state other than Enabled offers the slot as
                 ' free.

@@ -24,7 +24,7 @@ Public Class LayoutManagerForm
     ''' <summary>
     ''' This holds 128 entries, one per slot index 0 to 127.
     ''' </summary>
-    Private strLayoutName(127) As String
+    Private strLayoutName(LAYOUT_NO_MAX) As String
 
     ''' <summary>
     ''' -1 means nothing is copied.
@@ -453,7 +453,7 @@ Public Class LayoutManagerForm
         strTmp = GetText("MenuOpen")
 
         ' Covers all 128 slots, 0 to 127, and lists only those whose state is Enabled.
-        For Cnt As Integer = 0 To 127 Step 1
+        For Cnt As Integer = 0 To LAYOUT_NO_MAX Step 1
             Dim layoutSetting As New LayoutSetting(Cnt)
             If FZ_SharedClass.LayoutProperty(Cnt).State = FZ_SharedClass.LayoutState.Enabled Then
                 Item = Nothing
@@ -1242,7 +1242,7 @@ Public Class LayoutManagerForm
         Dim result As DialogResult = FZ_SharedClass.ShowMsg(strTitle, strText, ConfirmForm.BUTTON_TYPE.YES_NO, False)
         If result = Windows.Forms.DialogResult.Yes Then
             '   0から8はクリア、それ以外は削除
-            For cnt As Integer = 0 To 127 Step 1
+            For cnt As Integer = 0 To LAYOUT_NO_MAX Step 1
                 ' Slots 0 to 8 keep existing and are reset. An error stops the loop there, leaving
                 ' earlier slots already reset.
                 If cnt < 9 Then

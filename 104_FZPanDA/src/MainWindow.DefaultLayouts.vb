@@ -23,7 +23,7 @@ Partial Public Class MainWindow
 
         ' Window setting is written and the client setting cleared before this load. The client
         ' setting is then rebuilt from the panel size the load produced, so this order must stay.
-        Me.LoadWindowSetting(layout, 3)
+        Me.LoadWindowSetting(layout, LWS_Bounds)
         FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "Layout" & layout & "_ClientSetting", "0\0\" & Me.pnlDisplay.ClientSize.Width & "\" & Me.pnlDisplay.ClientSize.Height & "\" & lock.ToString & "\" & _noTitleBar.ToString)
 
         Dim BorderWidth As Integer = 0
@@ -78,7 +78,7 @@ Partial Public Class MainWindow
         Me.NoTitleBar = False
         MenuStripMain.Visible = False
 
-        Me.LoadWindowSetting(layout, 3)
+        Me.LoadWindowSetting(layout, LWS_Bounds)
         ' Lock and title-bar flags are written as literal False here, not taken from the fields.
         FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "Layout" & layout & "_ClientSetting", "0\0\" & Me.pnlDisplay.ClientSize.Width & "\" & Me.pnlDisplay.ClientSize.Height & "\" & "False\False")
 
@@ -130,7 +130,7 @@ Partial Public Class MainWindow
 
         Me.MenuStripMain.Visible = False
 
-        Me.LoadWindowSetting(layout, 3)
+        Me.LoadWindowSetting(layout, LWS_Bounds)
         FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "Layout" & layout & "_ClientSetting", "0\0\" & Me.pnlDisplay.ClientSize.Width & "\" & Me.pnlDisplay.ClientSize.Height & "\" & "False\False")
 
         Dim BorderWidth As Integer = 0
@@ -175,7 +175,7 @@ Partial Public Class MainWindow
 
         MenuStripMain.Visible = False
 
-        Me.LoadWindowSetting(layout, 3)
+        Me.LoadWindowSetting(layout, LWS_Bounds)
         FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "Layout" & layout & "_ClientSetting", "0\0\" & Me.pnlDisplay.ClientSize.Width & "\" & Me.pnlDisplay.ClientSize.Height & "\" & "False\False")
 
         Dim BorderWidth As Integer = 0
@@ -218,7 +218,7 @@ Partial Public Class MainWindow
         lock = False
         Me.NoTitleBar = False
 
-        Me.LoadWindowSetting(layout, 3)
+        Me.LoadWindowSetting(layout, LWS_Bounds)
         FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "Layout" & layout & "_ClientSetting", "0\0\" & Me.pnlDisplay.ClientSize.Width & "\" & Me.pnlDisplay.ClientSize.Height & "\" & lock.ToString & "\" & _noTitleBar.ToString)
 
         Dim BorderWidth As Integer = 0
@@ -264,7 +264,7 @@ Partial Public Class MainWindow
         lock = False
         Me.NoTitleBar = False
 
-        Me.LoadWindowSetting(layout, 3)
+        Me.LoadWindowSetting(layout, LWS_Bounds)
         FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "Layout" & layout & "_ClientSetting", "0\0\" & Me.pnlDisplay.ClientSize.Width & "\" & Me.pnlDisplay.ClientSize.Height & "\" & lock.ToString & "\" & _noTitleBar.ToString)
 
         Dim BorderWidth As Integer = 0

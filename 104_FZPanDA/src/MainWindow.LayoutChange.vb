@@ -600,7 +600,7 @@ Partial Public Class MainWindow
     End Sub
     Public Sub ReloadLayoutProperty()
         ' Covers layouts 0 to 127 inclusive. LayoutMax (128) is never reloaded here.
-        For i As Integer = 0 To LWS_AllSettings
+        For i As Integer = 0 To LAYOUT_NO_MAX
             Dim crntLayoutSetting As New LayoutSetting(i)
             ' Only when the title read returns 0 are the other properties refreshed. Otherwise
             ' LayoutProperty(i) keeps its earlier values.

@@ -706,7 +706,7 @@ Partial Public Class MainWindow
                     MyBase.WndProc(m)
                     Select Case m.Result.ToInt32
                         'HTLEFT, HTRIGHT, HTTOP, HTTOPLEFT, HTTOPRIGHT, HTBOTTOM, HTBOTTOMLEFT, HTBOTTOMRIGHT
-                        Case 10, 11, 12, 13, 14, 15, 16, 17
+                        Case HTLEFT, HTRIGHT, HTTOP, HTTOPLEFT, HTTOPRIGHT, HTBOTTOM, HTBOTTOMLEFT, HTBOTTOMRIGHT
                             '境界線に代替処理
                             m.Result = New IntPtr(HTBORDER)
                     End Select
@@ -768,7 +768,7 @@ Partial Public Class MainWindow
             SetFormBorderStyle(Windows.Forms.FormBorderStyle.Sizable)
             ' On exit the border is restored first, then the bounds saved when entering full
             ' screen are loaded back.
-            LoadWindowSetting(LayoutNo, 3)
+            LoadWindowSetting(LayoutNo, LWS_Bounds)
             maxim = False
         End If
     End Sub
@@ -814,31 +814,31 @@ Partial Public Class MainWindow
         ' the stored string stays positional. For example, &H7F gives
         ' "Left\Top\Width\Height\menu\maxim\controlBox", while 5 (bits 1 and 4) gives only
         ' "Left\Top" because bit 2 is missing.
-        If ((setting And 1) <> 0 AndAlso _
+        If ((setting And LWS_Location) <> 0 AndAlso _
              flg <> False) Then
             data = data & Me.Left.ToString & "\" & Me.Top.ToString
         Else
             flg = False
         End If
-        If ((setting And 2) <> 0 AndAlso _
+        If ((setting And LWS_Size) <> 0 AndAlso _
              flg <> False) Then
             data = data & "\" & Me.Width.ToString & "\" & Me.Height.ToString
         Else
             flg = False
         End If
-        If ((setting And 4) <> 0 AndAlso _
+        If ((setting And LWS_Menu) <> 0 AndAlso _
              flg <> False) Then
             data = data & "\" & menuVisible.ToString
         Else
             flg = False
         End If
-        If ((setting And 8) <> 0 AndAlso _
+        If ((setting And LWS_Maxim) <> 0 AndAlso _
              flg <> False) Then
             data = data & "\" & maximMode.ToString
         Else
             flg = False
         End If
-        If ((setting And 16) <> 0 AndAlso _
+        If ((setting And LWS_ControlBox) <> 0 AndAlso _
             flg <> False) Then
             data = data & "\" & controlBoxVisible.ToString
         Else
@@ -850,19 +850,19 @@ Partial Public Class MainWindow
         ' The client string uses only bits 1, 2, 32 and 64, in that order. Bits 4, 8 and 16 do not
         ' affect it, e.g. &H7F gives "0\0\W\H\lock\noTitle".
         flg = True
-        If ((setting And 1) <> 0 AndAlso _
+        If ((setting And LWS_Location) <> 0 AndAlso _
              flg <> False) Then
             data2 = data2 & "0\0"
         Else
             flg = False
         End If
-        If ((setting And 2) <> 0 AndAlso _
+        If ((setting And LWS_Size) <> 0 AndAlso _
              flg <> False) Then
             data2 = data2 & "\" & CStr(pnlDisplay.ClientSize.Width) & "\" & CStr(pnlDisplay.ClientSize.Height)
         Else
             flg = False
         End If
-        If ((setting And 32) <> 0 AndAlso _
+        If ((setting And LWS_Lock) <> 0 AndAlso _
              flg <> False) Then
             data2 = data2 & "\" & lock.ToString
         Else

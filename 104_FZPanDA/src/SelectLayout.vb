@@ -65,7 +65,7 @@ Public Class SelectLayout
         ComboBox1.Items.Clear()
 
         LabelText = ""
-        For LayoutNo = 0 To 127
+        For LayoutNo = 0 To LAYOUT_NO_MAX
             ' Only enabled layouts from 0 to 127 are listed. A layout with an empty title shows
             ' the Layout caption plus its number.
             If LayoutProperty(LayoutNo).State = LayoutState.Enabled Then
