@@ -630,8 +630,8 @@ Partial Public Class MainWindow
                 ' The resolved state and type are written back, so later reads of system data see
                 ' the defaults too.
                 FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "Layout" + i.ToString() + "_State", CInt(layoutStateValue))
-                FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "Layout" + i.ToString() + "_Type", CInt(layoutTypeValue))
-                FZ_SharedClass.LayoutProperty(i).State = CType((layoutStateValue), FZ_SharedClass.LayoutState)
+                FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "Layout" + i.ToString() + "_Type", layoutTypeValue)
+                FZ_SharedClass.LayoutProperty(i).State = (layoutStateValue)
                 FZ_SharedClass.LayoutProperty(i).Type = CType((layoutTypeValue), FZ_SharedClass.LayoutType)
             End If
         Next
