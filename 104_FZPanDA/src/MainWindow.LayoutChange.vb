@@ -400,7 +400,7 @@ Partial Public Class MainWindow
             ' A position counts as visible if the window's top is above the screen bottom less 10
             ' pixels and below the top less the caption height, and its left edge lies between -w
             ' and the right edge. For a screen 0..1920 wide and w=300, x from -300 to 1919 passes.
-            If (y < scr.Bounds.Bottom - HTLEFT And y > scr.Bounds.Top - SystemInformation.CaptionHeight And x < scr.Bounds.Right And x >= scr.Bounds.Left - w) Then
+            If (y < scr.Bounds.Bottom - 10 And y > scr.Bounds.Top - SystemInformation.CaptionHeight And x < scr.Bounds.Right And x >= scr.Bounds.Left - w) Then
                 view = True
             End If
         Next
@@ -600,7 +600,7 @@ Partial Public Class MainWindow
     End Sub
     Public Sub ReloadLayoutProperty()
         ' Covers layouts 0 to 127 inclusive. LayoutMax (128) is never reloaded here.
-        For i As Integer = 0 To LWS_AllSettings
+        For i As Integer = 0 To LAYOUT_NO_MAX
             Dim crntLayoutSetting As New LayoutSetting(i)
             ' Only when the title read returns 0 are the other properties refreshed. Otherwise
             ' LayoutProperty(i) keeps its earlier values.
@@ -630,8 +630,8 @@ Partial Public Class MainWindow
                 ' The resolved state and type are written back, so later reads of system data see
                 ' the defaults too.
                 FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "Layout" + i.ToString() + "_State", CInt(layoutStateValue))
-                FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "Layout" + i.ToString() + "_Type", CInt(layoutTypeValue))
-                FZ_SharedClass.LayoutProperty(i).State = CType((layoutStateValue), FZ_SharedClass.LayoutState)
+                FZ_FormBase.FZ_FormBase.SetSystemData("PanDA", "Layout" + i.ToString() + "_Type", layoutTypeValue)
+                FZ_SharedClass.LayoutProperty(i).State = (layoutStateValue)
                 FZ_SharedClass.LayoutProperty(i).Type = CType((layoutTypeValue), FZ_SharedClass.LayoutType)
             End If
         Next
