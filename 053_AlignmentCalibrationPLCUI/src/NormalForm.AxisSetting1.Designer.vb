@@ -51,7 +51,7 @@ Partial Public Class NormalForm
         Me.lblRotPolarVal2.Name = "lblRotPolarVal2"
         Me.lblRotPolarVal2.PasswordChar = ChrW(0)
         Me.lblRotPolarVal2.RefreshWindow = Nothing
-        Me.lblRotPolarVal2.Size = New System.Drawing.Size(PARALLEL_MAX, 19)
+        Me.lblRotPolarVal2.Size = New System.Drawing.Size(100, 19)
         Me.lblRotPolarVal2.StopChangeEvent = True
         Me.lblRotPolarVal2.TabIndex = 41
         Me.lblRotPolarVal2.Text = "回転極性 ："
@@ -182,7 +182,7 @@ Partial Public Class NormalForm
         Me.lblRotPolarVal4.Name = "lblRotPolarVal4"
         Me.lblRotPolarVal4.PasswordChar = ChrW(0)
         Me.lblRotPolarVal4.RefreshWindow = Nothing
-        Me.lblRotPolarVal4.Size = New System.Drawing.Size(PARALLEL_MAX, 19)
+        Me.lblRotPolarVal4.Size = New System.Drawing.Size(100, 19)
         Me.lblRotPolarVal4.StopChangeEvent = True
         Me.lblRotPolarVal4.TabIndex = 55
         Me.lblRotPolarVal4.Text = "回転極性 ："
@@ -686,7 +686,7 @@ Partial Public Class NormalForm
         Me.lblCenterYValue1.DataIdent = ""
         Me.lblCenterYValue1.DataType = FZ_CustomControl.DATATYPE.S_Bool
         Me.lblCenterYValue1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblCenterYValue1.Location = New System.Drawing.Point(395, PARALLEL_MAX)
+        Me.lblCenterYValue1.Location = New System.Drawing.Point(395, 100)
         Me.lblCenterYValue1.Name = "lblCenterYValue1"
         Me.lblCenterYValue1.PasswordChar = ChrW(0)
         Me.lblCenterYValue1.RefreshWindow = Nothing
@@ -704,7 +704,7 @@ Partial Public Class NormalForm
         Me.lblRotCenterY1.DataIdent = ""
         Me.lblRotCenterY1.DataType = FZ_CustomControl.DATATYPE.S_Bool
         Me.lblRotCenterY1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblRotCenterY1.Location = New System.Drawing.Point(260, PARALLEL_MAX)
+        Me.lblRotCenterY1.Location = New System.Drawing.Point(260, 100)
         Me.lblRotCenterY1.Name = "lblRotCenterY1"
         Me.lblRotCenterY1.PasswordChar = ChrW(0)
         Me.lblRotCenterY1.RefreshWindow = Nothing
@@ -740,7 +740,7 @@ Partial Public Class NormalForm
         Me.lblRotCenterX1.DataIdent = ""
         Me.lblRotCenterX1.DataType = FZ_CustomControl.DATATYPE.S_Bool
         Me.lblRotCenterX1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblRotCenterX1.Location = New System.Drawing.Point(15, PARALLEL_MAX)
+        Me.lblRotCenterX1.Location = New System.Drawing.Point(15, 100)
         Me.lblRotCenterX1.Name = "lblRotCenterX1"
         Me.lblRotCenterX1.PasswordChar = ChrW(0)
         Me.lblRotCenterX1.RefreshWindow = Nothing

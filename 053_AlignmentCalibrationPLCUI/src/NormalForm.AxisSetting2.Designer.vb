@@ -154,7 +154,7 @@ Partial Class NormalForm
         Me.lblCenterXValue1.DataIdent = ""
         Me.lblCenterXValue1.DataType = FZ_CustomControl.DATATYPE.VALUE
         Me.lblCenterXValue1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblCenterXValue1.Location = New System.Drawing.Point(154, PARALLEL_MAX)
+        Me.lblCenterXValue1.Location = New System.Drawing.Point(154, 100)
         Me.lblCenterXValue1.Name = "lblCenterXValue1"
         Me.lblCenterXValue1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblCenterXValue1.RefreshWindow = Nothing
@@ -253,7 +253,7 @@ Partial Class NormalForm
         Me.lblRotPolarVal5.Name = "lblRotPolarVal5"
         Me.lblRotPolarVal5.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblRotPolarVal5.RefreshWindow = Nothing
-        Me.lblRotPolarVal5.Size = New System.Drawing.Size(PARALLEL_MAX, 19)
+        Me.lblRotPolarVal5.Size = New System.Drawing.Size(100, 19)
         Me.lblRotPolarVal5.StopChangeEvent = True
         Me.lblRotPolarVal5.TabIndex = 55
         Me.lblRotPolarVal5.Text = "回転極性 ："
@@ -499,7 +499,7 @@ Partial Class NormalForm
         Me.lblTH4_2.DataIdent = ""
         Me.lblTH4_2.DataType = FZ_CustomControl.DATATYPE.VALUE
         Me.lblTH4_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblTH4_2.Location = New System.Drawing.Point(260, PARALLEL_MAX)
+        Me.lblTH4_2.Location = New System.Drawing.Point(260, 100)
         Me.lblTH4_2.Name = "lblTH4_2"
         Me.lblTH4_2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblTH4_2.RefreshWindow = Nothing
@@ -535,7 +535,7 @@ Partial Class NormalForm
         Me.lblR4_2.DataIdent = ""
         Me.lblR4_2.DataType = FZ_CustomControl.DATATYPE.VALUE
         Me.lblR4_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblR4_2.Location = New System.Drawing.Point(15, PARALLEL_MAX)
+        Me.lblR4_2.Location = New System.Drawing.Point(15, 100)
         Me.lblR4_2.Name = "lblR4_2"
         Me.lblR4_2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblR4_2.RefreshWindow = Nothing
@@ -697,7 +697,7 @@ Partial Class NormalForm
         Me.lblTH4Value2.DataIdent = ""
         Me.lblTH4Value2.DataType = FZ_CustomControl.DATATYPE.VALUE
         Me.lblTH4Value2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblTH4Value2.Location = New System.Drawing.Point(351, PARALLEL_MAX)
+        Me.lblTH4Value2.Location = New System.Drawing.Point(351, 100)
         Me.lblTH4Value2.Name = "lblTH4Value2"
         Me.lblTH4Value2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblTH4Value2.RefreshWindow = Nothing

@@ -23,7 +23,7 @@ Partial Public Class NormalForm
         Me.valParaNum.DataType = FZ_CustomControl.DATATYPE.TYPE_REAL
         Me.valParaNum.DecimalDigits = 0
         Me.valParaNum.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.valParaNum.Interval = PARALLEL_MAX
+        Me.valParaNum.Interval = 100
         Me.valParaNum.Location = New System.Drawing.Point(234, 24)
         Me.valParaNum.MaxValue = 100.0R
         Me.valParaNum.MinValue = 2.0R
@@ -92,7 +92,7 @@ Partial Public Class NormalForm
         Me.valDataNo.DataType = FZ_CustomControl.DATATYPE.TYPE_BOOL
         Me.valDataNo.DecimalDigits = 0
         Me.valDataNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.valDataNo.Interval = PARALLEL_MAX
+        Me.valDataNo.Interval = 100
         Me.valDataNo.Location = New System.Drawing.Point(170, 25)
         Me.valDataNo.MaxValue = 7.0R
         Me.valDataNo.MinValue = 0.0R
@@ -371,7 +371,7 @@ Partial Public Class NormalForm
         Me.lblDataA.Name = "lblDataA"
         Me.lblDataA.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDataA.RefreshWindow = Nothing
-        Me.lblDataA.Size = New System.Drawing.Size(PARALLEL_MAX, 20)
+        Me.lblDataA.Size = New System.Drawing.Size(100, 20)
         Me.lblDataA.StopChangeEvent = True
         Me.lblDataA.TabIndex = 16
         Me.lblDataA.Text = "1.000000"
@@ -435,7 +435,7 @@ Partial Public Class NormalForm
         Me.lblDataAngleXY.Name = "lblDataAngleXY"
         Me.lblDataAngleXY.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDataAngleXY.RefreshWindow = Nothing
-        Me.lblDataAngleXY.Size = New System.Drawing.Size(PARALLEL_MAX, 20)
+        Me.lblDataAngleXY.Size = New System.Drawing.Size(100, 20)
         Me.lblDataAngleXY.StopChangeEvent = True
         Me.lblDataAngleXY.TabIndex = 47
         Me.lblDataAngleXY.Text = "0.000000"
@@ -453,7 +453,7 @@ Partial Public Class NormalForm
         Me.lblDataAngleX.Name = "lblDataAngleX"
         Me.lblDataAngleX.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDataAngleX.RefreshWindow = Nothing
-        Me.lblDataAngleX.Size = New System.Drawing.Size(PARALLEL_MAX, 20)
+        Me.lblDataAngleX.Size = New System.Drawing.Size(100, 20)
         Me.lblDataAngleX.StopChangeEvent = True
         Me.lblDataAngleX.TabIndex = 45
         Me.lblDataAngleX.Text = "1.000000"
@@ -471,7 +471,7 @@ Partial Public Class NormalForm
         Me.lblDataAngleY.Name = "lblDataAngleY"
         Me.lblDataAngleY.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDataAngleY.RefreshWindow = Nothing
-        Me.lblDataAngleY.Size = New System.Drawing.Size(PARALLEL_MAX, 20)
+        Me.lblDataAngleY.Size = New System.Drawing.Size(100, 20)
         Me.lblDataAngleY.StopChangeEvent = True
         Me.lblDataAngleY.TabIndex = 46
         Me.lblDataAngleY.Text = "0.000000"
@@ -543,7 +543,7 @@ Partial Public Class NormalForm
         Me.lblDataF.Name = "lblDataF"
         Me.lblDataF.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDataF.RefreshWindow = Nothing
-        Me.lblDataF.Size = New System.Drawing.Size(PARALLEL_MAX, 20)
+        Me.lblDataF.Size = New System.Drawing.Size(100, 20)
         Me.lblDataF.StopChangeEvent = True
         Me.lblDataF.TabIndex = 41
         Me.lblDataF.Text = "0.000000"
@@ -561,7 +561,7 @@ Partial Public Class NormalForm
         Me.lblDataD.Name = "lblDataD"
         Me.lblDataD.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDataD.RefreshWindow = Nothing
-        Me.lblDataD.Size = New System.Drawing.Size(PARALLEL_MAX, 20)
+        Me.lblDataD.Size = New System.Drawing.Size(100, 20)
         Me.lblDataD.StopChangeEvent = True
         Me.lblDataD.TabIndex = 39
         Me.lblDataD.Text = "1.000000"
@@ -579,7 +579,7 @@ Partial Public Class NormalForm
         Me.lblDataE.Name = "lblDataE"
         Me.lblDataE.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDataE.RefreshWindow = Nothing
-        Me.lblDataE.Size = New System.Drawing.Size(PARALLEL_MAX, 20)
+        Me.lblDataE.Size = New System.Drawing.Size(100, 20)
         Me.lblDataE.StopChangeEvent = True
         Me.lblDataE.TabIndex = 40
         Me.lblDataE.Text = "0.000000"
@@ -651,7 +651,7 @@ Partial Public Class NormalForm
         Me.lblDataCenterY.Name = "lblDataCenterY"
         Me.lblDataCenterY.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDataCenterY.RefreshWindow = Nothing
-        Me.lblDataCenterY.Size = New System.Drawing.Size(PARALLEL_MAX, 20)
+        Me.lblDataCenterY.Size = New System.Drawing.Size(100, 20)
         Me.lblDataCenterY.StopChangeEvent = True
         Me.lblDataCenterY.TabIndex = 35
         Me.lblDataCenterY.Text = "0.000000"
@@ -669,7 +669,7 @@ Partial Public Class NormalForm
         Me.lblCenterY.Name = "lblCenterY"
         Me.lblCenterY.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblCenterY.RefreshWindow = Nothing
-        Me.lblCenterY.Size = New System.Drawing.Size(PARALLEL_MAX, 20)
+        Me.lblCenterY.Size = New System.Drawing.Size(100, 20)
         Me.lblCenterY.StopChangeEvent = True
         Me.lblCenterY.TabIndex = 34
         Me.lblCenterY.Text = "原点Y："
@@ -687,7 +687,7 @@ Partial Public Class NormalForm
         Me.lblDataCenterX.Name = "lblDataCenterX"
         Me.lblDataCenterX.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDataCenterX.RefreshWindow = Nothing
-        Me.lblDataCenterX.Size = New System.Drawing.Size(PARALLEL_MAX, 20)
+        Me.lblDataCenterX.Size = New System.Drawing.Size(100, 20)
         Me.lblDataCenterX.StopChangeEvent = True
         Me.lblDataCenterX.TabIndex = 30
         Me.lblDataCenterX.Text = "0.000000"
@@ -705,7 +705,7 @@ Partial Public Class NormalForm
         Me.lblDataScaleX.Name = "lblDataScaleX"
         Me.lblDataScaleX.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDataScaleX.RefreshWindow = Nothing
-        Me.lblDataScaleX.Size = New System.Drawing.Size(PARALLEL_MAX, 20)
+        Me.lblDataScaleX.Size = New System.Drawing.Size(100, 20)
         Me.lblDataScaleX.StopChangeEvent = True
         Me.lblDataScaleX.TabIndex = 28
         Me.lblDataScaleX.Text = "1.000000"
@@ -723,7 +723,7 @@ Partial Public Class NormalForm
         Me.lblDataScaleY.Name = "lblDataScaleY"
         Me.lblDataScaleY.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDataScaleY.RefreshWindow = Nothing
-        Me.lblDataScaleY.Size = New System.Drawing.Size(PARALLEL_MAX, 20)
+        Me.lblDataScaleY.Size = New System.Drawing.Size(100, 20)
     End Sub
 
 End Class

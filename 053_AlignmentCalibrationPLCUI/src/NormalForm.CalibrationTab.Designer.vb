@@ -337,7 +337,7 @@ Partial Public Class NormalForm
         Me.lblJudgeCondition.RefreshWindow = Nothing
         Me.lblJudgeCondition.Size = New System.Drawing.Size(280, 15)
         Me.lblJudgeCondition.StopChangeEvent = True
-        Me.lblJudgeCondition.TabIndex = PARALLEL_MAX
+        Me.lblJudgeCondition.TabIndex = 100
         Me.lblJudgeCondition.Text = "判定条件 :"
         Me.lblJudgeCondition.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblJudgeCondition.TextIdent = "lblJudgeCondition"
@@ -551,7 +551,7 @@ Partial Public Class NormalForm
         Me.valDistanceY.DecimalDigits = 4
         Me.valDistanceY.Enabled = False
         Me.valDistanceY.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.valDistanceY.Interval = PARALLEL_MAX
+        Me.valDistanceY.Interval = 100
         Me.valDistanceY.Location = New System.Drawing.Point(324, 480)
         Me.valDistanceY.MaxValue = 99999.9999R
         Me.valDistanceY.MinValue = -99999.9999R
@@ -576,7 +576,7 @@ Partial Public Class NormalForm
         Me.valTheta.DecimalDigits = 4
         Me.valTheta.Enabled = False
         Me.valTheta.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.valTheta.Interval = PARALLEL_MAX
+        Me.valTheta.Interval = 100
         Me.valTheta.Location = New System.Drawing.Point(524, 480)
         Me.valTheta.MaxValue = 180.0R
         Me.valTheta.MinValue = -180.0R
@@ -601,7 +601,7 @@ Partial Public Class NormalForm
         Me.valDistanceX.DecimalDigits = 4
         Me.valDistanceX.Enabled = False
         Me.valDistanceX.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.valDistanceX.Interval = PARALLEL_MAX
+        Me.valDistanceX.Interval = 100
         Me.valDistanceX.Location = New System.Drawing.Point(124, 480)
         Me.valDistanceX.MaxValue = 99999.9999R
         Me.valDistanceX.MinValue = -99999.9999R
@@ -761,7 +761,7 @@ Partial Public Class NormalForm
         Me.valRotNum.DataType = FZ_CustomControl.DATATYPE.Single
         Me.valRotNum.DecimalDigits = 0
         Me.valRotNum.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.valRotNum.Interval = PARALLEL_MAX
+        Me.valRotNum.Interval = 100
         Me.valRotNum.Location = New System.Drawing.Point(234, 55)
         Me.valRotNum.MaxValue = 100.0R
         Me.valRotNum.MinValue = 2.0R

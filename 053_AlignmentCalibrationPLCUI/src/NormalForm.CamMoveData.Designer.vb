@@ -101,7 +101,7 @@ Partial Public Class NormalForm
         Me.lblRotPolarVal8.Name = "lblRotPolarVal8"
         Me.lblRotPolarVal8.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblRotPolarVal8.RefreshWindow = Nothing
-        Me.lblRotPolarVal8.Size = New System.Drawing.Size(PARALLEL_MAX, 19)
+        Me.lblRotPolarVal8.Size = New System.Drawing.Size(100, 19)
         Me.lblRotPolarVal8.StopChangeEvent = True
         Me.lblRotPolarVal8.TabIndex = 41
         Me.lblRotPolarVal8.Text = "回転極性 ："
@@ -203,7 +203,7 @@ Partial Public Class NormalForm
         Me.lblMoveXL.RefreshWindow = Nothing
         Me.lblMoveXL.Size = New System.Drawing.Size(130, 19)
         Me.lblMoveXL.StopChangeEvent = True
-        Me.lblMoveXL.TabIndex = PARALLEL_MAX
+        Me.lblMoveXL.TabIndex = 100
         Me.lblMoveXL.Text = "移動軸 ："
         Me.lblMoveXL.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblMoveXL.TextIdent = "lblMoveAxis"
@@ -397,7 +397,7 @@ Partial Public Class NormalForm
         Me.lblRotPolarVal7.Name = "lblRotPolarVal7"
         Me.lblRotPolarVal7.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblRotPolarVal7.RefreshWindow = Nothing
-        Me.lblRotPolarVal7.Size = New System.Drawing.Size(PARALLEL_MAX, 19)
+        Me.lblRotPolarVal7.Size = New System.Drawing.Size(100, 19)
         Me.lblRotPolarVal7.StopChangeEvent = True
         Me.lblRotPolarVal7.TabIndex = 51
         Me.lblRotPolarVal7.Text = "回転極性 ："
@@ -506,7 +506,7 @@ Partial Public Class NormalForm
         Me.lblThetaTypeXYL.DataIdent = ""
         Me.lblThetaTypeXYL.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_NONE
         Me.lblThetaTypeXYL.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblThetaTypeXYL.Location = New System.Drawing.Point(267, PARALLEL_MAX)
+        Me.lblThetaTypeXYL.Location = New System.Drawing.Point(267, 100)
         Me.lblThetaTypeXYL.Name = "lblThetaTypeXYL"
         Me.lblThetaTypeXYL.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblThetaTypeXYL.RefreshWindow = Nothing
@@ -524,7 +524,7 @@ Partial Public Class NormalForm
         Me.lblThetaKindXYL.DataIdent = ""
         Me.lblThetaKindXYL.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_NONE
         Me.lblThetaKindXYL.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblThetaKindXYL.Location = New System.Drawing.Point(15, PARALLEL_MAX)
+        Me.lblThetaKindXYL.Location = New System.Drawing.Point(15, 100)
         Me.lblThetaKindXYL.Name = "lblThetaKindXYL"
         Me.lblThetaKindXYL.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblThetaKindXYL.RefreshWindow = Nothing
@@ -564,7 +564,7 @@ Partial Public Class NormalForm
         Me.lblRotPolarVal3.Name = "lblRotPolarVal3"
         Me.lblRotPolarVal3.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblRotPolarVal3.RefreshWindow = Nothing
-        Me.lblRotPolarVal3.Size = New System.Drawing.Size(PARALLEL_MAX, 19)
+        Me.lblRotPolarVal3.Size = New System.Drawing.Size(100, 19)
         Me.lblRotPolarVal3.StopChangeEvent = True
         Me.lblRotPolarVal3.TabIndex = 51
         Me.lblRotPolarVal3.Text = "回転極性 ："
@@ -618,7 +618,7 @@ Partial Public Class NormalForm
         Me.grpParam1.Location = New System.Drawing.Point(15, 125)
         Me.grpParam1.Name = "grpParam1"
         Me.grpParam1.Size = New System.Drawing.Size(507, 57)
-        Me.grpParam1.TabIndex = PARALLEL_MAX
+        Me.grpParam1.TabIndex = 100
         Me.grpParam1.TextIdent = "grpParam"
         Me.grpParam1.TitleColor = System.Drawing.SystemColors.WindowText
         Me.grpParam1.TitleFont = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
@@ -724,7 +724,7 @@ Partial Public Class NormalForm
         Me.lblThetaTypeXYT.DataIdent = ""
         Me.lblThetaTypeXYT.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_NONE
         Me.lblThetaTypeXYT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblThetaTypeXYT.Location = New System.Drawing.Point(193, PARALLEL_MAX)
+        Me.lblThetaTypeXYT.Location = New System.Drawing.Point(193, 100)
         Me.lblThetaTypeXYT.Name = "lblThetaTypeXYT"
         Me.lblThetaTypeXYT.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblThetaTypeXYT.RefreshWindow = Nothing
@@ -742,7 +742,7 @@ Partial Public Class NormalForm
         Me.lblThetaKindXYT.DataIdent = ""
         Me.lblThetaKindXYT.DataType = FZ_CustomControl.DATATYPE.DATA_TYPE_NONE
         Me.lblThetaKindXYT.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblThetaKindXYT.Location = New System.Drawing.Point(15, PARALLEL_MAX)
+        Me.lblThetaKindXYT.Location = New System.Drawing.Point(15, 100)
     End Sub
 
 

@@ -26,7 +26,7 @@ Partial Class NormalForm
         Me.lblCenterX.Name = "lblCenterX"
         Me.lblCenterX.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblCenterX.RefreshWindow = Nothing
-        Me.lblCenterX.Size = New System.Drawing.Size(PARALLEL_MAX, 20)
+        Me.lblCenterX.Size = New System.Drawing.Size(100, 20)
         Me.lblCenterX.StopChangeEvent = True
         Me.lblCenterX.TabIndex = 24
         Me.lblCenterX.Text = "原点X："
@@ -44,7 +44,7 @@ Partial Class NormalForm
         Me.lblScaleX.Name = "lblScaleX"
         Me.lblScaleX.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblScaleX.RefreshWindow = Nothing
-        Me.lblScaleX.Size = New System.Drawing.Size(PARALLEL_MAX, 20)
+        Me.lblScaleX.Size = New System.Drawing.Size(100, 20)
         Me.lblScaleX.StopChangeEvent = True
         Me.lblScaleX.TabIndex = 22
         Me.lblScaleX.Text = "X倍率："
@@ -62,7 +62,7 @@ Partial Class NormalForm
         Me.lblScaleY.Name = "lblScaleY"
         Me.lblScaleY.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblScaleY.RefreshWindow = Nothing
-        Me.lblScaleY.Size = New System.Drawing.Size(PARALLEL_MAX, 20)
+        Me.lblScaleY.Size = New System.Drawing.Size(100, 20)
         Me.lblScaleY.StopChangeEvent = True
         Me.lblScaleY.TabIndex = 23
         Me.lblScaleY.Text = "Y倍率："
@@ -80,7 +80,7 @@ Partial Class NormalForm
         Me.lblDataC.Name = "lblDataC"
         Me.lblDataC.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDataC.RefreshWindow = Nothing
-        Me.lblDataC.Size = New System.Drawing.Size(PARALLEL_MAX, 20)
+        Me.lblDataC.Size = New System.Drawing.Size(100, 20)
         Me.lblDataC.StopChangeEvent = True
         Me.lblDataC.TabIndex = 18
         Me.lblDataC.Text = "0.000000"
@@ -98,7 +98,7 @@ Partial Class NormalForm
         Me.lblDataB.Name = "lblDataB"
         Me.lblDataB.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblDataB.RefreshWindow = Nothing
-        Me.lblDataB.Size = New System.Drawing.Size(PARALLEL_MAX, 20)
+        Me.lblDataB.Size = New System.Drawing.Size(100, 20)
         Me.lblDataB.StopChangeEvent = True
         Me.lblDataB.TabIndex = 17
         Me.lblDataB.Text = "0.000000"

@@ -15,7 +15,7 @@ Partial Public Class NormalForm
         Me.lblR4Value2.DataIdent = ""
         Me.lblR4Value2.DataType = CType(0, FZ_CustomControl.DATATYPE)
         Me.lblR4Value2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblR4Value2.Location = New System.Drawing.Point(110, PARALLEL_MAX)
+        Me.lblR4Value2.Location = New System.Drawing.Point(110, 100)
         Me.lblR4Value2.Name = "lblR4Value2"
         Me.lblR4Value2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblR4Value2.RefreshWindow = Nothing
@@ -121,7 +121,7 @@ Partial Public Class NormalForm
         Me.lblRYValue2.DataIdent = ""
         Me.lblRYValue2.DataType = CType(0, FZ_CustomControl.DATATYPE)
         Me.lblRYValue2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblRYValue2.Location = New System.Drawing.Point(351, PARALLEL_MAX)
+        Me.lblRYValue2.Location = New System.Drawing.Point(351, 100)
         Me.lblRYValue2.Name = "lblRYValue2"
         Me.lblRYValue2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblRYValue2.RefreshWindow = Nothing
@@ -151,7 +151,7 @@ Partial Public Class NormalForm
         Me.lblRY2.DataIdent = ""
         Me.lblRY2.DataType = CType(0, FZ_CustomControl.DATATYPE)
         Me.lblRY2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblRY2.Location = New System.Drawing.Point(260, PARALLEL_MAX)
+        Me.lblRY2.Location = New System.Drawing.Point(260, 100)
         Me.lblRY2.Name = "lblRY2"
         Me.lblRY2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblRY2.RefreshWindow = Nothing
@@ -196,7 +196,7 @@ Partial Public Class NormalForm
         Me.lblRX2.DataIdent = ""
         Me.lblRX2.DataType = CType(0, FZ_CustomControl.DATATYPE)
         Me.lblRX2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblRX2.Location = New System.Drawing.Point(15, PARALLEL_MAX)
+        Me.lblRX2.Location = New System.Drawing.Point(15, 100)
         Me.lblRX2.Name = "lblRX2"
         Me.lblRX2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblRX2.RefreshWindow = Nothing
@@ -346,7 +346,7 @@ Partial Public Class NormalForm
         Me.lblRXValue2.DataIdent = ""
         Me.lblRXValue2.DataType = CType(0, FZ_CustomControl.DATATYPE)
         Me.lblRXValue2.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblRXValue2.Location = New System.Drawing.Point(110, PARALLEL_MAX)
+        Me.lblRXValue2.Location = New System.Drawing.Point(110, 100)
         Me.lblRXValue2.Name = "lblRXValue2"
         Me.lblRXValue2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblRXValue2.RefreshWindow = Nothing
@@ -581,7 +581,7 @@ Partial Public Class NormalForm
         Me.lblRotPolarVal6.Name = "lblRotPolarVal6"
         Me.lblRotPolarVal6.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblRotPolarVal6.RefreshWindow = Nothing
-        Me.lblRotPolarVal6.Size = New System.Drawing.Size(PARALLEL_MAX, 19)
+        Me.lblRotPolarVal6.Size = New System.Drawing.Size(100, 19)
         Me.lblRotPolarVal6.StopChangeEvent = True
         Me.lblRotPolarVal6.TabIndex = 51
         Me.lblRotPolarVal6.Text = "回転極性 ："

@@ -437,7 +437,7 @@ Partial Class NormalForm
         Me.lblXYZWPRRotPolarVal.Name = "lblXYZWPRRotPolarVal"
         Me.lblXYZWPRRotPolarVal.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblXYZWPRRotPolarVal.RefreshWindow = Nothing
-        Me.lblXYZWPRRotPolarVal.Size = New System.Drawing.Size(PARALLEL_MAX, 19)
+        Me.lblXYZWPRRotPolarVal.Size = New System.Drawing.Size(100, 19)
         Me.lblXYZWPRRotPolarVal.StopChangeEvent = True
         Me.lblXYZWPRRotPolarVal.TabIndex = 51
         Me.lblXYZWPRRotPolarVal.Text = "回転極性 ："
@@ -529,7 +529,7 @@ Partial Class NormalForm
         Me.lblXYZWPRPoseRotationTypeSetting.RefreshWindow = Nothing
         Me.lblXYZWPRPoseRotationTypeSetting.Size = New System.Drawing.Size(200, 19)
         Me.lblXYZWPRPoseRotationTypeSetting.StopChangeEvent = True
-        Me.lblXYZWPRPoseRotationTypeSetting.TabIndex = PARALLEL_MAX
+        Me.lblXYZWPRPoseRotationTypeSetting.TabIndex = 100
         Me.lblXYZWPRPoseRotationTypeSetting.Text = "ZYXオイラー角"
         Me.lblXYZWPRPoseRotationTypeSetting.TextAlign = System.Drawing.ContentAlignment.TopLeft
         Me.lblXYZWPRPoseRotationTypeSetting.TextIdent = ""
@@ -733,7 +733,7 @@ Partial Class NormalForm
         Me.lblXthCoordinate.DataIdent = ""
         Me.lblXthCoordinate.DataType = FZ_CustomControl.DATATYPE.STRING_DT
         Me.lblXthCoordinate.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblXthCoordinate.Location = New System.Drawing.Point(15, PARALLEL_MAX)
+        Me.lblXthCoordinate.Location = New System.Drawing.Point(15, 100)
         Me.lblXthCoordinate.Name = "lblXthCoordinate"
         Me.lblXthCoordinate.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblXthCoordinate.RefreshWindow = Nothing
@@ -769,7 +769,7 @@ Partial Class NormalForm
         Me.lblXthCoordinateValue.DataIdent = ""
         Me.lblXthCoordinateValue.DataType = FZ_CustomControl.DATATYPE.STRING_DT
         Me.lblXthCoordinateValue.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
-        Me.lblXthCoordinateValue.Location = New System.Drawing.Point(202, PARALLEL_MAX)
+        Me.lblXthCoordinateValue.Location = New System.Drawing.Point(202, 100)
         Me.lblXthCoordinateValue.Name = "lblXthCoordinateValue"
         Me.lblXthCoordinateValue.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
         Me.lblXthCoordinateValue.RefreshWindow = Nothing
