@@ -21,7 +21,7 @@ Public Class OutputDataListView
     ''２．・・・nIndex  取得する情報を示す値
     ''戻り・・・関数が成功すると、取得した値となる
     ''　　　　　途中でエラーが発生した場合は、0 となる
-    <Runtime.InteropServices.DllImport("Win32API.dll")> _
+    <Runtime.InteropServices.DllImport("user32.dll")> _
     Public Shared Function GetWindowLong(ByVal hWnd As IntPtr, ByVal nIndex As Integer) As IntPtr
     End Function
     ''名前・・・ウィンドウのスタイルを変更するAPI
@@ -31,7 +31,7 @@ Public Class OutputDataListView
     ''３．・・・dwNewLong   設定する値を指定する
     ''戻り・・・関数が成功すると、以前のウィンドウのスタイル値が返る
     ''　　　　　途中でエラーが発生した場合は、0 となる
-    <Runtime.InteropServices.DllImport("Win32API.dll")> _
+    <Runtime.InteropServices.DllImport("user32.dll")> _
     Public Shared Function SetWindowLong( _
             ByVal hWnd As IntPtr, ByVal nIndex As Integer, ByVal dwNewLong As IntPtr) As IntPtr
     End Function

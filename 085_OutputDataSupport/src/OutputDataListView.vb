@@ -260,8 +260,8 @@ Partial Public Class OutputDataListView
 
 #Region " Implement Declaration "
     Private Const GWL_STYLE As Integer = -16
-    Declare Function GetWindowLong Lib "Win32API.dll" Alias "GetWindowLong" (ByVal hWnd As IntPtr, ByVal nIndex As Integer) As IntPtr
-    Declare Function SetWindowLong Lib "Win32API.dll" Alias "SetWindowLong" (ByVal hWnd As IntPtr, ByVal nIndex As Integer, ByVal dwNewLong As IntPtr) As IntPtr
+    Declare Function GetWindowLong Lib "user32.dll" Alias "GetWindowLong" (ByVal hWnd As IntPtr, ByVal nIndex As Integer) As IntPtr
+    Declare Function SetWindowLong Lib "user32.dll" Alias "SetWindowLong" (ByVal hWnd As IntPtr, ByVal nIndex As Integer, ByVal dwNewLong As IntPtr) As IntPtr
 #End Region
 
 #Region " Local Variables "

@@ -11,6 +11,8 @@ void DisableProcessWindowsGhosting(void) { }
 int32_t GetSystemMetrics(int32_t index) { return index == 80 ? 1 : 0; }
 
 intptr_t GetWindowLong(intptr_t hwnd, int32_t index) { return 0; }
+/* Setting a window's style has no effect; the previous style, 0, is returned. */
+intptr_t SetWindowLong(intptr_t hwnd, int32_t index, intptr_t newLong) { return 0; }
 intptr_t GetWindowLongPtr(intptr_t hwnd, int32_t index) { return 0; }
 
 intptr_t FindWindow(const char *className, const char *windowName) { return 0; }
