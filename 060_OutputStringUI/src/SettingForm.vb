@@ -11,11 +11,6 @@ Partial Public Class SettingForm
 
 
     Private ReadOnly MinimumSizeForm As System.Drawing.Size
-    ''' <summary>
-    ''' 140 + 22 + 10 + 10 = 182, the same value as EM_LINESCROLL. It is passed as the message to
-    ''' SendMessage below, so each such call scrolls a text box by lParam lines.
-    ''' </summary>
-    Private Const FILENAME_SPACE As Integer = 140 + 22 + 10 + 10
     Private Const FORM_WINDOWSTATE_MINIMIZED As Integer = 1
 
 #End Region
@@ -193,7 +188,7 @@ Partial Public Class SettingForm
         moveLineCount = vsbPreviewString.Value - m_intPreviousPreviewStringScrollPos
         ' lParam is a line delta, not a position. m_intPreviousPreviewStringScrollPos must
         ' therefore hold the value the text box was last scrolled to, or the two will drift apart.
-        SendMessage(Me.txtPreviewString.Handle, FILENAME_SPACE, 0, moveLineCount)
+        SendMessage(Me.txtPreviewString.Handle, EM_LINESCROLL, 0, moveLineCount)
         m_intPreviousPreviewStringScrollPos = vsbPreviewString.Value
         '------------------------------------------------------------
     End Sub
@@ -220,8 +215,8 @@ Partial Public Class SettingForm
         moveLineCount = vsbPreviewBinary.Value - m_intPreviousPreviewBinaryScrollPos
         ' The address box and the data box have the same number of lines, so scrolling both by the
         ' same delta keeps the addresses beside their bytes.
-        SendMessage(Me.txtPreviewData.Handle, FILENAME_SPACE, 0, moveLineCount)
-        SendMessage(Me.txtPreviewAddress.Handle, FILENAME_SPACE, 0, moveLineCount)
+        SendMessage(Me.txtPreviewData.Handle, EM_LINESCROLL, 0, moveLineCount)
+        SendMessage(Me.txtPreviewAddress.Handle, EM_LINESCROLL, 0, moveLineCount)
         m_intPreviousPreviewBinaryScrollPos = vsbPreviewBinary.Value
         '------------------------------------------------------------
     End Sub
@@ -478,7 +473,7 @@ Partial Public Class SettingForm
                     vsbPreviewBinary.Value = scrollInfo.nPos
                     m_intPreviousPreviewBinaryScrollPos = vsbPreviewBinary.Value
                     If moveLineCount <> 0 Then
-                        SendMessage(Me.txtPreviewAddress.Handle, FILENAME_SPACE, 0, moveLineCount)
+                        SendMessage(Me.txtPreviewAddress.Handle, EM_LINESCROLL, 0, moveLineCount)
                     End If
                     m_blnDoSyncScrollBar = True
 
