@@ -372,7 +372,7 @@ Partial Public Class LightSettingControlMDMC
             lstItemLightSetting.Text = strPartNames(index)
             lstItemLightSetting.SubItems.Add(lightGainArray(index).ToString)
             lstItemLightSetting.SubItems.Add(lightGainArray(index + NUMBEROFPART).ToString) ''13~25
-            lstItemLightSetting.SubItems.Add(lightGainArray(index + INITIALMARKLOCATIONY).ToString) ''26~38
+            lstItemLightSetting.SubItems.Add(lightGainArray(index + 2 * NUMBEROFPART).ToString) ''26~38
             lstLightSetting.Items.Add(lstItemLightSetting)
         Next
     End Sub
@@ -447,7 +447,7 @@ Partial Public Class LightSettingControlMDMC
                     ''red
                     If (lightGainArray(index + NUMBEROFPART) <> 0) Then
                         ''green
-                        If (lightGainArray(index + INITIALMARKLOCATIONY) <> 0) Then
+                        If (lightGainArray(index + 2 * NUMBEROFPART) <> 0) Then
                             ''blue
                             DiagramAdjuster.FillPolygon(brushWhite, PointOfTips)
 
@@ -456,7 +456,7 @@ Partial Public Class LightSettingControlMDMC
                         End If
 
                     Else
-                        If (lightGainArray(index + INITIALMARKLOCATIONY) <> 0) Then
+                        If (lightGainArray(index + 2 * NUMBEROFPART) <> 0) Then
                             DiagramAdjuster.FillPolygon(brushMagenta, PointOfTips)
                         Else
                             DiagramAdjuster.FillPolygon(brushRed, PointOfTips)
@@ -464,13 +464,13 @@ Partial Public Class LightSettingControlMDMC
                     End If
 
                 ElseIf (lightGainArray(index + NUMBEROFPART) <> 0) Then
-                    If (lightGainArray(index + INITIALMARKLOCATIONY) <> 0) Then
+                    If (lightGainArray(index + 2 * NUMBEROFPART) <> 0) Then
                         DiagramAdjuster.FillPolygon(brushCyan, PointOfTips)
                     Else
                         DiagramAdjuster.FillPolygon(brushGreen, PointOfTips)
                     End If
 
-                ElseIf (lightGainArray(index + INITIALMARKLOCATIONY) <> 0) Then
+                ElseIf (lightGainArray(index + 2 * NUMBEROFPART) <> 0) Then
                     DiagramAdjuster.FillPolygon(brushBlue, PointOfTips)
 
                 Else
@@ -561,11 +561,9 @@ Partial Public Class LightSettingControlMDMC
                     Next
 
                 Else
-                    ' This blue slot via INITIALMARKLOCATIONY must be the same one reached through
-                    ' 2 * NUMBEROFPART above.
                     lightGainArray(index) = 0
                     lightGainArray(index + NUMBEROFPART) = 0
-                    lightGainArray(index + INITIALMARKLOCATIONY) = 0
+                    lightGainArray(index + 2 * NUMBEROFPART) = 0
                 End If
             Next
         End If
@@ -627,7 +625,7 @@ Partial Public Class LightSettingControlMDMC
                     ' a match is recorded as White.
                     lightGainChange(indexPart) = If(lightingTargetPartAngle(indexPatternPartAngle, indexPart) = 1 And lightTargetDirection(indexPatternDirection, indexPart) = 1, 1, 0)
                     lightGainChange(indexPart + NUMBEROFPART) = If(lightingTargetPartAngle(indexPatternPartAngle, indexPart) = 1 And lightTargetDirection(indexPatternDirection, indexPart) = 1, 1, 0)
-                    lightGainChange(indexPart + INITIALMARKLOCATIONY) = If(lightingTargetPartAngle(indexPatternPartAngle, indexPart) = 1 And lightTargetDirection(indexPatternDirection, indexPart) = 1, 1, 0)
+                    lightGainChange(indexPart + 2 * NUMBEROFPART) = If(lightingTargetPartAngle(indexPatternPartAngle, indexPart) = 1 And lightTargetDirection(indexPatternDirection, indexPart) = 1, 1, 0)
                 Next
 
                 ''Check Lighting confirm --> Pattern not changed
@@ -668,7 +666,7 @@ Partial Public Class LightSettingControlMDMC
                 For indexColor = 0 To 12
                     lightGainChange(indexColor) = If(lightingTargetPartSurface(indexPatternPartSurface, indexColor) = 1 And lightingTargetColorPattern(indexPatternColor, 0) = 1, 1, 0)
                     lightGainChange(indexColor + NUMBEROFPART) = If(lightingTargetPartSurface(indexPatternPartSurface, indexColor) = 1 And lightingTargetColorPattern(indexPatternColor, 1) = 1, 1, 0)
-                    lightGainChange(indexColor + INITIALMARKLOCATIONY) = If(lightingTargetPartSurface(indexPatternPartSurface, indexColor) = 1 And lightingTargetColorPattern(indexPatternColor, 2) = 1, 1, 0)
+                    lightGainChange(indexColor + 2 * NUMBEROFPART) = If(lightingTargetPartSurface(indexPatternPartSurface, indexColor) = 1 And lightingTargetColorPattern(indexPatternColor, 2) = 1, 1, 0)
                 Next
 
                 ''Check Lighting confirm --> Pattern not change

@@ -78,7 +78,7 @@ Partial Public Class LightSettingControlMDMC
                     ' lightGainArray for this part.
                     lstLightSetting.Items(index).SubItems(1).Text = lightGainArray(index).ToString
                     lstLightSetting.Items(index).SubItems(2).Text = lightGainArray(index + NUMBEROFPART).ToString
-                    lstLightSetting.Items(index).SubItems(3).Text = lightGainArray(index + INITIALMARKLOCATIONY).ToString
+                    lstLightSetting.Items(index).SubItems(3).Text = lightGainArray(index + 2 * NUMBEROFPART).ToString
                 Next
                 isValueChange = False
                 ' Draw the diagram
@@ -645,7 +645,7 @@ Partial Public Class LightSettingControlMDMC
                     Else
                         lightGainArray(index) = 0
                         lightGainArray(index + NUMBEROFPART) = 0
-                        lightGainArray(index + INITIALMARKLOCATIONY) = 0
+                        lightGainArray(index + 2 * NUMBEROFPART) = 0
                     End If
                 Next
 

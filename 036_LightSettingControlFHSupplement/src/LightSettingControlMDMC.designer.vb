@@ -540,7 +540,7 @@ Partial Class LightSettingControlMDMC
         Me.btnPatternSelectPartDome.ImageDisabled = Nothing
         Me.btnPatternSelectPartDome.ImageEnabledOFF = Nothing
         Me.btnPatternSelectPartDome.ImageEnabledON = Nothing
-        Me.btnPatternSelectPartDome.Location = New System.Drawing.Point(69, INITIALMARKLOCATIONY)
+        Me.btnPatternSelectPartDome.Location = New System.Drawing.Point(69, 26)
         Me.btnPatternSelectPartDome.Name = "btnPatternSelectPartDome"
         Me.btnPatternSelectPartDome.RefreshWindow = Nothing
         Me.btnPatternSelectPartDome.Size = New System.Drawing.Size(40, 40)
@@ -563,7 +563,7 @@ Partial Class LightSettingControlMDMC
         Me.btnPatternSelectPartAll.ImageDisabled = Nothing
         Me.btnPatternSelectPartAll.ImageEnabledOFF = Nothing
         Me.btnPatternSelectPartAll.ImageEnabledON = Nothing
-        Me.btnPatternSelectPartAll.Location = New System.Drawing.Point(INITIALDIAGRAMLOCATIONX, INITIALMARKLOCATIONY)
+        Me.btnPatternSelectPartAll.Location = New System.Drawing.Point(INITIALDIAGRAMLOCATIONX, 26)
         Me.btnPatternSelectPartAll.Name = "btnPatternSelectPartAll"
         Me.btnPatternSelectPartAll.RefreshWindow = Nothing
         Me.btnPatternSelectPartAll.Size = New System.Drawing.Size(40, 40)
@@ -628,7 +628,7 @@ Partial Class LightSettingControlMDMC
         Me.btnTurnOff.ImageDisabled = Nothing
         Me.btnTurnOff.ImageEnabledOFF = Nothing
         Me.btnTurnOff.ImageEnabledON = Nothing
-        Me.btnTurnOff.Location = New System.Drawing.Point(69, INITIALMARKLOCATIONY)
+        Me.btnTurnOff.Location = New System.Drawing.Point(69, 26)
         Me.btnTurnOff.Name = "btnTurnOff"
         Me.btnTurnOff.RefreshWindow = Nothing
         Me.btnTurnOff.Size = New System.Drawing.Size(40, 40)
@@ -799,7 +799,7 @@ Partial Class LightSettingControlMDMC
         Me.btnTurnOnWhite.ImageDisabled = Nothing
         Me.btnTurnOnWhite.ImageEnabledOFF = Nothing
         Me.btnTurnOnWhite.ImageEnabledON = Nothing
-        Me.btnTurnOnWhite.Location = New System.Drawing.Point(INITIALDIAGRAMLOCATIONX, INITIALMARKLOCATIONY)
+        Me.btnTurnOnWhite.Location = New System.Drawing.Point(INITIALDIAGRAMLOCATIONX, 26)
         Me.btnTurnOnWhite.Name = "btnTurnOnWhite"
         Me.btnTurnOnWhite.RefreshWindow = Nothing
         Me.btnTurnOnWhite.Size = New System.Drawing.Size(40, 40)
@@ -839,7 +839,7 @@ Partial Class LightSettingControlMDMC
         Me.btnPatternSelectDirectionLeftRight.ImageDisabled = Nothing
         Me.btnPatternSelectDirectionLeftRight.ImageEnabledOFF = Nothing
         Me.btnPatternSelectDirectionLeftRight.ImageEnabledON = Nothing
-        Me.btnPatternSelectDirectionLeftRight.Location = New System.Drawing.Point(123, INITIALMARKLOCATIONY)
+        Me.btnPatternSelectDirectionLeftRight.Location = New System.Drawing.Point(123, 26)
         Me.btnPatternSelectDirectionLeftRight.Name = "btnPatternSelectDirectionLeftRight"
         Me.btnPatternSelectDirectionLeftRight.RefreshWindow = Nothing
         Me.btnPatternSelectDirectionLeftRight.Size = New System.Drawing.Size(40, 40)
@@ -862,7 +862,7 @@ Partial Class LightSettingControlMDMC
         Me.btnPatternSelectDirectionUpDown.ImageDisabled = Nothing
         Me.btnPatternSelectDirectionUpDown.ImageEnabledOFF = Nothing
         Me.btnPatternSelectDirectionUpDown.ImageEnabledON = Nothing
-        Me.btnPatternSelectDirectionUpDown.Location = New System.Drawing.Point(69, INITIALMARKLOCATIONY)
+        Me.btnPatternSelectDirectionUpDown.Location = New System.Drawing.Point(69, 26)
         Me.btnPatternSelectDirectionUpDown.Name = "btnPatternSelectDirectionUpDown"
         Me.btnPatternSelectDirectionUpDown.RefreshWindow = Nothing
         Me.btnPatternSelectDirectionUpDown.Size = New System.Drawing.Size(40, 40)
@@ -885,7 +885,7 @@ Partial Class LightSettingControlMDMC
         Me.btnPatternSelectDirectionAll.ImageDisabled = Nothing
         Me.btnPatternSelectDirectionAll.ImageEnabledOFF = Nothing
         Me.btnPatternSelectDirectionAll.ImageEnabledON = Nothing
-        Me.btnPatternSelectDirectionAll.Location = New System.Drawing.Point(INITIALDIAGRAMLOCATIONX, INITIALMARKLOCATIONY)
+        Me.btnPatternSelectDirectionAll.Location = New System.Drawing.Point(INITIALDIAGRAMLOCATIONX, 26)
         Me.btnPatternSelectDirectionAll.Name = "btnPatternSelectDirectionAll"
         Me.btnPatternSelectDirectionAll.RefreshWindow = Nothing
         Me.btnPatternSelectDirectionAll.Size = New System.Drawing.Size(40, 40)
@@ -994,7 +994,7 @@ Partial Class LightSettingControlMDMC
         Me.btnPatternSelectAngleCoaxial.ImageDisabled = Nothing
         Me.btnPatternSelectAngleCoaxial.ImageEnabledOFF = Nothing
         Me.btnPatternSelectAngleCoaxial.ImageEnabledON = Nothing
-        Me.btnPatternSelectAngleCoaxial.Location = New System.Drawing.Point(INITIALDIAGRAMLOCATIONX, INITIALMARKLOCATIONY)
+        Me.btnPatternSelectAngleCoaxial.Location = New System.Drawing.Point(INITIALDIAGRAMLOCATIONX, 26)
         Me.btnPatternSelectAngleCoaxial.Name = "btnPatternSelectAngleCoaxial"
         Me.btnPatternSelectAngleCoaxial.RefreshWindow = Nothing
         Me.btnPatternSelectAngleCoaxial.Size = New System.Drawing.Size(40, 40)

@@ -24,8 +24,8 @@ Partial Public Class LightSettingControlMDMC
 #Region "Variable of light setting"
     ''' <summary>
     ''' Holds 39 gains in three blocks of NUMBEROFPART: red at 0-12, green at 13-25 and blue at
-    ''' INITIALMARKLOCATIONY (26) to 38. Part i's channels are i, i + NUMBEROFPART and i +
-    ''' INITIALMARKLOCATIONY.
+    ''' 2 * NUMBEROFPART (26) to 38. Part i's channels are i, i + NUMBEROFPART and i +
+    ''' 2 * NUMBEROFPART.
     ''' </summary>
     Private lightGainArray() As Integer
     ''' <summary>
@@ -90,12 +90,12 @@ Partial Public Class LightSettingControlMDMC
                 If Not grpControlRGB.Enabled Then
 
                     '全ての対象部品がOFFの状態から対象部品ボタンをON>すぐスライドバーに切り替わる
-                    EnableGrpControlRGB(i, i + NUMBEROFPART, i + INITIALMARKLOCATIONY)
+                    EnableGrpControlRGB(i, i + NUMBEROFPART, i + 2 * NUMBEROFPART)
 
                 Else
 
                     'スライドバー非表示状態、表示状態から対象部品ボタンをON>対象として設定されている部品のスライドバーに切り替わる
-                    ChangeValueAtRGBSlider(i, i + NUMBEROFPART, i + INITIALMARKLOCATIONY)
+                    ChangeValueAtRGBSlider(i, i + NUMBEROFPART, i + 2 * NUMBEROFPART)
 
                 End If
 
@@ -193,7 +193,7 @@ Partial Public Class LightSettingControlMDMC
             '対象部品がOFFの状態から、対象部品を選択>すぐスライドバーに切り替わる
             For j As Integer = 0 To NUMBEROFPART - 1 Step 1
                 If arrayLightingTargetPart(j) = 1 Then
-                    EnableGrpControlRGB(j, j + NUMBEROFPART, j + INITIALMARKLOCATIONY)
+                    EnableGrpControlRGB(j, j + NUMBEROFPART, j + 2 * NUMBEROFPART)
                     Exit For
                 End If
             Next
@@ -202,7 +202,7 @@ Partial Public Class LightSettingControlMDMC
             '対象として設定されている部品のスライドバーに切り替わる
             For j As Integer = 0 To NUMBEROFPART - 1 Step 1
                 If arrayLightingTargetPart(j) = 1 Then
-                    ChangeValueAtRGBSlider(j, j + NUMBEROFPART, j + INITIALMARKLOCATIONY)
+                    ChangeValueAtRGBSlider(j, j + NUMBEROFPART, j + 2 * NUMBEROFPART)
                     Exit For
                 End If
             Next
@@ -305,7 +305,7 @@ Partial Public Class LightSettingControlMDMC
             '対象部品がOFFの状態から、対象部品を選択>すぐスライドバーに切り替わる
             For i As Integer = 0 To NUMBEROFPART - 1 Step 1
                 If arrayLightingTargetPart(i) = 1 Then
-                    EnableGrpControlRGB(i, i + NUMBEROFPART, i + INITIALMARKLOCATIONY)
+                    EnableGrpControlRGB(i, i + NUMBEROFPART, i + 2 * NUMBEROFPART)
                     Exit For
                 End If
             Next
@@ -314,7 +314,7 @@ Partial Public Class LightSettingControlMDMC
             '対象として設定されている部品のスライドバーに切り替わる
             For i As Integer = 0 To NUMBEROFPART - 1 Step 1
                 If arrayLightingTargetPart(i) = 1 Then
-                    ChangeValueAtRGBSlider(i, i + NUMBEROFPART, i + INITIALMARKLOCATIONY)
+                    ChangeValueAtRGBSlider(i, i + NUMBEROFPART, i + 2 * NUMBEROFPART)
                     Exit For
                 End If
             Next
@@ -374,8 +374,8 @@ Partial Public Class LightSettingControlMDMC
                                       + CInt(lightGainArrayForPercent(i) * sldBrightnessValue.Measurement / 100.0)
                     lightGainArray(i + NUMBEROFPART) = lightGainArrayForPercent(i + NUMBEROFPART) _
                                                      + CInt(lightGainArrayForPercent(i + NUMBEROFPART) * sldBrightnessValue.Measurement / 100.0)
-                    lightGainArray(i + INITIALMARKLOCATIONY) = lightGainArrayForPercent(i + INITIALMARKLOCATIONY) _
-                                                             + CInt(lightGainArrayForPercent(i + INITIALMARKLOCATIONY) * sldBrightnessValue.Measurement / 100.0)
+                    lightGainArray(i + 2 * NUMBEROFPART) = lightGainArrayForPercent(i + 2 * NUMBEROFPART) _
+                                                             + CInt(lightGainArrayForPercent(i + 2 * NUMBEROFPART) * sldBrightnessValue.Measurement / 100.0)
 
                 End If
             Next
@@ -395,7 +395,7 @@ Partial Public Class LightSettingControlMDMC
                 lstLightSetting.Items(i).SubItems.Item(1).Text = lightGainArray(i).ToString
 
                 lstLightSetting.Items(i).SubItems.Item(2).Text = lightGainArray(i + NUMBEROFPART).ToString
-                lstLightSetting.Items(i).SubItems.Item(3).Text = lightGainArray(i + INITIALMARKLOCATIONY).ToString
+                lstLightSetting.Items(i).SubItems.Item(3).Text = lightGainArray(i + 2 * NUMBEROFPART).ToString
 
             Next
 
@@ -408,8 +408,8 @@ Partial Public Class LightSettingControlMDMC
                                               + CInt(lightGainArrayForPercent(selectedIndexAtSlider) * sldBrightnessValue.Measurement / 100.0)
             sldBrightnessValueGreen.Measurement = lightGainArrayForPercent(selectedIndexAtSlider + NUMBEROFPART) _
                                               + CInt(lightGainArrayForPercent(selectedIndexAtSlider + NUMBEROFPART) * sldBrightnessValue.Measurement / 100.0)
-            sldBrightnessValueBlue.Measurement = lightGainArrayForPercent(selectedIndexAtSlider + INITIALMARKLOCATIONY) _
-                                              + CInt(lightGainArrayForPercent(selectedIndexAtSlider + INITIALMARKLOCATIONY) * sldBrightnessValue.Measurement / 100.0)
+            sldBrightnessValueBlue.Measurement = lightGainArrayForPercent(selectedIndexAtSlider + 2 * NUMBEROFPART) _
+                                              + CInt(lightGainArrayForPercent(selectedIndexAtSlider + 2 * NUMBEROFPART) * sldBrightnessValue.Measurement / 100.0)
 
             isValueChange = False
         Else
@@ -419,7 +419,7 @@ Partial Public Class LightSettingControlMDMC
                 If arrayLightingTargetPart(i) = 1 Then
                     lightGainArray(i) = CInt(sldBrightnessValue.Measurement)
                     lightGainArray(i + NUMBEROFPART) = CInt(sldBrightnessValue.Measurement)
-                    lightGainArray(i + INITIALMARKLOCATIONY) = CInt(sldBrightnessValue.Measurement)
+                    lightGainArray(i + 2 * NUMBEROFPART) = CInt(sldBrightnessValue.Measurement)
                 End If
             Next
 
@@ -428,7 +428,7 @@ Partial Public Class LightSettingControlMDMC
                 lstLightSetting.Items(i).SubItems.Item(1).Text = lightGainArray(i).ToString
 
                 lstLightSetting.Items(i).SubItems.Item(2).Text = lightGainArray(i + NUMBEROFPART).ToString
-                lstLightSetting.Items(i).SubItems.Item(3).Text = lightGainArray(i + INITIALMARKLOCATIONY).ToString
+                lstLightSetting.Items(i).SubItems.Item(3).Text = lightGainArray(i + 2 * NUMBEROFPART).ToString
 
             Next
 
@@ -597,9 +597,9 @@ Partial Public Class LightSettingControlMDMC
             Return
         End If
 
-        ' Blue runs from INITIALMARKLOCATIONY (26) to 38, mapping back to part i Mod NUMBEROFPART.
+        ' Blue runs from 2 * NUMBEROFPART (26) to 38, mapping back to part i Mod NUMBEROFPART.
         ' Column 3 shows blue.
-        For i As Integer = INITIALMARKLOCATIONY To NUMBEROFPART * 3 - 1 Step 1
+        For i As Integer = 2 * NUMBEROFPART To NUMBEROFPART * 3 - 1 Step 1
             If arrayLightingTargetPart(i Mod NUMBEROFPART) = 1 Then
                 lightGainArray(i) = CInt(sldBrightnessValueBlue.Measurement)
 
