@@ -83,7 +83,7 @@ namespace CSTests
 				Control header = (Control)typeof(ListView).GetField("header_control", BindingFlags.Instance | BindingFlags.NonPublic).GetValue(list);
 				for (int click = 0; click < 2; click++)
 					foreach (int message in new int[] { 0x201, 0x202 })
-						typeof(Control).GetMethod("WndProc", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(header, new object[] { Message.Create(header.Handle, message, (System.IntPtr)(message == 0x201 ? 1 : 0), (System.IntPtr)(5 << 16 | 10)) });
+						MouseMessage(header, message, new System.Drawing.Point(10, 5));
 				Assert.Equal("7", list.Items[0].Text);
 				LimitBox range = Find<LimitBox>(form, "limReverse");
 				Type(range.Controls["boxLow"], "7");

@@ -1,5 +1,4 @@
 using System.Drawing;
-using System.Reflection;
 using System.Windows.Forms;
 using FZ_CustomControl;
 using Xunit;
@@ -98,10 +97,7 @@ namespace CSTests
 				ItemUIRun.Click(figure, "btnEdit");
 				SetupImageWindow image = ItemUIRun.Find<SetupImageWindow>(form, "imgMain");
 				foreach (int message in new int[] { 0x201, 0x200, 0x202 })
-				{
-					Point at = message == 0x201 ? new Point(20, 30) : new Point(120, 90);
-					typeof(Control).GetMethod("WndProc", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(image, new object[] { Message.Create(image.Handle, message, (System.IntPtr)(message == 0x202 ? 0 : 1), (System.IntPtr)(at.Y << 16 | at.X)) });
-				}
+					ItemUIRun.MouseMessage(image, message, message == 0x201 ? new Point(20, 30) : new Point(120, 90));
 				ItemUIRun.Click(figure, "btnEdit");
 				Assert.Equal(1, figure.FigCount);
 				ItemUIRun.Click(form, "btnOK");

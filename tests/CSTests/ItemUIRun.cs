@@ -86,6 +86,13 @@ namespace CSTests
 			typeof(Control).GetMethod("OnClick", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(button, new object[] { EventArgs.Empty });
 		}
 
+		/// <summary>Sends the control a mouse message (0x200 move, 0x201 left press, 0x202 left release) at the point, as the mouse does.</summary>
+		public static void MouseMessage(Control control, int message, System.Drawing.Point at)
+		{
+			Message m = Message.Create(control.Handle, message, (IntPtr)(message == 0x202 ? 0 : 1), (IntPtr)(at.Y << 16 | at.X));
+			typeof(Control).GetMethod("WndProc", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(control, new object[] { m });
+		}
+
 		/// <summary>Types text into a NumericBox-based control's field and presses Enter, as the user does.</summary>
 		public static void Type(Control box, string text)
 		{
