@@ -331,7 +331,7 @@ Partial Public Class NormalForm
         '
         'ラジオボタン：rdoResetModeRollingShutter（リセットモード）
         '
-        Me.rdoResetModeRollingShutter.Checked = True
+        Me.rdoResetModeRollingShutter.Checked = False
         Me.rdoResetModeRollingShutter.DataIdent = ""
         Me.rdoResetModeRollingShutter.DataType = FZ_CustomControl.DATATYPE.SETTING
         Me.rdoResetModeRollingShutter.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
