@@ -14,8 +14,8 @@ Partial Public Class NormalForm
     ''' </summary>
     Private Sub InitControl()
 
-        ' Any exception ends the setup at the step that threw. The empty Catch then leaves every
-        ' control after that point in its designer state, and no message is shown.
+        ' Any exception ends the setup at the step that threw. The Catch then leaves every
+        ' control after that point in its designer state, and writes the error to the trace output.
         Try
 
             ' 要素宣言
@@ -680,7 +680,7 @@ Partial Public Class NormalForm
             End If
 
         Catch ex As Exception
-
+            System.Diagnostics.Trace.WriteLine("NormalForm.InitControl: " & ex.ToString())
         End Try
 
     End Sub
