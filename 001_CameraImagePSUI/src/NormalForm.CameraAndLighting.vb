@@ -490,12 +490,14 @@ Partial Public Class NormalForm
 
 			gainStr = UnitDataS("lightGain" + iCameraNo.ToString)
 
-			Dim LackGain As Integer
-			' The first two characters are read as a hex byte, e.g. "1F" gives 31; the stored gain
-			' needs at least two characters.
-			LackGain = Convert.ToInt32(gainStr.Substring(0, 2), 16)
+			If gainStr <> "" Then
+				Dim LackGain As Integer
+				' The first two characters are read as a hex byte, e.g. "1F" gives 31; the stored gain
+				' needs at least two characters.
+				LackGain = Convert.ToInt32(gainStr.Substring(0, 2), 16)
 
-			sldLightGain.Measurement = LackGain
+				sldLightGain.Measurement = LackGain
+			End If
 
 			lblTypeWarnMsg.Visible = setGainFlg
 		Else
