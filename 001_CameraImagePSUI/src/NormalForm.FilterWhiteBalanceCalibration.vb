@@ -338,6 +338,9 @@ Partial Public Class NormalForm
             ElseIf stateValue = -2 Then
 
                 lblAutoSetting.Text = GetText("AutoSetDark")
+            ElseIf stateValue = -3 Then
+
+                lblAutoSetting.Text = GetText("AutoSetError")
             End If
             whyState = stateValue
         End If
