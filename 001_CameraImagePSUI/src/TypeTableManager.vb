@@ -65,10 +65,15 @@ Public Class TypeViewImageManager
 
     Public Shared Function GetIndexFromValue(ByVal value As Double, _
                                              ByVal inputPattern As Double) As Integer
-        ' Value 20 resolves only for inputPattern 1, to index 9, without searching the table.
+        ' Value 20 resolves to index 9 for inputPattern 1 and to index 4 otherwise; 24 resolves to index 4 only for inputPattern 1.
         If value = 20 Then
             If inputPattern = 1 Then
                 Return 9
+            End If
+            Return 4
+        ElseIf value = 24 Then
+            If inputPattern = 1 Then
+                Return 4
             End If
         Else
             For i = 0 To s_table.Length - 1
