@@ -127,6 +127,7 @@ Public Class FZ_UpdateStandardPosition
             imgMain.unitNo = procGroup(0).unitNo
             ' This is read back from the list text, so the value is rounded to four decimals. For
             ' example, 12.34567 becomes 12.3457.
+            ExeLockFlag = True
             stStdPosSet.PositionX = CDbl(lstStdPos.Items(0).SubItems(2).Text)
             stStdPosSet.PositionY = CDbl(lstStdPos.Items(0).SubItems(3).Text)
             lblNo.Visible = True
