@@ -408,7 +408,7 @@ Public Class GeneratedCode
         '        *CMD_FUNC0111
         '    Gosub *FUNC_0003
         'Return
-        Dim funcNameArray() As String = Split(funcNameTable, "Return")
+        Dim funcNameArray() As String = Split(funcNameTable, System.Environment.NewLine & "Return")
 
         'テーブル部の設定をディクショナリ化
         Dim funcName As String
