@@ -260,6 +260,9 @@ Public Class MainForm
         ' The editor reads the function code from the temp file, so the file must be written
         ' before the form opens.
         MakeEditTempFile(idx)
+        If Not File.Exists(TEMP_EDIT_FILE) Then
+            Return
+        End If
 
 
         _form = New FunctionInputForm(IO_MACRO_IDENT)
@@ -547,7 +550,7 @@ Public Class MainForm
 
 #Region "ファイル処理"
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Dim res As Integer = 0
+        Dim res As Integer = -1
         Try
             btnOK.Focus()
             ' The edited list goes to the TMP file and the system loads it from there. A nonzero
@@ -578,11 +581,12 @@ Public Class MainForm
             Dim title As String = GetText("ErrorTitle")
             Dim msg As String = GetText("ErrorAccess1") + vbCrLf + GetText("ErrorAccess2")
             MessageDialog.Show(msg, title)
-            ' On an exception both files are deleted and the form stays open.
+            ' On an exception the TMP file is deleted, the backup is kept once the system has
+            ' loaded the new list so Cancel can restore it, and the form stays open.
             If File.Exists(MacroFilePath) Then
                 File.Delete(MacroFilePath)
             End If
-            If File.Exists(MacroBackupFilePath) Then
+            If res <> 0 AndAlso File.Exists(MacroBackupFilePath) Then
                 File.Delete(MacroBackupFilePath)
             End If
         End Try
@@ -682,12 +686,14 @@ Public Class MainForm
     Private Sub MakeEditTempFile(ByVal idx As Integer)
         Try
             ' The file is written as UTF-8 and overwrites any previous content.
-            Dim writer As New StreamWriter(TEMP_EDIT_FILE, False, System.Text.Encoding.UTF8)
-            writer.Write(_sourceMgr.GetFunctionCode(idx))
-            writer.Close()
+            Using writer As New StreamWriter(TEMP_EDIT_FILE, False, System.Text.Encoding.UTF8)
+                writer.Write(_sourceMgr.GetFunctionCode(idx))
+                writer.Close()
+            End Using
 
         Catch ex As Exception
             MessageDialog.Show(GetText("ErrorAccess1"), GetText("ErrorTitle"))
+            DeleteEditTempFile()
         End Try
     End Sub
 
