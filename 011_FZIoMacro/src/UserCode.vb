@@ -51,7 +51,7 @@ Public Class UserCode
 
     Public Sub RemoveFunction(ByVal functionName As String)
         Dim cMatch As Match = Regex.Match(_source, _
-               "^[ \t]*\*" & functionName & "\b[ \t]*'.*\s[\s\S]*?^[ \t]*return[ \t]*'" & functionName & "\r\n", RegexOptions.IgnoreCase Or RegexOptions.Multiline)
+               "^[ \t]*\*" & functionName & "\b[ \t]*'.*\s[\s\S]*?^[ \t]*return[ \t]*'!" & functionName & "\r\n", RegexOptions.IgnoreCase Or RegexOptions.Multiline)
 
         If cMatch.Success Then
             _source = _source.Remove(cMatch.Index, cMatch.Length)
@@ -73,8 +73,11 @@ Public Class UserCode
             ' own line.
             _source = _source.Insert(cMatch.Groups(1).Index, text.TrimEnd() & vbCrLf)
         Else
+            Dim before As String = _source
             AddFunction(functionName)
-            SetFunctionCode(functionName, text.TrimEnd() & vbCrLf)
+            If _source <> before Then
+                SetFunctionCode(functionName, text.TrimEnd() & vbCrLf)
+            End If
         End If
 
     End Sub
