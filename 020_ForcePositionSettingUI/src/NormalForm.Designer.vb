@@ -480,7 +480,7 @@ Partial Class NormalForm
         'valCaptureNo
         '
         Me.valCaptureNo.AdjustMode = FZ_CustomControl.ARRAYSTYLE.LEFT
-        Me.valCaptureNo.DataIdent = "cameraNo"
+        Me.valCaptureNo.DataIdent = "captureNo"
         Me.valCaptureNo.DataType = FZ_CustomControl.DATATYPE.INTEGER
         Me.valCaptureNo.DecimalDigits = 0
         Me.valCaptureNo.Enabled = False
