@@ -241,7 +241,7 @@ Public Class NormalForm
 
     Public ReadOnly Property Comment(ByVal index As Integer) As String
         Get
-            Return Me.UnitDataS("comment")
+            Return Me.UnitDataS("comment" & index.ToString("0000"))
         End Get
     End Property
 
