@@ -124,11 +124,11 @@ Public Class OutputDataSelectForm
     ''' <remarks></remarks>
     Private Sub InitControl()
 
-        ' 初期選択状態をなしにする
-        cmbDataType.SelectedIndex = -1
-
         ' メッセージ設定
         SetMessage()
+
+        ' 初期選択状態をなしにする
+        cmbDataType.SelectedIndex = -1
     End Sub
 
     ''' <summary>
