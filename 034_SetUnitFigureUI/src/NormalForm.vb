@@ -186,6 +186,8 @@ Public Class NormalForm
         set_UnitDataN("unitIndex", unitIndex)
         Dim targetUnitNo As Integer = CInt(get_UnitDataN("targetUnitNo_" & unitIndex))
         Dim registFigureNo As Integer = CInt(get_UnitDataN("registFigureNo_" & unitIndex))
+        set_UnitDataN("targetUnitNo", targetUnitNo)
+        set_UnitDataN("registFigureNo", registFigureNo)
 
         UpdateSetTargetDataList()
 
@@ -197,10 +199,12 @@ Public Class NormalForm
         UpdateSetupDataList()
 
         '対象ユニット
+        isLoadFlag = False
         UnitcmbUnit.ItemNo = targetUnitNo
 
         '図形NO一覧作成
         MakeFigureList(UnitcmbUnit.ItemNo, cmbFigureNo)
+        isLoadFlag = True
 
 
     End Function
