@@ -544,7 +544,7 @@ Partial Public Class NormalForm
         '
         'rdoDo
         '
-        Me.rdoDo.Checked = True
+        Me.rdoDo.Checked = False
         Me.rdoDo.DataIdent = "overallJudge"
         Me.rdoDo.DataType = FZ_CustomControl.DATATYPE.TYPE_LONG
         Me.rdoDo.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!, System.Drawing.FontStyle.Regular)
