@@ -114,12 +114,27 @@ Public Class NetworkSettingForm
                 Return False
             End If
 
+            bCancel = False
             proc = Process.Start(procinfo)
 
             'プロセスが終了していない場合
             If (Not proc Is Nothing) AndAlso (proc.HasExited = False) Then
                 ' 終了するまで待機する
-                proc.WaitForExit()
+                btnOK.Enabled = False
+                Do While Not proc.HasExited
+                    Windows.Forms.Application.DoEvents()
+                    Thread.Sleep(50)
+                Loop
+                btnOK.Enabled = True
+            End If
+
+            If Not proc Is Nothing Then
+                proc.Dispose()
+                proc = Nothing
+            End If
+
+            If bCancel Then
+                Return False
             End If
 
             ' Success means only that the helper ran to exit. Its exit code is not read.
