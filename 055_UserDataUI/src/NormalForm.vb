@@ -609,7 +609,10 @@ Public Class NormalForm
     ''-----------------------------------------------------------------------------
     Private Sub checkMeasureValue(ByRef stValue As String)
         Dim tmpValue As Double
-        tmpValue = Double.Parse(stValue)
+        If Not Double.TryParse(stValue, System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture, tmpValue) Then
+            stValue = UD_INIT_DATA
+            Exit Sub
+        End If
         ' Formats with four decimals, so "1.5" becomes "1.5000" and "2" becomes "2.0000".
         stValue = tmpValue.ToString(UD_DATA_FORMAT)
         ' Where the culture uses a comma as the decimal mark, "1,5000" is turned back into
