@@ -11,6 +11,7 @@ Module PreLoadForm
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub ShowSplash(Optional ByVal filein As String = "")
+        If _frmSpla.IsDisposed Then _frmSpla = New NewFormSplash
         _frmSpla.DX_PictureBox1.Image = DX.Resources.Utils.GetICon(filein)
         _thrSpla = New Thread(AddressOf Show_frm)
         _thrSpla.Start()
@@ -25,6 +26,10 @@ Module PreLoadForm
             ' Spin until the splash thread leaves Unstarted, so closing is requested only after it
             ' started.
             Do Until Not _thrSpla.ThreadState.Equals(ThreadState.Unstarted)
+            Loop
+            ' Wait until the splash window handle exists, so closing goes through the splash thread.
+            Do While _thrSpla.IsAlive AndAlso Not _frmSpla.IsHandleCreated
+                Thread.Sleep(1)
             Loop
             _frmSpla.frm_Close(True)
         End If
