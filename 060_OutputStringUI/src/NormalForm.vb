@@ -501,7 +501,9 @@ Public Class NormalForm
                 Continue For
             ElseIf isBlank Then
                 'それ以降に値を持つデータがある場合は削除リストに追加
-                deleteOutputNoList.Add(index)
+                If String.IsNullOrEmpty(CStr(outputVal)) = False Then
+                    deleteOutputNoList.Add(index)
+                End If
                 Continue For
             End If
             outputDataList.Add(New OutputStringData(index, CStr(outputVal), CStr(titleVal)))
@@ -528,6 +530,7 @@ Public Class NormalForm
         tabSettingOutput.Text = GetText("SettingOutput")
 
         'Comboboxデータソースの設定
+        Dim savedIoIdent As String = Me.UnitDataS("ioIdent")
         cmbOutputTarget.DropDownStyle = ComboBoxStyle.DropDownList
         cmbOutputTarget.DataSource = Nothing
 
@@ -549,6 +552,8 @@ Public Class NormalForm
             .DisplayMember = "Name"
 
         End With
+
+        Me.UnitDataS("ioIdent") = savedIoIdent
 
         'ファイル選択コントロールのフィルターをセットする(一覧にAll Fileが表示されない場合があるため)
 
@@ -583,6 +588,12 @@ Public Class NormalForm
         vsbPreviewString.Maximum = scrollData.nMax
         vsbPreviewString.LargeChange = scrollData.nPage
         Select Case trigger
+            Case SyncPreviewScrollBarTriggers.OutputDataSeted
+                m_blnDoSyncScrollBar = False
+                vsbPreviewString.Value = 0
+                m_intPreviousPreviewStringScrollPos = vsbPreviewString.Value
+                m_blnDoSyncScrollBar = True
+
             Case SyncPreviewScrollBarTriggers.OutputDataSelected
                 m_blnDoSyncScrollBar = False
                 ' The bar follows the text box's own position after ScrollToCaret, with syncing
