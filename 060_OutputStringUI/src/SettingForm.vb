@@ -419,6 +419,12 @@ Partial Public Class SettingForm
             '4: ------------------------------------------------------------------
             'set scroll bar value to equal with position of the scroll bar inside a text box control
             Select Case trigger
+                Case SyncPreviewScrollBarTriggers.OutputDataSeted
+                    m_blnDoSyncScrollBar = False
+                    vsbPreviewString.Value = 0
+                    m_intPreviousPreviewStringScrollPos = vsbPreviewString.Value
+                    m_blnDoSyncScrollBar = True
+
                 Case SyncPreviewScrollBarTriggers.OutputDataSelected
                     ' The flag is cleared around the assignment so ValueChanged does not scroll
                     ' the text box again; ScrollToCaret has already moved it.
