@@ -139,7 +139,7 @@ Public Class SettingOutputForm
 
     Private Sub btnLogFile_Click(sender As System.Object, e As System.EventArgs) Handles btnLogFile.Click
 
-        Dim FE As New FZ_CustomControl.FileExplorer
+        Using FE As New FZ_CustomControl.FileExplorer
 
         InitXMLFileExplorer(FE, False)
         If FE.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -147,6 +147,7 @@ Public Class SettingOutputForm
             ' backslash.
             lgFileName.Text = FE.SelectedFolderQuickAccess & "\" + FE.SelectedFile
         End If
+        End Using
     End Sub
 
     Private Sub OK_btn_Click(sender As System.Object, e As System.EventArgs) Handles OK_btn.Click
@@ -247,6 +248,9 @@ Public Class SettingOutputForm
             FileHeader = 0
         End If
         SetUnitData(UnitNo, "fileHeader", FileHeader)
+
+        Dim CodePage As Double = CDbl(numCodePage.Value)
+        SetUnitData(UnitNo, "codePage", CodePage)
 
     End Sub
 
