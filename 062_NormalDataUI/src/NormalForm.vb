@@ -437,7 +437,7 @@ Partial Public Class NormalForm : Inherits ProcItemForm.ProcItemForm
       cmbField.Enabled = True
       cmbRecord.Enabled = True
       grp0Sup.Enabled = True
-      grpPlusNumber.Enabled = True
+      grpPlusNumber.Enabled = (cmbInteger.SelectedIndex <> 0)
     End If
   End Sub
 
