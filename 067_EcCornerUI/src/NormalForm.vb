@@ -88,6 +88,7 @@ Partial Public Class NormalForm
         ' the toggles were left in.
         grpEdgeExist.Visible = False
         figsetAria.Visible = True
+        btnEdge.Text = GetText("EdgeExtract")
         grpCrossPointCond.Visible = True
         grpLine0Cond.Visible = True
         grpLine1Cond.Visible = True
