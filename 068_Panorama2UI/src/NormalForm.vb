@@ -34,9 +34,11 @@ Public Class NormalForm
 
         ' The list must be rebuilt before row 0 is read below.
         RefreshListParam()
-        ' This reads row 0, so RefreshListParam must have made at least one row. If selectCamera
-        ' is 0 the list is empty and Items(0) throws.
-        valCameraNo.Value = CInt(lstParam.Items(0).SubItems(1).Text)
+        ' This reads row 0 only when RefreshListParam made at least one row. If selectCamera
+        ' is 0 the list is empty and valCameraNo keeps its value.
+        If lstParam.Items.Count > 0 Then
+            valCameraNo.Value = CInt(lstParam.Items(0).SubItems(1).Text)
+        End If
 
         Me.UnitDataN("onlyMosaic") = 0
         Me.UnitDataN("measFlg") = 0
@@ -700,6 +702,7 @@ Public Class NormalForm
         ' The window always ends in freeze mode, whatever its state before.
         imgMain.throughDisp = True
         imgMain.throughDisp = False
+        Me.lblthrFreese.Text = GetText("lblthrFreese")
 
         ' Clears onlyMosaic and redraws after the capture.
         Me.UnitDataN("onlyMosaic") = 0
