@@ -507,7 +507,7 @@ Partial Class FileSaveForm
         Me.rdImgTypePng.TextIdent = ""
         Me.rdImgTypePng.TransparentBackground = True
         Me.rdImgTypePng.UnitNo = -1
-        Me.rdImgTypePng.Value = 1
+        Me.rdImgTypePng.Value = 2
         '
         'lblCompressionLevel
         '
