@@ -299,7 +299,8 @@ Public Class FileSaveForm
 
             If str <> "" Then
                 For i = 0 To imagecount - 1
-                    ret = FZ_FormBase.FZ_FormBase.ConvertImageFile(index, DestFileName & "_" & i.ToString & str, i, format)
+                    Dim rc As Integer = FZ_FormBase.FZ_FormBase.ConvertImageFile(index, DestFileName & "_" & i.ToString & str, i, format)
+                    If ret = 0 Then ret = rc
                 Next
             End If
         End If
@@ -379,8 +380,9 @@ Public Class FileSaveForm
                           System.IO.Path.GetFileNameWithoutExtension(SrcFilename) & str), 0, format)
                 Else
                     For i = 0 To imagecount - 1
-                        ret = ConvertImageFile(SrcFilename, System.IO.Path.Combine(DestFolderName, _
+                        Dim rc As Integer = ConvertImageFile(SrcFilename, System.IO.Path.Combine(DestFolderName, _
                                System.IO.Path.GetFileNameWithoutExtension(SrcFilename) & "_" & i.ToString & str), i, format)
+                        If ret = 0 Then ret = rc
                     Next
                 End If
 
