@@ -133,6 +133,7 @@ Public Class NormalForm
         isIndexChanged = True
 
         If lstView.SelectedIndices.Count = 0 Then
+            isIndexChanged = False
             Exit Sub
         End If
 
