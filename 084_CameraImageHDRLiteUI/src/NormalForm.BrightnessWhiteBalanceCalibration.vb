@@ -86,6 +86,9 @@ Partial Public Class NormalForm
         Dim xstart As Integer = CInt(pbBrightRange.Width * 78) \ 99
         Dim ystart As Integer = 8
         e.Graphics.FillRectangle(ptarrow, xstart, ystart, pbBrightRange.Width, 2)
+        ptarrow.Dispose()
+        whiteBrush.Dispose()
+        redBrush.Dispose()
     End Sub
 #End Region
 #Region "選択カメラの変更時の処理"
