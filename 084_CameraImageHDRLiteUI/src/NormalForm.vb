@@ -635,7 +635,7 @@ Partial Public Class NormalForm
         ' Setting hdrAutoState to 1 starts the automatic HDR sequence, and TmrAutoBright polls
         ' until it drops back to 0.
         UnitDataN("hdrAutoState") = 1
-        AutoBrightEnable(True)
+        AutoBrightEnable(False)
         TmrAutoBright.Enabled = True
 
     End Sub
