@@ -402,7 +402,7 @@ Partial Public Class OutputDataListView
     ''' <remarks></remarks>
     Public Sub DispOutputDataList(Optional ByVal dataList As List(Of OutputData) = Nothing)
         If Not dataList Is Nothing Then
-            If Not m_clsOutputDataList Is Nothing Then
+            If Not m_clsOutputDataList Is Nothing AndAlso Not m_clsOutputDataList Is dataList Then
                 ' The previous list object is emptied before being replaced, so another holder of
                 ' it sees it empty.
                 m_clsOutputDataList.Clear()
@@ -649,7 +649,7 @@ Partial Public Class OutputDataListView
             Case OutputTypes.OutputIO
 
                 item.SubItems(OutputIOListViewColumns.DataType).Text = typeMessage
-                item.SubItems(OutputIOListViewColumns.Offset).Text = data.Offset
+                item.SubItems(OutputIOListViewColumns.Offset).Text = If(data.Offset < 0, "", data.Offset.ToString())
                 item.SubItems(OutputIOListViewColumns.DataValue).Text = data.DataValue
                 item.SubItems(OutputIOListViewColumns.DataValuePreview).Text = data.DataValuePreview
                 item.SubItems(OutputIOListViewColumns.Title).Text = GetLanguageString(data.Title)
