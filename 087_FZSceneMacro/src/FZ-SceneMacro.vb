@@ -157,6 +157,7 @@ Module Program
             End If
             result = True
         Else
+            SetSceneData("macroEnabled", "0")
             SetSceneData("Load", SCENE_MACRO_TEMPLATE)
         End If
     End Sub
