@@ -89,6 +89,7 @@ Public Class OutputIOData
 				CreateInvalidOutputData(outputNo, data, title)
 
 			' Data Setting
+			m_intOffset = objOutputIOData.Offset
 			m_strOriginalOutputData = data
 			m_strChangedOutputData = String.Empty
 
