@@ -993,7 +993,6 @@ Public Class NormalForm
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        DialogResult = Windows.Forms.DialogResult.OK
         btnOK.Focus()
         'フォーカスを外しマクロの有効化状態を確定
 
@@ -1017,6 +1016,7 @@ Public Class NormalForm
             MessageDialog.Show(message, title)
             Return
         End Try
+        DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
 
