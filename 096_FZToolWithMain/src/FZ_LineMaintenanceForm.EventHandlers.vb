@@ -207,6 +207,7 @@ Partial Public Class FZ_LineMaintenanceForm
 
                 If (ret <> 0) Then
                     FZ_CustomControl.MessageDialog.Show(GetText("ReflectError1") + vbCrLf + GetText("ReflectError2"), GetText("MsgboxTitleError"), MessageBoxButtons.OK)
+                    chkDoMode.Checked = False
                     ClearAllDataInfo()
                     RefreshEditBotton()
                     Exit Sub
