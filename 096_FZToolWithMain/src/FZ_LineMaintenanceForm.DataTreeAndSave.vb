@@ -132,6 +132,7 @@ Partial Public Class FZ_LineMaintenanceForm
         If dataSerializer.ElementExist(dataIdent) = False Then
             MessageDialog.Show(GetText("ReadXmlError"), GetText("MsgboxTitleError"), _
             MessageBoxButtons.OK)
+            Exit Sub
         End If
         '必要な情報をリストにセット
         xmlInfo(nodeCount).NameIdent = dataIdent
