@@ -670,7 +670,7 @@ Partial Public Class FZ_LineMaintenanceForm
         For j = 0 To 1
             iniValue = GetIniValue(MemPath, ID_SCG, "dataPath" & j.ToString)
             Dim ary As String() = iniValue.Split(","c)
-            If (j = 0) Then
+            If (j = 0) AndAlso ary.Length >= 2 Then
                 pathMem = iniValue.Split(","c)(1)
             End If
             If iniValue = "" Or ary.Length < 2 Then
@@ -739,6 +739,9 @@ Partial Public Class FZ_LineMaintenanceForm
                     Dim deleteFiles() As String
 
                     '[2]取得したＸＭＬの削除対象ファイルを処理
+                    If localXmlInfo2.DeleteFiles = "" Then
+                        Return -1
+                    End If
                     deleteFiles = localXmlInfo2.DeleteFiles.Split(":"c)
 
                     '[3]ファイル削除
