@@ -236,7 +236,7 @@ Public Class FZ_UserDataForm
 
 		dValue = nb_DataValue.Value
 		' The value is saved with four decimals, e.g. 12.5 becomes "12.5000".
-		stValue = dValue.ToString(UD_DATA_FORMAT)
+		stValue = dValue.ToString(UD_DATA_FORMAT, System.Globalization.CultureInfo.InvariantCulture)
 		stComment = listParam.Items(LIST_INDEX).SubItems(2).Text
         'リストの値と、ParamFileを書き変える
         bRet = SetUserData(LIST_INDEX, stValue, stComment)
@@ -350,7 +350,7 @@ Public Class FZ_UserDataForm
         Dim bRet As Boolean
 
         dValue = 0
-        stValue = dValue.ToString(UD_DATA_FORMAT)
+        stValue = dValue.ToString(UD_DATA_FORMAT, System.Globalization.CultureInfo.InvariantCulture)
         stComment = ""
         'PandAType.txtのデータを書き変える。書き換えに成功した場合TRUEとなる
         bRet = SetUserData(LIST_INDEX, stValue, stComment)
