@@ -57,8 +57,12 @@ Public MustInherit Class AbstractProcessManager
         m_form = form
         m_processStates = CreateProcessStatus()
         m_bgwProcess.RunWorkerAsync()
-        If (m_form.ShowDialog() = DialogResult.Cancel) Then
+        Dim result As DialogResult = m_form.ShowDialog()
+        If (result = DialogResult.Cancel) Then
             Return ProcessResult.Cancel
+        End If
+        If (result = DialogResult.Abort) Then
+            Return ProcessResult.ERR
         End If
         ' QDKJタイムアウトはDialogResultOKになる。エラーコードを見る。
         If (m_processStates.Result >= 0) Then
@@ -82,7 +86,9 @@ Public MustInherit Class AbstractProcessManager
     ''' Setting DialogResult and closing ends ShowDialog in ExecuteProcess.
     ''' </summary>
     Private Sub bgwProcess_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles m_bgwProcess.RunWorkerCompleted
-        If e.Cancelled Then
+        If e.Error IsNot Nothing Then
+            m_form.DialogResult = DialogResult.Abort
+        ElseIf e.Cancelled Then
             m_form.DialogResult = DialogResult.Cancel
         Else
             m_form.DialogResult = DialogResult.OK
@@ -128,6 +134,7 @@ Public Class LearningProcessManager
         FZ_FormBase.FZ_FormBase.SetUnitData(m_unitNo, "learningData.create.start", 1)
         Do While (processState <> IProcessStates.ProcessStateValue.FINISH_PROCESS)
             If (IsCanceled()) Then
+                e.Cancel = True
                 Exit Do
             End If
             If (ErrorCode < 0) Then
