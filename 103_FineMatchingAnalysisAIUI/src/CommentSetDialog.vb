@@ -119,9 +119,9 @@ Public Class CommentSetDialog
         Dim index As Integer = txtValue.SelectionStart
 
 
-        m_text = txtValue.Text
-        m_text = m_text.Insert(index, e.ReturnValue)
-        txtValue.Text = m_text
+        Dim newText As String = txtValue.Text
+        newText = newText.Insert(index, e.ReturnValue)
+        txtValue.Text = newText
         txtValue.SelectionStart = index
 
     End Sub
