@@ -188,7 +188,7 @@ Partial Class FixReferenceErrorWindow
         Me.rdDelete.RefreshWindow = Nothing
         Me.rdDelete.Size = New System.Drawing.Size(90, 21)
         Me.rdDelete.TabIndex = 15
-        Me.rdUpdate.TabStop = False
+        Me.rdDelete.TabStop = False
         Me.rdDelete.Text = "削除する"
         Me.rdDelete.TextIdent = ""
         Me.rdDelete.TransparentBackground = True
