@@ -161,11 +161,11 @@ Public Class FolderExplorerEx
             path_ = FileControl.AddYenMark(p)
             path = FileControl.AddYenMark(FileControl.GetRelativePath(node, firstFolderPaht))
 
-            ' This is a substring test on paths that both end in a yen mark. Every ancestor of a
+            ' This is a prefix test on paths that both end in a yen mark. Every ancestor of a
             ' wanted path matches, so each one is loaded and opened on the way down, and "A" does
             ' not match inside "AB". A node already Checked is skipped, but its subtree is still
             ' visited below.
-            If path_.Contains(path) AndAlso node.StateImageIndex <> CInt(StateIndexValue.Checked) Then
+            If path_.StartsWith(path, StringComparison.Ordinal) AndAlso node.StateImageIndex <> CInt(StateIndexValue.Checked) Then
                 ' Replaces the placeholder child with the real subfolders so the loop below can
                 ' reach the wanted node.
                 GetFolderNode(node)
