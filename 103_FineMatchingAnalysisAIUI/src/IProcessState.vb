@@ -13,6 +13,9 @@ Public Class LearningProcessStates : Implements IProcessStates
 	''' </summary>
 	Private m_isExecute As Boolean = False
 	
+	' 経過時間計算開始時の状態
+	Private m_stateStart As IProcessStates.ProcessStateValue
+	
 	Public Sub New(ByVal unitNo As Integer)
 		m_unitNo = unitNo
 	End Sub
@@ -158,16 +161,20 @@ Public Class LearningProcessStates : Implements IProcessStates
 	End Property
 	
 	''' <summary>
-	''' The first call that gets a usable rate fixes the start sample. Every later call moves
-	''' only the end sample, so the estimate uses the average rate since that start. A rate of
+	''' The first call that gets a usable rate fixes the start sample. Every later call in the
+	''' same state moves only the end sample, so the estimate uses the average rate since that
+	''' start; a change of state takes a new start sample. A rate of
 	''' -1 is stored as -1, so a sample taken while no progress is readable is not kept as the
 	''' start.
 	''' </summary>
 	Public Sub CalculateRemainTime() Implements IProcessStates.CalculateRemainTime
-		If m_progressStart = - 1 Then
+		Dim state As IProcessStates.ProcessStateValue = Me.ProcessState
+		If m_progressStart = - 1 Or state <> m_stateStart Then
 			' 経過時間計算開始
+			m_stateStart = state
 			m_progressStart = Me.ProgressRate
 			m_dtStart = Date.Now
+			m_progressEnd = - 1
 		Else
 			' 経過時間計算終了
 			m_progressEnd = Me.ProgressRate
