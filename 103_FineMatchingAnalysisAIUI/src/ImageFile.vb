@@ -292,6 +292,7 @@ Public Class ImageFile
         ' A new number marks the comment changed so it is written under the new key; the old
         ' key is left untouched.
         If m_imageFileNo <> imagefileNo Then
+            LoadComment()
             m_isChangeCommet = True
             m_imageFileNo = imagefileNo
         End If
@@ -357,6 +358,8 @@ Public Class ImageFile
     Public Sub SaveFigureAndComment(imagefileNo As Integer)
         If m_imageFileNo <> imagefileNo Then
             'm_isChangeDefectMarkingFigureとm_isChangeCommetは、ここで変更するとデータが損失する可能性があるので、真にしたい！
+            LoadComment()
+            LoadDefectMarkingFigure()
             m_isChangeDefectMarkingFigure = True
             ' Must run before m_imageFileNo is reassigned, so the figure at the old number is
             ' the one cleared.
