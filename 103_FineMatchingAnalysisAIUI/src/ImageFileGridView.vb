@@ -780,7 +780,7 @@ Public Class ImageFileGridView : Inherits TDM_Editor.SafeDataGridView
 
         End Select
 
-        If m_listSortColumnIndex > 0 And m_listSortColumnIndex < MyBase.ColumnCount Then
+        If m_listSortColumnIndex >= 0 And m_listSortColumnIndex < MyBase.ColumnCount Then
             MyBase.Columns(m_listSortColumnIndex).HeaderCell.SortGlyphDirection = m_listSortDirection
         End If
 
@@ -1371,7 +1371,7 @@ Public Class ImageFileGridView : Inherits TDM_Editor.SafeDataGridView
                 End If
             Next
 
-            colFileName.Width = ColWidth - MaxWidth
+            colFileName.Width = Math.Max(ColWidth - MaxWidth, colFileName.MinimumWidth)
 
             e.Handled = True
         End If
