@@ -460,8 +460,10 @@ Me.tspImageFileListTop.Items.Add(Me.tslFilter)
             figureDialog.StartPosition = FormStartPosition.CenterParent
             figureDialog.FormBorderStyle = Windows.Forms.FormBorderStyle.Sizable
             ' The size from the previous opening is reused. Before any dialog has closed, the
-            ' field still holds an empty Size.
-            figureDialog.Size = Me.m_figureSetDialogSize
+            ' field still holds an empty Size and the dialog keeps its own size.
+            If Not Me.m_figureSetDialogSize.IsEmpty Then
+                figureDialog.Size = Me.m_figureSetDialogSize
+            End If
 
             figureDialog.FigureMax = 15
             figureDialog.OrNotEnabled = False
