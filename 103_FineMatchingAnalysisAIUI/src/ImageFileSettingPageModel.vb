@@ -41,10 +41,11 @@ Public Class ImageFileSettingPageModel
         End Get
 
         Set(value As List(Of String))
-            ' Clear runs before AddRange, so assigning the list returned by the getter leaves
-            ' the filter empty.
+            ' The new paths are copied before Clear, so the list returned by the getter can be
+            ' assigned back.
+            Dim newPathList As New List(Of String)(value)
             m_filterImageFilePathList.Clear()
-            m_filterImageFilePathList.AddRange(value)
+            m_filterImageFilePathList.AddRange(newPathList)
 
             ' Builds a new filtered list on each assignment. Broken links stay visible
             ' whatever folder is chosen. Matching uses the relative DirectoryName, not the
