@@ -362,6 +362,7 @@ Public Class FileControl
             iniFile = System.IO.Path.GetTempFileName                                           'ファイル取得
             result = FZ_FormBase.FZ_FormBase.GetFile(file, iniFile)
             If result <> 0 Then
+                Call System.IO.File.Delete(iniFile)
                 Return -1
             End If
         Else
