@@ -22,7 +22,7 @@ Public Class ProgressBarDialog
     Public Enum UpDateType
         State = &H1
         Progress = &H2
-        RemainingTime = &H2
+        RemainingTime = &H4
     End Enum
 
 #End Region
