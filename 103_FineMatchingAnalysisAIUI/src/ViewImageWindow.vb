@@ -308,7 +308,7 @@ Public Class ViewImageWindow
             If m_defectCount = 0 Then
                 txtDefectAreaCount.Text = 0
                 tslDefectAreaCount.Text = Format("/" & Format(Common.GetText("DefectAreaCount"), m_defectCount), "")
-            ElseIf m_defectLocation > m_defectCount Then
+            ElseIf m_defectLocation >= m_defectCount Then
                 m_defectLocation = m_defectCount - 1
                 txtDefectAreaCount.Text = m_defectLocation
                 tslDefectAreaCount.Text = Format("/" & Format(Common.GetText("DefectAreaCount"), m_defectCount - 1), "")
@@ -331,13 +331,13 @@ Public Class ViewImageWindow
             ' 不良数を制限する
             If m_defectCount > m_defectCountAll Then m_defectCount = m_defectCountAll
 
-            ' Text that is not a number, or that is not below the capped count, is replaced with
-            ' the current location and no move happens.
+            ' Text that is not a number, is negative, or is not below the capped count, is replaced
+            ' with the current location and no move happens.
             If Not IsNumeric(txtDefectAreaCount.Text) Then
                 txtDefectAreaCount.Text = m_defectLocation
                 Return
             Else
-                If CDbl(txtDefectAreaCount.Text) >= m_defectCount Then
+                If CDbl(txtDefectAreaCount.Text) >= m_defectCount OrElse CDbl(txtDefectAreaCount.Text) < 0 Then
                     txtDefectAreaCount.Text = m_defectLocation
                     Return
                 Else
