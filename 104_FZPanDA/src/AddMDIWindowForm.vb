@@ -72,7 +72,9 @@ Partial Public Class AddMDIWindowForm
         Dim FirstSelectedIndex As Integer = -1
 
         lstSmallCategory.BeginUpdate()
+        Try
         lstSmallCategory.Items.Clear()
+        MyClass.btnOK.Enabled = False
 
         If argFullPath = String.Empty Then
             Return
@@ -167,7 +169,9 @@ Partial Public Class AddMDIWindowForm
         End Try
 
         lstSmallCategory.Columns.Item(1).Width = -2
+        Finally
         lstSmallCategory.EndUpdate()
+        End Try
 
 
     End Sub
@@ -301,7 +305,7 @@ Partial Public Class AddMDIWindowForm
                 End If
             End If
         Catch ex As Exception
-
+            MessageDialog.Show(ex.Message)
         End Try
 
 
