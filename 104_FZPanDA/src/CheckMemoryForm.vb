@@ -84,6 +84,9 @@ Public Class CheckMemoryForm
         lblDriveCapacityHeader.Visible = True
         ' Rows are cleared first because this runs again after each successful eject, and the old
         ' rows would otherwise stay in the panel.
+        For i As Integer = pnlDriveCapacity.Controls.Count - 1 To 0 Step -1
+            pnlDriveCapacity.Controls(i).Dispose()
+        Next
         pnlDriveCapacity.Controls.Clear()
         pnlDriveCapacity.Location = New Point(20, lblDriveCapacityHeader.Top + lblDriveCapacityHeader.Height)
         pnlDriveCapacity.Width = Me.Width - 40
