@@ -403,7 +403,7 @@ Partial Public Class FZ_PanDA_MDIBase
                 Case &H10110
                     '右上
                     newright = startRight + dx
-                    newtop = newtop + dy
+                    newtop = Math.Max(0, newtop + dy)
                 Case &H10001
                     '左
                     newleft = Math.Max(0, newleft + dx)
@@ -625,14 +625,19 @@ Partial Public Class FZ_PanDA_MDIBase
                     ' transparent in later paints.
                     dsg.DrawImage(bmp, 0, 0)
 
-                    Dim rectform As Font = New Font(Font.Name, 10, System.Drawing.FontStyle.Regular)
-                    If m_bFocus Then
-                        dsg.DrawRectangle(New Pen(Color.Coral, 5), 0, 0, Width - 1, Height - 1)
-                        TextRenderer.DrawText(dsg, Name, rectform, New Point(0, 0), Color.Black, Color.Coral)
-                    Else
-                        dsg.DrawRectangle(New Pen(Color.Pink, 5), 0, 0, Width - 1, Height - 1)
-                        TextRenderer.DrawText(dsg, Name, rectform, New Point(0, 0), Color.Black, Color.Pink)
-                    End If
+                    Using rectform As Font = New Font(Font.Name, 10, System.Drawing.FontStyle.Regular)
+                        If m_bFocus Then
+                            Using borderPen As New Pen(Color.Coral, 5)
+                                dsg.DrawRectangle(borderPen, 0, 0, Width - 1, Height - 1)
+                            End Using
+                            TextRenderer.DrawText(dsg, Name, rectform, New Point(0, 0), Color.Black, Color.Coral)
+                        Else
+                            Using borderPen As New Pen(Color.Pink, 5)
+                                dsg.DrawRectangle(borderPen, 0, 0, Width - 1, Height - 1)
+                            End Using
+                            TextRenderer.DrawText(dsg, Name, rectform, New Point(0, 0), Color.Black, Color.Pink)
+                        End If
+                    End Using
 
                     e.Graphics.DrawImage(dstmp, 0, 0)
                 End Using
