@@ -47,6 +47,7 @@ Public Class FZ_PanDA_MDIBase_Setting
             btnOK.Text = GetText(hText, "MenuOK")
             btnCancel.Text = GetText(hText, "MenuCancel")
             CloseTextData(hText)
+            hText = IntPtr.Zero
 
             ' Text is set before data loads; MyBase.OnLoad runs last, so Load handlers see loaded
             ' values.
