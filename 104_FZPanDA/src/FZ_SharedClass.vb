@@ -253,7 +253,7 @@ Public Class FZ_SharedClass
         DeviceIoControl(hDevice, _
                     FSCTL_UNLOCK_VOLUME, IntPtr.Zero, 0, IntPtr.Zero, 0, 0, IntPtr.Zero)
         CloseHandle(hDevice)
-        Return True
+        Return lock <= 19
 
     End Function
 
@@ -280,7 +280,7 @@ Public Class FZ_SharedClass
         If (DriveType And (DRIVE_REMOTE Or DRIVE_RAMDISK)) = (DRIVE_REMOTE Or DRIVE_RAMDISK) Then
             ' PocketPC through ActiveSync (using MobileDevice?) or an RDP Drive
             Return False
-        ElseIf (DriveType And DRIVE_REMOVABLE) = DRIVE_REMOVABLE Then
+        ElseIf DriveType = DRIVE_REMOVABLE Then
             ' USB Detected
             Return True
         End If
