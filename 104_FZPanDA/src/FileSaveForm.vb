@@ -925,6 +925,7 @@ Public Class FileSaveForm
                                         0)
 
             checkRet = 0
+            blnSameProc = False
             ' Cancel from the progress dialog returns -1, which keeps this form open.
             If MainWindow.FJ_ShowDialog(fs) = System.Windows.Forms.DialogResult.Cancel Then
                 ret = -1
@@ -1156,7 +1157,7 @@ Public Class FileSaveForm
 
         ' A new answer is asked for each item until the user picks Cancel or blnSameProc becomes
         ' True. From then on the last answer in checkRet is reused for every remaining item.
-        ' blnSameProc is reset to False only in SaveFiles.
+        ' blnSameProc is reset to False before each save.
         If checkRet <> CONFIRM_RETURN.CANCEL AndAlso blnSameProc = False Then
             checkRet = CheckFile(SaveFileName(Count).ToString(), SaveFileName.Count)
         End If
