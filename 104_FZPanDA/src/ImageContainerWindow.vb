@@ -1003,7 +1003,7 @@ Public Class ImageContainerWindow
                 For i = 0 To Me.ClientRectangle.Height Step GridSize
                     e.Graphics.DrawLine(myPen, 0, i, Me.ClientRectangle.Width, i)
                 Next
-                myPen = Nothing
+                myPen.Dispose()
             End If
         End If
 
