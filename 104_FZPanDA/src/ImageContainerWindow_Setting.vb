@@ -84,6 +84,11 @@ Public Class ImageContainerWindow_Setting
     Protected Overrides Function SaveSettingData() As Boolean
         Dim bRet As Boolean
 
+        If numMinNo.Value > numMaxNo.Value Then
+            MessageDialog.Show(NoticeMessage)
+            Return False
+        End If
+
         ' Stored as "first,last". For example, 3 and 17 give "3,17".
         Me.SettingData = numMinNo.Value & "," & numMaxNo.Value
 
