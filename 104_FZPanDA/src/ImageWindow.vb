@@ -307,7 +307,7 @@ Public Class ImageWindow
     Protected Overloads Overrides Sub OnPaint(ByVal e As PaintEventArgs)
         MyBase.OnPaint(e)
         If PaintBackGround Then
-            e.Graphics.FillRectangle(New SolidBrush(Color.Black), 0, 0, Width - 1, Height - 1)
+            e.Graphics.FillRectangle(Brushes.Black, 0, 0, Width - 1, Height - 1)
         End If
     End Sub
     Private Sub WindowMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MyBase.MouseDown
@@ -408,6 +408,7 @@ Public Class ImageWindow
                 DoubleClickPossible = True
                 TripleClickPossible = True
                 Dim timer As New System.Timers.Timer(SystemInformation.DoubleClickTime)
+                timer.SynchronizingObject = Me
                 AddHandler timer.Elapsed, AddressOf TripleClickTimerHandler
                 timer.Start()
             End If
@@ -418,8 +419,8 @@ Public Class ImageWindow
         End Try
     End Sub
     ''' <summary>
-    ''' System.Timers.Timer raises Elapsed on a thread-pool thread, not the UI thread. This handler
-    ''' therefore runs concurrently with UI events.
+    ''' The timer's SynchronizingObject is this control, so Elapsed is raised on the UI thread and
+    ''' this handler does not run concurrently with UI events.
     ''' </summary>
     Private Sub TripleClickTimerHandler(ByVal sender As Object, ByVal e As ElapsedEventArgs)
         CType(sender, System.Timers.Timer).Stop()
