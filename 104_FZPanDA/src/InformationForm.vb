@@ -178,6 +178,9 @@ Public Class InformationForm
                 If (String.IsNullOrEmpty(strOSVersion)) Then
                     lblOSVersionLocalTitle.Visible = False
                     lblOSVersionLocal.Visible = False
+                    Dim reduceSize As New Size(0, 36)
+                    .Size -= reduceSize
+                    pnlLocal.Size -= reduceSize
                 Else
                     lblOSVersionLocal.Text = String.Format("{0} {1}", strOSVersion,
                                                              FZ_PanDAForm.FZ_PanDAForm.GetApplicationVersion(GetApplicationVersionKinds.OwnOSCreateDate))
@@ -335,7 +338,7 @@ Public Class InformationForm
         End Using
 
         Dim fileName As String = ""
-        Dim ofd As New OpenFileDialog
+        Using ofd As New OpenFileDialog
         ' A 4-byte IntPtr means a 32-bit process, so only the x86 tool name is offered.
         If (IntPtr.Size = 4) Then
             ofd.Filter = "Remote Verup|RemoteVerup_x86.exe"
@@ -357,6 +360,7 @@ Public Class InformationForm
                 FZ_SharedClass.ShowMsg(GetText("InfomationTitle"), GetText("InformationErrorNoLinkFile"), ConfirmForm.BUTTON_TYPE.OK, False)
             End If
         End If
+        End Using
     End Sub
 
     Private Sub RunLocalVersionUp()
