@@ -477,13 +477,21 @@ Public Class InformationWindow
         pnlAccountInfo.BackColor = Color.Teal
     End Sub
 
+    Private HookedParentForm As Form
+
     Private Sub InformationWindow_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ParentChanged
+        If HookedParentForm IsNot Nothing Then
+            RemoveHandler HookedParentForm.Activated, AddressOf InformationWindow_ParentActivated
+            RemoveHandler HookedParentForm.GotFocus, AddressOf InformationWindow_ParentActivated
+            HookedParentForm = Nothing
+        End If
         If Me.Parent Is Nothing Then Exit Sub
         Dim Par As Form = Me.ParentForm
-        ' This runs on every change to a non-null parent and adds both handlers each time, so the
-        ' icon follows logins made from other screens.
+        ' This runs on every change to a non-null parent and moves both handlers to the current
+        ' parent form, so the icon follows logins made from other screens.
         AddHandler Par.Activated, AddressOf InformationWindow_ParentActivated
         AddHandler Me.ParentForm.GotFocus, AddressOf InformationWindow_ParentActivated
+        HookedParentForm = Par
     End Sub
 
     Private Sub InformationWindow_ParentActivated(ByVal sender As Object, ByVal e As System.EventArgs)
