@@ -58,7 +58,7 @@ Partial Public Class InformationWindow_Setting
                 For y = 0 To Me.ClientRectangle.Height Step GridSize
                     e.Graphics.DrawLine(p, 0, y, Me.ClientRectangle.Width, y)
                 Next
-                p = Nothing
+                p.Dispose()
             End If
         End Sub
         Protected Overrides Sub OnResize(ByVal eventargs As System.EventArgs)
