@@ -104,6 +104,9 @@ Public Class LanguageSettingForm
         languageset = ""
         ' The combo index doubles as the abbrevLanguage index; SetupMenuLabel fills both in the
         ' same order.
+        If cmbLanguage.SelectedIndex < 0 Then
+            Exit Sub
+        End If
         languageset = abbrevLanguage(cmbLanguage.SelectedIndex)
 
         languageoldset = ""
