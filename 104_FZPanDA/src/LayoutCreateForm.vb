@@ -74,8 +74,12 @@ Public Class LayoutCreateForm
                 End If
             Next
             ' Needs at least one free slot; if all 128 slots are enabled the list is empty and
-            ' this throws ArgumentOutOfRangeException.
-            cmbLayoutNo.SelectedIndex = 0
+            ' OK is disabled.
+            If cmbLayoutNo.Items.Count > 0 Then
+                cmbLayoutNo.SelectedIndex = 0
+            Else
+                btnOK.Enabled = False
+            End If
 
             Dim dv As DataView = New DataView(dt)
             cmbSelectTemplate.DataSource = dv
