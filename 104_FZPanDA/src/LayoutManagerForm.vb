@@ -36,6 +36,11 @@ Public Class LayoutManagerForm
     ''' </summary>
     Private isEdit As Boolean = False       '   Editで閉じたならTRUE
 
+    ''' <summary>
+    ''' Set once the legacy power column has been appended to the list.
+    ''' </summary>
+    Private isPowerColumnAdded As Boolean = False
+
     '   MESSAGE =======================================================================
     Private Sub OnUpdate()
 
@@ -436,7 +441,8 @@ Public Class LayoutManagerForm
         lstMain.SuspendLayout()
 
         '   Legacyの場合はPowerを追加
-        If Security.UseLegacySetting Then
+        If Security.UseLegacySetting AndAlso Not isPowerColumnAdded Then
+            isPowerColumnAdded = True
             lstMain.Columns.Add(GetText("NeedPower"), 100)
             lstMain.Width += 100
             Me.Width += 100
