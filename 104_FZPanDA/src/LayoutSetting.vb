@@ -363,12 +363,23 @@ Public Class LayoutSetting
                 plsFrom.GetLayoutData("Layout_Program", strData)
                 ret = ret Or SetSystemData(PANDA_SECTION, LAYOUT_SECTION & LayoutNo_To & "_Program", strData)
 
-                For i As Integer = 0 To 99
+                Dim i As Integer
+                For i = 0 To 99
                     strData = ""
                     If 0 <> plsFrom.GetLayoutData("LayoutSetting_" & i, strData) Then
                         Exit For
                     End If
                     ret = ret Or SetSystemData(PANDA_SECTION, "LayoutSetting" & LayoutNo_To & "_" & i, strData)
+                Next
+                Dim w As String = ""
+                Dim m As Integer
+                For m = i To 99
+                    w = ""
+                    GetSystemData(PANDA_SECTION, "LayoutSetting" & LayoutNo_To & "_" & m, w)
+                    If String.IsNullOrEmpty(w) Then
+                        Exit For
+                    End If
+                    ret = ret Or SetSystemData(PANDA_SECTION, "LayoutSetting" & LayoutNo_To & "_" & m, "")
                 Next
             Else
                 ret = ret Or SetLayoutGallery(LayoutNo_To, strData)
@@ -412,7 +423,13 @@ Public Class LayoutSetting
             If ret = 0 Then
                 If lsFrom.IsSettingFile Then
                     ret = SetProfileData(prolayoutfile, LAYOUT_SECTION, "Layout_Gallery", lsFrom.LayoutSettingFileName)
-                    ' A gallery-backed layout saves only Layout_Gallery, so keyCount is 1.
+                    ' A gallery-backed layout saves Layout_Gallery and Layout_Coexistence, so keyCount is 2.
+                    keyCount += 1
+                    If LayoutNo_From = 8 Then
+                        ret = ret Or SetProfileData(prolayoutfile, LAYOUT_SECTION, "Layout_Coexistence", "1")
+                    Else
+                        ret = ret Or SetProfileData(prolayoutfile, LAYOUT_SECTION, "Layout_Coexistence", "0")
+                    End If
                     keyCount += 1
                 Else
                     strData = ""
