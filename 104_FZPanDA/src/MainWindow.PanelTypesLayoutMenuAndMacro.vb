@@ -116,6 +116,7 @@ Partial Public Class MainWindow
                     For j = 0 To Me.ClientRectangle.Height Step parentForm.GridSize
                         e.Graphics.DrawLine(pen, 0, j, Me.ClientRectangle.Width, j)
                     Next j
+                    pen.Dispose()
                     pen = Nothing
                 End If
             End If
