@@ -133,6 +133,7 @@ Partial Public Class MainWindow
         If EditorExists() = True Then
             FZ_CustomControl.MessageDialog.Show(GetText("MessageErrorLayoutEditModeClosing").Replace(";", vbCrLf), GetText("ErrorTitle"))
             e.Cancel = True
+            Exit Sub
         End If
 
         '計測器を解放する
