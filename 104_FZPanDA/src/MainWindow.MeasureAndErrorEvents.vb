@@ -383,6 +383,7 @@ Partial Public Class MainWindow
         ' Static, so one flag is shared by every call. It is set only when MeasureStop(0) returned
         ' 0 here, and the flag decides whether MeasureStart runs once at the end.
         Static errormes As Boolean = False
+        Dim ownsMeasureStop As Boolean = Not errormes
 
         Dim dispText As String = ""
         Dim msgText As String = ""
@@ -520,7 +521,7 @@ Partial Public Class MainWindow
             Me.FlgRAMDiskErrorMsg = False
         End If
 
-        If errormes Then
+        If errormes AndAlso ownsMeasureStop Then
             FZ_PanDAForm.FZ_PanDAForm.MeasureStart()
             errormes = False
         End If
