@@ -210,8 +210,11 @@ Partial Public Class MainWindow
             End If
             If FZ_PanDAForm.FZ_PanDAForm.IsRemoteOperation() = 1 Then
                 FZ_FormBase.FZ_FormBase.GetGlobalData("LayoutNoLocal_IoCommand", rtnlayout_local)
-                Dim objLayoutSetting As LayoutSetting = New LayoutSetting(Integer.Parse(rtnlayout_local))
-                If objLayoutSetting.GetLayoutDataInt("Layout_Type", 0) = FZ_SharedClass.LayoutType.Coexistence Then
+                Dim objLayoutSetting As LayoutSetting = Nothing
+                If String.IsNullOrEmpty(rtnlayout_local) = False Then
+                    objLayoutSetting = New LayoutSetting(Integer.Parse(rtnlayout_local))
+                End If
+                If Not objLayoutSetting Is Nothing AndAlso objLayoutSetting.GetLayoutDataInt("Layout_Type", 0) = FZ_SharedClass.LayoutType.Coexistence Then
                     FZ_CustomControl.MessageDialog.Show(Me.GetText("RemoteLayoutError1") + vbCrLf + Me.GetText("RemoteLayoutError2"))
                     LayoutNo = BeforeLayoutNo
                     result = -1 'レイアウト遷移なし
