@@ -402,6 +402,9 @@ Public Class MeasureWindow
     Private Sub btnMeasure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeasure.Click
         Try
             If chkRunningMeas.Checked Then
+                If Not Security.CheckAccessFunction("\\Measure") Then
+                    Exit Sub
+                End If
                 '連続計測処理
                 Using frmMeas As New ContinueMeasureForm
                     frmMeas.StartPosition = FormStartPosition.Manual
@@ -510,9 +513,10 @@ Public Class MeasureWindow
                 ' next_file is "" and the label becomes empty, so later calls return -1 and the
                 ' measure handlers exit.
                 Do
+                    Dim cnt As Integer = ListBox1.Items.Count
                     next_file = GetFileIndex(1)
-                    If next_file = "" Then Exit Do
-                Loop While IsExistFile(next_file) = 0 And IsExistDirectory(next_file) = 0
+                    If next_file = "" AndAlso (ListBox1.Items.Count = cnt OrElse LabelFileName.Text = "") Then Exit Do
+                Loop While next_file = "" OrElse (IsExistFile(next_file) = 0 And IsExistDirectory(next_file) = 0)
                 LabelFileName.Text = next_file
                 lblRemeasureFile.Text = LabelFileName.Text.Replace(GetFzPath(FzPathKind.FZ_GLASS), "")
                 ToolTip1.SetToolTip(lblRemeasureFile, lblRemeasureFile.Text)
@@ -739,6 +743,7 @@ Public Class MeasureWindow
         Dim fileExtension As String = IO.Path.GetExtension(filename)
 
         If IsExtension(fileExtension) Then
+            _fKind = 0
             LabelFileName.Text = filename
             lblRemeasureFile.Text = LabelFileName.Text.Replace(GetFzPath(FzPathKind.FZ_GLASS), "")
             ToolTip1.SetToolTip(lblRemeasureFile, lblRemeasureFile.Text)
