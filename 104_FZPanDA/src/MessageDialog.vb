@@ -21,11 +21,13 @@ Public Class MessageDialog
                     textSize = g.MeasureString(message, lblMessage.Font)
                 Case "Arial"
                     ' Arial is measured one point smaller than the label font.
-                    Dim ft As New Font(lstr, lblMessage.Font.Size - 1, lblMessage.Font.Style)
-                    textSize = g.MeasureString(message, ft)
+                    Using ft As New Font(lstr, lblMessage.Font.Size - 1, lblMessage.Font.Style)
+                        textSize = g.MeasureString(message, ft)
+                    End Using
                 Case Else
-                    Dim ft As New Font(lstr, lblMessage.Font.Size, lblMessage.Font.Style)
-                    textSize = g.MeasureString(message, ft)
+                    Using ft As New Font(lstr, lblMessage.Font.Size, lblMessage.Font.Style)
+                        textSize = g.MeasureString(message, ft)
+                    End Using
             End Select
             ' Adds 10% height headroom, e.g. a measured 20.0 becomes 22.0.
             textSize.Height = CType(textSize.Height * 1.1F, Single)
