@@ -108,8 +108,9 @@ Public Class PictureWindow
         Using fs As New System.IO.FileStream( _
             filename, System.IO.FileMode.Open, System.IO.FileAccess.Read)
             '画像ファイルを読み込む
-            Dim img As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
-            Return img
+            Using img As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                Return New System.Drawing.Bitmap(img)
+            End Using
         End Using
     End Function
 
