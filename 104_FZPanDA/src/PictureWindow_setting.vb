@@ -117,8 +117,9 @@ Public Class PictureWindow_setting
         End If
         Using fs As New System.IO.FileStream( _
             filename, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            Dim bmp As Image = Image.FromStream(fs)
-            Return bmp
+            Using bmp As Image = Image.FromStream(fs)
+                Return New Bitmap(bmp)
+            End Using
         End Using
     End Function
 
