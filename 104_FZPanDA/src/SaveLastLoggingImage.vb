@@ -125,6 +125,7 @@ Public Class SaveLastLoggingImage
                         Case System.Windows.Forms.DialogResult.Cancel
                             Return
                     End Select
+                    ret = prgForm.ExitCode
                 End Using
 
                 Select Case ret
