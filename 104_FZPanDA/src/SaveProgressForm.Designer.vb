@@ -23,7 +23,8 @@ Partial Class SaveProgressForm
         Me.lblMessage = New FZ_CustomControl.LabelEx()
         Me.btnCancel = New FZ_CustomControl.ImageButton()
         Me.prgSaveProgress = New System.Windows.Forms.ProgressBar()
-        Me.Timer1 = New System.Windows.Forms.Timer()
+        Me.components = New System.ComponentModel.Container()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
         '
         'lblMessage
