@@ -283,7 +283,9 @@ Public Class SaveProgressForm
         End If
 
         LoopCount = LoopCount + 1
-        Timer1.Enabled = True
+        If Me.DialogResult = System.Windows.Forms.DialogResult.None Then
+            Timer1.Enabled = True
+        End If
 
     End Sub
 
