@@ -296,10 +296,11 @@ Public Class SceneCreateForm
 
     Private Sub AdjustDropDownWidth(cmb As ComboBox)
         Dim maxWidth As Integer = 0
-        Dim g As Graphics = cmb.CreateGraphics()
+        Using g As Graphics = cmb.CreateGraphics()
         For Each item As Object In cmb.Items
             maxWidth = Math.Max(maxWidth, CInt(g.MeasureString(item.ToString(), cmb.Font).Width))
         Next
+        End Using
         ' Adds the scrollbar width plus a 10 px margin. For example, a 200 px longest item with a
         ' 17 px scrollbar gives a 227 px drop-down.
         Dim scrollbarWidth As Integer = SystemInformation.VerticalScrollBarWidth + 10
