@@ -38,6 +38,7 @@ Public Class SceneGroupMaintenanceForm
             Catch exx As Exception
             End Try
         Catch ex As Exception
+            CopySceneGroupNo = -1
             Dim Title As String = GetText("ErrorTitle")
             Dim msg As String = GetText("ErrorMemory1") + vbCrLf + GetText("ErrorMemory2")
             ShowMsg(Title, msg, ConfirmForm.BUTTON_TYPE.OK, False)
