@@ -355,6 +355,7 @@ Public Class SceneMaintenanceForm
             DispScene(Index)
         End If
 
+        SceneEditDlg.Dispose()
     End Sub
 
     Private Sub btnSgpNameEdit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSgpNameEdit.Click
@@ -371,6 +372,8 @@ Public Class SceneMaintenanceForm
             ' 名称編集ダイアログでカーソルを移動する旨
             CopySceneNo = -1
         End If
+
+        sgpNameEditDlg.Dispose()
     End Sub
 
     Private Sub SceneMaintenanceForm_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
