@@ -26,6 +26,8 @@ Partial Public Class ToolWindow_setting
 
             ' Remaining buttons close up the gap when the layout is rebuilt.
             pnlGuide.Controls.Remove(clickbtn)
+            RemoveHandler clickbtn.Click, AddressOf ToolButtonClick
+            clickbtn.Dispose()
             ReplaceButton()
 
     End Sub
