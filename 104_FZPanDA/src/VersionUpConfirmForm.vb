@@ -40,6 +40,7 @@ Public Class VersionUpConfirmForm
 
             Dim gr As System.Drawing.Graphics = Me.lblExplain.CreateGraphics
             Dim sz As SizeF = gr.MeasureString(Me.lblExplain.Text, Me.lblExplain.Font)
+            gr.Dispose()
             ' Pads the measured height by 30% so the last line is not clipped.
             sz.Height *= 1.3
             If sz.Width < 220 Then
