@@ -45,6 +45,7 @@ Public Class CameraSettingForm
         SetupMenuLabel()
         listCamera.Focus()
         ' The list must already be filled; an empty list throws here.
+        listCamera.Items(0).Focused = True
         listCamera.Items(0).Selected = True
     End Sub
 
