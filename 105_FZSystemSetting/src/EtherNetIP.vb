@@ -217,15 +217,14 @@ Partial Public Class EtherNetIP
     End Sub
 
     ''' <summary>
-    ''' Because this is Shared, it reaches PaternOutCnt through the My.Forms default instance rather
-    ''' than the calling form.
+    ''' This reads PaternOutCnt from the calling form.
     ''' </summary>
-    Private Shared Sub setDataCountCombo(ByRef comb As ComboBox, ByVal datasize As ULong)
+    Private Sub setDataCountCombo(ByRef comb As ComboBox, ByVal datasize As ULong)
 
         comb.SelectedIndex = 0
 
-        For i As Integer = 0 To My.Forms.EtherNetIP.PaternOutCnt.Length - 1
-            If datasize = My.Forms.EtherNetIP.PaternOutCnt(i) Then
+        For i As Integer = 0 To Me.PaternOutCnt.Length - 1
+            If datasize = Me.PaternOutCnt(i) Then
                 comb.SelectedIndex = i
                 Exit For
             End If
