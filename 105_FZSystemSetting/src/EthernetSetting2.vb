@@ -145,8 +145,8 @@ Public Class EthernetSetting2
 
         ' selectedAdapterNo records which adapterParam entry the controls now reflect. SaveSetting
         ' and the selection handler both depend on it.
-        cmbAdapterName.SelectedIndex = 0
         selectedAdapterNo = 0
+        cmbAdapterName.SelectedIndex = 0
 
         updateDisplayData(cmbAdapterName.SelectedIndex)
     End Sub
