@@ -563,6 +563,7 @@ Public Class LoggingSettingForm
             ftpEnableStr = "0"
         ElseIf Me.rdoSaveFile.Checked = True Then
             'Use directory
+            tmpStr = ""
             If Me.fldImagePath.FolderName <> "" Then
                 tmpStr = Me.fldImagePath.FolderName
                 tmpSubDirectoryStr = Me.fldImagePath.FolderName
