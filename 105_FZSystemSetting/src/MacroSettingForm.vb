@@ -95,7 +95,7 @@ Public Class MacroSettingForm
         GetSystemData("Macro", "codePage", strSetData)
         ' If the stored value matches no entry, nothing is selected.
         For nIndex = 0 To strCharacterCode.GetUpperBound(0)
-            If strSetData.Equals(strCharacterCode(nIndex)) Then
+            If nIndex < cmbCharacterCode.Items.Count AndAlso strSetData.Equals(strCharacterCode(nIndex)) Then
                 cmbCharacterCode.SelectedIndex = nIndex
                 Exit For
             End If
