@@ -7,7 +7,7 @@ Public Class Profinet
     ''' as PaternOutCnt(i), so the text list must keep the same order and have at least four
     ''' entries.
     ''' </summary>
-    Private PaternOutCnt() As ULong = {32, 64, 128, 256}
+    Private Shared PaternOutCnt() As ULong = {32, 64, 128, 256}
 
 #Region "コンストラクタ・デストラクタ"
     Public Sub New()
