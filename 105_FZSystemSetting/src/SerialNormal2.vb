@@ -224,6 +224,7 @@ Public Class SerialNormal2
             End If
 
         Catch ex As Exception
+            Timer1.Enabled = False
             MsgBox(ex.ToString)
         Finally
             ' Finally also runs after the Exit Sub above, so every tick leaves the timer enabled.
