@@ -671,8 +671,8 @@ Public Class SetEncoderDataForm
                 chkE0TriggerA4.Enabled = False
                 chkE0TriggerA5.Checked = False
                 chkE0TriggerA5.Enabled = False
-                If EncTriggerTable(EncNo).TriggerAngle0 = 0 And EncTriggerTable(EncNo).IsUseEncoderTrigger = True Then
-                    EncTriggerTable(EncNo).TriggerAngle0 = 1
+                If EncTriggerTable(EncNo).TriggerPulseA = 0 And EncTriggerTable(EncNo).IsUseEncoderTrigger = True Then
+                    EncTriggerTable(EncNo).TriggerPulseA = 1
                 End If
 
                 nbE0TriggerA0.Value = EncTriggerTable(EncNo).TriggerPulseA
