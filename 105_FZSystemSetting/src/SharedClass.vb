@@ -84,7 +84,7 @@ Public Class SharedClass
            (type = ConfirmForm.BUTTON_TYPE.CLOSE) Or (type = ConfirmForm.BUTTON_TYPE.EXECUTE_CANCEL) Then
             Dim dlg As New ConfirmForm(title, type, eng_mode)
             dlg.Message = msg
-            Dim ret As DialogResult = dlg.ShowDialog(dlg)
+            Dim ret As DialogResult = dlg.ShowDialog()
             ' A form shown with ShowDialog is not disposed on close, so it is released here after
             ' reading the result.
             dlg.Dispose()
