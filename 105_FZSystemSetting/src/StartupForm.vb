@@ -184,8 +184,10 @@ Public Class StartupForm
             TabSwitchBtn.TabControl = TabControl1
 
             ' Run after SetItemEnabled, so this line decides the final visibility of the
-            ' multi-line panel from the selected mode text.
-            GroupPanel2.Visible = IIf(cmbOperationMode.Text = GetText("OpModeMultiLine"), True, False)
+            ' multi-line panel from the selected mode text, keeping it hidden while the mode
+            ' selector is locked.
+            GroupPanel2.Visible = IIf(cmbOperationMode.Text = GetText("OpModeMultiLine") _
+                AndAlso Not (GetCoreRANo() <> 0 AndAlso GetOperatingMode() = OperatingMode.OPE_MODE_PAUSE), True, False)
 
             MyBase.LoadSetting()
         Catch ex As System.Exception
@@ -709,6 +711,9 @@ Public Class StartupForm
         Dim strLanguage As String = ""
         ' Relies on cmbLanguage indexes matching abbrevLanguage indexes as built in
         ' SetupLanguageCombo.
+        If cmbLanguage.SelectedIndex = -1 Then
+            Exit Sub
+        End If
         strLanguage = abbrevLanguage(cmbLanguage.SelectedIndex)
         SetSystemData("Configuration", "language", strLanguage)
         'Language Startup DataをUpdateする
