@@ -111,15 +111,18 @@ Public Class TcpClient
             Dim strIP As String = ""
             'V1.25
             FZ_FormBase.FZ_FormBase.GetSystemData(IoModuleName, "serverIpAddress", strIP)
-            ' An empty value or one with fewer than four dot-separated parts throws here or below.
-            ' The empty Catch then skips the remaining octets and the Ethernet panel load, so the
-            ' designer defaults stay on screen.
+            ' An empty value or one with fewer than four dot-separated parts throws below.
+            ' The inner Catch then skips the remaining octets, which keep their designer defaults,
+            ' and the Ethernet panel is still loaded.
             Dim arrIP As String() = strIP.Split(CChar("."))
 
-            Me.numServerIP1.Value = CDbl(arrIP(0))
-            Me.numServerIP2.Value = CDbl(arrIP(1))
-            Me.numServerIP3.Value = CDbl(arrIP(2))
-            Me.numServerIP4.Value = CDbl(arrIP(3))
+            Try
+                Me.numServerIP1.Value = CDbl(arrIP(0))
+                Me.numServerIP2.Value = CDbl(arrIP(1))
+                Me.numServerIP3.Value = CDbl(arrIP(2))
+                Me.numServerIP4.Value = CDbl(arrIP(3))
+            Catch
+            End Try
             If (FZ_FormBase.FZ_FormBase.GetSystemInfo(FZ_FormBase.FZ_FormBase.SystemInfoKind.ModelCode) And 64) <> 0 Then
                 Me.EthernetSetting2.LoadSetting()
             Else
