@@ -445,7 +445,7 @@ Public Class OutputDataListView
     ''' </summary>
     Public Sub DispOutputDataList(Optional ByVal dataList As List(Of OutputData) = Nothing)
         If dataList IsNot Nothing Then
-            If Me.m_clsOutputDataList IsNot Nothing Then
+            If Me.m_clsOutputDataList IsNot Nothing AndAlso Me.m_clsOutputDataList IsNot dataList Then
                 Me.m_clsOutputDataList.Clear()
                 Me.m_clsOutputDataList = Nothing
             End If
@@ -475,7 +475,7 @@ Public Class OutputDataListView
     ''' </summary>
     Public Sub DispOutputDataList2(Optional ByVal dataList As List(Of OutputData) = Nothing)
         If dataList IsNot Nothing Then
-            If Me.m_clsOutputDataList IsNot Nothing Then
+            If Me.m_clsOutputDataList IsNot Nothing AndAlso Me.m_clsOutputDataList IsNot dataList Then
                 Me.m_clsOutputDataList.Clear()
                 Me.m_clsOutputDataList = Nothing
             End If
@@ -650,7 +650,7 @@ Public Class OutputDataListView
 
             Case OutputTypes.OutputIO
                 lvwitm.SubItems(OutputIOListViewColumns.DataType).Text = dataTypeMessage
-                lvwitm.SubItems(OutputIOListViewColumns.Offset).Text = CStr(data.Offset)
+                lvwitm.SubItems(OutputIOListViewColumns.Offset).Text = IIf(data.Offset < 0, "", data.Offset.ToString)
                 lvwitm.SubItems(OutputIOListViewColumns.DataValue).Text = data.DataValue
                 lvwitm.SubItems(OutputIOListViewColumns.DataValuePreview).Text = data.DataValuePreview
                 lvwitm.SubItems(OutputIOListViewColumns.Title).Text = FZ_FormBase.FZ_FormBase.GetLanguageString(data.Title)
