@@ -63,6 +63,15 @@ Public Class FZUpdateStandardPositionTests
     End Sub
 
     <Fact>
+    Public Sub OkWithoutAnEditLeavesTheStoredPositionAsItWas()
+        UseUnitsWithReferences()
+        FZ_FormBase.FZ_FormBase.SetUnitData(36, "referencePosX", 10.03125)
+        FZPlatform.DataStore.Save()
+        Run(Sub(f) FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnOK")))
+        Assert.Equal(10.03125, FZPlatform.DataStore.ToDouble(FileValue(36, "referencePosX")))
+    End Sub
+
+    <Fact>
     Public Sub MeasuringTheReferenceRegistersOnlyTheCheckedUnits()
         UseUnitsWithReferences()
         Run(Sub(f)
