@@ -47,6 +47,23 @@ Public Class FZIoMacroTests
     End Sub
 
     <Fact>
+    Public Sub AFunctionNameHoldingReturnIsListedAgainAfterOk()
+        UseSampleData()
+        OnMainForm(
+            Sub(f)
+                SettingUIRun.Find(Of ListView)(f, "lstCutomCommand").Items(1).Selected = True
+                SettingUIRun.Find(Of FZ_CustomControl.SoftKeyboard2)(f, "txtFuncName").TextString = "ReturnHome"
+                FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnOK"))
+            End Sub)
+        OnMainForm(
+            Sub(f)
+                Dim list As ListView = SettingUIRun.Find(Of ListView)(f, "lstCutomCommand")
+                Assert.Equal({"FUNC_0000", "ReturnHome", "FUNC_0002"}, {list.Items(0).SubItems(3).Text, list.Items(1).SubItems(3).Text, list.Items(2).SubItems(3).Text})
+                FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnCancel"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SavesToAFileAndLoadsItBackAfterClearAll()
         Dim folder As String = UseSampleData()
         OnMainForm(
