@@ -58,6 +58,21 @@ Public Class CameraImagePSUITests
     End Sub
 
     <Fact>
+    Public Sub InternalLightWithoutAStoredGainOpensTheDialog()
+        UseSampleData()
+        FZ_FormBase.FZ_FormBase.SetUnitData(UNIT, "lightMode0", 1)
+        FZ_FormBase.FZ_FormBase.SetUnitData(UNIT, "lightGain0", "")
+        FZPlatform.DataStore.Save()
+        Dim shown As Boolean = False
+        SettingUIRun.Run("CameraImagePS_UI", UNIT, Sub(dlg)
+                                                       shown = dlg.Visible
+                                                       Click(dlg, "btnOK")
+                                                   End Sub)
+        Assert.True(shown)
+        Assert.Equal("", FileValue(UNIT, "lightGain0"))
+    End Sub
+
+    <Fact>
     Public Sub CalibrationPointsSetOnTheImageMakeTheCalibration()
         UseSampleData()
         SettingUIRun.Run("CameraImagePS_UI", UNIT, Sub(dlg)
