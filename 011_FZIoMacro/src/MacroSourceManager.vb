@@ -245,9 +245,9 @@ Public Class MacroSourceManager
         Dim ucode As String = _userCode.Source
         sb.Append(ucode)
 
-        Dim sw As New System.IO.StreamWriter(filePath, False, System.Text.Encoding.UTF8)
-        sw.Write(sb.ToString)
-        sw.Close()
+        Using sw As New System.IO.StreamWriter(filePath, False, System.Text.Encoding.UTF8)
+            sw.Write(sb.ToString)
+        End Using
     End Sub
 
     Public ReadOnly Property Count() As Integer
