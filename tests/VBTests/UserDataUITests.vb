@@ -62,4 +62,20 @@ Public Class UserDataUITests
                                               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ListShowsTheStoredValuesWhereTheCultureWritesACommaMark()
+        UseSampleData()
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            SettingUIRun.Run("UserData_UI", UNIT, Sub(dlg)
+                                                      Dim list As ListView = SettingUIRun.Find(Of ListView)(dlg, "listParam")
+                                                      Assert.Equal("1.5000", list.Items(0).SubItems(1).Text)
+                                                      Assert.Equal("-2.2500", list.Items(1).SubItems(1).Text)
+                                                  End Sub)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
 End Class
