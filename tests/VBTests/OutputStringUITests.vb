@@ -83,4 +83,31 @@ Public Class OutputStringUITests
         Assert.Equal("Serial", FileValue(UNIT, "ioIdent"))
     End Sub
 
+    <Fact>
+    Public Sub StoredOutputTargetIsShownAndKeptAfterOk()
+        UseSampleData()
+        FZPlatform.DataStore.SetUnitValue(UNIT, "ioIdent", "Serial")
+        FZPlatform.DataStore.Save()
+        SettingUIRun.Run("OutputString_UI", UNIT, Sub(dlg)
+                                                      Assert.Equal("Serial", SettingUIRun.Find(Of ComboBox)(dlg, "cmbOutputTarget").Text)
+                                                      FZPanDATests.Click(SettingUIRun.Find(Of Control)(dlg, "btnOK"))
+                                                  End Sub)
+        Assert.Equal("Serial", FileValue(UNIT, "ioIdent"))
+    End Sub
+
+    <Fact>
+    Public Sub CodePageSetInTheOutputSettingIsKept()
+        UseSampleData()
+        SettingUIRun.Run("OutputString_UI", UNIT, Sub(dlg)
+                                                      Using SettingUIRun.OnDialog(Of OutputString_UI.SettingOutputForm)(Sub(target)
+                                                                                                                           SettingUIRun.TypeEnter(SettingUIRun.Find(Of TextBox)(SettingUIRun.Find(Of NumericBox)(target, "numCodePage"), "textValue"), "65001")
+                                                                                                                           FZPanDATests.Click(SettingUIRun.Find(Of Control)(target, "OK_btn"))
+                                                                                                                       End Sub)
+                                                          FZPanDATests.Click(SettingUIRun.Find(Of Control)(dlg, "BtnSettingOutput"))
+                                                      End Using
+                                                      FZPanDATests.Click(SettingUIRun.Find(Of Control)(dlg, "Btn_Ok"))
+                                                  End Sub, 1)
+        Assert.Equal("65001", FileValue(UNIT, "codePage"))
+    End Sub
+
 End Class
