@@ -300,13 +300,14 @@ Partial Public Class SettingForm
     End Sub
 
     Private Sub btnLogFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLogFile.Click
-        Dim form As New FZ_CustomControl.FileExplorer
+        Using form As New FZ_CustomControl.FileExplorer
 
         InitXMLFileExplorer(form, False)
 
         If form.ShowDialog = Windows.Forms.DialogResult.OK Then
             lgFileName.Text = form.SelectedFolder & "\" & form.SelectedFile
         End If
+        End Using
 
     End Sub
 
