@@ -362,8 +362,8 @@ Partial Public Class SettingForm
         'Setting output data
         Dim outputDataExists As Boolean = False
         ' Slots are read in order up to the first one whose output value is empty. Every slot
-        ' after that gap goes to deleteOutputNos, whether it holds data or not, and the gap slot
-        ' itself is in neither list.
+        ' after that gap that holds data goes to deleteOutputNos, and the gap slot itself is in
+        ' neither list.
         For outputNo As Integer = 0 To 1023
             Dim outputData As String = Nothing
             FZ_FormBase.FZ_FormBase.GetUnitData(Me.unitNo, "output" & outputNo, outputData)
@@ -372,7 +372,9 @@ Partial Public Class SettingForm
             If outputDataExists = False AndAlso String.IsNullOrEmpty(outputData) = True Then
                 outputDataExists = True
             ElseIf outputDataExists = True Then
-                deleteOutputNoList.Add(outputNo)
+                If String.IsNullOrEmpty(outputData) = False Then
+                    deleteOutputNoList.Add(outputNo)
+                End If
             Else
                 outputDataList.Add(New OutputStringData(outputNo, outputData, outputTitle))
             End If
