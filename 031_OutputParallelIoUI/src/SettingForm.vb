@@ -377,8 +377,8 @@ Public Class SettingForm
         '-- 出力データ数分実行
         blankFlag = False
         ' Reads at most 1024 slots, output0 to output1023. The first empty slot ends the data.
-        ' Every later slot goes to the delete list, filled or not. Example: 0 and 1 filled, 2
-        ' empty, 3 filled gives data 0 and 1 and deletes 3 to 1023.
+        ' Every later filled slot goes to the delete list. Example: 0 and 1 filled, 2 empty, 3
+        ' filled gives data 0 and 1 and deletes 3.
         For intNo As Integer = 0 To 1023
 
             '-- Unitデータを取得
@@ -394,7 +394,9 @@ Public Class SettingForm
                 '処理開始位置（空行は読み飛ばす）
                 blankFlag = True
             ElseIf blankFlag = True Then
-                deleteOutputNoList.Add(intNo)
+                If String.IsNullOrEmpty(outputDataString) = False Then
+                    deleteOutputNoList.Add(intNo)
+                End If
             Else
                 outputList.Add(New OutputParallelData(intNo, outputDataString, title, wrongDatas(intNo)))
             End If
