@@ -508,9 +508,9 @@ Partial Public Class NormalForm : Inherits ProcItemForm.ProcItemForm
     '演算リストボックスの選択動作によるチェック等の変更
     isIndexChanged = True
 
-    ' With no row selected, the method returns with the flag still True, so checkbox changes are
-    ' not stored until a row is selected again.
+    ' With no row selected there is nothing to load.
     If lstView.SelectedIndices.Count = 0 Then
+      isIndexChanged = False
       Exit Sub
     End If
 
