@@ -36,6 +36,7 @@ Public Class NormalDataUITests
                                                     Find(Of TabControl)(dlg, "tcNormal").SelectedIndex = 1
                                                     Assert.False(Find(Of Control)(dlg, "grpPlusNumber").Enabled)
                                                     Find(Of RadioButton)(dlg, "rdoAscii").Checked = True
+                                                    Assert.False(Find(Of Control)(dlg, "grpPlusNumber").Enabled)
                                                     Find(Of RadioButton)(dlg, "rdoEthernet").Checked = True
                                                     FZPanDATests.Click(Find(Of Control)(dlg, "btnCancel"))
                                                 End Sub)
@@ -62,6 +63,22 @@ Public Class NormalDataUITests
                                                     FZPanDATests.Click(Find(Of Control)(dlg, "btnOK"))
                                                 End Sub)
         Assert.Equal({"12", "U0.X"}, {FileValue(UNIT, "dataNum"), FileValue(UNIT, "setupData11")})
+    End Sub
+
+    <Fact>
+    Public Sub CommentFlagIsKeptWhenTheListSelectionWasCleared()
+        UseSampleData()
+        SettingUIRun.Run("NormalData_UI", UNIT, Sub(dlg)
+                                                    Dim rows As ListView = Find(Of ListView)(Find(Of CalculationList)(dlg, "calclist"), "listCalcucate")
+                                                    ' A click on the blank area below the rows clears the selection; Mono's rows area is the list's own inner control.
+                                                    Dim items As Control = DirectCast(GetType(ListView).GetField("item_control", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(rows), Control)
+                                                    SettingUIRun.MouseMessage(items, &H201, New System.Drawing.Point(items.Width - 5, items.Height - 5))
+                                                    SettingUIRun.MouseMessage(items, &H202, New System.Drawing.Point(items.Width - 5, items.Height - 5))
+                                                    Assert.Equal(0, rows.SelectedIndices.Count)
+                                                    FZPanDATests.Click(Find(Of Control)(dlg, "chkShowComment"))
+                                                    FZPanDATests.Click(Find(Of Control)(dlg, "btnOK"))
+                                                End Sub)
+        Assert.Equal("1", FileValue(UNIT, "commentView0"))
     End Sub
 
 End Class
