@@ -126,6 +126,21 @@ Public Class ProcItemUIBatchCTests
     End Sub
 
     <Fact>
+    Public Sub EcCornerEdgeButtonOpensTheEdgePanelAgainAfterATabChange()
+        UseSampleData()
+        SettingUIRun.Run("EcCorner_UI", 34, Sub(dlg)
+                                                 Click(dlg, "btnEdge")
+                                                 Assert.True(Find(Of Control)(dlg, "grpEdgeExist").Visible)
+                                                 ShowTab(dlg, "tcNormal", 1)
+                                                 ShowTab(dlg, "tcNormal", 0)
+                                                 Assert.False(Find(Of Control)(dlg, "grpEdgeExist").Visible)
+                                                 Click(dlg, "btnEdge")
+                                                 Assert.True(Find(Of Control)(dlg, "grpEdgeExist").Visible)
+                                                 Click(dlg, "btnCancel")
+                                             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ShapeSearchModelIsRegisteredAndAFailedRegistrationIsReported()
         UseSampleData()
         SettingUIRun.Run("ShapeSearch2_UI", 35, Sub(dlg)
