@@ -129,6 +129,19 @@ Public Class ProcItemUIBatchDTests
     End Sub
 
     <Fact>
+    Public Sub PanoramaCaptureFromTheLiveImageShowsTheFreezeLabel()
+        UseSampleData()
+        SettingUIRun.Run("Panorama2_UI", 39, Sub(dlg)
+                                                  Dim label As Control = Find(Of Control)(dlg, "lblthrFreese")
+                                                  Click(dlg, "btnDispChange")
+                                                  Assert.Equal("Showing the live image", label.Text)
+                                                  Click(dlg, "btnInputCam")
+                                                  Assert.Equal("Showing the frozen image", label.Text)
+                                                  Click(dlg, "btnCancel")
+                                              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ForcePositionEntriesTheirUnitsAndEnableFlagsAreKeptAfterOk()
         UseSampleData()
         SettingUIRun.Run("ForcePositionSetting_UI", 37, Sub(dlg)
