@@ -245,6 +245,7 @@ Public Class ProcItemUIBatchDTests
                                                            level.SelectedIndex = 2
                                                            Click(dlg, "btnAutoHdrSetting")
                                                            Assert.Equal("1", DataStore.GetUnitValue(41, "hdrAutoState"))
+                                                           Assert.False(Find(Of Control)(dlg, "grppnlFQHdrSetting").Enabled)
                                                            DataStore.SetUnitValue(41, "drLevel", "3")
                                                            DataStore.SetUnitValue(41, "hdrAutoState", "0")
                                                            Dim wait As Stopwatch = Stopwatch.StartNew()
@@ -252,6 +253,7 @@ Public Class ProcItemUIBatchDTests
                                                                Application.DoEvents()
                                                            End While
                                                            Assert.Equal(3, level.SelectedIndex)
+                                                           Assert.True(Find(Of Control)(dlg, "grppnlFQHdrSetting").Enabled)
                                                            ProcItemUIBatchCTests.ShowTab(dlg, "tcNormal2", 3)
                                                            Find(Of NumericBox)(dlg, "sldRed").Value = 1.5
                                                            Assert.Equal("1.5,1,1", DataStore.GetUnitValue(41, "whiteBalance0"))
