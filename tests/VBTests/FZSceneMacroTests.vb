@@ -49,6 +49,19 @@ Public Class FZSceneMacroTests
     End Sub
 
     <Fact>
+    Public Sub OkWithEnabledUntickedTurnsTheSceneMacroOff()
+        UseSampleData()
+        SetUp(FZPlatform.DataStore.SceneFile(0), "Scene", "macroEnabled", "1")
+        Assert.True(OnEditor(
+            Sub(f)
+                Assert.True(f.MacroEnabled)
+                SettingUIRun.Find(Of CheckBox)(f, "chkMacroEnabled").Checked = False
+                FZPanDATests.Click(SettingUIRun.Find(Of Button)(f, "btnOK"))
+            End Sub))
+        Assert.Equal("0", FZPlatform.IniFile.Load(FZPlatform.DataStore.SceneFile(0)).GetValue("Scene", "macroEnabled"))
+    End Sub
+
+    <Fact>
     Public Sub RefusesRemoteOperationAndACancelledLogin()
         Dim folder As String = UseSampleData()
         SetUp(Path.Combine(folder, "system.ini"), "AccessControl", "\\FZ-SceneMacro", "1")
