@@ -52,4 +52,26 @@ Public Class FZUserDataTests
         Assert.Equal({"12.5000", "gap, left", "0.0000(not set)"}, shown)
     End Sub
 
+    <Fact>
+    Public Sub ValueIsStoredWithAPointUnderADecimalCommaCulture()
+        UseSampleData()
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Using waiter = SettingUIRun.OnDialog(Of FZ_UserData.FZ_UserDataForm)(
+                Sub(f)
+                    SelectRow(SettingUIRun.Find(Of ListView)(f, "listParam"), 3)
+                    SettingUIRun.Find(Of FZ_CustomControl.NumericBox)(f, "nb_DataValue").Value = 12.5
+                    FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnClose"))
+                End Sub)
+                Application.Run(New FZ_UserData.FZ_UserDataForm())
+                Assert.True(waiter.Shown)
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        FZPlatform.DataStore.Reload()
+        Assert.Equal("12.5000,", Stored("UserData003"))
+    End Sub
+
 End Class
