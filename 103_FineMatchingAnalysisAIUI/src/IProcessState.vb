@@ -226,6 +226,7 @@ Partial Public Class OptimizationProcessManager : Inherits AbstractProcessManage
 		' may be -1.
 		While (Me.processState <> IProcessStates.ProcessStateValue.FINISH_PROCESS)
 			If Me.IsCanceled Then
+				e.Cancel = True
 				Exit While
 			End If
 			If Me.ErrorCode < 0 Then
