@@ -246,7 +246,9 @@ Public Class LearningPage
             dlg.FormBorderStyle = Windows.Forms.FormBorderStyle.Sizable
             ' Keeps the dialog size the user last left for as long as this page lives. Before the
             ' first close it is an empty Size.
-            dlg.Size = Me.m_figureSetDialogSize
+            If Not Me.m_figureSetDialogSize.IsEmpty Then
+                dlg.Size = Me.m_figureSetDialogSize
+            End If
             dlg.FigureMax = 8
             dlg.ShowDialog()
 
