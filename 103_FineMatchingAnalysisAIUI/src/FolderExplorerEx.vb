@@ -199,7 +199,7 @@ Public Class FolderExplorerEx
 
             ' Same walk as SetCheckedFolderPathList; a node already UnChecked is neither loaded
             ' nor changed.
-            If path_.Contains(path) AndAlso node.StateImageIndex <> CInt(StateIndexValue.UnChecked) Then
+            If path_.StartsWith(path, StringComparison.Ordinal) AndAlso node.StateImageIndex <> CInt(StateIndexValue.UnChecked) Then
                 GetFolderNode(node)
                 Me.NodeExpand(node, nodeExpand)
                 If path_ = path Then
