@@ -244,6 +244,30 @@ Partial Public Class FineMatchingAnalysisAIUITests
     End Sub
 
     <Fact>
+    Public Sub LearningThatTheDeviceCancelsLeavesTheItemsModelAsItWas()
+        Dim folder As String = UseSampleData()
+        MakeImages(folder)
+        ListParts("0", "0")
+        DataStore.SetUnitValue(UNIT, "learningData.imageFileList.number", "1")
+        DataStore.SetUnitValue(UNIT, "learningData.imageFileList.property000", "<USBDisk>\Parts\part2.bmp")
+        DataStore.Save()
+        File.WriteAllLines(Path.Combine(folder, "Unit64.learningData.create.txt"), {"learningData.create.result=2"})
+        SettingUIRun.Run("FineMatchingAnalysisAI_UI", UNIT, Sub(dlg)
+                                                              SettingUIRun.Find(Of TabControl)(dlg, "tabPages").SelectedIndex = 1
+                                                              Dim menu As MenuStrip = SettingUIRun.Find(Of MenuStrip)(Page(dlg, 1), "menuMain")
+                                                              Dim yes As EventHandler = AnswerOk()
+                                                              Using parameters = SettingUIRun.OnDialog(Of FineMatchingAnalysisAI_UI.ParameterSetDialog)(Sub(f) SettingUIRun.Find(Of Button)(f, "btnOk").PerformClick()),
+                                                                    save = SettingUIRun.OnDialog(Of FZ_CustomControl.FileExplorer)(Sub(f) SettingUIRun.Find(Of Button)(f, "btnOK").PerformClick())
+                                                                  menu.Items("tsmExecuteLearningWindow").PerformClick()
+                                                                  Assert.True(save.Shown)
+                                                              End Using
+                                                              RemoveHandler Application.Idle, yes
+                                                              SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
+                                                          End Sub)
+        Assert.Equal("", FileValue(UNIT, "filterParam.learningDataFileName"))
+    End Sub
+
+    <Fact>
     Public Sub OptimizationShowsTheDevicesCandidatesAndKeepsThemAfterOk()
         Dim folder As String = UseSampleData()
         MakeImages(folder)
@@ -261,6 +285,23 @@ Partial Public Class FineMatchingAnalysisAIUITests
                                                               SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
                                                           End Sub)
         Assert.Equal({"1", candidate}, {"settingOptimization.optimizationParameterList.number", "settingOptimization.optimizationParameterList.parameter0"}.Select(Function(n) FileValue(UNIT, n)).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub OptimizationThatTheDeviceCancelsOpensNoResults()
+        Dim folder As String = UseSampleData()
+        MakeImages(folder)
+        ListParts("0", "1")
+        File.WriteAllLines(Path.Combine(folder, "Unit64.settingOptimization.process.txt"), {"settingOptimization.process.result=2"})
+        SettingUIRun.Run("FineMatchingAnalysisAI_UI", UNIT, Sub(dlg)
+                                                              SettingUIRun.Find(Of TabControl)(dlg, "tabPages").SelectedIndex = 2
+                                                              Dim menu As MenuStrip = SettingUIRun.Find(Of MenuStrip)(Page(dlg, 2), "menuMain")
+                                                              Dim ok As EventHandler = AnswerOk()
+                                                              menu.Items("tsmExecuteOptimizationWindow").PerformClick()
+                                                              RemoveHandler Application.Idle, ok
+                                                              Assert.False(DirectCast(menu.Items("tsmConfirmOptimizationResultWindow").Tag, ProcItemDialog.ToolWindowForm).Visible)
+                                                              SettingUIRun.Find(Of Button)(dlg, "btnOK").PerformClick()
+                                                          End Sub)
     End Sub
 
     <Fact>
