@@ -526,7 +526,9 @@ Partial Public Class InformationWindow_Setting
             InformationWindow.RefreshTimeWindowEx()
         End If
 
-        e.Graphics.DrawRectangles(New Pen(lineColor, 3), New Rectangle() {New Rectangle(0, 0, ctrl.Width - 1, ctrl.Height - 1)})
+        Using p As New Pen(lineColor, 3)
+            e.Graphics.DrawRectangles(p, New Rectangle() {New Rectangle(0, 0, ctrl.Width - 1, ctrl.Height - 1)})
+        End Using
 
     End Sub
 
