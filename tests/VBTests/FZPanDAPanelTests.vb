@@ -121,6 +121,29 @@ Public Class FZPanDAPanelTests
     End Sub
 
     <Fact>
+    Public Sub ImageContainerWindowSettingRefusesAFirstWindowNumberAboveTheLast()
+        FZ_PanDA_T.UseStartedSampleData()
+        FZ_PanDA_T.RunMain(Sub(w)
+                               FZ_PanDA_T.EditLayout0(w)
+                               Dim container As ImageContainerWindow = FZ_PanDA_T.Panel(Of ImageContainerWindow)(w)
+                               Dim refused As Func(Of Boolean) = Nothing
+                               Using setting = SettingUIRun.OnDialog(Of ImageContainerWindow_Setting)(Sub(f)
+                                                                                                           SettingUIRun.Find(Of FZ_CustomControl.NumericBox)(f, "numMinNo").Value = 5
+                                                                                                           SettingUIRun.Find(Of FZ_CustomControl.NumericBox)(f, "numMaxNo").Value = 3
+                                                                                                           refused = FZ_PanDA_T.OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
+                                                                                                           FZ_PanDA_T.Click(SettingUIRun.Find(Of Control)(f, "btnOK"))
+                                                                                                           If Not f.IsDisposed AndAlso f.Visible Then FZ_PanDA_T.Click(SettingUIRun.Find(Of Control)(f, "btnCancel"))
+                                                                                                       End Sub)
+                                   FZ_PanDA_T.Click(SettingUIRun.Find(Of Control)(container, "btnSetting"))
+                                   Assert.True(setting.Shown)
+                               End Using
+                               Assert.True(refused())
+                               Assert.Equal("0,23", container.SettingData)
+                               FZ_PanDA_T.EndEditing(w)
+                           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub MeasureWindowMeasuresAgainOnAChosenImageFileRunsContinuouslyAndSwitchesTheOutput()
         FZ_PanDA_T.UseStartedSampleData()
         Dim imageFolder As String = FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.FZ_GLASS)
