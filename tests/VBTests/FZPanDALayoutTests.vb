@@ -77,6 +77,39 @@ Public Class FZPanDALayoutTests
     End Sub
 
     <Fact>
+    Public Sub LayoutManagerLoadingALodFileOfFewerPanelsLeavesNoneOfTheOldOnes()
+        T.UseStartedSampleData()
+        Dim folder As String = DataStore.DataFolder()
+        T.RunMain(Sub(w)
+                      InManager(w, Sub(f)
+                                       SelectLayout(f, 1)
+                                       Using save = SettingUIRun.OnDialog(Of FZ_CustomControl.FileExplorer)(Sub(d)
+                                                                                                                 d.SelectedFolder = folder
+                                                                                                                 d.SelectedFile = "one.lod"
+                                                                                                                 d.AcceptButton.PerformClick()
+                                                                                                             End Sub)
+                                           Press(f, "btnSave")
+                                           Assert.True(save.Shown)
+                                       End Using
+                                       SelectLayout(f, 2)
+                                       Using load = SettingUIRun.OnDialog(Of FZ_CustomControl.FileExplorer)(Sub(d)
+                                                                                                                 d.SelectedFolder = folder
+                                                                                                                 d.SelectedFile = "one.lod"
+                                                                                                                 d.AcceptButton.PerformClick()
+                                                                                                             End Sub)
+                                           Press(f, "btnLoad")
+                                           Assert.True(load.Shown)
+                                       End Using
+                                   End Sub)
+                  End Sub)
+        ' Layout 1 has six panels, layout 2 had seven: the seventh goes.
+        For i As Integer = 0 To 5
+            Assert.Equal(Stored("LayoutSetting1_" & i), Stored("LayoutSetting2_" & i))
+        Next
+        Assert.True(String.IsNullOrEmpty(Stored("LayoutSetting2_6")))
+    End Sub
+
+    <Fact>
     Public Sub LayoutManagerPastesAddsDeletesAllButTheCurrentAndInitializesAll()
         T.UseStartedSampleData()
         Dim added As List(Of Integer) = Nothing
@@ -249,6 +282,25 @@ Public Class FZPanDALayoutTests
         Dim fields() As String = T.StoredPanel(0, "TextWindow").Split("\"c)
         Assert.Equal("0", fields(2))
         Assert.Equal(right.ToString(), fields(4))
+    End Sub
+
+    <Fact>
+    Public Sub EditModeTopRightResizeStopsAtTheLayoutTop()
+        T.UseStartedSampleData()
+        Dim top As Integer
+        T.RunMain(Sub(w)
+                      T.EditLayout0(w)
+                      w.SnapToGrid = False
+                      Dim text As TextWindow = T.Panel(Of TextWindow)(w)
+                      Dim x As Integer = text.Width - 2
+                      Mouse(text, "OnMouseDown", x, 2)
+                      Mouse(text, "OnMouseMove", x, 2 - text.Top - 40)
+                      Mouse(text, "OnMouseUp", x, 2)
+                      top = text.Top
+                      T.EndEditing(w)
+                  End Sub)
+        Assert.Equal(0, top)
+        Assert.Equal("0", T.StoredPanel(0, "TextWindow").Split("\"c)(3))
     End Sub
 
     <Fact>
