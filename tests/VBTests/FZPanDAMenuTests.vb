@@ -269,6 +269,56 @@ Public Class FZPanDAMenuTests
     End Sub
 
     <Fact>
+    Public Sub FileSaveOfTheLoggingImagesAsksAgainAfterACancelForTheRestAndOverwrites()
+        UseStartedSampleData()
+        Dim folder As String = Path.Combine(DataStore.DataFolder(), "USBDisk")
+        Directory.CreateDirectory(folder)
+        Dim files As String() = Nothing
+        RunMain(Sub(w)
+            Dim clear = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
+            ClickMenu(w, "LoggingImgClrToolStripMenuItem")
+            Assert.True(clear())
+            ClickMenu(w, "MeasureToolStripMenuItem")
+            ClickMenu(w, "MeasureToolStripMenuItem")
+            Dim logAll As Action(Of FileSaveForm) = Sub(f)
+                SettingUIRun.Find(Of TabControl)(f, "tabFileSave").SelectedIndex = 1
+                SettingUIRun.Find(Of RadioButton)(f, "rdoLogAll").Checked = True
+                SettingUIRun.Find(Of FZ_CustomControl.FolderBrowser)(f, "fldLogFolder").FolderName = folder
+            End Sub
+            Dim save = OnShown(Of FileSaveForm)(Sub(f)
+                logAll(f)
+                Press(f, "btnOK")
+            End Sub)
+            ClickMenu(w, "FileSaveToolStripMenuItem")
+            Assert.True(save())
+            files = Directory.GetFiles(folder, "LoggingImage*.ifz")
+            Assert.Equal(2, files.Length)
+            For Each file As String In files
+                IO.File.SetLastWriteTime(file, New DateTime(2000, 1, 1))
+            Next
+            ' Cancel with "the same for the rest" ticked keeps the form open; the next OK asks again.
+            save = OnShown(Of FileSaveForm)(Sub(f)
+                logAll(f)
+                Dim cancel = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m)
+                    SettingUIRun.Find(Of CheckBox)(m, "chkSameProc").Checked = True
+                    SettingUIRun.Find(Of Button)(m, "btnCancel").PerformClick()
+                End Sub)
+                Press(f, "btnOK")
+                Assert.True(cancel())
+                Dim yes = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m)
+                    SettingUIRun.Find(Of CheckBox)(m, "chkSameProc").Checked = True
+                    SettingUIRun.Find(Of Button)(m, "btnYes").PerformClick()
+                End Sub)
+                Press(f, "btnOK")
+                Assert.True(yes())
+            End Sub)
+            ClickMenu(w, "FileSaveToolStripMenuItem")
+            Assert.True(save())
+        End Sub)
+        Assert.All(files, Sub(file) Assert.True(IO.File.GetLastWriteTime(file).Year > 2000))
+    End Sub
+
+    <Fact>
     Public Sub RebootDropsWhatIsNotSavedInitializeClearsTheSettingsAndTransferReportsNoOtherController()
         UseStartedSampleData()
         DataStore.SystemIni().SetValue("SystemInfo", "OperatingMode", CInt(FZ_FormBase.FZ_FormBase.OperatingMode.WithController).ToString())
