@@ -1,3 +1,4 @@
+Imports System.Drawing
 Imports System.Reflection
 Imports FZPlatform
 Imports FZ_PanDA
@@ -260,6 +261,31 @@ Public Class FZPanDATests
         Dim saved As IniFile = IniFile.Load(Path.Combine(DataStore.DataFolder(), "system.ini"))
         Assert.Equal("1", saved.GetValue("PanDA", "StartupLanguageSet"))
         Assert.Equal("eng", saved.GetValue("Configuration", "language"))
+    End Sub
+
+    <Fact>
+    Public Sub MeasureWindowNextSkipsAnImageFileRemovedSinceItWasListed()
+        UseStartedSampleData()
+        Dim imageFolder As String = FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.FZ_GLASS)
+        Directory.CreateDirectory(imageFolder)
+        For Each name As String In {"step1.bmp", "step2.bmp", "step3.bmp"}
+            Using b As New Bitmap(8, 4)
+                b.Save(Path.Combine(imageFolder, name), Imaging.ImageFormat.Bmp)
+            End Using
+        Next
+        RunMain(Sub(w)
+                    Dim measure As MeasureWindow = Panel(Of MeasureWindow)(w)
+                    SettingUIRun.Find(Of CheckBox)(measure, "chkAutoReMeasure").Checked = False
+                    Dim pick = OnShown(Of FZ_CustomControl.FileExplorer)(Sub(f)
+                                                                             SettingUIRun.Find(Of ListBox)(f, "lstEntries").SelectedItem = "step1.bmp"
+                                                                             SettingUIRun.Find(Of Button)(f, "btnOK").PerformClick()
+                                                                         End Sub)
+                    Click(SettingUIRun.Find(Of Control)(measure, "btnSelectImageFile"))
+                    Assert.True(pick())
+                    File.Delete(Path.Combine(imageFolder, "step2.bmp"))
+                    Click(SettingUIRun.Find(Of Control)(measure, "btnMeasureNext"))
+                    Assert.Equal(Path.Combine(imageFolder, "step3.bmp"), SettingUIRun.Find(Of Label)(measure, "LabelFileName").Text)
+                End Sub)
     End Sub
 
 End Class
