@@ -288,4 +288,19 @@ Public Class FZPanDATests
                 End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ClosingRefusedWhileTheMacroEditorIsOpenLeavesTheMeasurementRunning()
+        UseStartedSampleData()
+        RunMain(Sub(w)
+                    Assert.True(Measurement.Running)
+                    Using editor As New Threading.Mutex(False, "OMRON$$FH$$MacroEditor$$")
+                        Dim refused = OnShown(Of FZ_CustomControl.MessageDialog)(Sub(f) f.Close())
+                        w.Close()
+                        Assert.True(refused())
+                        Assert.True(w.Visible)
+                        Assert.True(Measurement.Running)
+                    End Using
+                End Sub)
+    End Sub
+
 End Class
