@@ -368,10 +368,9 @@ Public Class EtherCAT
     End Sub
 
     ''' <summary>
-    ''' This is Shared, so the pattern tables are read through My.Forms.EtherCAT rather than through
-    ''' the calling instance.
+    ''' This reads the pattern tables from the calling form.
     ''' </summary>
-    Private Shared Sub setDataCountCombo(ByRef comb As System.Windows.Forms.ComboBox, ByVal line As Integer)
+    Private Sub setDataCountCombo(ByRef comb As System.Windows.Forms.ComboBox, ByVal line As Integer)
 
         Dim dataSize As UInt64
         Dim dataSizeS As UInt64
@@ -392,19 +391,19 @@ Public Class EtherCAT
         If dataSize = 0 Then
             If dataSizeS <> 0 Then
                 'Series
-                For i = 0 To My.Forms.EtherCAT.PaternOutSCnt.Length - 1
-                    If dataSizeS = My.Forms.EtherCAT.PaternOutSCnt(i) Then
+                For i = 0 To Me.PaternOutSCnt.Length - 1
+                    If dataSizeS = Me.PaternOutSCnt(i) Then
                         ' The series item comes after all normal items. For example, a stored
                         ' outputDataSizeS of 128 matches i = 2 and selects item 14.
-                        comb.SelectedIndex = i + My.Forms.EtherCAT.PaternOutCnt.Length
+                        comb.SelectedIndex = i + Me.PaternOutCnt.Length
                         Exit For
                     End If
                 Next
             End If
         Else
             'Nomal
-            For i = 0 To My.Forms.EtherCAT.PaternOutCnt.Length - 1
-                If dataSize = My.Forms.EtherCAT.PaternOutCnt(i) Then
+            For i = 0 To Me.PaternOutCnt.Length - 1
+                If dataSize = Me.PaternOutCnt(i) Then
                     comb.SelectedIndex = i
                     Exit For
                 End If
@@ -478,20 +477,20 @@ Public Class EtherCAT
     ''' The index comes from the combo's SelectedIndex and is resolved against the same two tables,
     ''' in the same order, as setDataCountCombo.
     ''' </summary>
-    Private Shared Sub setOutputDataSize(ByVal line As Integer, ByVal index As Integer)
+    Private Sub setOutputDataSize(ByVal line As Integer, ByVal index As Integer)
         Dim dataSize As UInt64 = 0
         Dim dataSizeS As UInt64 = 0
 
         ' Exactly one of the two keys is nonzero after a save, which is what lets
         ' setDataCountCombo tell normal from series on reload.
-        If index < My.Forms.EtherCAT.PaternOutCnt.Length Then
+        If index < Me.PaternOutCnt.Length Then
             'Nomal
-            dataSize = My.Forms.EtherCAT.PaternOutCnt(index)
+            dataSize = Me.PaternOutCnt(index)
             dataSizeS = 0
         Else
             'Series
             dataSize = 0
-            dataSizeS = My.Forms.EtherCAT.PaternOutSCnt(index - My.Forms.EtherCAT.PaternOutCnt.Length)
+            dataSizeS = Me.PaternOutSCnt(index - Me.PaternOutCnt.Length)
         End If
 
         SetSystemData("EtherCAT", "outputDataSize" & line.ToString, CStr(dataSize))
