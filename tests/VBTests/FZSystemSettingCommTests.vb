@@ -112,6 +112,20 @@ Partial Public Class FZSystemSettingTests
     End Sub
 
     <Fact>
+    Public Sub TcpClientPageWithNoServerYetKeepsTheStoredAddressOfThePort()
+        UseSampleData()
+        DataStore.SystemIni().SetValue("IoModule", "ioIdent2", "TcpClient")
+        DataStore.SystemIni().SetValue("TcpClient", "ipAddress", "10.1.2.3")
+        Run(Sub(f)
+                Dim page As TcpClient = Open(Of TcpClient)(f, "TcpClient")
+                SettingUIRun.Find(Of FZ_CustomControl.NumericBox)(page, "numPortNumber").Value = 9601
+                Assert.False(Update(page))
+            End Sub)
+        Assert.Equal("10.1.2.3", Sys("TcpClient", "ipAddress"))
+        Assert.Equal("9601", Sys("TcpClient", "portNo"))
+    End Sub
+
+    <Fact>
     Public Sub EthernetPlcLinkSavesTheServerItsAreasAndTheLogSetting()
         UseSampleData()
         DataStore.SystemIni().SetValue("IoModule", "ioIdent2", "TcpPlcLink")
