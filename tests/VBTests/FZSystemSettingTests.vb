@@ -192,6 +192,18 @@ Public Class FZSystemSettingTests
     End Sub
 
     <Fact>
+    Public Sub EncoderTriggerTurnedOnCountsAtLeastOnePulse()
+        UseSampleData()
+        Run(Sub(f)
+                Dim page As SetEncoderDataForm = Open(Of SetEncoderDataForm)(f, "SetEncoderDataForm")
+                FZ_PanDA_T.Click(SettingUIRun.Find(Of CheckBox)(page, "chkE0IsUseEncoderTrigger"))
+                Assert.Equal(1.0, SettingUIRun.Find(Of FZ_CustomControl.NumericBox)(page, "nbE0TriggerA0").Value)
+                Assert.False(Update(page))
+                Assert.Equal("1", DataStore.SystemIni().GetValue("Trigger", "encoderTriggerCountA"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub NetworkDriveEditRefusesASlashAndTheDriveIsSaved()
         UseSampleData()
         Run(Sub(f)
