@@ -213,6 +213,7 @@ Public Class SerialNormal
                 txtMonitor.Text = GetText("SerialReceive") & System.Text.Encoding.ASCII.GetString(rdata, 0, len) & ControlChars.CrLf & txtMonitor.Text
             End If
         Catch ex As Exception
+            Timer1.Enabled = False
             MsgBox(ex.ToString)
         Finally
 
