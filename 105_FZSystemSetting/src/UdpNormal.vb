@@ -145,12 +145,15 @@ Public Class UdpNormal
 
             Dim txt() As String
             ' An address with fewer than four parts, or a part that is not a number, throws here.
-            ' The empty Catch then skips the remaining fields and the panel's LoadSetting.
+            ' The inner Catch then skips the remaining parts, and the panel is still loaded.
             txt = DestinationAddress.Split(CChar("."))
-            Me.numDestination1.Value = CDbl(txt(0))
-            Me.numDestination2.Value = CDbl(txt(1))
-            Me.numDestination3.Value = CDbl(txt(2))
-            Me.numDestination4.Value = CDbl(txt(3))
+            Try
+                Me.numDestination1.Value = CDbl(txt(0))
+                Me.numDestination2.Value = CDbl(txt(1))
+                Me.numDestination3.Value = CDbl(txt(2))
+                Me.numDestination4.Value = CDbl(txt(3))
+            Catch
+            End Try
 
             If (FZ_FormBase.FZ_FormBase.GetSystemInfo(FZ_FormBase.FZ_FormBase.SystemInfoKind.SystemBitData) And 64) Then
                 Me.EthernetSetting2.LoadSetting()
