@@ -140,13 +140,16 @@ Public Class UdpNormal2
 
             ipstr = ""
             GetSystemData(IoModuleName, "destIpAddress", ipstr)
-            ' This expects four dotted parts. With fewer, the index throws, the catch below
-            ' swallows it, and the panel's LoadSetting is skipped.
+            ' This expects four dotted parts. With fewer, the index throws, the inner catch
+            ' swallows it, and the panel is still loaded.
             ary = ipstr.Split("."c)
-            numDestination1.Value = ary(0)
-            numDestination2.Value = ary(1)
-            numDestination3.Value = ary(2)
-            numDestination4.Value = ary(3)
+            Try
+                numDestination1.Value = ary(0)
+                numDestination2.Value = ary(1)
+                numDestination3.Value = ary(2)
+                numDestination4.Value = ary(3)
+            Catch
+            End Try
 
             If CBool(GetSystemInfo(SystemInfoKind.IO_MODULE_INFO) And &H40) Then
                 EthernetSetting2.LoadSetting()
