@@ -117,6 +117,19 @@ Public Class FZSystemSettingTests
 
 
     <Fact>
+    Public Sub StartupWithNoLanguageStoredSavesItsSettings()
+        UseSampleData()
+        DataStore.SystemIni().SetValue("Configuration", "language", "")
+        Run(Sub(f)
+                Dim page As StartupForm = Open(Of StartupForm)(f, "StartupForm")
+                SettingUIRun.Find(Of ComboBox)(page, "cmbModuleEther").SelectedIndex = 1
+                Assert.False(Update(page))
+                Assert.Equal("UdpNormal", DataStore.SystemIni().GetValue("IoModule", "ioIdent2"))
+                Assert.False(SettingUIRun.Find(Of Control)(page, "btnUpdate").Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CameraPagesShowTheConnectedCamerasAndKeepTheDelaySpeedAndOutputSignal()
         UseSampleData()
         Run(Sub(f)
