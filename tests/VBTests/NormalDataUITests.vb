@@ -70,10 +70,7 @@ Public Class NormalDataUITests
         UseSampleData()
         SettingUIRun.Run("NormalData_UI", UNIT, Sub(dlg)
                                                     Dim rows As ListView = Find(Of ListView)(Find(Of CalculationList)(dlg, "calclist"), "listCalcucate")
-                                                    ' A click on the blank area below the rows clears the selection; Mono's rows area is the list's own inner control.
-                                                    Dim items As Control = DirectCast(GetType(ListView).GetField("item_control", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(rows), Control)
-                                                    SettingUIRun.MouseMessage(items, &H201, New System.Drawing.Point(items.Width - 5, items.Height - 5))
-                                                    SettingUIRun.MouseMessage(items, &H202, New System.Drawing.Point(items.Width - 5, items.Height - 5))
+                                                    SettingUIRun.ClickBelowTheRows(rows)
                                                     Assert.Equal(0, rows.SelectedIndices.Count)
                                                     FZPanDATests.Click(Find(Of Control)(dlg, "chkShowComment"))
                                                     FZPanDATests.Click(Find(Of Control)(dlg, "btnOK"))

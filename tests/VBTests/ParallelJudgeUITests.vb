@@ -42,10 +42,7 @@ Public Class ParallelJudgeUITests
         SettingUIRun.Run("ParallelJudge_UI", UNIT, Sub(dlg)
                                                        Dim list As CalculationList = SettingUIRun.Find(Of CalculationList)(dlg, "calclist")
                                                        Dim rows As ListView = SettingUIRun.Find(Of ListView)(list, "listCalcucate")
-                                                       ' A click on the blank area below the rows clears the selection; Mono's rows area is the list's own inner control.
-                                                       Dim items As Control = DirectCast(GetType(ListView).GetField("item_control", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(rows), Control)
-                                                       SettingUIRun.MouseMessage(items, &H201, New System.Drawing.Point(items.Width - 5, items.Height - 5))
-                                                       SettingUIRun.MouseMessage(items, &H202, New System.Drawing.Point(items.Width - 5, items.Height - 5))
+                                                       SettingUIRun.ClickBelowTheRows(rows)
                                                        Assert.Equal(0, rows.SelectedIndices.Count)
                                                        FZPanDATests.Click(SettingUIRun.Find(Of Control)(dlg, "chkShowComment"))
                                                        FZPanDATests.Click(SettingUIRun.Find(Of Control)(dlg, "btnOK"))

@@ -147,4 +147,11 @@ Public Module SettingUIRun
         MouseMessage(ctl, &H202)
     End Sub
 
+    ''' <summary>Clicks the blank area below the rows of the list, which clears its selection; Mono's rows area is the list's own inner control.</summary>
+    Public Sub ClickBelowTheRows(ByVal rows As ListView)
+        Dim items As Control = DirectCast(GetType(ListView).GetField("item_control", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(rows), Control)
+        MouseMessage(items, &H201, New Drawing.Point(items.Width - 5, items.Height - 5))
+        MouseMessage(items, &H202, New Drawing.Point(items.Width - 5, items.Height - 5))
+    End Sub
+
 End Module
