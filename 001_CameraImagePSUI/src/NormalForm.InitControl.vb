@@ -680,7 +680,7 @@ Partial Public Class NormalForm
             End If
 
         Catch ex As Exception
-            System.Diagnostics.Trace.WriteLine("NormalForm.InitControl: " & ex.ToString())
+            Trace.WriteLine("NormalForm.InitControl: " & ex.ToString())
         End Try
 
     End Sub
