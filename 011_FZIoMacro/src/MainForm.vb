@@ -688,7 +688,6 @@ Public Class MainForm
             ' The file is written as UTF-8 and overwrites any previous content.
             Using writer As New StreamWriter(TEMP_EDIT_FILE, False, System.Text.Encoding.UTF8)
                 writer.Write(_sourceMgr.GetFunctionCode(idx))
-                writer.Close()
             End Using
 
         Catch ex As Exception
