@@ -249,7 +249,7 @@ Public Class SettingOutputForm
         End If
         SetUnitData(UnitNo, "fileHeader", FileHeader)
 
-        Dim CodePage As Double = CDbl(numCodePage.Value)
+        Dim CodePage As Double = numCodePage.Value
         SetUnitData(UnitNo, "codePage", CodePage)
 
     End Sub
