@@ -522,9 +522,9 @@ Public Class NormalForm
                 File.Delete(TEMP_EDIT_FILE)
             End If
         Catch ex As Exception
-            Dim m As String = GetText("ErrorAccess2")
-            Dim c As String = GetText("ErrorTitle")
-            MessageDialog.Show(m, c)
+            Dim message As String = GetText("ErrorAccess2")
+            Dim title As String = GetText("ErrorTitle")
+            MessageDialog.Show(message, title)
         End Try
     End Sub
 
