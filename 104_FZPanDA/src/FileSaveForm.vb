@@ -1429,16 +1429,16 @@ Public Class FileSaveForm
     Friend Function CheckFile(ByVal SavefileName As String, ByVal FileCount As Integer) As CONFIRM_RETURN
         If 0 <> FZ_FormBase.FZ_FormBase.IsExistFile(SavefileName) Then
             Dim MsgText As String
-            Dim tdate As String = ""
-            Dim tsize As Integer = 0
             Dim name As String = ""
-            SaveLoad.GetFileInfo(SavefileName, tdate, tsize, name)
+            Dim tsize As Integer = 0
+            Dim tdate As String = ""
+            SaveLoad.GetFileInfo(SavefileName, name, tsize, tdate)
 
             MsgText = String.Format("{0} '{1}' {2}" _
             + vbCrLf + "{3}" _
             + vbCrLf & vbCrLf + "{4}" _
             + vbCrLf + "{5}" + "KB " + "{6}" & vbCrLf & vbCrLf _
-                , Me.GetText("SaveOVERWRITEHEADER"), tdate, Me.GetText("SaveEXIST"), Me.GetText("SaveOVERWRITE"), Me.GetText("SaveTOFILE"), tsize, name)
+                , Me.GetText("SaveOVERWRITEHEADER"), name, Me.GetText("SaveEXIST"), Me.GetText("SaveOVERWRITE"), Me.GetText("SaveTOFILE"), tsize, tdate)
             Dim ret As DialogResult
             ' blnSameProc is passed to the dialog only when more than one file is being saved.
             If FileCount = 1 Then
@@ -1482,16 +1482,16 @@ Public Class FileSaveForm
         ' True compares as -1 in Visual Basic, so this test is the same as testing blnDirectory.
         If 0 <> blnDirectory Then
             Dim MsgText As String
-            Dim tdate1 As String = ""
-            Dim tsize1 As Integer = 0
             Dim name1 As String = ""
-            Dim tdate2 As String = ""
-            Dim tsize2 As Integer = 0
+            Dim tsize1 As Integer = 0
+            Dim tdate1 As String = ""
             Dim name2 As String = ""
-            SaveLoad.GetFileInfo(TargetfileName, tdate2, tsize2, name2)
-            SaveLoad.GetFileInfo(SavefileName, tdate1, tsize1, name1)
+            Dim tsize2 As Integer = 0
+            Dim tdate2 As String = ""
+            SaveLoad.GetFileInfo(TargetfileName, name2, tsize2, tdate2)
+            SaveLoad.GetFileInfo(SavefileName, name1, tsize1, tdate1)
 
-            ' The message lists the destination's size and name ({5}, {6}), then the source's
+            ' The message lists the destination's size and time ({5}, {6}), then the source's
             ' ({8}, {9}).
             MsgText = String.Format("{0} '{1}' {2}" _
             + vbCrLf + "{3}" _
@@ -1499,7 +1499,7 @@ Public Class FileSaveForm
             + vbCrLf + "{5}" + "KB " + "{6}" & vbCrLf & vbCrLf _
             + "{7}" _
             + vbCrLf + "{8}" + "KB " + "{9}" & vbCrLf & vbCrLf _
-            , Me.GetText("SaveOVERWRITEHEADER"), tdate2, Me.GetText("SaveEXIST"), Me.GetText("SaveOVERWRITE"), Me.GetText("SaveTOFILE"), tsize1, name1, Me.GetText("SaveFROMFILE"), tsize2, name2)
+            , Me.GetText("SaveOVERWRITEHEADER"), name2, Me.GetText("SaveEXIST"), Me.GetText("SaveOVERWRITE"), Me.GetText("SaveTOFILE"), tsize1, tdate1, Me.GetText("SaveFROMFILE"), tsize2, tdate2)
 
             Dim ret As DialogResult
             If FileCount = 1 Then
