@@ -73,104 +73,104 @@ Partial Public Class AddMDIWindowForm
 
         lstSmallCategory.BeginUpdate()
         Try
-        lstSmallCategory.Items.Clear()
-        MyClass.btnOK.Enabled = False
+            lstSmallCategory.Items.Clear()
+            MyClass.btnOK.Enabled = False
 
-        If argFullPath = String.Empty Then
-            Return
-        End If
-
-        Dim ra As System.Reflection.Assembly
-        ra = Reflection.Assembly.LoadFrom(argFullPath)
-
-        DllShortName = (New System.IO.FileInfo(argFullPath)).Name
-
-        'すでに開いているフォームを取得する
-        For Each openWindow As FZ_PanDA_MDIBase In OwnerMainWindow.MdiChildren
-            ' Hidden child windows are not counted as open, so their type stays selectable.
-            If openWindow.Visible <> True Then
-                Continue For
+            If argFullPath = String.Empty Then
+                Return
             End If
-            ' Form.ToString gives "<type full name>, Text: ...", so the key is the type's full
-            ' name. This matches the type.FullName lookup below.
-            openMDIForms.Add(openWindow, openWindow.ToString.Split(","c)(0))
-        Next
 
-        Try
-            ' The text resource is named by the file name up to its first dot, e.g.
-            ' "LORLANIA-PanDA.exe" gives "LORLANIA-PanDA".
-            FZ_PanDA_ResourceId = FZ_FormBase.FZ_FormBase.OpenTextData(DllShortName.Split("."c)(0), 0)
+            Dim ra As System.Reflection.Assembly
+            ra = Reflection.Assembly.LoadFrom(argFullPath)
 
-            Dim type As System.Type
-            For Each type In ra.GetExportedTypes()
-                '基本クラスは除外する
-                If type.FullName = "FZ_PanDA.FZ_PanDA_MDIBase" Then
+            DllShortName = (New System.IO.FileInfo(argFullPath)).Name
+
+            'すでに開いているフォームを取得する
+            For Each openWindow As FZ_PanDA_MDIBase In OwnerMainWindow.MdiChildren
+                ' Hidden child windows are not counted as open, so their type stays selectable.
+                If openWindow.Visible <> True Then
                     Continue For
                 End If
-
-                If type.IsSubclassOf(GetType(FZ_PanDA_MDIBase)) Then
-
-                    ' The description key uses the second name part, e.g. "FZ_PanDA.TextWindow"
-                    ' gives "TextWindowDescription". If that key is missing, the first part is
-                    ' tried, giving "FZ_PanDADescription".
-                    WindowDescription = FZ_FormBase.FZ_FormBase.GetText(FZ_PanDA_ResourceId, type.FullName.Split("."c)(1) & "Description")
-                    If WindowDescription = "#ERROR" Then
-                        WindowDescription = FZ_FormBase.FZ_FormBase.GetText(FZ_PanDA_ResourceId, type.FullName.Split("."c)(0) & "Description")
-                    End If
-
-
-                    Dim stViewItem As System.Windows.Forms.ListViewItem
-                    stViewItem = New System.Windows.Forms.ListViewItem(New String() {type.FullName, WindowDescription})
-                    stViewItem.Tag = DllShortName & ":" & type.FullName
-
-                    Dim setting As LayoutSetting = New LayoutSetting(OwnerMainWindow.GetLayoutNo)
-
-                    ' In layout type -3, the four windows rejected by isUsableLayout8 are greyed
-                    ' even if not open.
-                    If setting.GetLayoutDataInt("Layout_Type", 0) = -3 Then
-                        If isUsableLayout8(type.FullName) = True Then
-                            WindowIsUse = Not openMDIForms.Contains(type.FullName)
-                        Else
-                            WindowIsUse = False
-                        End If
-                    Else
-                        WindowIsUse = Not openMDIForms.Contains(type.FullName)
-                    End If
-
-                    If WindowIsUse = False Then
-                        stViewItem.ForeColor = DisableColor
-                    ElseIf FirstSelectedIndex = -1 Then
-                        ' Count is read before the Add below, so it is the index of the item about
-                        ' to be added: the first usable row.
-                        FirstSelectedIndex = lstSmallCategory.Items.Count
-                    End If
-
-                    lstSmallCategory.Items.Add(stViewItem)
-                End If
+                ' Form.ToString gives "<type full name>, Text: ...", so the key is the type's full
+                ' name. This matches the type.FullName lookup below.
+                openMDIForms.Add(openWindow, openWindow.ToString.Split(","c)(0))
             Next
 
-            ' OK stays disabled when every window is open or not allowed.
-            MyClass.btnOK.Enabled = Not (FirstSelectedIndex = -1)
+            Try
+                ' The text resource is named by the file name up to its first dot, e.g.
+                ' "LORLANIA-PanDA.exe" gives "LORLANIA-PanDA".
+                FZ_PanDA_ResourceId = FZ_FormBase.FZ_FormBase.OpenTextData(DllShortName.Split("."c)(0), 0)
 
-            If FirstSelectedIndex <> -1 Then
-                'アイテムを選択中にする
-                lstSmallCategory.Items(FirstSelectedIndex).Selected = True
-                lstSmallCategory.Select()
+                Dim type As System.Type
+                For Each type In ra.GetExportedTypes()
+                    '基本クラスは除外する
+                    If type.FullName = "FZ_PanDA.FZ_PanDA_MDIBase" Then
+                        Continue For
+                    End If
 
-                'アイテムをビューに表示する
-                lstSmallCategory.EnsureVisible(FirstSelectedIndex)
-            End If
+                    If type.IsSubclassOf(GetType(FZ_PanDA_MDIBase)) Then
+
+                        ' The description key uses the second name part, e.g. "FZ_PanDA.TextWindow"
+                        ' gives "TextWindowDescription". If that key is missing, the first part is
+                        ' tried, giving "FZ_PanDADescription".
+                        WindowDescription = FZ_FormBase.FZ_FormBase.GetText(FZ_PanDA_ResourceId, type.FullName.Split("."c)(1) & "Description")
+                        If WindowDescription = "#ERROR" Then
+                            WindowDescription = FZ_FormBase.FZ_FormBase.GetText(FZ_PanDA_ResourceId, type.FullName.Split("."c)(0) & "Description")
+                        End If
+
+
+                        Dim stViewItem As System.Windows.Forms.ListViewItem
+                        stViewItem = New System.Windows.Forms.ListViewItem(New String() {type.FullName, WindowDescription})
+                        stViewItem.Tag = DllShortName & ":" & type.FullName
+
+                        Dim setting As LayoutSetting = New LayoutSetting(OwnerMainWindow.GetLayoutNo)
+
+                        ' In layout type -3, the four windows rejected by isUsableLayout8 are greyed
+                        ' even if not open.
+                        If setting.GetLayoutDataInt("Layout_Type", 0) = -3 Then
+                            If isUsableLayout8(type.FullName) = True Then
+                                WindowIsUse = Not openMDIForms.Contains(type.FullName)
+                            Else
+                                WindowIsUse = False
+                            End If
+                        Else
+                            WindowIsUse = Not openMDIForms.Contains(type.FullName)
+                        End If
+
+                        If WindowIsUse = False Then
+                            stViewItem.ForeColor = DisableColor
+                        ElseIf FirstSelectedIndex = -1 Then
+                            ' Count is read before the Add below, so it is the index of the item about
+                            ' to be added: the first usable row.
+                            FirstSelectedIndex = lstSmallCategory.Items.Count
+                        End If
+
+                        lstSmallCategory.Items.Add(stViewItem)
+                    End If
+                Next
+
+                ' OK stays disabled when every window is open or not allowed.
+                MyClass.btnOK.Enabled = Not (FirstSelectedIndex = -1)
+
+                If FirstSelectedIndex <> -1 Then
+                    'アイテムを選択中にする
+                    lstSmallCategory.Items(FirstSelectedIndex).Selected = True
+                    lstSmallCategory.Select()
+
+                    'アイテムをビューに表示する
+                    lstSmallCategory.EnsureVisible(FirstSelectedIndex)
+                End If
+            Finally
+                ' The handle is released only if OpenTextData returned one, including when the loop
+                ' throws.
+                If FZ_PanDA_ResourceId <> System.IntPtr.Zero Then
+                    FZ_FormBase.FZ_FormBase.CloseTextData(FZ_PanDA_ResourceId)
+                End If
+            End Try
+
+            lstSmallCategory.Columns.Item(1).Width = -2
         Finally
-            ' The handle is released only if OpenTextData returned one, including when the loop
-            ' throws.
-            If FZ_PanDA_ResourceId <> System.IntPtr.Zero Then
-                FZ_FormBase.FZ_FormBase.CloseTextData(FZ_PanDA_ResourceId)
-            End If
-        End Try
-
-        lstSmallCategory.Columns.Item(1).Width = -2
-        Finally
-        lstSmallCategory.EndUpdate()
+            lstSmallCategory.EndUpdate()
         End Try
 
 

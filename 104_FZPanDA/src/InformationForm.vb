@@ -339,27 +339,27 @@ Public Class InformationForm
 
         Dim fileName As String = ""
         Using ofd As New OpenFileDialog
-        ' A 4-byte IntPtr means a 32-bit process, so only the x86 tool name is offered.
-        If (IntPtr.Size = 4) Then
-            ofd.Filter = "Remote Verup|RemoteVerup_x86.exe"
-        Else
-            ofd.Filter = "Remote Verup|RemoteVerup_x64.exe"
-        End If
-
-        If ofd.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            fileName = ofd.FileName
-            'リモートバージョンアップパスの存在をチェック
-            If (IsValidAssemblyInformation(fileName)) Then
-                ' The startup path is quoted so that spaces in it reach the tool as one argument.
-                ' A result of 0 sets DialogResult to Abort, which closes this form.
-                Dim result As Integer = FZ_FormBase.FZ_FormBase.Execute(fileName, """" & Application.StartupPath & """")
-                If (result = 0) Then
-                    Me.DialogResult = System.Windows.Forms.DialogResult.Abort
-                End If
+            ' A 4-byte IntPtr means a 32-bit process, so only the x86 tool name is offered.
+            If (IntPtr.Size = 4) Then
+                ofd.Filter = "Remote Verup|RemoteVerup_x86.exe"
             Else
-                FZ_SharedClass.ShowMsg(GetText("InfomationTitle"), GetText("InformationErrorNoLinkFile"), ConfirmForm.BUTTON_TYPE.OK, False)
+                ofd.Filter = "Remote Verup|RemoteVerup_x64.exe"
             End If
-        End If
+
+            If ofd.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                fileName = ofd.FileName
+                'リモートバージョンアップパスの存在をチェック
+                If (IsValidAssemblyInformation(fileName)) Then
+                    ' The startup path is quoted so that spaces in it reach the tool as one argument.
+                    ' A result of 0 sets DialogResult to Abort, which closes this form.
+                    Dim result As Integer = FZ_FormBase.FZ_FormBase.Execute(fileName, """" & Application.StartupPath & """")
+                    If (result = 0) Then
+                        Me.DialogResult = System.Windows.Forms.DialogResult.Abort
+                    End If
+                Else
+                    FZ_SharedClass.ShowMsg(GetText("InfomationTitle"), GetText("InformationErrorNoLinkFile"), ConfirmForm.BUTTON_TYPE.OK, False)
+                End If
+            End If
         End Using
     End Sub
 

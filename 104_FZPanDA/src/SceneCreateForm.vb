@@ -297,9 +297,9 @@ Public Class SceneCreateForm
     Private Sub AdjustDropDownWidth(cmb As ComboBox)
         Dim maxWidth As Integer = 0
         Using g As Graphics = cmb.CreateGraphics()
-        For Each item As Object In cmb.Items
-            maxWidth = Math.Max(maxWidth, CInt(g.MeasureString(item.ToString(), cmb.Font).Width))
-        Next
+            For Each item As Object In cmb.Items
+                maxWidth = Math.Max(maxWidth, CInt(g.MeasureString(item.ToString(), cmb.Font).Width))
+            Next
         End Using
         ' Adds the scrollbar width plus a 10 px margin. For example, a 200 px longest item with a
         ' 17 px scrollbar gives a 227 px drop-down.
