@@ -119,9 +119,7 @@ Public Class CommentSetDialog
         Dim index As Integer = txtValue.SelectionStart
 
 
-        Dim newText As String = txtValue.Text
-        newText = newText.Insert(index, e.ReturnValue)
-        txtValue.Text = newText
+        txtValue.Text = txtValue.Text.Insert(index, e.ReturnValue)
         txtValue.SelectionStart = index
 
     End Sub
