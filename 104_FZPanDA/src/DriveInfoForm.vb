@@ -70,12 +70,10 @@ Public Class DriveInfoForm
 
         lblDriveCapacityHeader.Visible = True
         ' Rebuilding after an eject must start empty, or the rows would stack.
-        Dim oldControls(pnlDriveCapacity.Controls.Count - 1) As Control
-        pnlDriveCapacity.Controls.CopyTo(oldControls, 0)
-        pnlDriveCapacity.Controls.Clear()
-        For Each oldControl As Control In oldControls
-            oldControl.Dispose()
+        For index As Integer = pnlDriveCapacity.Controls.Count - 1 To 0 Step -1
+            pnlDriveCapacity.Controls(index).Dispose()
         Next
+        pnlDriveCapacity.Controls.Clear()
         pnlDriveCapacity.Location = New Point(20, lblDriveCapacityHeader.Top + lblDriveCapacityHeader.Height)
         pnlDriveCapacity.Width = Me.Width - 40
         pnlDriveCapacity.Height = 300
