@@ -57,9 +57,20 @@ Public Class PasswordChangeForm
     End Sub
 
     Friend Sub SavePasswordChangeData()
-        '新パスワードの保存
-        Call SetSystemData("PanDA", "passwordStringTemp", skbNewPassword.TextString())
+        '新パスワードの保存(ソルト:ハッシュ)
+        Dim salt(15) As Byte
+        Using rng As New System.Security.Cryptography.RNGCryptoServiceProvider
+            rng.GetBytes(salt)
+        End Using
+        Call SetSystemData("PanDA", "passwordStringTemp", PasswordHash(skbNewPassword.TextString(), salt))
     End Sub
+
+    'パスワードのソルト付きハッシュ(ソルト:ハッシュ、Base64)
+    Private Shared Function PasswordHash(ByVal password As String, ByVal salt As Byte()) As String
+        Using kdf As New System.Security.Cryptography.Rfc2898DeriveBytes(password, salt, 10000)
+            Return Convert.ToBase64String(salt) & ":" & Convert.ToBase64String(kdf.GetBytes(32))
+        End Using
+    End Function
 
 
     Friend Function PasswordCheck() As Boolean
@@ -70,6 +81,9 @@ Public Class PasswordChangeForm
         '前回のパスワード(limiｔ無し）を取得
         Call GetSystemData("PanDA", "passwordStringTemp", oldPasswordNoLimit)
         newPasswordNoLimit = skbOldPassword.TextString()     '入力された旧パスワード
+        'ハッシュで保存されていれば、入力も同じソルトでハッシュ化して比べる
+        Dim saved() As String = oldPasswordNoLimit.Split(":"c)
+        If saved.Length = 2 AndAlso saved(0).Length = 24 Then newPasswordNoLimit = PasswordHash(newPasswordNoLimit, Convert.FromBase64String(saved(0)))
 
         If String.Compare(oldPasswordNoLimit, newPasswordNoLimit) = 0 Then
             Return True
