@@ -267,6 +267,29 @@ Public Class FZSystemSettingTests
     End Sub
 
     <Fact>
+    Public Sub PasswordChangeStoresNoPlainPasswordAndTakesItAsTheOldOneNextTime()
+        UseSampleData()
+        For Each pair As String() In {New String() {"", "secret"}, New String() {"secret", "next"}}
+            Dim old As String = pair(0), typed As String = pair(1)
+            Using d As New PasswordChangeForm
+                Dim shown = FZ_PanDA_T.OnShown(Of PasswordChangeForm)(Sub(f)
+                                                                          SettingUIRun.Find(Of FZ_CustomControl.SoftKeyboard2)(f, "skbOldPassword").TextString = old
+                                                                          SettingUIRun.Find(Of FZ_CustomControl.SoftKeyboard2)(f, "skbNewPassword").TextString = typed
+                                                                          Dim msg = FZ_PanDA_T.OnShown(Of FZ_CustomControl.MessageDialog)(Sub(m) m.Close())
+                                                                          FZ_PanDA_T.Click(SettingUIRun.Find(Of Control)(f, "btnOK"))
+                                                                          Assert.True(msg())
+                                                                          If f.Visible Then f.Close()
+                                                                      End Sub)
+                Assert.Equal(DialogResult.OK, d.ShowDialog())
+                Assert.True(shown())
+            End Using
+            Dim stored As String = DataStore.SystemIni().GetValue("PanDA", "passwordStringTemp")
+            Assert.NotEqual(typed, stored)
+            Assert.DoesNotContain(typed, stored)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub LoggingRefusesAPrefixWithAFileNameCharacter()
         UseSampleData()
         Run(Sub(f)
