@@ -14,9 +14,8 @@ Partial Public Class NormalForm
     Private Sub RefCtrlJudge()
         ' Shows at most one group for the unit and sets its inputs' Enabled state. If machineType
         ' or thetaType falls outside the handled cases, every group stays hidden and
-        ' chkReferenceSetting keeps its last position. Labels and boxes hidden or moved here are
-        ' never shown again or moved back by this method, so a later call with another axis keeps
-        ' the earlier layout.
+        ' chkReferenceSetting keeps its last position. Labels and boxes hidden or moved by an
+        ' earlier call are first shown again at their designer places and heights.
         Dim u As Integer '機種識別
         Dim r As Integer '動作機構
         Dim enabledState As Boolean
@@ -47,6 +46,31 @@ Partial Public Class NormalForm
         Me.grpJudgeXYL.Visible = False
         Me.grpJudgeUVW.Visible = False
         Me.grpJudgeUVWR.Visible = False
+
+        '前回隠した・移動したコントロールを元の配置に戻す
+        For Each ctrl As Control In New Control() {Me.LabelEx51, Me.lblMovingX2, Me.lmtXYMoveX, Me.LabelEx50, Me.lblMovingY2, Me.lmtXYMoveY,
+                                                   Me.LabelEx32, Me.lblMovingX3, Me.lmtXYTMoveX, Me.LabelEx26, Me.lblMovingY3, Me.lmtXYTMoveY,
+                                                   Me.LabelEx15, Me.lblMovingX1, Me.lmtXYLMoveX, Me.LabelEx14, Me.lblMovingY1, Me.lmtXYLMoveY}
+            ctrl.Visible = True
+        Next
+        Me.LabelEx50.Location = New Point(13, 66)
+        Me.lblMovingY2.Location = New Point(155, 66)
+        Me.lmtXYMoveY.Location = New Point(106, 81)
+        Me.grpJudgeXY.Height = 120
+        Me.LabelEx26.Location = New Point(13, LOCATION_Y)
+        Me.lblMovingY3.Location = New Point(155, LOCATION_Y)
+        Me.lmtXYTMoveY.Location = New Point(106, LOCATION_LMTY)
+        Me.LabelEx25.Location = New Point(13, 115)
+        Me.lblMoveTheta.Location = New Point(155, 115)
+        Me.lmtXYTMoveT.Location = New Point(106, 132)
+        Me.grpJudgeXYT.Height = 168
+        Me.LabelEx14.Location = New Point(13, LOCATION_Y)
+        Me.lblMovingY1.Location = New Point(155, LOCATION_Y)
+        Me.lmtXYLMoveY.Location = New Point(106, LOCATION_LMTY)
+        Me.LabelEx13.Location = New Point(13, 115)
+        Me.lblMoveLinearTheta.Location = New Point(155, 115)
+        Me.lmtXYLMoveL.Location = New Point(106, 132)
+        Me.grpJudgeXYL.Height = 168
 
         '動作軸取得
         axis = CInt(Me.UnitDataN("moveAxis"))
