@@ -44,4 +44,29 @@ Public Class ScrollCalculationUITests
                                                        End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AfterAYOnlyStageAnotherSceneShowsTheXInputOfTheXYThetaGroupAgain()
+        UseSampleData()
+        DataStore.SetUnitValue(UNIT, "machineType", "5")
+        DataStore.SetUnitValue(UNIT, "moveAxis", "1")
+        DataStore.Save()
+        SettingUIRun.Run("ScrollCalculation_UI", UNIT, Sub(dlg)
+                                                           Dim tabs As TabControl = SettingUIRun.Find(Of TabControl)(dlg, "tcNormal")
+                                                           Dim moveX As Control = SettingUIRun.Find(Of Control)(dlg, "lmtXYTMoveX")
+                                                           Dim moveY As Control = SettingUIRun.Find(Of Control)(dlg, "lmtXYTMoveY")
+                                                           Assert.Equal("59.Stage data", SettingUIRun.Find(Of ComboBoxEx)(dlg, "cmbUnitNo").Text)
+                                                           tabs.SelectedIndex = 2
+                                                           Assert.False(moveX.Visible)
+                                                           Assert.Equal(44, moveY.Top)
+                                                           tabs.SelectedIndex = 0
+                                                           SettingUIRun.Find(Of ComboBoxEx)(dlg, "cmbSceneNo").SelectedIndex = 2
+                                                           Assert.Equal("None", SettingUIRun.Find(Of ComboBoxEx)(dlg, "cmbUnitNo").Text)
+                                                           tabs.SelectedIndex = 2
+                                                           Assert.True(moveX.Visible)
+                                                           Assert.Equal(44, moveX.Top)
+                                                           Assert.True(moveY.Visible)
+                                                           Assert.Equal(87, moveY.Top)
+                                                       End Sub)
+    End Sub
+
 End Class
