@@ -759,9 +759,9 @@ Partial Public Class FZ_LineMaintenanceForm
                     Next
                 End If
             Next
-            ' The backup folder is removed only after every queued operation succeeds. The queue
-            ' is cleared only after that removal.
-            If FZ_FormBase.FZ_FormBase.RemoveFile(backupFolder) <> 0 Then
+            ' The backup folder, where a paste made one, is removed only after every queued
+            ' operation succeeds. The queue is cleared only after that removal.
+            If FZ_FormBase.FZ_FormBase.IsExistDirectory(backupFolder) <> 0 AndAlso FZ_FormBase.FZ_FormBase.RemoveFile(backupFolder) <> 0 Then
                 Return -1
             End If
             ClearAllDataInfo()
