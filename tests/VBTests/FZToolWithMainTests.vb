@@ -69,6 +69,74 @@ Public Class FZToolWithMainTests
         Assert.False(Directory.Exists(Path.Combine(folder, "RAMDisk", "$$TEMP_LINE_MAINTENANCE$$")))
     End Sub
 
+    ''' <summary>
+    ''' Runs Main on the sample data with lines 0 and 1 offline, where drive C: has room (simulation mode); user acts on the
+    ''' main window, which is closed after. Each message box is answered OK and its text kept in messages.
+    ''' </summary>
+    Private Shared Sub RunTool(ByVal folder As String, ByVal messages As List(Of String), ByVal user As Action(Of FZ_ToolWithMain.FZ_LineMaintenanceForm))
+        File.AppendAllText(Path.Combine(folder, "system.ini"), vbCrLf & "[SystemInfo]" & vbCrLf & "OperatingMode=9" & vbCrLf & "CoreRACount=2" & vbCrLf)
+        FZPlatform.DataStore.Reload()
+        Environment.SetEnvironmentVariable("FZ_DRIVE_C", Path.GetTempPath())
+        Dim started As Boolean, failure As Exception = Nothing
+        Dim leftOpen As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
+        Dim answered As New List(Of Form)
+        Dim answer As EventHandler = Sub(sender, e)
+                                         For Each m In Application.OpenForms.OfType(Of FZ_CustomControl.MessageDialog)().Where(Function(d) d.Visible AndAlso Not answered.Contains(d)).ToArray()
+                                             answered.Add(m)
+                                             messages.Add(SettingUIRun.Find(Of Control)(m, "lblMessage").Text)
+                                             SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick()
+                                         Next
+                                     End Sub
+        Dim act As EventHandler = Nothing
+        act = Sub(sender, e)
+                  Dim open As Form() = Application.OpenForms.Cast(Of Form)().Except(leftOpen).ToArray()
+                  If Not started OrElse open.Length <> 1 OrElse DirectCast(open(0), FZ_ToolWithMain.FZ_LineMaintenanceForm).backupFolder = "" Then Return
+                  RemoveHandler Application.Idle, act
+                  Dim f = DirectCast(open(0), FZ_ToolWithMain.FZ_LineMaintenanceForm)
+                  AddHandler Application.Idle, answer
+                  Try
+                      user(f)
+                  Catch ex As Exception
+                      failure = ex
+                  End Try
+                  RemoveHandler Application.Idle, answer
+                  f.Close()
+              End Sub
+        AddHandler Application.Idle, act
+        Using startup = SettingUIRun.OnDialog(Of FZ_ToolWithMain.StartUpComfirmForm)(Sub(d)
+                                                                                           started = True
+                                                                                           d.DialogResult = DialogResult.OK
+                                                                                       End Sub)
+            Try
+                Assert.Equal(0, FZ_ToolWithMain.FZ_LineMaintenanceForm.Main({}))
+            Finally
+                RemoveHandler Application.Idle, act
+                RemoveHandler Application.Idle, answer
+                Environment.SetEnvironmentVariable("FZ_DRIVE_C", Nothing)
+            End Try
+            Assert.True(startup.Shown)
+        End Using
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    <Fact>
+    Public Sub ClearAloneIsExecutedWithoutAnError()
+        Dim folder As String = UseSampleData()
+        Directory.CreateDirectory(Path.Combine(folder, "SettingData"))
+        Directory.CreateDirectory(Path.Combine(folder, "SettingData1"))
+        File.WriteAllText(Path.Combine(folder, "SettingData1", "MacroIO.ini"), "line1")
+        Dim messages As New List(Of String)
+        RunTool(folder, messages, Sub(f)
+                                      Node(SettingUIRun.Find(Of TreeView)(f, "tvAfterEdit"), "Line1", "MacroIO").Checked = True
+                                      FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnClear"))
+                                      FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnExcute"))
+                                  End Sub)
+        Assert.False(File.Exists(Path.Combine(folder, "SettingData1", "MacroIO.ini")))
+        ' Only the question whether to execute: no report that the changes could not be executed.
+        Assert.Equal(1, messages.Count)
+        Assert.StartsWith("Execute the changes?", messages(0))
+    End Sub
+
     <Fact>
     Public Sub RefusesToStartOutsideOfflineMode()
         UseSampleData()
