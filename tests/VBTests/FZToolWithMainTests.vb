@@ -138,6 +138,28 @@ Public Class FZToolWithMainTests
     End Sub
 
     <Fact>
+    Public Sub LiveModeThatFailsToExecuteLeavesItsBoxUnchecked()
+        Dim folder As String = UseSampleData()
+        Directory.CreateDirectory(Path.Combine(folder, "SettingData"))
+        Directory.CreateDirectory(Path.Combine(folder, "SettingData1"))
+        Dim messages As New List(Of String)
+        Dim checkedAfter As Boolean, modeAfter As Integer = -1
+        ' Line 1 holds no MacroIO.ini, so its queued clear fails when live mode executes it.
+        RunTool(folder, messages, Sub(f)
+                                      Node(SettingUIRun.Find(Of TreeView)(f, "tvAfterEdit"), "Line1", "MacroIO").Checked = True
+                                      FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnClear"))
+                                      Dim live As CheckBox = SettingUIRun.Find(Of CheckBox)(f, "chkDoMode")
+                                      FZPanDATests.Click(live)
+                                      checkedAfter = live.Checked
+                                      modeAfter = f.mode
+                                  End Sub)
+        Assert.Equal(2, messages.Count)
+        Assert.StartsWith("The changes could not be executed:", messages(1))
+        Assert.Equal(FZ_ToolWithMain.FZ_LineMaintenanceForm.MODE_DELAY, modeAfter)
+        Assert.False(checkedAfter)
+    End Sub
+
+    <Fact>
     Public Sub RefusesToStartOutsideOfflineMode()
         UseSampleData()
         Using refused = SettingUIRun.OnDialog(Of FZ_CustomControl.MessageDialog)(Sub(m) m.Close())
