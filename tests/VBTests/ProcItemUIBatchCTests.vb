@@ -126,6 +126,18 @@ Public Class ProcItemUIBatchCTests
     End Sub
 
     <Fact>
+    Public Sub EcCornerResultLabelsShowTheCornerCountAndAngleOfTheLastMeasurement()
+        UseSampleData()
+        Store(34, "angle", "45.5", "cornerCount", "3", "correlation", "77")
+        SettingUIRun.Run("EcCorner_UI", 34, Sub(dlg)
+                                                 ShowTab(dlg, "tcNormal", 4)
+                                                 Assert.Equal("3", Find(Of Control)(dlg, "lblMeasCornerCount").Text)
+                                                 Assert.StartsWith("45.5", Find(Of Control)(dlg, "lblMeasAngle").Text)
+                                                 Click(dlg, "btnCancel")
+                                             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EcCornerEdgeButtonOpensTheEdgePanelAgainAfterATabChange()
         UseSampleData()
         SettingUIRun.Run("EcCorner_UI", 34, Sub(dlg)
