@@ -136,7 +136,7 @@ Partial Public Class MainWindow
         Dim ValueList As New ArrayList
         Dim value As String
         Dim loc() As String
-        Dim owner As MenuItem
+        Dim owner As ToolStripMenuItem
         Dim index, insertIndex As Integer
 
         path = FZ_FormBase.FZ_FormBase.GetCoreRAPath & iniFile
@@ -148,14 +148,15 @@ Partial Public Class MainWindow
 
         For i As Integer = 0 To itemcount - 1
             value = ValueList(i).ToString
-            ' Each value is comma-separated, with the owner MenuItem's field or property name on
-            ' frm first and the insert position second. Insert failures are ignored.
-            loc = value.Split(","c)
-            owner = DirectCast(FindControlByFieldName(frm, loc(0)), MenuItem)
+            ' Each value is comma-separated, with the owner menu item's field or property name on
+            ' frm first, the insert position second and the add-in entry "key,file.exe[,FLAGS]"
+            ' as the rest. Insert failures are ignored.
+            loc = value.Split(New Char() {","c}, 3)
+            owner = DirectCast(FindControlByFieldName(frm, loc(0)), ToolStripMenuItem)
             index = Integer.Parse(loc(1))
             insertIndex = index
             Try
-                CType(owner.MenuItems, IList).Insert(insertIndex, MakeAdinMenuItem(loc(2)))
+                owner.DropDownItems.Insert(insertIndex, MakeAdinMenuItem(loc(2)))
             Catch
             End Try
         Next
