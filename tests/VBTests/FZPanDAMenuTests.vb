@@ -470,6 +470,25 @@ Public Class FZPanDAMenuTests
     End Sub
 
     <Fact>
+    Public Sub InsertToolMenuPutsTheAddInOfItsEntryIntoTheNamedMenuAtItsPosition()
+        UseStartedSampleData()
+        Dim insertMenu As String = Path.Combine(DataStore.ProgramFolder(), "InsertMenu.ini")
+        File.WriteAllText(insertMenu, "[InsertMenuItem]" & vbLf & "1=ExToolToolStripMenuItem,0,Select,Select_UI.exe 4,NOMEASURESTOP" & vbLf)
+        Try
+            RunMain(Sub(w)
+                Dim exTool As ToolStripMenuItem = MenuItem(w.MainMenuStrip.Items, "ExToolToolStripMenuItem")
+                Dim before As Integer = exTool.DropDownItems.Count
+                MainWindow.InsertToolMenu(w, "InsertMenu.ini")
+                Assert.Equal(before + 1, exTool.DropDownItems.Count)
+                Assert.Equal("MenuSelect", exTool.DropDownItems(0).Name)
+                Assert.Equal("SELECT_UI", exTool.DropDownItems(0).Text)
+            End Sub)
+        Finally
+            File.Delete(insertMenu)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub FlowWindowDoubleClickRunsTheUnitsUIAndShowsTheUnitAsTheUISavedIt()
         UseStartedSampleData()
         Dim args As String = Nothing
