@@ -214,7 +214,7 @@ Partial Public Class MainWindow
 
                 Dim indata As String = ""
                 ' Integer.Parse throws when LayoutNoLocal_IoCommand is empty or not a number. The
-                ' outer Catch then ends OnLoad quietly, skipping all layout setup.
+                ' outer Catch then shows the error and ends OnLoad, skipping all layout setup.
                 GetGlobalData("LayoutNoLocal_IoCommand", indata)
                 Dim out As LayoutSetting = New LayoutSetting(Integer.Parse(indata))
                 Dim inl As LayoutSetting = New LayoutSetting(LayoutNo)
@@ -333,7 +333,7 @@ Partial Public Class MainWindow
 
         Catch ex As OutOfMemoryException
             ' Out of memory is reported and then ends the application, and any failure while
-            ' reporting is ignored. Every other exception is swallowed, leaving the form open with
+            ' reporting is ignored. Every other exception is shown, leaving the form open with
             ' setup possibly incomplete.
             Try
                 FZ_CustomControl.SharedClass.ExceptionOutOfMemory(ex, True)
@@ -341,7 +341,7 @@ Partial Public Class MainWindow
             Catch ex_e As Exception
             End Try
         Catch ex As Exception
-
+            FZ_CustomControl.MessageDialog.Show(ex.Message)
         End Try
     End Sub
 
