@@ -379,7 +379,9 @@ Public Class MeasureWindow
                 reMeasCnt += 1
         End Select
         If ret = 0 Then
-            ret = SelectNextImage(False)
+            ' This runs on ContinueMeasureForm's measuring thread; the next image, which sets the
+            ' labels and the list, is chosen on the window's own thread.
+            ret = CInt(Me.Invoke(New Func(Of Boolean, Integer)(AddressOf SelectNextImage), False))
         End If
         Return ret
     End Function
