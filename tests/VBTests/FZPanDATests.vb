@@ -289,6 +289,42 @@ Public Class FZPanDATests
     End Sub
 
     <Fact>
+    Public Sub MeasureWindowContinuousRunOnImageFilesStepsThroughThemOnTheWindowsThread()
+        UseStartedSampleData()
+        Dim imageFolder As String = FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.FZ_GLASS)
+        Directory.CreateDirectory(imageFolder)
+        For Each name As String In {"run1.bmp", "run2.bmp", "run3.bmp"}
+            Using b As New Bitmap(8, 4)
+                b.Save(Path.Combine(imageFolder, name), Imaging.ImageFormat.Bmp)
+            End Using
+        Next
+        RunMain(Sub(w)
+                    Dim measure As MeasureWindow = Panel(Of MeasureWindow)(w)
+                    Dim pick = OnShown(Of FZ_CustomControl.FileExplorer)(Sub(f)
+                                                                             SettingUIRun.Find(Of ListBox)(f, "lstEntries").SelectedItem = "run1.bmp"
+                                                                             SettingUIRun.Find(Of Button)(f, "btnOK").PerformClick()
+                                                                         End Sub)
+                    Click(SettingUIRun.Find(Of Control)(measure, "btnSelectImageFile"))
+                    Assert.True(pick())
+                    Dim label As Label = SettingUIRun.Find(Of Label)(measure, "LabelFileName")
+                    Dim ui As Threading.Thread = Threading.Thread.CurrentThread
+                    Dim offThread As Boolean = False
+                    Dim steps As Integer = 0
+                    AddHandler label.TextChanged, Sub()
+                                                      steps += 1
+                                                      If Threading.Thread.CurrentThread IsNot ui Then offThread = True
+                                                  End Sub
+                    SettingUIRun.Find(Of CheckBox)(measure, "chkRunningMeas").Checked = True
+                    Dim count As Integer = Measurement.MeasureCount
+                    Click(SettingUIRun.Find(Of Control)(measure, "btnMeasureImageFile"))
+                    Assert.Equal(count + 3, Measurement.MeasureCount)
+                    Assert.Equal(3, steps)
+                    Assert.False(offThread)
+                End Sub)
+        Measurement.Clear()
+    End Sub
+
+    <Fact>
     Public Sub ClosingRefusedWhileTheMacroEditorIsOpenLeavesTheMeasurementRunning()
         UseStartedSampleData()
         RunMain(Sub(w)
