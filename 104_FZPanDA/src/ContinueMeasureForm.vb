@@ -154,7 +154,8 @@ Public Class ContinueMeasureForm
                                 End If
                             Catch
                                 Me.OpenTextData("FZ-PanDA")
-                                MessageDialog.Show(GetText("ErrorFailedExec3"), GetText("JudgeMonitorBtn1"))
+                                ' Like the judgement dialog, the message is shown on the UI thread.
+                                Me.Invoke(New MethodInvoker(Sub() MessageDialog.Show(GetText("ErrorFailedExec3"), GetText("JudgeMonitorBtn1"))))
                                 Me.CloseTextData()
                                 Exit Do
                             End Try
