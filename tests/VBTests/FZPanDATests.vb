@@ -263,25 +263,36 @@ Public Class FZPanDATests
         Assert.Equal("eng", saved.GetValue("Configuration", "language"))
     End Sub
 
-    <Fact>
-    Public Sub MeasureWindowNextSkipsAnImageFileRemovedSinceItWasListed()
-        UseStartedSampleData()
+    ''' <summary>Small bitmaps of these names in the image-file folder, which is returned.</summary>
+    Private Shared Function ImageFiles(ByVal ParamArray names As String()) As String
         Dim imageFolder As String = FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.FZ_GLASS)
         Directory.CreateDirectory(imageFolder)
-        For Each name As String In {"step1.bmp", "step2.bmp", "step3.bmp"}
+        For Each name As String In names
             Using b As New Bitmap(8, 4)
                 b.Save(Path.Combine(imageFolder, name), Imaging.ImageFormat.Bmp)
             End Using
         Next
+        Return imageFolder
+    End Function
+
+    ''' <summary>The measure window's image-file button, and the file chosen in the explorer it opens.</summary>
+    Private Shared Sub PickImageFile(ByVal measure As MeasureWindow, ByVal name As String)
+        Dim pick = OnShown(Of FZ_CustomControl.FileExplorer)(Sub(f)
+                                                                 SettingUIRun.Find(Of ListBox)(f, "lstEntries").SelectedItem = name
+                                                                 SettingUIRun.Find(Of Button)(f, "btnOK").PerformClick()
+                                                             End Sub)
+        Click(SettingUIRun.Find(Of Control)(measure, "btnSelectImageFile"))
+        Assert.True(pick())
+    End Sub
+
+    <Fact>
+    Public Sub MeasureWindowNextSkipsAnImageFileRemovedSinceItWasListed()
+        UseStartedSampleData()
+        Dim imageFolder As String = ImageFiles("step1.bmp", "step2.bmp", "step3.bmp")
         RunMain(Sub(w)
                     Dim measure As MeasureWindow = Panel(Of MeasureWindow)(w)
                     SettingUIRun.Find(Of CheckBox)(measure, "chkAutoReMeasure").Checked = False
-                    Dim pick = OnShown(Of FZ_CustomControl.FileExplorer)(Sub(f)
-                                                                             SettingUIRun.Find(Of ListBox)(f, "lstEntries").SelectedItem = "step1.bmp"
-                                                                             SettingUIRun.Find(Of Button)(f, "btnOK").PerformClick()
-                                                                         End Sub)
-                    Click(SettingUIRun.Find(Of Control)(measure, "btnSelectImageFile"))
-                    Assert.True(pick())
+                    PickImageFile(measure, "step1.bmp")
                     File.Delete(Path.Combine(imageFolder, "step2.bmp"))
                     Click(SettingUIRun.Find(Of Control)(measure, "btnMeasureNext"))
                     Assert.Equal(Path.Combine(imageFolder, "step3.bmp"), SettingUIRun.Find(Of Label)(measure, "LabelFileName").Text)
@@ -291,21 +302,10 @@ Public Class FZPanDATests
     <Fact>
     Public Sub MeasureWindowContinuousRunOnImageFilesStepsThroughThemOnTheWindowsThread()
         UseStartedSampleData()
-        Dim imageFolder As String = FZ_FormBase.FZ_FormBase.GetFzPath(FZ_FormBase.FZ_FormBase.FzPathKind.FZ_GLASS)
-        Directory.CreateDirectory(imageFolder)
-        For Each name As String In {"run1.bmp", "run2.bmp", "run3.bmp"}
-            Using b As New Bitmap(8, 4)
-                b.Save(Path.Combine(imageFolder, name), Imaging.ImageFormat.Bmp)
-            End Using
-        Next
+        ImageFiles("run1.bmp", "run2.bmp", "run3.bmp")
         RunMain(Sub(w)
                     Dim measure As MeasureWindow = Panel(Of MeasureWindow)(w)
-                    Dim pick = OnShown(Of FZ_CustomControl.FileExplorer)(Sub(f)
-                                                                             SettingUIRun.Find(Of ListBox)(f, "lstEntries").SelectedItem = "run1.bmp"
-                                                                             SettingUIRun.Find(Of Button)(f, "btnOK").PerformClick()
-                                                                         End Sub)
-                    Click(SettingUIRun.Find(Of Control)(measure, "btnSelectImageFile"))
-                    Assert.True(pick())
+                    PickImageFile(measure, "run1.bmp")
                     Dim label As Label = SettingUIRun.Find(Of Label)(measure, "LabelFileName")
                     Dim ui As Threading.Thread = Threading.Thread.CurrentThread
                     Dim offThread As Boolean = False
