@@ -14,53 +14,22 @@ Public Class FZToolWithMainTests
     <Fact>
     Public Sub PastesLineZeroSettingsOntoLineOneOnExecute()
         Dim folder As String = UseSampleData()
-        File.AppendAllText(Path.Combine(folder, "system.ini"), vbCrLf & "[SystemInfo]" & vbCrLf & "OperatingMode=9" & vbCrLf & "CoreRACount=2" & vbCrLf)
-        FZPlatform.DataStore.Reload()
         Directory.CreateDirectory(Path.Combine(folder, "SettingData"))
         Directory.CreateDirectory(Path.Combine(folder, "SettingData1"))
         File.WriteAllText(Path.Combine(folder, "SettingData", "MacroIO.ini"), "line0")
         File.WriteAllText(Path.Combine(folder, "SettingData1", "MacroIO.ini"), "line1")
-        Environment.SetEnvironmentVariable("FZ_DRIVE_C", Path.GetTempPath())
-        Dim started As Boolean, pastedBeforeExecute As String = Nothing, copied As String = Nothing, copyCaption As String = Nothing
-        Dim leftOpen As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
-        Dim act As EventHandler = Nothing
-        act = Sub(sender, e)
-                  ' Simulation mode is expected: the warning of live mode ends the run.
-                  For Each warning In Application.OpenForms.OfType(Of FZ_ToolWithMain.MemoryCheckForm)()
-                      warning.DialogResult = DialogResult.Cancel
-                  Next
-                  ' The main window alone, once its start has chosen the backup place (a window another test left open
-                  ' doesn't count; the start dialog may close before the start goes on).
-                  Dim open As Form() = Application.OpenForms.Cast(Of Form)().Except(leftOpen).ToArray()
-                  If Not started OrElse open.Length <> 1 OrElse DirectCast(open(0), FZ_ToolWithMain.FZ_LineMaintenanceForm).backupFolder = "" Then Return
-                  RemoveHandler Application.Idle, act
-                  Dim f = DirectCast(open(0), FZ_ToolWithMain.FZ_LineMaintenanceForm)
-                  copyCaption = SettingUIRun.Find(Of Control)(f, "btnCopy").Text
-                  Dim before As TreeView = SettingUIRun.Find(Of TreeView)(f, "tvBeforeEdit")
-                  before.SelectedNode = Node(before, "Line0", "MacroIO")
-                  FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnCopy"))
-                  copied = before.SelectedNode.Text
-                  Node(SettingUIRun.Find(Of TreeView)(f, "tvAfterEdit"), "Line1", "MacroIO").Checked = True
-                  FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnPaste"))
-                  pastedBeforeExecute = File.ReadAllText(Path.Combine(folder, "SettingData1", "MacroIO.ini"))
-                  Using ok = SettingUIRun.OnDialog(Of FZ_CustomControl.MessageDialog)(Sub(m) SettingUIRun.Find(Of Button)(m, "btnOK").PerformClick())
-                      FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnExcute"))
-                  End Using
-                  f.Close()
-              End Sub
-        AddHandler Application.Idle, act
-        Using startup = SettingUIRun.OnDialog(Of FZ_ToolWithMain.StartUpComfirmForm)(Sub(d)
-                                                                                           started = True
-                                                                                           d.DialogResult = DialogResult.OK
-                                                                                       End Sub)
-            Try
-                Assert.Equal(0, FZ_ToolWithMain.FZ_LineMaintenanceForm.Main({}))
-            Finally
-                RemoveHandler Application.Idle, act
-                Environment.SetEnvironmentVariable("FZ_DRIVE_C", Nothing)
-            End Try
-            Assert.True(startup.Shown)
-        End Using
+        Dim pastedBeforeExecute As String = Nothing, copied As String = Nothing, copyCaption As String = Nothing
+        RunTool(folder, New List(Of String), Sub(f)
+                                                 copyCaption = SettingUIRun.Find(Of Control)(f, "btnCopy").Text
+                                                 Dim before As TreeView = SettingUIRun.Find(Of TreeView)(f, "tvBeforeEdit")
+                                                 before.SelectedNode = Node(before, "Line0", "MacroIO")
+                                                 FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnCopy"))
+                                                 copied = before.SelectedNode.Text
+                                                 Node(SettingUIRun.Find(Of TreeView)(f, "tvAfterEdit"), "Line1", "MacroIO").Checked = True
+                                                 FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnPaste"))
+                                                 pastedBeforeExecute = File.ReadAllText(Path.Combine(folder, "SettingData1", "MacroIO.ini"))
+                                                 FZPanDATests.Click(SettingUIRun.Find(Of Control)(f, "btnExcute"))
+                                             End Sub)
         ' The designer's TextIdent reads the table the window opened.
         Assert.Equal("Copy", copyCaption)
         Assert.Equal("Macro I/O (copied)", copied)
@@ -89,6 +58,12 @@ Public Class FZToolWithMainTests
                                      End Sub
         Dim act As EventHandler = Nothing
         act = Sub(sender, e)
+                  ' Simulation mode is expected: the warning of live mode ends the run.
+                  For Each warning In Application.OpenForms.OfType(Of FZ_ToolWithMain.MemoryCheckForm)()
+                      warning.DialogResult = DialogResult.Cancel
+                  Next
+                  ' The main window alone, once its start has chosen the backup place (a window another test left open
+                  ' doesn't count; the start dialog may close before the start goes on).
                   Dim open As Form() = Application.OpenForms.Cast(Of Form)().Except(leftOpen).ToArray()
                   If Not started OrElse open.Length <> 1 OrElse DirectCast(open(0), FZ_ToolWithMain.FZ_LineMaintenanceForm).backupFolder = "" Then Return
                   RemoveHandler Application.Idle, act
